@@ -1,0 +1,486 @@
+Option Compare Text
+
+Imports System.Globalization
+Imports System.Text
+Imports PSTaskDialog
+
+Partial Public Class FMain
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' The status label shows every message, but only text starting with "Error" also raises a
+    ''' message box. The tick timer is restarted on each call.
+    ''' </summary>
+    Public Function SaveMessage(ByVal text As String) As DialogResult
+        GetStatusTimeLabel().Text = text
+        If text.StartsWith("Error") Then MsgBox(text)
+
+        GetTickTimer().Start()
+    End Function
+
+    ''' <summary>
+    ''' The three password steps reuse one dialog in a fixed order. Cancelling the first or second
+    ''' step ends the sequence, and the result of the last step is not checked.
+    ''' </summary>
+    Private Sub ConfigurePassword(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Using setpassword As New FPassword
+            setpassword.SetOldRequired(True)
+            setpassword.SetStep(FPassword.PasswordStep.Temp)
+            If setpassword.ShowDialog = Windows.Forms.DialogResult.Cancel Then Exit Sub
+            setpassword.SetStep(FPassword.PasswordStep.Data)
+            If setpassword.ShowDialog = Windows.Forms.DialogResult.Cancel Then Exit Sub
+            setpassword.SetStep(FPassword.PasswordStep.GunBrokerReporting)
+            setpassword.ShowDialog()
+        End Using
+    End Sub
+
+    Private Sub RestoreBackup(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' ShowCommandBox returns the index of the chosen command, so 0 is "Restore from Backup"
+        ' and anything else, including Cancel, does nothing.
+        If cTaskDialog.ShowCommandBox(Me, My.Application.Info.ProductName, "Restore from Backup?", CommonStrings.RestoreHelp, Nothing, Nothing, Nothing, "&Restore from Backup;Cancel", False, eSysIcons.Warning, eSysIcons.Shield, 1) = 0 Then
+            Using fbr As New FBackupRestore
+                fbr.Action = FBackupRestore.BackupRestoreAction.Restore
+                If fbr.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+                    ' IsLoaded is cleared before the main window closes, the same as after a full
+                    ' reset.
+                    IsLoaded = False
+                    Me.Close()
+                End If
+            End Using
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The order matters here. The cleared dataset is written to both Data and BackupData before
+    ''' saving, so the stored backup holds the empty set too. Item directories are removed only
+    ''' after the settings are saved.
+    ''' </summary>
+    Private Sub ResetAllData(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If cTaskDialog.ShowCommandBox(Me, My.Application.Info.ProductName, CommonStrings.ClearAllItemsCaption, CommonStrings.ClearAllItemsContent, Nothing, Nothing, Nothing, CommonStrings.ClearAllItemsCommand, False, eSysIcons.Warning, eSysIcons.Shield, 1) = 0 Then
+            Globals.StorageData.Clear()
+            SettingsAccessor.GetSettings().Data = DataSetXmlHelper.GetDataSetXml(Globals.StorageData)
+            SettingsAccessor.GetSettings().BackupData = SettingsAccessor.GetSettings().Data
+            SettingsAccessor.GetSettings().Save()
+            IsLoaded = False
+            ' Each item's files live in a top-level directory named after its id, so deleting
+            ' every root directory removes all item files.
+            For Each section As String In Globals.Storage.ListDirectories(String.Empty)
+                Globals.Storage.DeleteDirectoryRecursive(section)
+            Next
+
+            cTaskDialog.MessageBox(Me, My.Application.Info.ProductName, CommonStrings.ClearAllItemsTitle, CommonStrings.ClearAllItemsText, eTaskDialogButtons.OK, eSysIcons.Information)
+
+            Me.Close()
+        End If
+    End Sub
+
+    Private Sub ShowAbout(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' Holding Shift opens the storage root in Explorer instead of the About box. This only
+        ' works when storage is an IsolatedFileStore; otherwise Shift does nothing.
+        If My.Computer.Keyboard.ShiftKeyDown Then
+            If TypeOf Globals.Storage Is IsolatedFileStore Then
+                Process.Start("explorer", DirectCast(Globals.Storage, IsolatedFileStore).GetRootDirectory())
+            End If
+        Else
+            Using form As New FAboutBox
+                form.ShowDialog()
+            End Using
+        End If
+    End Sub
+
+    Private Sub ShowHelp(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        AppStartup2.ShowHelp(Me, CommonStrings.MainHelp)
+    End Sub
+
+    Private Sub HelpRequested(ByVal sender As Object, ByVal hlpevent As System.Windows.Forms.HelpEventArgs) Handles MyBase.HelpRequested
+        AppStartup2.ShowHelp(Me, CommonStrings.MainHelp)
+    End Sub
+
+    ''' <summary>
+    ''' EditTypeList1 to EditTypeList12 differ only in which lookup table they pass to the same
+    ''' editor.
+    ''' </summary>
+    Private Sub EditTypeList1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Using edittypes As New FEditTypes
+            edittypes.SetTypesTable(Globals.StorageData.GetTable32())
+            edittypes.ShowDialog()
+        End Using
+    End Sub
+
+    Private Sub EditTypeList2(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Using edittypes As New FEditTypes
+            edittypes.SetTypesTable(Globals.StorageData.GetTable14())
+            edittypes.ShowDialog()
+        End Using
+    End Sub
+
+    Private Sub EditTypeList3(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Using edittypes As New FEditTypes
+            edittypes.SetTypesTable(Globals.StorageData.GetTable12())
+            edittypes.ShowDialog()
+        End Using
+    End Sub
+
+    Private Sub EditTypeList4(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Using edittypes As New FEditTypes
+            edittypes.SetTypesTable(Globals.StorageData.GetTable18())
+            edittypes.ShowDialog()
+        End Using
+    End Sub
+
+    Private Sub EditTypeList5(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Using edittypes As New FEditTypes
+            edittypes.SetTypesTable(Globals.StorageData.GetTable19())
+            edittypes.ShowDialog()
+        End Using
+    End Sub
+
+    Private Sub EditTypeList6(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Using edittypes As New FEditTypes
+            edittypes.SetTypesTable(Globals.StorageData.GetTable17())
+            edittypes.ShowDialog()
+        End Using
+    End Sub
+
+    Private Sub EditTypeList7(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Using edittypes As New FEditTypes
+            edittypes.SetTypesTable(Globals.StorageData.GetTable11())
+            edittypes.ShowDialog()
+        End Using
+    End Sub
+
+    Private Sub EditTypeList8(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Using edittypes As New FEditTypes
+            edittypes.SetTypesTable(Globals.StorageData.GetTable24())
+            edittypes.ShowDialog()
+        End Using
+    End Sub
+
+    Private Sub EditTypeList9(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Using edittypes As New FEditTypes
+            edittypes.SetTypesTable(Globals.StorageData.GetTable30())
+            edittypes.ShowDialog()
+        End Using
+    End Sub
+
+    Private Sub EditTypeList10(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Using edittypes As New FEditTypes
+            edittypes.SetTypesTable(Globals.StorageData.GetTable29())
+            edittypes.ShowDialog()
+        End Using
+    End Sub
+
+    Private Sub EditTypeList11(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Using edittypes As New FEditTypes
+            edittypes.SetTypesTable(Globals.StorageData.GetTable34())
+            edittypes.ShowDialog()
+        End Using
+    End Sub
+
+    Private Sub EditTypeList12(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Using edittypes As New FEditTypes
+            edittypes.SetTypesTable(Globals.StorageData.GetTable35())
+            edittypes.ShowDialog()
+        End Using
+    End Sub
+
+    Private Sub RunMaintenanceTask(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' The verification text, its sub text and the buttons are joined with vbLf into one
+        ' argument. Only the first command (index 0) resets the tables.
+        If cTaskDialog.ShowCommandBox(Me, My.Application.Info.ProductName, CommonStrings.NewTabletTaskCaption, CommonStrings.NewTabletTaskContent, Nothing, Nothing, Nothing, CommonStrings.NewTabletTaskVerification & vbLf & CommonStrings.NewTabletTaskVerificationSub & vbLf & CommonStrings.NewTabletTaskButtons, False, eSysIcons.Warning, eSysIcons.Shield, 1) = 0 Then
+            DataTableLoader.ResetTables()
+        End If
+    End Sub
+
+    Private Sub SetAccessoryView(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' Choosing the view that is already shown leaves the grid as it is.
+        If CurrentTable <> Globals.tabletype.accessory Then
+            CurrentTable = Globals.tabletype.accessory
+            LoadItemGrid()
+        End If
+    End Sub
+
+    Private Sub SetFirearmView(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If CurrentTable <> Globals.tabletype.firearm Then
+            CurrentTable = Globals.tabletype.firearm
+            LoadItemGrid()
+        End If
+    End Sub
+
+    Private Sub SetMaintenanceView(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If CurrentTable <> Globals.tabletype.maintenance Then
+            CurrentTable = Globals.tabletype.maintenance
+            LoadItemGrid()
+        End If
+    End Sub
+
+    Private Sub SetTargetView(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If CurrentTable <> Globals.tabletype.target Then
+            CurrentTable = Globals.tabletype.target
+            LoadItemGrid()
+        End If
+    End Sub
+
+    Private Sub SetComponentsView(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If CurrentTable <> Globals.tabletype.components Then
+            CurrentTable = Globals.tabletype.components
+            LoadItemGrid()
+        End If
+    End Sub
+
+    Private Sub ReloadItems(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        OpenSelectedItem(Nothing, Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' Deletion runs in this order: linked maintenance entries with their attributes, then every
+    ''' relationship row for the item, then the item's own attributes and row, then AcceptChanges,
+    ''' then the item's directory.
+    ''' </summary>
+    Private Sub DeleteSelectedItem(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If GetItemsGrid().CurrentRow Is Nothing Then Exit Sub
+        If cTaskDialog.ShowCommandBox(Me, My.Application.Info.ProductName, String.Format(CultureInfo.CurrentCulture, CommonStrings.DeleteDataRowTaskCaptionTemp, GetItemsGrid().CurrentRow.Cells("colName").Value.ToString), CommonStrings.DeleteDataRowTaskContent, Nothing, Nothing, Nothing, CommonStrings.DeleteDataRowTaskVerificationSimple, False, eSysIcons.Warning, eSysIcons.Shield, 1) = 0 Then
+            Dim id As Integer = CInt(GetItemsGrid().CurrentRow.Cells("colID").Value)
+            ' id is an Integer, so concatenating it into the filter needs no quoting.
+            For Each row As StorageDataSet.ItemRelationshipRow In Globals.StorageData.GetTable05().Select("ItemId=" & id)
+                If Globals.StorageData.GetTable03().FromItemId(row.ID).ItemType = Globals.tabletype.maintenance.ToString Then
+                    For Each child As StorageDataSet.AttributeRow In Globals.StorageData.GetTable01().Select(String.Format(CultureInfo.CurrentCulture, CurrentItemCondition, row.ID))
+                        child.Delete()
+                    Next
+                    Globals.StorageData.GetTable03().FromItemId(row.ID).Delete()
+                End If
+                row.Delete()
+            Next
+
+            For Each child As StorageDataSet.AttributeRow In Globals.StorageData.GetTable01().Select(String.Format(CultureInfo.CurrentCulture, CurrentItemCondition, id))
+                child.Delete()
+            Next
+
+            Globals.StorageData.GetTable03().FromItemId(id).Delete()
+
+            ' AcceptChanges removes the rows marked as deleted from their tables before the
+            ' background save runs.
+            Globals.StorageData.AcceptChanges()
+
+            ' This name must match the directory the item's files were stored under, which is the
+            ' id as text.
+            Globals.Storage.DeleteDirectoryRecursive(id.ToString(CultureInfo.CurrentCulture))
+
+            StartBackgroundSave()
+            LoadItemGrid()
+        End If
+    End Sub
+
+    Private Sub EditColumns(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Using edit As New FEditColumns
+            edit.SetTableKind(CurrentTable)
+            edit.ShowDialog()
+        End Using
+        ' The grid is reloaded even if the column editor was cancelled.
+        LoadItemGrid()
+    End Sub
+
+    Private Sub ToggleArchivedImage(ByVal sender As Object, ByVal e As EventArgs)
+        ' The icon and the ShowArchivedItems setting change together. Bitmap10 means archived
+        ' items are being shown.
+        If Not SettingsAccessor.GetSettings().ShowArchivedItems Then
+            GetTenthToolbarButton().Image = ImageResources.GetBitmap10()
+            SettingsAccessor.GetSettings().ShowArchivedItems = True
+        Else
+            GetTenthToolbarButton().Image = ImageResources.GetBitmap11()
+            SettingsAccessor.GetSettings().ShowArchivedItems = False
+        End If
+
+        LoadItemGrid()
+    End Sub
+
+    Private Sub ToggleArchived(ByVal sender As Object, ByVal e As EventArgs)
+        If GetItemsGrid().CurrentRow Is Nothing Then Exit Sub
+        Dim id As Integer = CInt(GetItemsGrid().CurrentRow.Cells("colID").Value)
+        ' This flips the Archived flag. It is committed and saved at once, then the grid is
+        ' reloaded so the item shows or hides according to ShowArchivedItems.
+        Globals.StorageData.GetTable03().FromItemId(id).Archived = CBool(IIf(Globals.StorageData.GetTable03().FromItemId(id).Archived, False, True))
+        Globals.StorageData.AcceptChanges()
+        StartBackgroundSave()
+        LoadItemGrid()
+    End Sub
+
+    ''' <summary>
+    ''' Export columns are the visible grid columns. Values come from the attribute table, looked up
+    ''' by item id, current kind and column name, not from the grid cells. The one exception is
+    ''' colName, which is copied from the grid. A missing attribute leaves the cell empty.
+    ''' </summary>
+    Private Sub ExportToFile(ByVal sender As Object, ByVal e As EventArgs)
+        Dim export As SaveFileDialog = GetExportFileDialog()
+        export.InitialDirectory = SettingsAccessor.GetSettings().LastExportLocation
+        export.AddExtension = True
+        export.DefaultExt = ".csv"
+        ' The default file name is the enum name, for example "firearm.csv".
+        export.FileName = CurrentTable.ToString & ".csv"
+        export.Filter = CommonStrings.ExportFilter
+
+        If export.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+
+        ' The folder is remembered as soon as a file is chosen, even if writing the file then
+        ' fails.
+        SettingsAccessor.GetSettings().LastExportLocation = System.IO.Path.GetDirectoryName(export.FileName)
+
+        Using dt As New DataTable
+            dt.Locale = CultureInfo.CurrentCulture
+            Dim columns As New List(Of String)
+            For Each column As DataGridViewColumn In GetItemsGrid().Columns
+                If column.Visible Then
+                    dt.Columns.Add(column.Name)
+                    columns.Add(column.Name)
+                End If
+            Next
+            For Each row As DataGridViewRow In GetItemsGrid().Rows
+                Dim nr As DataRow = dt.NewRow()
+                nr.Item("colName") = row.Cells("colName").Value
+                For Each field As String In columns
+                    Dim value As StorageDataSet.AttributeRow = Globals.StorageData.GetTable01().GetAttribute(CInt(row.Cells("colID").Value), CurrentTable.ToString, field)
+                    If value IsNot Nothing Then
+                        nr.Item(field) = value.Value
+                    End If
+                Next
+                dt.Rows.Add(nr)
+            Next
+
+            Dim csv As New CsvWriter
+            csv.SetIncludeHeader(True)
+            ' An existing file is overwritten rather than appended to. Text is written in the
+            ' system's default ANSI code page.
+            My.Computer.FileSystem.WriteAllText(export.FileName, csv.WriteTable(dt), False, Encoding.Default)
+
+            cTaskDialog.MessageBox(Me, My.Application.Info.ProductName, CommonStrings.ExportCompleteTaskCaption, CommonStrings.ExportCompleteTaskContent, eTaskDialogButtons.OK, eSysIcons.Information)
+        End Using
+        export = Nothing
+    End Sub
+
+    ''' <summary>
+    ''' Report columns come from the edit form for the current kind. The form is created only so its
+    ''' controls can be walked in tab order, and it is disposed right after.
+    ''' </summary>
+    Private Sub ShowReport(ByVal sender As Object, ByVal e As EventArgs)
+        Dim dt As New DataTable
+        Try
+            dt.Locale = CultureInfo.CurrentCulture
+            Dim columns As New List(Of String)
+
+            dt.Columns.Add("colName")
+
+            Dim form As Form = Nothing
+            Select Case CurrentTable
+                Case Globals.tabletype.accessory
+                    form = New FAccessory
+                Case Globals.tabletype.ammunition
+                    form = New FAmmunition
+                Case Globals.tabletype.firearm
+                    form = New FFirearm
+                Case Globals.tabletype.maintenance
+                    form = New FMaintenance
+                Case Globals.tabletype.target
+                    form = New FTarget
+                Case Globals.tabletype.components
+                    form = New FComponents
+            End Select
+            Dim c As Control = form.GetNextControl(Me, True)
+
+            While c IsNot Nothing
+                ' Only a control whose Tag names a field defined for this kind becomes a column.
+                ' Tags must be unique and must not be "colName", because DataTable.Columns.Add
+                ' throws on a repeated name.
+                If c.Tag IsNot Nothing AndAlso Not String.IsNullOrEmpty(c.Tag.ToString) Then
+                    If Globals.StorageData.GetTable02().FindByTypeField(CurrentTable.ToString, c.Tag.ToString) IsNot Nothing Then
+                        dt.Columns.Add(c.Tag.ToString)
+                        columns.Add(c.Tag.ToString)
+                    End If
+                End If
+                c = form.GetNextControl(c, True)
+            End While
+            form.Dispose()
+
+            For Each row As DataGridViewRow In GetItemsGrid().Rows
+                Dim nr As DataRow = dt.NewRow
+                nr.Item("colName") = row.Cells("colName").Value
+                For Each field As String In columns
+                    Dim ar As StorageDataSet.AttributeRow = Globals.StorageData.GetTable01().GetAttribute(CInt(row.Cells("colID").Value), CurrentTable.ToString, field)
+                    If ar IsNot Nothing Then nr.Item(field) = ar.Value
+                Next
+                dt.Rows.Add(nr)
+            Next
+
+            Using report As New FReport
+                report.ReportDataTable = dt
+
+                ' ProperCase turns the enum name into a title, for example "firearm" becomes
+                ' "Firearm".
+                report.ItemType = StrConv(CurrentTable.ToString, VbStrConv.ProperCase)
+                report.ShowDialog()
+            End Using
+
+        Finally
+            dt.Dispose()
+        End Try
+    End Sub
+
+    Private Sub OnReloadRequested(ByVal sender As Object, ByVal e As EventArgs)
+        OpenSelectedItem(sender, Nothing)
+    End Sub
+
+    Private Sub OnDeleteRequested(ByVal sender As Object, ByVal e As EventArgs)
+        DeleteSelectedItem(sender, e)
+    End Sub
+
+    ''' <summary>
+    ''' The edit form opens on the selected id in duplicate mode. A background save starts only when
+    ''' the form returns OK, but the grid is reloaded either way.
+    ''' </summary>
+    Private Sub DuplicateSelectedItem(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If GetItemsGrid().CurrentRow Is Nothing Then Exit Sub
+        Dim r As DialogResult = DialogResult.Cancel
+        Select Case CurrentTable
+            Case Globals.tabletype.accessory
+                Using f As New FAccessory
+                    f.Id = CInt(GetItemsGrid().CurrentRow.Cells("colID").Value)
+                    f.Duplicate = True
+                    r = f.ShowDialog
+                End Using
+            Case Globals.tabletype.ammunition
+                Using f As New FAmmunition
+                    f.Id = CInt(GetItemsGrid().CurrentRow.Cells("colID").Value)
+                    f.Duplicate = True
+                    r = f.ShowDialog
+                End Using
+            Case Globals.tabletype.firearm
+                Using f As New FFirearm
+                    f.Id = CInt(GetItemsGrid().CurrentRow.Cells("colID").Value)
+                    f.Duplicate = True
+                    r = f.ShowDialog
+                End Using
+            Case Globals.tabletype.maintenance
+                Using f As New FMaintenance
+                    f.Id = CInt(GetItemsGrid().CurrentRow.Cells("colID").Value)
+                    f.Duplicate = True
+                    r = f.ShowDialog
+                End Using
+            Case Globals.tabletype.target
+                Using f As New FTarget
+                    f.Id = CInt(GetItemsGrid().CurrentRow.Cells("colID").Value)
+                    f.Duplicate = True
+                    r = f.ShowDialog
+                End Using
+            Case Globals.tabletype.components
+                Using f As New FComponents
+                    f.Id = CInt(GetItemsGrid().CurrentRow.Cells("colID").Value)
+                    f.Duplicate = True
+                    r = f.ShowDialog
+                End Using
+        End Select
+        If r = System.Windows.Forms.DialogResult.OK Then
+            StartBackgroundSave()
+        End If
+        LoadItemGrid()
+    End Sub
+
+End Class

@@ -1,0 +1,363 @@
+Option Compare Text
+
+Imports System.ComponentModel
+
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Public Class FMain
+    Inherits System.Windows.Forms.Form
+
+    Private CurrentTable As Globals.tabletype = Globals.tabletype.firearm
+    Public Property IsLoaded As Boolean = False
+    Private WithEvents _clearSearchTimer As New System.Windows.Forms.Timer()
+    Private _selectedIndex As Integer = -1
+    Private _components As System.ComponentModel.IContainer
+    Friend WithEvents _mainToolStrip As System.Windows.Forms.ToolStrip
+    Friend WithEvents _statusStrip As System.Windows.Forms.StatusStrip
+    Friend WithEvents _ammunitionButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _firearmsButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _targetsButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _dataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents _mainSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _mainSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _mainSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _utilitiesDropDown As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents _utilitiesContextMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents _changePasswordItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _folderBrowserDialog As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents _openFileDialog As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents _accessoriesButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _mainSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _idColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents _makeColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents _modelColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents _caliberColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents _serialNumberColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents _roundCountColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents _maintenanceButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _mainSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _editListsItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _countryListItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _caliberListItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _subMenuStrip As System.Windows.Forms.ToolStrip
+    Friend WithEvents _addButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _editButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _deleteButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _editColumnsButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _showArchiveButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _archiveButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _firearmTypesItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _mainSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _ammunitionTypesItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _accessoryTypesItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _firearmManufacturersItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _ammunitionManufacturersItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _accessoryManufacturersItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _sightListItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _finishListItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _conditionListItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _storageLocationsItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _saveFileDialog As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents _dataItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _backupDataItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _restoreDataItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _clearDataItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _rollbackChangesItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _printDropDown As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents _previewItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _printItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _aboutItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _maintenanceTypesItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _helpItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _peopleItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _visitWebsiteItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _archiveContextMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents _editItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _deleteItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _archiveItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _unArchiveContextMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents _viewEditItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _unArchiveItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _deleteItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _duplicateItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _duplicateItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _directionsItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _lightConditionsItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _targetTypesItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _statusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents _statusLabel2 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents _statusLabel3 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents _checkForNewReleaseItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _rankingsItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _mainSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _reloadAllDefaultsItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _caseTypeItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _bulletManufacturerItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _powderTypeItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _primerListItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _wadTypesItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _preferencesItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _automaticBackupsItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _statusTypesItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _helpProvider As System.Windows.Forms.HelpProvider
+    Friend WithEvents _whatsNewItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _stockTypesItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _exportDropDown As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents _csvForSpreadsheetsItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _htmlReportItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _htmlReportSelectedItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _componentsButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _mainSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents _brassItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _lubeItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _miscComponentItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _showReloadingComponentDataItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _csvBelowColumnsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents _backgroundWorker As BackgroundWorker
+    Friend WithEvents _searchTextBox As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents _searchButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents _mainSeparator9 As System.Windows.Forms.ToolStripSeparator
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    Private Sub sTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _clearSearchTimer.Tick
+        ' Stopping first makes each Start clear the label only once.
+        _clearSearchTimer.Stop()
+        _statusLabel3.Text = String.Empty
+    End Sub
+
+    Private Sub OnFormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        AppStartup2.LogMessage(Name, sConst.cBegin, "Version", My.Application.Info.Version.ToString)
+
+        Me.Text = My.Application.Info.ProductName
+        Me.Icon = ImageResources.GetIcon3()
+        PSTaskDialog.cTaskDialog.ForceEmulationMode = SettingsAccessor.GetSettings().PromptForceEmulation
+
+        'Make sure I am licensed
+        If SettingsAccessor.GetSettings().EKey = String.Empty Then
+            If FRegister.ShowDialog <> System.Windows.Forms.DialogResult.OK Then
+                Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
+                Me.Close()
+            End If
+        End If
+
+        ' An empty key means no password has been set yet: the password is first initialized
+        ' and then asked for again. Cancelling either dialog closes the form. With a key
+        ' present, a single prompt must return OK.
+        If SettingsAccessor.GetSettings().EKey = String.Empty Then
+            Using do_not_reload = New FPassword
+                do_not_reload.PasswordMode = FPassword.PasswordStep.Initialize
+                If do_not_reload.ShowDialog = DialogResult.Cancel Then
+                    Me.Close()
+                    Exit Sub
+                End If
+                do_not_reload.PasswordMode = FPassword.PasswordStep.Reload
+                If do_not_reload.ShowDialog = DialogResult.Cancel Then
+                    Me.Close()
+                    Exit Sub
+                End If
+            End Using
+        Else
+            Using do_not_reload = New FPassword
+                If do_not_reload.ShowDialog <> System.Windows.Forms.DialogResult.OK Then
+                    Me.Close()
+                    AppStartup2.LogMessage(Me.Name, sConst.cAbort, do_not_reload.DialogResult.ToString)
+                    Exit Sub
+                End If
+            End Using
+        End If
+
+        ' Set only after the password step succeeds. OnFormClosing saves data and layout only
+        ' when this is True, so a start abandoned at the password prompt never overwrites the
+        ' stored data with an empty set.
+        IsLoaded = True
+        AppStartup2.LogMessage(Me.Name, "OnStart Loaded")
+        ' Copies the stored data string before anything is loaded or changed, so the state
+        ' found at start is kept apart from Data, which is overwritten on close.
+        SettingsAccessor.GetSettings().BackupData = SettingsAccessor.GetSettings().Data
+
+        DataSetXmlHelper.LoadDataSetXml(Globals.StorageData, SettingsAccessor.GetSettings().Data)
+
+        AppStartup2.LogMessage(Me.Name, "OnStart Created", "Parent", Globals.StorageData.GetTables().Count.ToString)
+
+        AppStartup2.LogMessage(Me.Name, "OnStart Load Defaults")
+        DataTableLoader.FillRowsFromResource(Globals.StorageData.GetTable02(), BulletSizeFile)
+        DataTableLoader.FillRowsFromResource(Globals.StorageData.GetTable04(), CaseLengthFile)
+        DataTableLoader.RegisterTables()
+
+        AppStartup2.LogMessage(Me.Name, "OnStart Load Complete")
+        For Each tables As DataTable In Globals.StorageData.GetTables()
+            ' Every prefixed table is sorted by name except the data-types and copy-fields
+            ' tables. The locations table gets its own sort on State below.
+            If tables.TableName.StartsWith(sConst.cTable_Prefix) Then
+                Select Case tables.TableName
+                    Case sConst.cTable_Data_Types, sConst.cTable_Copy_Fields
+                    Case Else
+                        tables.DefaultView.Sort = sConst.cField_Data_Name
+                End Select
+            End If
+        Next
+        Globals.StorageData.GetTable03().DefaultView.Sort = sConst.cTable_Locations_Fields.State.ToString
+        AppStartup2.LogMessage(Me.Name, "OnStart Grid Layout")
+        If String.IsNullOrEmpty(SettingsAccessor.GetSettings().LastMenu) = False Then
+            Try
+                ' A stale or unknown name makes Enum.Parse throw. The error is logged and the
+                ' default firearm table stays selected.
+                CurrentTable = CType([Enum].Parse(GetType(Globals.tabletype), CStr(SettingsAccessor.GetSettings().LastMenu)), Globals.tabletype)
+            Catch Ex As Exception
+                AppStartup2.LogMessage(Me.Name, "Unable to get last menu", Ex.Message)
+            End Try
+        End If
+        Try
+            ' IIf evaluates both arguments, so both bitmaps are always fetched. It returns
+            ' Object, hence the CType.
+            _showArchiveButton.Image = CType(IIf(SettingsAccessor.GetSettings().ShowArchivedItems, ImageResources.GetBitmap10(), ImageResources.GetBitmap11()), System.Drawing.Image)
+        Catch Ex As Exception
+            AppStartup2.LogMessage(Me.Name, "Unable to get archived image", Ex.Message)
+        End Try
+
+        AppStartup2.LogMessage(Me.Name, "OnStart Load Menu")
+
+        If String.IsNullOrEmpty(SettingsAccessor.GetSettings().MainLayout) = False Then
+            Try
+                Dim M_XML As New System.Xml.XmlDocument()
+                ' With no resolver, the layout XML cannot pull in external entities or DTDs.
+                M_XML.XmlResolver = Nothing
+                M_XML.LoadXml(SettingsAccessor.GetSettings().MainLayout)
+                Dim LayoutRectangle As Rectangle = CType(XmlSerializationHelper.Deserialize(M_XML, GetType(Rectangle)), Rectangle)
+                ' The saved size is always applied. The location is applied only when its
+                ' top-left corner lies inside a current screen, so a window saved on a monitor
+                ' that is no longer attached opens at the default position instead of
+                ' off-screen.
+                Me.Size = LayoutRectangle.Size
+                Dim onScreen As Boolean = False
+                For Each s As Screen In Screen.AllScreens
+                    ' Rectangle.Contains excludes the right and bottom edges: on a single
+                    ' 1920-pixel-wide screen, X = 1920 is off-screen.
+                    If s.Bounds.Contains(LayoutRectangle.Location) Then
+                        onScreen = True
+                    End If
+                Next
+                If onScreen Then
+                    Me.StartPosition = FormStartPosition.Manual
+                    Me.Location = LayoutRectangle.Location
+                End If
+            Catch ex As Exception
+                AppStartup2.LogMessage(Me.Name, "Unable to set layout", ex.Message)
+            End Try
+        End If
+
+        Me._statusLabel1.Text = String.Empty
+        Me._statusLabel2.Text = String.Empty
+        Me._statusLabel3.Text = String.Empty
+        LoadItemGrid()
+        ' The menu is given the drop-down button's width so it lines up under the button.
+        _utilitiesContextMenu.Width = _utilitiesDropDown.Width
+        AppStartup2.LogMessage(Me.Name, "OnStart Last menu")
+        Me._automaticBackupsItem.Checked = SettingsAccessor.GetSettings().AutoBackup
+        Me._showReloadingComponentDataItem.Checked = SettingsAccessor.GetSettings().ShowReloadingComponentData
+
+        ResizeFormToFit(Nothing, Nothing)
+
+        AppStartup2.LogMessage(Me.Name, "OnStart Last menu set")
+
+        For Each c As String In Globals.Storage.folders(String.Empty)
+            ' Only folders with numeric names are treated as item folders. Any failure, such
+            ' as a value too large for CInt, is swallowed and skips the rest of that folder
+            ' only.
+            If IsNumeric(c) Then
+                Try
+                    ' The file names are copied into a new list before anything is deleted.
+                    Dim ql As New List(Of String)
+
+                    ql.AddRange(Globals.Storage.files(c))
+                    ' A file with the image extension is deleted unless a file named as its
+                    ' name without that extension is in the same folder. List.Contains
+                    ' compares ordinally and case-sensitively, and Option Compare Text does
+                    ' not change that.
+                    For Each FileName As String In ql
+                        ' The extension is upper-cased before the comparison, so
+                        ' sConst.cImage_Extension has to be upper case to match.
+                        If System.IO.Path.GetExtension(FileName).ToUpperInvariant = sConst.cImage_Extension AndAlso
+                        Not ql.Contains(System.IO.Path.GetFileNameWithoutExtension(FileName)) Then
+                            Globals.Storage.delete(System.IO.Path.Combine(c, FileName))
+                        End If
+                    Next
+                    ' Any folder whose number has no row in table 03 is removed as a whole,
+                    ' including files kept above.
+                    If (Globals.StorageData.GetTable03().FindByfnID(CInt(c))) Is Nothing Then
+                        Globals.Storage.delete_folder(c)
+                    End If
+                Catch Ex As Exception
+                End Try
+            End If
+        Next
+        ' The label is set only when the session reports no changes; otherwise it stays empty
+        ' as cleared above.
+        If AppStartup2.Session.DataChanged() = False Then
+            AppStartup2.LogMessage(Me.Name, "Data Not Changed")
+            Me._statusLabel1.Text = "Data Not Changed"
+        End If
+
+        ' The status label is cleared 5000 ms, five seconds, after the timer is started.
+        _clearSearchTimer.Interval = 5000
+
+    End Sub
+
+    Private Sub OnFormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        AppStartup2.LogMessage(Name, "OnClose Begin")
+        If IsLoaded Then
+            Dim LayoutRectangle As New Rectangle
+            LayoutRectangle.Size = Me.Size
+            LayoutRectangle.Location = Me.Location
+            ' Size and location are stored together as a serialized Rectangle and read back
+            ' the same way in OnFormLoad.
+            SettingsAccessor.GetSettings().MainLayout = XmlSerializationHelper.SerializeToXmlDocument(LayoutRectangle).InnerXml
+            ' Called directly rather than through the BackgroundWorker, so the save finishes
+            ' on the UI thread before the backup dialog opens and before the form goes away.
+            SaveDataInBackground(Nothing, Nothing)
+
+            If SettingsAccessor.GetSettings().AutoBackup Then
+                AppStartup2.LogMessage(Me.Name, "Start auto backup")
+                Using f As New FBackupRestore
+                    ' The short date follows the current culture. Slashes are replaced because
+                    ' they are not allowed in file names; other separators are left as they
+                    ' are.
+                    f.rfdSF.FileName = System.IO.Path.Combine(SettingsAccessor.GetSettings().LastBackupLocation, String.Format(System.Globalization.CultureInfo.InvariantCulture, cBackup_Name_Format, DateTime.Today.ToShortDateString.Replace("/"c, "-"c)))
+                    f.Action = FBackupRestore.BackupRestoreAction.AutoBackup
+                    f.ShowDialog()
+                End Using
+            End If
+        End If
+
+    End Sub
+
+    Private Sub OnKeyDownTrap(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        ' Alt+Ctrl+E throws on purpose, so the exception leaves the form through its KeyDown
+        ' handler.
+        If e.Alt And e.Control And e.KeyCode = Keys.E Then
+            Throw New Exception("Fixing Serial Number Data")
+        End If
+    End Sub
+
+    Private Sub SaveDataInBackground(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+        AppStartup2.LogMessage(Me.Name, "Save Options File")
+        Try
+            SettingsAccessor.GetSettings().Data = DataSetXmlHelper.GetDataSetXml(Globals.StorageData)
+            SettingsAccessor.GetSettings().Save()
+            AppStartup2.LogMessage(Me.Name, "Options Saved")
+            ' Invoke runs SaveMessage on the UI thread, which is needed when this runs as
+            ' DoWork on a worker thread. Called from the UI thread, Invoke runs it inline.
+            Me.Invoke(New StringDialogHandler(AddressOf SaveMessage), "Options have been saved")
+        Catch Ex As Exception
+            AppStartup2.LogMessage(Me.Name, "Unable to save data", Ex.Message)
+            Me.Invoke(New StringDialogHandler(AddressOf SaveMessage), "Options have not been saved: " & Ex.Message)
+        End Try
+
+    End Sub
+
+    Private Sub StartBackgroundSave()
+        _backgroundWorker.RunWorkerAsync()
+    End Sub
+End Class
