@@ -16,11 +16,11 @@ Public NotInheritable Class ApplicationSettingsProvider
     Private mProvider As AppSettings
 
     ''' <summary>
-    ''' A "Write" folder beside the executable selects the file store; otherwise settings go to
-    ''' isolated storage.
+    ''' The folder beside the executable that makes AppStartup2 choose the file store (R._11)
+    ''' selects it here too; otherwise settings go to isolated storage.
     ''' </summary>
     Public Sub New()
-        If My.Computer.FileSystem.DirectoryExists(IO.Path.Combine(My.Application.Info.DirectoryPath, "Write")) Then
+        If My.Computer.FileSystem.DirectoryExists(IO.Path.Combine(My.Application.Info.DirectoryPath, R._11)) Then
             mProvider = New FileSettingsStore()
             AppStartup2.LogMessage(New String() {"XMLSettingsProvider", "Logging Enabled #1"})
         Else

@@ -62,7 +62,7 @@ Module AppStartup2
         Session = New SessionInfo()
         LogMessage(R._14 & Session.GetID())
 
-        Application.Run(My.Forms.MainForm)
+        Application.Run(My.Forms.FMain)
 
         RemoveHandler Application.ThreadException, AddressOf UIThreadHandler
         RemoveHandler AppDomain.CurrentDomain.UnhandledException, AddressOf NonUIThreadHandler
@@ -79,7 +79,7 @@ Module AppStartup2
 
     Private Sub UIThreadHandler(ByVal sender As Object, ByVal t As ThreadExceptionEventArgs)
         HandleError(t.Exception)
-        My.Forms.MainForm.IsLoaded = False
+        My.Forms.FMain.IsLoaded = False
         Application.Exit()
     End Sub
 

@@ -11,9 +11,9 @@ Friend NotInheritable Class DataSetXmlHelper
             doc.XmlResolver = Nothing
             doc.LoadXml(xml)
             Try
-                Globals.Session.kw(doc)
+                Globals.Session.DecryptXmlDocument(doc)
                 Using reader As New System.Xml.XmlNodeReader(doc)
-                    ' The data set is cleared only after kw has run, and then refilled. Null or
+                    ' The data set is cleared only after DecryptXmlDocument has run, and then refilled. Null or
                     ' empty input leaves it unchanged.
                     dataSet.Clear()
                     dataSet.ReadXml(reader)
@@ -26,11 +26,11 @@ Friend NotInheritable Class DataSetXmlHelper
     Friend Shared Function GetDataSetXml(ByVal dataSet As DataSet) As String
         Dim doc As New System.Xml.XmlDocument()
         Using writer As New System.IO.StringWriter(System.Globalization.CultureInfo.CurrentCulture)
-            ' The data set is written to text and parsed again so that kv gets a DOM to work on.
+            ' The data set is written to text and parsed again so that EncryptXmlElement gets a DOM to work on.
             dataSet.WriteXml(writer)
             doc.LoadXml(writer.ToString())
         End Using
-        Globals.Session.kv(doc, ResourceStrings.aap(618662871))
+        Globals.Session.EncryptXmlElement(doc, ResourceStrings.aap(618662871))
         Return doc.InnerXml
     End Function
 

@@ -7,7 +7,7 @@ Friend NotInheritable Class EmbeddedResources
 		' spaces.
 		Dim ns As String = Replace(GetType(BriteRen.FMain).Namespace, "_", " ",,,CompareMethod.Binary)
 
-		Dim assemblyNames As String() = aw.vz(runningAssembly)
+		Dim assemblyNames As String() = runningAssembly.GetManifestResourceNames()
 		Dim finalNames As New List(Of String)()
 		For Each name As String In assemblyNames
 			' Removing the namespace prefix gives the same short form that GetResourceStream

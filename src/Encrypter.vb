@@ -89,8 +89,7 @@ Friend NotInheritable Class KeyProtector
     Friend Sub EncryptXmlElement(ByVal xmlDoc As Xml.XmlDocument, ByVal elementXPath As String)
         Dim keyName As String = "rsaKey"
         Dim elementToEncrypt As Xml.XmlElement = DirectCast(xmlDoc.SelectSingleNode(elementXPath), Xml.XmlElement)
-        Using key As New Security.Cryptography.RijndaelManaged()
-            key.KeySize = 256
+        Using key As New Security.Cryptography.TripleDESCryptoServiceProvider()
             Dim eXml As New Security.Cryptography.Xml.EncryptedXml()
             Dim encrElem As Byte() = eXml.EncryptData(elementToEncrypt, key, False)
 

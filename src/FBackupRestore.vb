@@ -107,7 +107,7 @@ Public Class FBackupRestore
       Me.ProgressBar1.Minimum = 0
       Me.ProgressBar1.Value = 0
       ' One more than the file count, so the bar stays short of full until the method returns.
-      Me.ProgressBar1.Maximum = Globals.Storage.GetAll(String.Empty).Count + 1
+      Me.ProgressBar1.Maximum = Globals.Storage.ListFilesRecursive(String.Empty).Count + 1
 
       Dim writer As ArchiveFile
       Dim tarOn As Integer
@@ -117,17 +117,17 @@ Public Class FBackupRestore
          writer = ArchiveFile.Create(Me.SaveFileDialog1.FileName, "00000000")
 
          tarOn = 1
-         For Each filename As String In Globals.Storage.GetAll(String.Empty)
+         For Each filename As String In Globals.Storage.ListFilesRecursive(String.Empty)
             ' A new archive starts when this file would take the current one past Int32.MaxValue
             ' bytes. For example, 2,100,000,000 written plus a 100,000,000 byte file starts a new
             ' archive, and "Backup.tgz" continues as "Backup.tgz2", then "Backup.tgz3".
-            If writer.GetCurrentSize() + Globals.Storage.FileLength(filename) > Int32.MaxValue Then
+            If writer.GetCurrentSize() + Globals.Storage.GetFileLength(filename) > Int32.MaxValue Then
                tarOn += 1
                writer.Dispose()
                writer = ArchiveFile.Create(System.IO.Path.ChangeExtension(Me.SaveFileDialog1.FileName, ".tgz" + tarOn.ToString()), "00000000")
             End If
             writer.Write(ArchiveFile.EntryOptions.None, filename, _
-                         Globals.Storage.GetReadStream(filename), _
+                         Globals.Storage.ReadStream(filename), _
                          Now, String.Empty)
             Me.Label1.Text = String.Format(CultureInfo.CurrentCulture, _
                                            text, _
@@ -145,7 +145,7 @@ Public Class FBackupRestore
          ' AutoBackup finishes without a message on success; errors are still shown.
          If Me.Action = BackupRestoreAction.Backup Then
             cTaskDialog.MessageBox(Me, _
-                                 AppServices.GetApplicationHost().Info.ProductName, _
+                                 My.Application.Info.ProductName, _
                                  "Backup created", _
                                  "You are safe unless your hard drive fails. It is recomended that you copy your backups to another computer and CD/DVD.", _
                                  eTaskDialogButtons.OK, _
@@ -153,7 +153,7 @@ Public Class FBackupRestore
          End If
       Catch ex As Exception
          cTaskDialog.MessageBox(Me, _
-                                   AppServices.GetApplicationHost().Info.ProductName, _
+                                   My.Application.Info.ProductName, _
                                    "Unable to create backup", _
                                    String.Format(CultureInfo.CurrentCulture, _
                                        "An error occured while attempting to backup data.  You may be unable to return to a previuos state. Error: {0}", _
@@ -169,12 +169,12 @@ Public Class FBackupRestore
       Dim text As String = "{0}..."
       ' Storage is emptied before any archive is opened; if opening or reading fails after this,
       ' the earlier files are not brought back.
-      For Each filename As String In Globals.Storage.GetAll(String.Empty)
-         Globals.Storage.DeleteFile(filename)
+      For Each filename As String In Globals.Storage.ListFilesRecursive(String.Empty)
+         Globals.Storage.DeletePath(filename)
       Next
 
-      For Each directoryName As String In Globals.Storage.GetAllDirectories(String.Empty)
-         Globals.Storage.DeleteDirectory(directoryName)
+      For Each directoryName As String In Globals.Storage.ListDirectories(String.Empty)
+         Globals.Storage.DeleteDirectoryRecursive(directoryName)
       Next
 
       ' Every file in the chosen file's folder that matches its full name followed by ".*" is
@@ -199,7 +199,7 @@ Public Class FBackupRestore
             ' Rooted names, names with a colon and names with a ".." segment are not written, so
             ' no entry lands outside storage.
             If IsRelativeEntryName(item.FileName) Then
-               reader.ReadFileToStream(item, Globals.Storage.GetWriteStream(item.FileName))
+               reader.ReadFileToStream(item, Globals.Storage.CreateFileStream(item.FileName))
             End If
          Next
          reader.Dispose()
@@ -207,7 +207,7 @@ Public Class FBackupRestore
       ' Tells the caller the restore completed.
       Me.DialogResult = Windows.Forms.DialogResult.OK
       cTaskDialog.MessageBox(Me, _
-                                 AppServices.GetApplicationHost().Info.ProductName, _
+                                 My.Application.Info.ProductName, _
                                  "Backup Restored", _
                                  "1 file contained in the backup was unpacked.", _
                                  eTaskDialogButtons.OK, _
@@ -234,12 +234,12 @@ Public Class FBackupRestore
 
       End Using
       ' Storage is emptied only after the counting pass has read the whole archive.
-      For Each filename As String In Globals.Storage.GetAll(String.Empty)
-         Globals.Storage.DeleteFile(filename)
+      For Each filename As String In Globals.Storage.ListFilesRecursive(String.Empty)
+         Globals.Storage.DeletePath(filename)
       Next
 
-      For Each directoryName As String In Globals.Storage.GetAllDirectories(String.Empty)
-         Globals.Storage.DeleteDirectory(directoryName)
+      For Each directoryName As String In Globals.Storage.ListDirectories(String.Empty)
+         Globals.Storage.DeleteDirectoryRecursive(directoryName)
       Next
       Using inputStream As System.IO.FileStream = System.IO.File.OpenRead(Me.OpenFileDialog1.FileName)
          Using gzipReader As GZipStream = New GZipStream(inputStream, CompressionMode.Decompress)
@@ -260,7 +260,7 @@ Public Class FBackupRestore
                ' Skipped entries are still read into Stream.Null so the reader moves past their
                ' data to the next header.
                If IsRelativeEntryName(reader.FileInfo.FileName) Then
-                  reader.Read(Globals.Storage.GetWriteStream(reader.FileInfo.FileName))
+                  reader.Read(Globals.Storage.CreateFileStream(reader.FileInfo.FileName))
                Else
                   reader.Read(System.IO.Stream.Null)
                End If
@@ -270,7 +270,7 @@ Public Class FBackupRestore
       End Using
       Me.DialogResult = Windows.Forms.DialogResult.OK
       cTaskDialog.MessageBox(Me, _
-                                 AppServices.GetApplicationHost().Info.ProductName, _
+                                 My.Application.Info.ProductName, _
                                  "Backup Restored", _
                                  "1 file contained in the backup was unpacked.", _
                                  eTaskDialogButtons.OK, _

@@ -14,7 +14,7 @@ Public Class FComponents
         End Get
         Set(value As Integer)
             _id = value
-            FilmstripWrapper1.PageIndex(value)
+            FilmstripWrapper1.PageIndex = value
         End Set
     End Property
 
@@ -55,7 +55,7 @@ Public Class FComponents
                     Dim key As String = ctl.Tag.ToString()
                     ' Tooltip text comes from the attribute type table, keyed by this form's table
                     ' type and the control's Tag. A tag with no matching row gets no tooltip.
-                    Dim at As StorageDataSet.AttributeTypeRow = StorageData.GetTable02().FindByTypeAttribute(adaptertype.ToString(), key)
+                    Dim at As StorageDataSet.AttributeTypeRow = StorageData.GetTable02().FindByKeys(adaptertype.ToString(), key)
                     If Not at Is Nothing Then ToolTip1.SetToolTip(ctl, at.ToolTip)
                 End If
                 If ctl.GetType Is GetType(ComboBox) Then
@@ -227,9 +227,9 @@ Public Class FComponents
             ' The ID column is passed as Nothing, and the new ID is read back from the returned
             ' row. The ItemType attribute is written only here, so an item's type never changes on
             ' later edits.
-            _id = CType(StorageData.GetTable03().LoadDataRow(New Object() {Nothing, txtName.Text, adaptertype.ToString()}, True)("ID"), Integer)
+            _id = CType(StorageData.GetTable03().LoadDataRow(New Object() {Nothing, txtName.Text, adaptertype.ToString()}, True)(StorageData.GetTable03().IdColumn), Integer)
             StorageData.GetTable01().LoadDataRow(New Object() {_id, adaptertype.ToString(), "ItemType", ItemTypeType.ToString()}, True)
-            Storage.Insert("New Component", Id.ToString(CultureInfo.InvariantCulture))
+            AppStartup2.LogMessage("New Component", Id.ToString(CultureInfo.InvariantCulture))
         Else
             StorageData.GetTable03().FindByID(_id).Name = txtName.Text
         End If
@@ -239,8 +239,8 @@ Public Class FComponents
                 Dim sValue As String = ctl.Text
                 ' Only tags registered for this table type are stored. Tags on other controls,
                 ' such as the lookup buttons, are skipped here.
-                If StorageData.GetTable02().FindByTypeAttribute(adaptertype.ToString, sTag) IsNot Nothing Then
-                    Dim ar As StorageDataSet.AttributeRow = StorageData.GetTable01().FindByItemIDTypeAttribute(_id, adaptertype.ToString, sTag)
+                If StorageData.GetTable02().FindByKeys(adaptertype.ToString, sTag) IsNot Nothing Then
+                    Dim ar As StorageDataSet.AttributeRow = StorageData.GetTable01().FindAttributeRow(_id, adaptertype.ToString, sTag)
                     If Not ar Is Nothing Then
                         ' An existing attribute whose text is empty or only spaces is deleted, not
                         ' stored blank.
@@ -350,7 +350,7 @@ Public Class FComponents
                 ' or "ItemType", makes Columns.Add throw.
                 ctl = GetNextControl(Me, True)
                 Do Until ctl Is Nothing
-                    If Not ctl.Tag Is Nothing AndAlso Not String.IsNullOrEmpty(ctl.Tag.ToString) AndAlso Not StorageData.GetTable02().FindByTypeAttribute(adaptertype.ToString, ctl.Tag.ToString) Is Nothing Then
+                    If Not ctl.Tag Is Nothing AndAlso Not String.IsNullOrEmpty(ctl.Tag.ToString) AndAlso Not StorageData.GetTable02().FindByKeys(adaptertype.ToString, ctl.Tag.ToString) Is Nothing Then
                         .Columns.Add(ctl.Tag.ToString)
                         nRow(ctl.Tag.ToString) = ctl.Text
                     End If

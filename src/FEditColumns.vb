@@ -20,11 +20,11 @@ Public Class FEditColumns
         Dim loop1 As Integer
         Dim theseRows2() As DataRow
 
-        Me.Text = AppServices.GetApplicationHost().Info.ProductName
+        Me.Text = My.Application.Info.ProductName
         Me.Icon = ImageResources.GetIcon3()
 
         ' Saved columns come first, in their stored order, and all start checked.
-        theseRows = StorageData.GetTable06().Select(String.Format(CultureInfo.CurrentCulture, "ItemType = '{0}'", Me.GetTableKind()), "Order")
+        theseRows = StorageData.GetTable06().Select(String.Format(CultureInfo.CurrentCulture, "[{0}] = '{1}'", StorageData.GetTable06().GetNameColumn().ColumnName, Me.GetTableKind()), StorageData.GetTable06().GetTypeColumn().ColumnName)
         For loop1 = 0 To theseRows.Length - 1
             thisRow = CType(theseRows(loop1), StorageDataSet.ColumnListingRow)
             Me.CheckedListBox1.Items.Add(thisRow.ColumnName)
@@ -58,7 +58,7 @@ Public Class FEditColumns
         Dim theOrder As Integer
 
         'adjust itemOrder values
-        Dim theseRows() As DataRow = StorageData.GetTable06().Select(String.Format(CultureInfo.CurrentCulture, "ItemType = '{0}'", Me.GetTableKind()), "Order")
+        Dim theseRows() As DataRow = StorageData.GetTable06().Select(String.Format(CultureInfo.CurrentCulture, "[{0}] = '{1}'", StorageData.GetTable06().GetNameColumn().ColumnName, Me.GetTableKind()), StorageData.GetTable06().GetTypeColumn().ColumnName)
 
         'first delete all rows
         Dim loop1 As Integer

@@ -12,17 +12,17 @@ Partial Public Class FMain
     ''' message box. The tick timer is restarted on each call.
     ''' </summary>
     Public Function SaveMessage(ByVal text As String) As DialogResult
-        GetStatusTimeLabel().Text = text
+        statusLabel3.Text = text
         If text.StartsWith("Error") Then MsgBox(text)
 
-        GetTickTimer().Start()
+        _clearSearchTimer.Start()
     End Function
 
     ''' <summary>
     ''' The three password steps reuse one dialog in a fixed order. Cancelling the first or second
     ''' step ends the sequence, and the result of the last step is not checked.
     ''' </summary>
-    Private Sub ConfigurePassword(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ConfigurePassword(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles changePasswordItem.Click
         Using setpassword As New FPassword
             setpassword.SetOldRequired(True)
             setpassword.SetStep(FPassword.PasswordStep.Temp)
@@ -34,7 +34,7 @@ Partial Public Class FMain
         End Using
     End Sub
 
-    Private Sub RestoreBackup(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RestoreBackup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles restoreDataItem.Click
         ' ShowCommandBox returns the index of the chosen command, so 0 is "Restore from Backup"
         ' and anything else, including Cancel, does nothing.
         If cTaskDialog.ShowCommandBox(Me, My.Application.Info.ProductName, "Restore from Backup?", CommonStrings.RestoreHelp, Nothing, Nothing, Nothing, "&Restore from Backup;Cancel", False, eSysIcons.Warning, eSysIcons.Shield, 1) = 0 Then
@@ -55,7 +55,7 @@ Partial Public Class FMain
     ''' saving, so the stored backup holds the empty set too. Item directories are removed only
     ''' after the settings are saved.
     ''' </summary>
-    Private Sub ResetAllData(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ResetAllData(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clearDataItem.Click
         If cTaskDialog.ShowCommandBox(Me, My.Application.Info.ProductName, CommonStrings.ClearAllItemsCaption, CommonStrings.ClearAllItemsContent, Nothing, Nothing, Nothing, CommonStrings.ClearAllItemsCommand, False, eSysIcons.Warning, eSysIcons.Shield, 1) = 0 Then
             Globals.StorageData.Clear()
             SettingsAccessor.GetSettings().Data = DataSetXmlHelper.GetDataSetXml(Globals.StorageData)
@@ -74,7 +74,7 @@ Partial Public Class FMain
         End If
     End Sub
 
-    Private Sub ShowAbout(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ShowAbout(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles aboutItem.Click
         ' Holding Shift opens the storage root in Explorer instead of the About box. This only
         ' works when storage is an IsolatedFileStore; otherwise Shift does nothing.
         If My.Computer.Keyboard.ShiftKeyDown Then
@@ -88,7 +88,7 @@ Partial Public Class FMain
         End If
     End Sub
 
-    Private Sub ShowHelp(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ShowHelp(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles helpItem.Click
         AppStartup2.ShowHelp(Me, CommonStrings.MainHelp)
     End Sub
 
@@ -100,91 +100,91 @@ Partial Public Class FMain
     ''' EditTypeList1 to EditTypeList12 differ only in which lookup table they pass to the same
     ''' editor.
     ''' </summary>
-    Private Sub EditTypeList1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EditTypeList1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatusTypesToolStripMenuItem.Click
         Using edittypes As New FEditTypes
             edittypes.SetTypesTable(Globals.StorageData.GetTable32())
             edittypes.ShowDialog()
         End Using
     End Sub
 
-    Private Sub EditTypeList2(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EditTypeList2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sightListItem.Click
         Using edittypes As New FEditTypes
             edittypes.SetTypesTable(Globals.StorageData.GetTable14())
             edittypes.ShowDialog()
         End Using
     End Sub
 
-    Private Sub EditTypeList3(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EditTypeList3(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles finishListItem.Click
         Using edittypes As New FEditTypes
             edittypes.SetTypesTable(Globals.StorageData.GetTable12())
             edittypes.ShowDialog()
         End Using
     End Sub
 
-    Private Sub EditTypeList4(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EditTypeList4(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles conditionListItem.Click
         Using edittypes As New FEditTypes
             edittypes.SetTypesTable(Globals.StorageData.GetTable18())
             edittypes.ShowDialog()
         End Using
     End Sub
 
-    Private Sub EditTypeList5(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EditTypeList5(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ammunitionManufacturersItem.Click
         Using edittypes As New FEditTypes
             edittypes.SetTypesTable(Globals.StorageData.GetTable19())
             edittypes.ShowDialog()
         End Using
     End Sub
 
-    Private Sub EditTypeList6(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EditTypeList6(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles accessoryManufacturersItem.Click
         Using edittypes As New FEditTypes
             edittypes.SetTypesTable(Globals.StorageData.GetTable17())
             edittypes.ShowDialog()
         End Using
     End Sub
 
-    Private Sub EditTypeList7(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EditTypeList7(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ammunitionTypesItem.Click
         Using edittypes As New FEditTypes
             edittypes.SetTypesTable(Globals.StorageData.GetTable11())
             edittypes.ShowDialog()
         End Using
     End Sub
 
-    Private Sub EditTypeList8(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EditTypeList8(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles targetTypesItem.Click
         Using edittypes As New FEditTypes
             edittypes.SetTypesTable(Globals.StorageData.GetTable24())
             edittypes.ShowDialog()
         End Using
     End Sub
 
-    Private Sub EditTypeList9(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EditTypeList9(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles caseTypeItem.Click
         Using edittypes As New FEditTypes
             edittypes.SetTypesTable(Globals.StorageData.GetTable30())
             edittypes.ShowDialog()
         End Using
     End Sub
 
-    Private Sub EditTypeList10(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EditTypeList10(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrimerListToolStripMenuItem.Click
         Using edittypes As New FEditTypes
             edittypes.SetTypesTable(Globals.StorageData.GetTable29())
             edittypes.ShowDialog()
         End Using
     End Sub
 
-    Private Sub EditTypeList11(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EditTypeList11(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrassToolStripMenuItem.Click
         Using edittypes As New FEditTypes
             edittypes.SetTypesTable(Globals.StorageData.GetTable34())
             edittypes.ShowDialog()
         End Using
     End Sub
 
-    Private Sub EditTypeList12(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EditTypeList12(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MiscComponentToolStripMenuItem.Click
         Using edittypes As New FEditTypes
             edittypes.SetTypesTable(Globals.StorageData.GetTable35())
             edittypes.ShowDialog()
         End Using
     End Sub
 
-    Private Sub RunMaintenanceTask(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RunMaintenanceTask(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles reloadAllDefaultsItem.Click
         ' The verification text, its sub text and the buttons are joined with vbLf into one
         ' argument. Only the first command (index 0) resets the tables.
         If cTaskDialog.ShowCommandBox(Me, My.Application.Info.ProductName, CommonStrings.NewTabletTaskCaption, CommonStrings.NewTabletTaskContent, Nothing, Nothing, Nothing, CommonStrings.NewTabletTaskVerification & vbLf & CommonStrings.NewTabletTaskVerificationSub & vbLf & CommonStrings.NewTabletTaskButtons, False, eSysIcons.Warning, eSysIcons.Shield, 1) = 0 Then
@@ -192,7 +192,7 @@ Partial Public Class FMain
         End If
     End Sub
 
-    Private Sub SetAccessoryView(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SetAccessoryView(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles accessoriesButton.Click
         ' Choosing the view that is already shown leaves the grid as it is.
         If CurrentTable <> Globals.tabletype.accessory Then
             CurrentTable = Globals.tabletype.accessory
@@ -200,35 +200,35 @@ Partial Public Class FMain
         End If
     End Sub
 
-    Private Sub SetFirearmView(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SetFirearmView(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles firearmsButton.Click
         If CurrentTable <> Globals.tabletype.firearm Then
             CurrentTable = Globals.tabletype.firearm
             LoadItemGrid()
         End If
     End Sub
 
-    Private Sub SetMaintenanceView(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SetMaintenanceView(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles maintenanceButton.Click
         If CurrentTable <> Globals.tabletype.maintenance Then
             CurrentTable = Globals.tabletype.maintenance
             LoadItemGrid()
         End If
     End Sub
 
-    Private Sub SetTargetView(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SetTargetView(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles targetsButton.Click
         If CurrentTable <> Globals.tabletype.target Then
             CurrentTable = Globals.tabletype.target
             LoadItemGrid()
         End If
     End Sub
 
-    Private Sub SetComponentsView(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SetComponentsView(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbComponents.Click
         If CurrentTable <> Globals.tabletype.components Then
             CurrentTable = Globals.tabletype.components
             LoadItemGrid()
         End If
     End Sub
 
-    Private Sub ReloadItems(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ReloadItems(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles editButton.Click
         OpenSelectedItem(Nothing, Nothing)
     End Sub
 
@@ -237,17 +237,17 @@ Partial Public Class FMain
     ''' relationship row for the item, then the item's own attributes and row, then AcceptChanges,
     ''' then the item's directory.
     ''' </summary>
-    Private Sub DeleteSelectedItem(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If GetItemsGrid().CurrentRow Is Nothing Then Exit Sub
-        If cTaskDialog.ShowCommandBox(Me, My.Application.Info.ProductName, String.Format(CultureInfo.CurrentCulture, CommonStrings.DeleteDataRowTaskCaptionTemp, GetItemsGrid().CurrentRow.Cells("colName").Value.ToString), CommonStrings.DeleteDataRowTaskContent, Nothing, Nothing, Nothing, CommonStrings.DeleteDataRowTaskVerificationSimple, False, eSysIcons.Warning, eSysIcons.Shield, 1) = 0 Then
-            Dim id As Integer = CInt(GetItemsGrid().CurrentRow.Cells("colID").Value)
+    Private Sub DeleteSelectedItem(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles deleteButton.Click
+        If dataGridView.CurrentRow Is Nothing Then Exit Sub
+        If cTaskDialog.ShowCommandBox(Me, My.Application.Info.ProductName, String.Format(CultureInfo.CurrentCulture, CommonStrings.DeleteDataRowTaskCaptionTemp, dataGridView.CurrentRow.Cells("Name").Value.ToString), CommonStrings.DeleteDataRowTaskContent, Nothing, Nothing, Nothing, CommonStrings.DeleteDataRowTaskVerificationSimple, False, eSysIcons.Warning, eSysIcons.Shield, 1) = 0 Then
+            Dim id As Integer = CInt(dataGridView.CurrentRow.Cells("DB ID").Value)
             ' id is an Integer, so concatenating it into the filter needs no quoting.
             For Each row As StorageDataSet.ItemRelationshipRow In Globals.StorageData.GetTable05().Select("ItemId=" & id)
-                If Globals.StorageData.GetTable03().FromItemId(row.ID).ItemType = Globals.tabletype.maintenance.ToString Then
-                    For Each child As StorageDataSet.AttributeRow In Globals.StorageData.GetTable01().Select(String.Format(CultureInfo.CurrentCulture, CurrentItemCondition, row.ID))
+                If Globals.StorageData.GetTable03().FindByID(row.ChildID).ItemType = Globals.tabletype.maintenance.ToString Then
+                    For Each child As StorageDataSet.AttributeRow In Globals.StorageData.GetTable01().Select(String.Format(CultureInfo.CurrentCulture, CurrentItemCondition, row.ChildID))
                         child.Delete()
                     Next
-                    Globals.StorageData.GetTable03().FromItemId(row.ID).Delete()
+                    Globals.StorageData.GetTable03().FindByID(row.ChildID).Delete()
                 End If
                 row.Delete()
             Next
@@ -256,7 +256,7 @@ Partial Public Class FMain
                 child.Delete()
             Next
 
-            Globals.StorageData.GetTable03().FromItemId(id).Delete()
+            Globals.StorageData.GetTable03().FindByID(id).Delete()
 
             ' AcceptChanges removes the rows marked as deleted from their tables before the
             ' background save runs.
@@ -271,7 +271,7 @@ Partial Public Class FMain
         End If
     End Sub
 
-    Private Sub EditColumns(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EditColumns(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles editColumnsButton.Click
         Using edit As New FEditColumns
             edit.SetTableKind(CurrentTable)
             edit.ShowDialog()
@@ -280,26 +280,26 @@ Partial Public Class FMain
         LoadItemGrid()
     End Sub
 
-    Private Sub ToggleArchivedImage(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ToggleArchivedImage(ByVal sender As Object, ByVal e As EventArgs) Handles showArchiveButton.Click
         ' The icon and the ShowArchivedItems setting change together. Bitmap10 means archived
         ' items are being shown.
         If Not SettingsAccessor.GetSettings().ShowArchivedItems Then
-            GetTenthToolbarButton().Image = ImageResources.GetBitmap10()
+            showArchiveButton.Image = ImageResources.GetBitmap10()
             SettingsAccessor.GetSettings().ShowArchivedItems = True
         Else
-            GetTenthToolbarButton().Image = ImageResources.GetBitmap11()
+            showArchiveButton.Image = ImageResources.GetBitmap11()
             SettingsAccessor.GetSettings().ShowArchivedItems = False
         End If
 
         LoadItemGrid()
     End Sub
 
-    Private Sub ToggleArchived(ByVal sender As Object, ByVal e As EventArgs)
-        If GetItemsGrid().CurrentRow Is Nothing Then Exit Sub
-        Dim id As Integer = CInt(GetItemsGrid().CurrentRow.Cells("colID").Value)
+    Private Sub ToggleArchived(ByVal sender As Object, ByVal e As EventArgs) Handles archiveButton.Click, archiveItem.Click, unArchiveItem.Click
+        If dataGridView.CurrentRow Is Nothing Then Exit Sub
+        Dim id As Integer = CInt(dataGridView.CurrentRow.Cells("DB ID").Value)
         ' This flips the Archived flag. It is committed and saved at once, then the grid is
         ' reloaded so the item shows or hides according to ShowArchivedItems.
-        Globals.StorageData.GetTable03().FromItemId(id).Archived = CBool(IIf(Globals.StorageData.GetTable03().FromItemId(id).Archived, False, True))
+        Globals.StorageData.GetTable03().FindByID(id).Archived = CBool(IIf(Globals.StorageData.GetTable03().FindByID(id).Archived, False, True))
         Globals.StorageData.AcceptChanges()
         StartBackgroundSave()
         LoadItemGrid()
@@ -308,10 +308,10 @@ Partial Public Class FMain
     ''' <summary>
     ''' Export columns are the visible grid columns. Values come from the attribute table, looked up
     ''' by item id, current kind and column name, not from the grid cells. The one exception is
-    ''' colName, which is copied from the grid. A missing attribute leaves the cell empty.
+    ''' Name, which is copied from the grid. A missing attribute leaves the cell empty.
     ''' </summary>
-    Private Sub ExportToFile(ByVal sender As Object, ByVal e As EventArgs)
-        Dim export As SaveFileDialog = GetExportFileDialog()
+    Private Sub ExportToFile(ByVal sender As Object, ByVal e As EventArgs) Handles CSVForSpreadsheetsBelowColumnsOnlyToolStripMenuItem.Click
+        Dim export As SaveFileDialog = saveFileDialog
         export.InitialDirectory = SettingsAccessor.GetSettings().LastExportLocation
         export.AddExtension = True
         export.DefaultExt = ".csv"
@@ -328,17 +328,17 @@ Partial Public Class FMain
         Using dt As New DataTable
             dt.Locale = CultureInfo.CurrentCulture
             Dim columns As New List(Of String)
-            For Each column As DataGridViewColumn In GetItemsGrid().Columns
+            For Each column As DataGridViewColumn In dataGridView.Columns
                 If column.Visible Then
                     dt.Columns.Add(column.Name)
                     columns.Add(column.Name)
                 End If
             Next
-            For Each row As DataGridViewRow In GetItemsGrid().Rows
+            For Each row As DataGridViewRow In dataGridView.Rows
                 Dim nr As DataRow = dt.NewRow()
-                nr.Item("colName") = row.Cells("colName").Value
+                nr.Item("Name") = row.Cells("Name").Value
                 For Each field As String In columns
-                    Dim value As StorageDataSet.AttributeRow = Globals.StorageData.GetTable01().GetAttribute(CInt(row.Cells("colID").Value), CurrentTable.ToString, field)
+                    Dim value As StorageDataSet.AttributeRow = Globals.StorageData.GetTable01().FindAttributeRow(CInt(row.Cells("DB ID").Value), CurrentTable.ToString, field)
                     If value IsNot Nothing Then
                         nr.Item(field) = value.Value
                     End If
@@ -361,13 +361,13 @@ Partial Public Class FMain
     ''' Report columns come from the edit form for the current kind. The form is created only so its
     ''' controls can be walked in tab order, and it is disposed right after.
     ''' </summary>
-    Private Sub ShowReport(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ShowReport(ByVal sender As Object, ByVal e As EventArgs) Handles HTMLReportToolStripMenuItem.Click
         Dim dt As New DataTable
         Try
             dt.Locale = CultureInfo.CurrentCulture
             Dim columns As New List(Of String)
 
-            dt.Columns.Add("colName")
+            dt.Columns.Add("Name")
 
             Dim form As Form = Nothing
             Select Case CurrentTable
@@ -388,10 +388,10 @@ Partial Public Class FMain
 
             While c IsNot Nothing
                 ' Only a control whose Tag names a field defined for this kind becomes a column.
-                ' Tags must be unique and must not be "colName", because DataTable.Columns.Add
+                ' Tags must be unique and must not be "Name", because DataTable.Columns.Add
                 ' throws on a repeated name.
                 If c.Tag IsNot Nothing AndAlso Not String.IsNullOrEmpty(c.Tag.ToString) Then
-                    If Globals.StorageData.GetTable02().FindByTypeField(CurrentTable.ToString, c.Tag.ToString) IsNot Nothing Then
+                    If Globals.StorageData.GetTable02().FindByKeys(CurrentTable.ToString, c.Tag.ToString) IsNot Nothing Then
                         dt.Columns.Add(c.Tag.ToString)
                         columns.Add(c.Tag.ToString)
                     End If
@@ -400,11 +400,11 @@ Partial Public Class FMain
             End While
             form.Dispose()
 
-            For Each row As DataGridViewRow In GetItemsGrid().Rows
+            For Each row As DataGridViewRow In dataGridView.Rows
                 Dim nr As DataRow = dt.NewRow
-                nr.Item("colName") = row.Cells("colName").Value
+                nr.Item("Name") = row.Cells("Name").Value
                 For Each field As String In columns
-                    Dim ar As StorageDataSet.AttributeRow = Globals.StorageData.GetTable01().GetAttribute(CInt(row.Cells("colID").Value), CurrentTable.ToString, field)
+                    Dim ar As StorageDataSet.AttributeRow = Globals.StorageData.GetTable01().FindAttributeRow(CInt(row.Cells("DB ID").Value), CurrentTable.ToString, field)
                     If ar IsNot Nothing Then nr.Item(field) = ar.Value
                 Next
                 dt.Rows.Add(nr)
@@ -424,11 +424,11 @@ Partial Public Class FMain
         End Try
     End Sub
 
-    Private Sub OnReloadRequested(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnReloadRequested(ByVal sender As Object, ByVal e As EventArgs) Handles editItem.Click, viewEditItem.Click
         OpenSelectedItem(sender, Nothing)
     End Sub
 
-    Private Sub OnDeleteRequested(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnDeleteRequested(ByVal sender As Object, ByVal e As EventArgs) Handles deleteItem.Click, deleteItem2.Click
         DeleteSelectedItem(sender, e)
     End Sub
 
@@ -436,43 +436,43 @@ Partial Public Class FMain
     ''' The edit form opens on the selected id in duplicate mode. A background save starts only when
     ''' the form returns OK, but the grid is reloaded either way.
     ''' </summary>
-    Private Sub DuplicateSelectedItem(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If GetItemsGrid().CurrentRow Is Nothing Then Exit Sub
+    Private Sub DuplicateSelectedItem(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles duplicateItem.Click, duplicateItem1.Click
+        If dataGridView.CurrentRow Is Nothing Then Exit Sub
         Dim r As DialogResult = DialogResult.Cancel
         Select Case CurrentTable
             Case Globals.tabletype.accessory
                 Using f As New FAccessory
-                    f.Id = CInt(GetItemsGrid().CurrentRow.Cells("colID").Value)
+                    f.Id = CInt(dataGridView.CurrentRow.Cells("DB ID").Value)
                     f.Duplicate = True
                     r = f.ShowDialog
                 End Using
             Case Globals.tabletype.ammunition
                 Using f As New FAmmunition
-                    f.Id = CInt(GetItemsGrid().CurrentRow.Cells("colID").Value)
+                    f.Id = CInt(dataGridView.CurrentRow.Cells("DB ID").Value)
                     f.Duplicate = True
                     r = f.ShowDialog
                 End Using
             Case Globals.tabletype.firearm
                 Using f As New FFirearm
-                    f.Id = CInt(GetItemsGrid().CurrentRow.Cells("colID").Value)
+                    f.Id = CInt(dataGridView.CurrentRow.Cells("DB ID").Value)
                     f.Duplicate = True
                     r = f.ShowDialog
                 End Using
             Case Globals.tabletype.maintenance
                 Using f As New FMaintenance
-                    f.Id = CInt(GetItemsGrid().CurrentRow.Cells("colID").Value)
+                    f.Id = CInt(dataGridView.CurrentRow.Cells("DB ID").Value)
                     f.Duplicate = True
                     r = f.ShowDialog
                 End Using
             Case Globals.tabletype.target
                 Using f As New FTarget
-                    f.Id = CInt(GetItemsGrid().CurrentRow.Cells("colID").Value)
+                    f.Id = CInt(dataGridView.CurrentRow.Cells("DB ID").Value)
                     f.Duplicate = True
                     r = f.ShowDialog
                 End Using
             Case Globals.tabletype.components
                 Using f As New FComponents
-                    f.Id = CInt(GetItemsGrid().CurrentRow.Cells("colID").Value)
+                    f.Id = CInt(dataGridView.CurrentRow.Cells("DB ID").Value)
                     f.Duplicate = True
                     r = f.ShowDialog
                 End Using

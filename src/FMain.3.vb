@@ -28,7 +28,7 @@ Partial Public Class FMain
 
                 ' Extra columns follow DisplayOrder. Any column whose name contains DATE, in any
                 ' case, is typed DateTime so dates sort and display as dates.
-                For Each r As StorageDataSet.ColumnListingRow In Globals.StorageData.GetTable06().Select(String.Format(CultureInfo.CurrentCulture, "dbtable = '{0}'", CurrentTable.ToString), "DisplayOrder")
+                For Each r As StorageDataSet.ColumnListingRow In Globals.StorageData.GetTable06().Select(String.Format(CultureInfo.CurrentCulture, "[{0}] = '{1}'", Globals.StorageData.GetTable06().GetNameColumn().ColumnName, CurrentTable.ToString), Globals.StorageData.GetTable06().GetTypeColumn().ColumnName)
                     If r.ColumnName.ToUpperInvariant.Contains("DATE") Then
                         dtTable.Columns.Add(r.ColumnName, GetType(DateTime))
                     Else
@@ -38,29 +38,29 @@ Partial Public Class FMain
 
                 Dim AttribMatch As New List(Of Integer)
                 ' A non-transparent search button is the only flag that a value filter is active.
-                If GetSearchButton().BackColor <> Color.Transparent Then
+                If btnSearch.BackColor <> Color.Transparent Then
                     Try
                         ' Quotes are doubled because the text goes into a DataTable.Select
                         ' expression. Text that still makes an invalid Like pattern throws, which
                         ' turns the filter off so every row is listed.
-                        For Each a As StorageDataSet.AttributeRow In Globals.StorageData.GetTable01().Select(String.Format(CultureInfo.CurrentCulture, "Value Like '%{0}%'", GetSearchTextBox().Text.Replace("'", "''")))
+                        For Each a As StorageDataSet.AttributeRow In Globals.StorageData.GetTable01().Select(String.Format(CultureInfo.CurrentCulture, "Value Like '%{0}%'", txtSearch.Text.Replace("'", "''")))
                             AttribMatch.Add(a.ItemID)
                         Next
                     Catch ex As Exception
                         MsgBox("Filter criteria is invalid.  Try again.")
-                        GetSearchButton().BackColor = Color.Transparent
+                        btnSearch.BackColor = Color.Transparent
                     End Try
                 End If
 
                 ' Archived items are excluded unless the ShowArchivedItems setting is on.
-                For Each i As StorageDataSet.ItemRow In Globals.StorageData.GetTable03().Select(String.Format(CultureInfo.CurrentCulture, "dbtable = '{0}' {1}", CurrentTable.ToString, IIf(SettingsAccessor.GetSettings().ShowArchivedItems, String.Empty, " AND Archived = 0").ToString))
+                For Each i As StorageDataSet.ItemRow In Globals.StorageData.GetTable03().Select(String.Format(CultureInfo.CurrentCulture, "[{0}] = '{1}' {2}", Globals.StorageData.GetTable03().SecondTextColumn.ColumnName, CurrentTable.ToString, IIf(SettingsAccessor.GetSettings().ShowArchivedItems, String.Empty, " AND [" & Globals.StorageData.GetTable03().FlagColumn.ColumnName & "] = 0").ToString))
                     Dim r As DataRow = dtTable.NewRow()
                     r("DB ID") = i.ID
                     r("Name") = i.Name
                     r("Archived") = i.Archived
 
                     For Each c As DataColumn In dtTable.Columns
-                        Dim attVal As StorageDataSet.AttributeRow = Globals.StorageData.GetTable01().GetAttribute(i.ID, CurrentTable.ToString, c.ColumnName)
+                        Dim attVal As StorageDataSet.AttributeRow = Globals.StorageData.GetTable01().FindAttributeRow(i.ID, CurrentTable.ToString, c.ColumnName)
                         If attVal IsNot Nothing = True Then
                             If c.DataType Is GetType(DateTime) Then
                                 Dim dtdate As Date
@@ -75,10 +75,10 @@ Partial Public Class FMain
                             End If
                         End If
                     Next
-                    If GetSearchButton().BackColor <> Color.Transparent Then 'doing a filter by value
+                    If btnSearch.BackColor <> Color.Transparent Then 'doing a filter by value
                         If AttribMatch.Contains(i.ID) = True Then
                             dtTable.Rows.Add(r)
-                        ElseIf i.Name.IndexOf(GetSearchTextBox().Text, StringComparison.OrdinalIgnoreCase) >= 0 Then
+                        ElseIf i.Name.IndexOf(txtSearch.Text, StringComparison.OrdinalIgnoreCase) >= 0 Then
                             dtTable.Rows.Add(r)
                         End If
                     Else
@@ -87,12 +87,12 @@ Partial Public Class FMain
                 Next
                 dtTable.AcceptChanges()
 
-                If Globals.StorageData.GetTable07().GetDBStats(CurrentTable.ToString) IsNot Nothing = True Then
-                    Dim sortcolumn As String = Globals.StorageData.GetTable07().GetDBStats(CurrentTable.ToString).SortedColumn
+                If Globals.StorageData.GetTable07().FindByKey(CurrentTable.ToString) IsNot Nothing = True Then
+                    Dim sortcolumn As String = Globals.StorageData.GetTable07().FindByKey(CurrentTable.ToString).SortedColumn
                     ApplySortOrder(dtTable, sortcolumn)
                 End If
 
-                With GetItemsGrid()
+                With dataGridView
                     ' Clearing DataSource first makes the grid rebuild its columns for the new
                     ' table.
                     .DataSource = Nothing
@@ -112,17 +112,17 @@ Partial Public Class FMain
                     .ClearSelection()
                     .AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
 
-                    If Globals.StorageData.GetTable07().GetDBStats(CurrentTable.ToString) IsNot Nothing = True Then
+                    If Globals.StorageData.GetTable07().FindByKey(CurrentTable.ToString) IsNot Nothing = True Then
                         Try
                             ' The rows are ordered by Sort_Order, but the glyph goes on
                             ' SortedColumn. Direction must parse as a ListSortDirection name, or
                             ' the whole step is skipped.
-                            .Sort(.Columns("Sort_Order"), CType([Enum].Parse(GetType(ComponentModel.ListSortDirection), Globals.StorageData.GetTable07().GetDBStats(CurrentTable.ToString).Direction), ComponentModel.ListSortDirection))
-                            Select Case CType([Enum].Parse(GetType(ComponentModel.ListSortDirection), Globals.StorageData.GetTable07().GetDBStats(CurrentTable.ToString).Direction), ComponentModel.ListSortDirection)
+                            .Sort(.Columns("Sort_Order"), CType([Enum].Parse(GetType(ComponentModel.ListSortDirection), Globals.StorageData.GetTable07().FindByKey(CurrentTable.ToString).Direction), ComponentModel.ListSortDirection))
+                            Select Case CType([Enum].Parse(GetType(ComponentModel.ListSortDirection), Globals.StorageData.GetTable07().FindByKey(CurrentTable.ToString).Direction), ComponentModel.ListSortDirection)
                                 Case Is = ComponentModel.ListSortDirection.Ascending
-                                    .Columns(Globals.StorageData.GetTable07().GetDBStats(CurrentTable.ToString).SortedColumn).HeaderCell.SortGlyphDirection = SortOrder.Ascending
+                                    .Columns(Globals.StorageData.GetTable07().FindByKey(CurrentTable.ToString).SortedColumn).HeaderCell.SortGlyphDirection = SortOrder.Ascending
                                 Case Is = ComponentModel.ListSortDirection.Descending
-                                    .Columns(Globals.StorageData.GetTable07().GetDBStats(CurrentTable.ToString).SortedColumn).HeaderCell.SortGlyphDirection = SortOrder.Descending
+                                    .Columns(Globals.StorageData.GetTable07().FindByKey(CurrentTable.ToString).SortedColumn).HeaderCell.SortGlyphDirection = SortOrder.Descending
                             End Select
                         Catch ex As Exception
                             'The column we were sorting on isn't there, so we'll simply skip it
@@ -132,7 +132,7 @@ Partial Public Class FMain
                     ' -1 means no row is waiting to be selected. It is reset once the matching row
                     ' is found.
                     If _selectedIndex <> -1 Then 'We're going to select a row that was newly added or whatever
-                        For Each r As DataGridViewRow In GetItemsGrid().Rows
+                        For Each r As DataGridViewRow In dataGridView.Rows
                             ' Cells(0) is DB ID because that column is added first.
                             If CType(r.Cells(0).Value, Integer) = _selectedIndex Then
                                 r.Selected = True
@@ -148,34 +148,34 @@ Partial Public Class FMain
                         Next
                     End If
                 End With
-                If GetSearchButton().BackColor <> Color.Transparent Then
-                    GetStatusTimeLabel().Text = String.Format(My.Resources.ShowingXItemsMsg, GetItemsGrid().RowCount)
+                If btnSearch.BackColor <> Color.Transparent Then
+                    statusLabel3.Text = String.Format(My.Resources.ShowingXItemsMsg, dataGridView.RowCount)
                 Else
-                    GetStatusTimeLabel().Text = String.Empty
+                    statusLabel3.Text = String.Empty
                 End If
 
                 ' All category buttons are cleared first so only the current table stays
                 ' highlighted.
-                GetSecondToolbarButton().BackColor = Color.Transparent
-                GetAmmunitionButton().BackColor = Color.Transparent
-                GetFourthToolbarButton().BackColor = Color.Transparent
-                GetThirdToolbarButton().BackColor = Color.Transparent
-                GetFifthToolbarButton().BackColor = Color.Transparent
-                GetComponentsButton().BackColor = Color.Transparent
+                firearmsButton.BackColor = Color.Transparent
+                ammunitionButton.BackColor = Color.Transparent
+                accessoriesButton.BackColor = Color.Transparent
+                targetsButton.BackColor = Color.Transparent
+                maintenanceButton.BackColor = Color.Transparent
+                tsbComponents.BackColor = Color.Transparent
 
                 Select Case CurrentTable
                     Case Is = Globals.tabletype.accessory
-                        GetFourthToolbarButton().BackColor = ControlPaint.ContrastControlDark
+                        accessoriesButton.BackColor = ControlPaint.ContrastControlDark
                     Case Is = Globals.tabletype.ammunition
-                        GetAmmunitionButton().BackColor = ControlPaint.ContrastControlDark
+                        ammunitionButton.BackColor = ControlPaint.ContrastControlDark
                     Case Is = Globals.tabletype.firearm
-                        GetSecondToolbarButton().BackColor = ControlPaint.ContrastControlDark
+                        firearmsButton.BackColor = ControlPaint.ContrastControlDark
                     Case Is = Globals.tabletype.maintenance
-                        GetFifthToolbarButton().BackColor = ControlPaint.ContrastControlDark
+                        maintenanceButton.BackColor = ControlPaint.ContrastControlDark
                     Case Is = Globals.tabletype.target
-                        GetThirdToolbarButton().BackColor = ControlPaint.ContrastControlDark
+                        targetsButton.BackColor = ControlPaint.ContrastControlDark
                     Case Is = Globals.tabletype.components
-                        GetComponentsButton().BackColor = ControlPaint.ContrastControlDark
+                        tsbComponents.BackColor = ControlPaint.ContrastControlDark
                 End Select
             End Using
 
@@ -184,16 +184,16 @@ Partial Public Class FMain
 
             Me.Invalidate()
 
-            AppStartup2.LogMessage(New String() {Me.Name, "Grid filled", CurrentTable.ToString, "Count: " & GetItemsGrid().Rows.Count})
+            AppStartup2.LogMessage(New String() {Me.Name, "Grid filled", CurrentTable.ToString, "Count: " & dataGridView.Rows.Count})
         End If
     End Sub
 
-    Private Sub ToggleHighlight(sender As System.Object, e As System.EventArgs)
-        If GetSearchTextBox().Text = String.Empty Then
-            GetSearchButton().BackColor = Color.Transparent
+    Private Sub ToggleHighlight(sender As System.Object, e As System.EventArgs) Handles btnSearch.Click
+        If txtSearch.Text = String.Empty Then
+            btnSearch.BackColor = Color.Transparent
         Else
             ' A non-empty box flips the filter on or off. An empty box always turns it off.
-            GetSearchButton().BackColor = CType(IIf(GetSearchButton().BackColor = Color.SpringGreen, Color.Transparent, Color.SpringGreen), Color)
+            btnSearch.BackColor = CType(IIf(btnSearch.BackColor = Color.SpringGreen, Color.Transparent, Color.SpringGreen), Color)
         End If
         LoadItemGrid()
     End Sub
@@ -203,13 +203,13 @@ Partial Public Class FMain
 
 #Region "Grid Events"
     Private Sub OpenSelectedItem(sender As System.Object, e As DataGridViewCellEventArgs)
-        If GetItemsGrid().CurrentRow Is Nothing Then
+        If dataGridView.CurrentRow Is Nothing Then
             ' With no current row there is nothing to open, so this shows a message and returns.
             PSTaskDialog.cTaskDialog.MessageBox(ResourceLookup.GetString(618675376), ResourceLookup.GetString(618675367), String.Empty, PSTaskDialog.eTaskDialogButtons.Close, CType(4, PSTaskDialog.eSysIcons))
             Exit Sub
         End If
 
-        AppStartup2.LogMessage(New String() {Me.Name, ResourceLookup.GetString(618675282), CurrentTable.ToString, ResourceLookup.GetString(618675266), CInt(GetItemsGrid().CurrentRow.Cells("DB ID").Value).ToString})
+        AppStartup2.LogMessage(New String() {Me.Name, ResourceLookup.GetString(618675282), CurrentTable.ToString, ResourceLookup.GetString(618675266), CInt(dataGridView.CurrentRow.Cells("DB ID").Value).ToString})
 
         Me.Cursor = Cursors.WaitCursor
         ' DoEvents lets the wait cursor show before the edit form loads.
@@ -217,37 +217,37 @@ Partial Public Class FMain
 
         Dim result As DialogResult = DialogResult.Cancel
         ' The ID is kept so LoadItemGrid can reselect this row after reloading.
-        _selectedIndex = CInt(GetItemsGrid().CurrentRow.Cells("DB ID").Value)
+        _selectedIndex = CInt(dataGridView.CurrentRow.Cells("DB ID").Value)
 
         Select Case CurrentTable
             Case Is = Globals.tabletype.accessory
                 Using frm As New FAccessory
-                    frm.Id = CInt(GetItemsGrid().CurrentRow.Cells("DB ID").Value)
+                    frm.Id = CInt(dataGridView.CurrentRow.Cells("DB ID").Value)
                     result = frm.ShowDialog(Me)
                 End Using
             Case Is = Globals.tabletype.ammunition
                 Using frm As New FAmmunition
-                    frm.Id = CInt(GetItemsGrid().CurrentRow.Cells("DB ID").Value)
+                    frm.Id = CInt(dataGridView.CurrentRow.Cells("DB ID").Value)
                     result = frm.ShowDialog(Me)
                 End Using
             Case Is = Globals.tabletype.firearm
                 Using frm As New FFirearm
-                    frm.Id = CInt(GetItemsGrid().CurrentRow.Cells("DB ID").Value)
+                    frm.Id = CInt(dataGridView.CurrentRow.Cells("DB ID").Value)
                     result = frm.ShowDialog(Me)
                 End Using
             Case Is = Globals.tabletype.maintenance
                 Using frm As New FMaintenance
-                    frm.Id = CInt(GetItemsGrid().CurrentRow.Cells("DB ID").Value)
+                    frm.Id = CInt(dataGridView.CurrentRow.Cells("DB ID").Value)
                     result = frm.ShowDialog(Me)
                 End Using
             Case Is = Globals.tabletype.target
                 Using frm As New FTarget
-                    frm.Id = CInt(GetItemsGrid().CurrentRow.Cells("DB ID").Value)
+                    frm.Id = CInt(dataGridView.CurrentRow.Cells("DB ID").Value)
                     result = frm.ShowDialog(Me)
                 End Using
             Case Is = Globals.tabletype.components
                 Using frm As New FComponents
-                    frm.Id = CInt(GetItemsGrid().CurrentRow.Cells("DB ID").Value)
+                    frm.Id = CInt(dataGridView.CurrentRow.Cells("DB ID").Value)
                     result = frm.ShowDialog(Me)
                 End Using
         End Select
@@ -260,18 +260,18 @@ Partial Public Class FMain
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub ResizeFormToFit(sender As System.Object, e As System.EventArgs)
-        SettingsAccessor.GetSettings().ShowReloadingComponentData = GetShowReloadingComponentDataMenuItem().Checked
+    Private Sub ResizeFormToFit(sender As System.Object, e As System.EventArgs) Handles ShowReloadingComponentDataToolStripMenuItem.Click
+        SettingsAccessor.GetSettings().ShowReloadingComponentData = ShowReloadingComponentDataToolStripMenuItem.Checked
         ' A non-Nothing Tag leaves the button out of the width sum below. The button is tagged
         ' when reloading components are hidden.
-        GetComponentsButton().Tag = IIf(GetShowReloadingComponentDataMenuItem().Checked, Nothing, ResourceLookup.GetString(618675598))
-        GetComponentsButton().Visible = SettingsAccessor.GetSettings().ShowReloadingComponentData
-        GetSeparator8().Visible = SettingsAccessor.GetSettings().ShowReloadingComponentData
+        tsbComponents.Tag = IIf(ShowReloadingComponentDataToolStripMenuItem.Checked, Nothing, ResourceLookup.GetString(618675598))
+        tsbComponents.Visible = SettingsAccessor.GetSettings().ShowReloadingComponentData
+        ToolStripSeparator8.Visible = SettingsAccessor.GetSettings().ShowReloadingComponentData
 
         ' The sum starts with the frame width. For example, Width 800 and ClientSize.Width 784
         ' give 16, then each untagged item's width plus 20 is added.
         Dim minWidth As Integer = Me.Width - ClientSize.Width
-        For Each item As ToolStripItem In GetMainToolStrip().Items
+        For Each item As ToolStripItem In mainToolStrip.Items
             If item.Tag Is Nothing Then
                 minWidth += item.Width
             End If

@@ -19,12 +19,6 @@ Partial Class FMain
   Friend WithEvents openFileDialog As System.Windows.Forms.OpenFileDialog
   Friend WithEvents accessoriesButton As System.Windows.Forms.ToolStripButton
   Friend WithEvents mainSeparator4 As System.Windows.Forms.ToolStripSeparator
-  Friend WithEvents idColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-  Friend WithEvents makeColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-  Friend WithEvents modelColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-  Friend WithEvents caliberColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-  Friend WithEvents serialNumberColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-  Friend WithEvents roundCountColumn As System.Windows.Forms.DataGridViewTextBoxColumn
   Friend WithEvents maintenanceButton As System.Windows.Forms.ToolStripButton
   Friend WithEvents mainSeparator5 As System.Windows.Forms.ToolStripSeparator
   Friend WithEvents editListsItem As System.Windows.Forms.ToolStripMenuItem
@@ -84,16 +78,16 @@ Partial Class FMain
       ' Each list has at most one saved setting. An unsorted grid removes it, an existing one is
       ' updated, and otherwise a new one is added.
       If dataGridView.SortOrder = System.Windows.Forms.SortOrder.None Then
-        If Globals.StorageData.SortSettings.FindByTableName(CurrentTable.ToString()) IsNot Nothing Then
-          Globals.StorageData.SortSettings.FindByTableName(CurrentTable.ToString()).Delete()
+        If Globals.StorageData.GetTable07().FindByKey(CurrentTable.ToString()) IsNot Nothing Then
+          Globals.StorageData.GetTable07().FindByKey(CurrentTable.ToString()).Delete()
         End If
-      ElseIf Globals.StorageData.SortSettings.FindByTableName(CurrentTable.ToString()) IsNot Nothing Then
-        Globals.StorageData.SortSettings.FindByTableName(CurrentTable.ToString()).SortedColumn = .Columns(e.ColumnIndex).Name
-        Globals.StorageData.SortSettings.FindByTableName(CurrentTable.ToString()).Direction = .SortOrder.ToString()
+      ElseIf Globals.StorageData.GetTable07().FindByKey(CurrentTable.ToString()) IsNot Nothing Then
+        Globals.StorageData.GetTable07().FindByKey(CurrentTable.ToString()).SortedColumn = .Columns(e.ColumnIndex).Name
+        Globals.StorageData.GetTable07().FindByKey(CurrentTable.ToString()).Direction = .SortOrder.ToString()
       Else
         ' The values go in as table name, column name and direction. Passing True accepts the new
         ' row at once.
-        Globals.StorageData.SortSettings.LoadDataRow(New String() {CurrentTable.ToString(), .Columns(e.ColumnIndex).Name, .SortOrder.ToString()}, True)
+        Globals.StorageData.GetTable07().LoadDataRow(New String() {CurrentTable.ToString(), .Columns(e.ColumnIndex).Name, .SortOrder.ToString()}, True)
       End If
       ' AcceptChanges also finalises the Delete above, so the removed setting drops out of the
       ' table.
@@ -114,9 +108,9 @@ Partial Class FMain
       ' Archived rows get gray text and the archive menu. Every other row gets the normal menu.
       If row.Cells(ResourceStrings.GetString(618665156)).Value.ToString() = ResourceStrings.GetString(618675397) Then
         row.DefaultCellStyle.ForeColor = System.Drawing.Color.Gray
-        row.ContextMenuStrip = archivedContextMenu
+        row.ContextMenuStrip = unArchiveContextMenu
       Else
-        row.ContextMenuStrip = trayContextMenu
+        row.ContextMenuStrip = archiveContextMenu
       End If
     Next
   End Sub
@@ -143,14 +137,14 @@ Partial Class FMain
     ' Each lookup list is edited in place in the shared data through the same dialog, and Using
     ' disposes the dialog when it closes.
     Using dlg As New FEditTypes()
-      dlg.SetTypesTable(Globals.StorageData.Countries)
+      dlg.SetTypesTable(Globals.StorageData.GetTable09())
       dlg.ShowDialog()
     End Using
   End Sub
 
   Private Sub CaliberListItem_Click(sender As Object, e As EventArgs) Handles caliberListItem.Click
     Using dlg As New FEditTypes()
-      dlg.SetTypesTable(Globals.StorageData.Calibers)
+      dlg.SetTypesTable(Globals.StorageData.GetTable10())
       dlg.ShowDialog()
     End Using
   End Sub
@@ -217,21 +211,21 @@ Partial Class FMain
 
   Private Sub FirearmTypesItem_Click(sender As Object, e As EventArgs) Handles firearmTypesItem.Click
     Using dlg As New FEditTypes()
-      dlg.SetTypesTable(Globals.StorageData.FirearmTypes)
+      dlg.SetTypesTable(Globals.StorageData.GetTable08())
       dlg.ShowDialog()
     End Using
   End Sub
 
   Private Sub AccessoryTypesItem_Click(sender As Object, e As EventArgs) Handles accessoryTypesItem.Click
     Using dlg As New FEditTypes()
-      dlg.SetTypesTable(Globals.StorageData.AccessoryTypes)
+      dlg.SetTypesTable(Globals.StorageData.GetTable16())
       dlg.ShowDialog()
     End Using
   End Sub
 
   Private Sub FirearmManufacturersItem_Click(sender As Object, e As EventArgs) Handles firearmManufacturersItem.Click
     Using dlg As New FEditTypes()
-      dlg.SetTypesTable(Globals.StorageData.FirearmManufacturers)
+      dlg.SetTypesTable(Globals.StorageData.GetTable15())
       dlg.ShowDialog()
     End Using
   End Sub

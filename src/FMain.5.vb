@@ -43,7 +43,6 @@ Partial Class FMain
     Friend WithEvents reloadAllDefaultsItem As ToolStripMenuItem
     Friend WithEvents caseTypeItem As ToolStripMenuItem
     Friend WithEvents bulletManufacturerItem As ToolStripMenuItem
-    Friend WithEvents powderTypeItem As ToolStripMenuItem
 
     ''' <summary>
     ''' Each list menu item opens the same editor on a different table. Using is needed because a
@@ -51,7 +50,7 @@ Partial Class FMain
     ''' </summary>
     Private Sub storageLocationsItem_Click(sender As Object, e As EventArgs) Handles storageLocationsItem.Click
         Using dlg As New FEditTypes()
-            dlg.SetTypesTable(Globals.StorageData.bry())
+            dlg.SetTypesTable(Globals.StorageData.GetTable13())
             dlg.ShowDialog()
         End Using
     End Sub
@@ -83,7 +82,7 @@ Partial Class FMain
     Private Sub previewItem_Click(sender As Object, e As EventArgs) Handles previewItem.Click
         ' The preview and print handlers differ only in the PrintAction passed at the end, so the
         ' page setup should be changed in both together.
-        Using printer As New DataGridPrinter(GetItemsGrid)
+        Using printer As New DataGridPrinter(dataGridView)
             With printer
                 ' This document is created only to borrow its default margins for the landscape
                 ' page settings.
@@ -103,7 +102,7 @@ Partial Class FMain
     End Sub
 
     Private Sub printItem_Click(sender As Object, e As EventArgs) Handles printItem.Click
-        Using printer As New DataGridPrinter(GetItemsGrid)
+        Using printer As New DataGridPrinter(dataGridView)
             With printer
                 Dim doc As New PrintDocument()
                 Dim settings As New PageSettings()
@@ -121,14 +120,14 @@ Partial Class FMain
 
     Private Sub maintenanceTypesItem_Click(sender As Object, e As EventArgs) Handles maintenanceTypesItem.Click
         Using dlg As New FEditTypes()
-            dlg.SetTypesTable(Globals.StorageData.bsf())
+            dlg.SetTypesTable(Globals.StorageData.GetTable20())
             dlg.ShowDialog()
         End Using
     End Sub
 
     Private Sub peopleItem_Click(sender As Object, e As EventArgs) Handles peopleItem.Click
         Using dlg As New FEditTypes()
-            dlg.SetTypesTable(Globals.StorageData.bsg())
+            dlg.SetTypesTable(Globals.StorageData.GetTable21())
             dlg.ShowDialog()
         End Using
     End Sub
@@ -147,14 +146,14 @@ Partial Class FMain
 
     Private Sub directionsItem_Click(sender As Object, e As EventArgs) Handles directionsItem.Click
         Using dlg As New FEditTypes()
-            dlg.SetTypesTable(Globals.StorageData.bsi())
+            dlg.SetTypesTable(Globals.StorageData.GetTable23())
             dlg.ShowDialog()
         End Using
     End Sub
 
     Private Sub lightConditionsItem_Click(sender As Object, e As EventArgs) Handles lightConditionsItem.Click
         Using dlg As New FEditTypes()
-            dlg.SetTypesTable(Globals.StorageData.bsh())
+            dlg.SetTypesTable(Globals.StorageData.GetTable22())
             dlg.ShowDialog()
         End Using
     End Sub
@@ -189,14 +188,14 @@ Partial Class FMain
 
     Private Sub rankingsItem_Click(sender As Object, e As EventArgs) Handles rankingsItem.Click
         Using dlg As New FEditTypes()
-            dlg.SetTypesTable(Globals.StorageData.bsl())
+            dlg.SetTypesTable(Globals.StorageData.GetTable26())
             dlg.ShowDialog()
         End Using
     End Sub
 
     Private Sub bulletManufacturerItem_Click(sender As Object, e As EventArgs) Handles bulletManufacturerItem.Click
         Using dlg As New FEditTypes()
-            dlg.SetTypesTable(Globals.StorageData.bsm())
+            dlg.SetTypesTable(Globals.StorageData.GetTable27())
             dlg.ShowDialog()
         End Using
     End Sub

@@ -85,7 +85,7 @@ Partial Public Class FMain
   End Sub
 
   Private Sub CSVForSpreadsheetsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CSVForSpreadsheetsToolStripMenuItem.Click
-    Dim sfd As SaveFileDialog = GetExportFileDialog
+    Dim sfd As SaveFileDialog = saveFileDialog
     sfd.InitialDirectory = My.Settings.LastExportLocation
     sfd.AddExtension = True
     sfd.DefaultExt = ""
@@ -97,7 +97,7 @@ Partial Public Class FMain
         ' The current culture is set so that values keep the user's regional formatting.
         dt.Locale = Globalization.CultureInfo.CurrentCulture
         Dim columns As New List(Of String)
-        dt.Columns.Add("")
+        dt.Columns.Add("Name")
         Dim frm As Form = Nothing
         Select Case CurrentTable
           Case Globals.tabletype.accessory
@@ -118,7 +118,7 @@ Partial Public Class FMain
         ' in tab order after the first column.
         Dim ctl As Control = frm.GetNextControl(Me, True)
         While ctl IsNot Nothing
-          If ctl.Tag IsNot Nothing AndAlso Not String.IsNullOrEmpty(ctl.Tag.ToString()) AndAlso Globals.StorageData.GetTable02().FindByTableTypeAttributeName(CurrentTable.ToString(), ctl.Tag.ToString()) IsNot Nothing Then
+          If ctl.Tag IsNot Nothing AndAlso Not String.IsNullOrEmpty(ctl.Tag.ToString()) AndAlso Globals.StorageData.GetTable02().FindByKeys(CurrentTable.ToString(), ctl.Tag.ToString()) IsNot Nothing Then
             dt.Columns.Add(ctl.Tag.ToString())
             columns.Add(ctl.Tag.ToString())
           End If
@@ -128,13 +128,13 @@ Partial Public Class FMain
         ' are read.
         frm.Dispose()
         ' Every row in the grid is exported, not only the selected ones.
-        For Each gridRow As DataGridViewRow In GetItemsGrid.Rows
+        For Each gridRow As DataGridViewRow In dataGridView.Rows
           Dim newRow As DataRow = dt.NewRow()
-          newRow("") = gridRow.Cells("").Value
+          newRow("Name") = gridRow.Cells("Name").Value
           For Each columnName As String In columns
             ' Each value is looked up by item ID, table type and attribute name. If an item has no
             ' such attribute, its cell is left empty.
-            Dim attribute As StorageDataSet.AttributeRow = Globals.StorageData.GetTable01().FindByItemIDTableTypeAttributeName(CInt(gridRow.Cells("").Value), CurrentTable.ToString(), columnName)
+            Dim attribute As StorageDataSet.AttributeRow = Globals.StorageData.GetTable01().FindAttributeRow(CInt(gridRow.Cells("DB ID").Value), CurrentTable.ToString(), columnName)
             If attribute IsNot Nothing Then
               newRow(columnName) = attribute.Value
             End If
@@ -154,11 +154,11 @@ Partial Public Class FMain
 
   Private Sub HTMLReportSelectedItemOnlyToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HTMLReportSelectedItemOnlyToolStripMenuItem.Click
     ' Nothing happens when no row is selected. Only the first selected row is reported.
-    If GetItemsGrid.SelectedRows.Count <> 0 Then
+    If dataGridView.SelectedRows.Count <> 0 Then
       Using dt As New DataTable()
         dt.Locale = Globalization.CultureInfo.CurrentCulture
         Dim columns As New List(Of String)
-        dt.Columns.Add("")
+        dt.Columns.Add("Name")
         Dim frm As Form = Nothing
         Select Case CurrentTable
           Case Globals.tabletype.accessory
@@ -178,18 +178,18 @@ Partial Public Class FMain
         While ctl IsNot Nothing
           ' The columns are found the same way as for the CSV export, so the report and the
           ' spreadsheet share one column order.
-          If ctl.Tag IsNot Nothing AndAlso Not String.IsNullOrEmpty(ctl.Tag.ToString()) AndAlso Globals.StorageData.GetTable02().FindByTableTypeAttributeName(CurrentTable.ToString(), ctl.Tag.ToString()) IsNot Nothing Then
+          If ctl.Tag IsNot Nothing AndAlso Not String.IsNullOrEmpty(ctl.Tag.ToString()) AndAlso Globals.StorageData.GetTable02().FindByKeys(CurrentTable.ToString(), ctl.Tag.ToString()) IsNot Nothing Then
             dt.Columns.Add(ctl.Tag.ToString())
             columns.Add(ctl.Tag.ToString())
           End If
           ctl = frm.GetNextControl(ctl, True)
         End While
         frm.Dispose()
-        Dim gridRow As DataGridViewRow = GetItemsGrid.SelectedRows(0)
+        Dim gridRow As DataGridViewRow = dataGridView.SelectedRows(0)
         Dim newRow As DataRow = dt.NewRow()
-        newRow("") = gridRow.Cells("").Value
+        newRow("Name") = gridRow.Cells("Name").Value
         For Each columnName As String In columns
-          Dim attribute As StorageDataSet.AttributeRow = Globals.StorageData.GetTable01().FindByItemIDTableTypeAttributeName(CInt(gridRow.Cells("").Value), CurrentTable.ToString(), columnName)
+          Dim attribute As StorageDataSet.AttributeRow = Globals.StorageData.GetTable01().FindAttributeRow(CInt(gridRow.Cells("DB ID").Value), CurrentTable.ToString(), columnName)
           If attribute IsNot Nothing Then
             newRow(columnName) = attribute.Value
           End If

@@ -7,597 +7,597 @@ Partial Class FMain
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me._components = New System.ComponentModel.Container()
-        Me.MainToolStrip = New System.Windows.Forms.ToolStrip()
-        Me.SecondToolbarButton = New System.Windows.Forms.ToolStripButton()
-        Me.ToolbarSeparatorB = New System.Windows.Forms.ToolStripSeparator()
-        Me.AmmunitionButton = New System.Windows.Forms.ToolStripButton()
-        Me.ToolbarSeparatorC = New System.Windows.Forms.ToolStripSeparator()
-        Me.FourthToolbarButton = New System.Windows.Forms.ToolStripButton()
-        Me.ToolbarSeparatorD = New System.Windows.Forms.ToolStripSeparator()
-        Me.FifthToolbarButton = New System.Windows.Forms.ToolStripButton()
-        Me.ToolbarSeparatorA = New System.Windows.Forms.ToolStripSeparator()
-        Me.ThirdToolbarButton = New System.Windows.Forms.ToolStripButton()
-        Me.ToolbarSeparatorE = New System.Windows.Forms.ToolStripSeparator()
-        Me.ComponentsButton = New System.Windows.Forms.ToolStripButton()
-        Me.Separator8 = New System.Windows.Forms.ToolStripSeparator()
-        Me.DropDownButton = New System.Windows.Forms.ToolStripDropDownButton()
-        Me.ContextMenu = New System.Windows.Forms.ContextMenuStrip(Me._components)
-        Me.HelpMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.FirstMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ExportMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.BackupMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ImportMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.CloseMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ResetDataMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SecondMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.TenthMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SeventhMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ClearHistoryMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.NinthMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SixthMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.BrassMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.EditFiltersMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.FourthMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SaveFileMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ThirdMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.EditLayoutsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.OpenFileMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.EighthMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.FifthMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.EditStylesMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.LubeMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.EditFormatsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MiscComponentMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.EditFieldsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.PowderTypeMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.PrimerListMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.EditRulesMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.EleventhMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.StatusTypesMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.StockTypesMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.EditTypesMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.LanguageMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.WadTypesMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MenuSeparator = New System.Windows.Forms.ToolStripSeparator()
-        Me.AboutMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.PreferencesMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.FirstPreferenceMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ShowReloadingComponentDataMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.WebsiteMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.WhatsNewMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.CheckUpdatesMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SettingsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MainStatusStrip = New System.Windows.Forms.StatusStrip()
-        Me.StatusMessageLabel = New System.Windows.Forms.ToolStripStatusLabel()
-        Me.StatusTimeLabel = New System.Windows.Forms.ToolStripStatusLabel()
-        Me.StatusCountLabel = New System.Windows.Forms.ToolStripStatusLabel()
-        Me.ItemsGrid = New System.Windows.Forms.DataGridView()
-        Me.TrayContextMenu = New System.Windows.Forms.ContextMenuStrip(Me._components)
-        Me.ShowWindowMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.NotifyMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.HideWindowMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.TrayAboutMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.FolderDialog = New System.Windows.Forms.FolderBrowserDialog()
-        Me.FileDialog = New System.Windows.Forms.OpenFileDialog()
-        Me.ToolbarStrip = New System.Windows.Forms.ToolStrip()
-        Me.SixthToolbarButton = New System.Windows.Forms.ToolStripButton()
-        Me.SeventhToolbarButton = New System.Windows.Forms.ToolStripButton()
-        Me.EighthToolbarButton = New System.Windows.Forms.ToolStripButton()
-        Me.ToolbarSeparatorF = New System.Windows.Forms.ToolStripSeparator()
-        Me.NinthToolbarButton = New System.Windows.Forms.ToolStripButton()
-        Me.TenthToolbarButton = New System.Windows.Forms.ToolStripButton()
-        Me.ExportDropDownButton = New System.Windows.Forms.ToolStripDropDownButton()
-        Me.CsvForSpreadsheetsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.CsvBelowColumnsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.HtmlReportMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.HtmlReportSelectedItemMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.EleventhToolbarButton = New System.Windows.Forms.ToolStripButton()
-        Me.ToolsDropDownButton = New System.Windows.Forms.ToolStripDropDownButton()
-        Me.PrintPreviewMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.PrintMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.Separator9 = New System.Windows.Forms.ToolStripSeparator()
-        Me.SearchTextBox = New System.Windows.Forms.ToolStripTextBox()
-        Me.SearchButton = New System.Windows.Forms.ToolStripButton()
-        Me.SaveDialog = New System.Windows.Forms.SaveFileDialog()
-        Me.NotifyContextMenu = New System.Windows.Forms.ContextMenuStrip(Me._components)
-        Me.TrayShowMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.TrayExitMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.TrayHideMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.TraySettingsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.HelpProvider = New System.Windows.Forms.HelpProvider()
-        Me.BackgroundWorker = New System.ComponentModel.BackgroundWorker()
-        Me.MainToolStrip.SuspendLayout()
-        Me.ContextMenu.SuspendLayout()
-        Me.MainStatusStrip.SuspendLayout()
-        CType(Me.ItemsGrid, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.TrayContextMenu.SuspendLayout()
-        Me.ToolbarStrip.SuspendLayout()
-        Me.NotifyContextMenu.SuspendLayout()
+        Me.mainToolStrip = New System.Windows.Forms.ToolStrip()
+        Me.firearmsButton = New System.Windows.Forms.ToolStripButton()
+        Me.mainSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ammunitionButton = New System.Windows.Forms.ToolStripButton()
+        Me.mainSeparator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.accessoriesButton = New System.Windows.Forms.ToolStripButton()
+        Me.mainSeparator4 = New System.Windows.Forms.ToolStripSeparator()
+        Me.maintenanceButton = New System.Windows.Forms.ToolStripButton()
+        Me.mainSeparator5 = New System.Windows.Forms.ToolStripSeparator()
+        Me.targetsButton = New System.Windows.Forms.ToolStripButton()
+        Me.mainSeparator3 = New System.Windows.Forms.ToolStripSeparator()
+        Me.tsbComponents = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator8 = New System.Windows.Forms.ToolStripSeparator()
+        Me.utilitiesDropDown = New System.Windows.Forms.ToolStripDropDownButton()
+        Me.utilitiesContextMenu = New System.Windows.Forms.ContextMenuStrip(Me._components)
+        Me.helpItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.changePasswordItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.dataItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.backupDataItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.restoreDataItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.clearDataItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.rollbackChangesItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.editListsItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.accessoryManufacturersItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.accessoryTypesItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ammunitionManufacturersItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ammunitionTypesItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.bulletManufacturerItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BrassToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.caliberListItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.caseTypeItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.conditionListItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.countryListItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.directionsItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.finishListItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.firearmManufacturersItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.firearmTypesItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.lightConditionsItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LubeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.maintenanceTypesItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MiscComponentToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.peopleItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PowderTypeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PrimerListToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.rankingsItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.sightListItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.StatusTypesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.StockTypesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.storageLocationsItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.targetTypesItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.WadTypesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mainSeparator7 = New System.Windows.Forms.ToolStripSeparator()
+        Me.reloadAllDefaultsItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PreferencesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AutomaticBackupsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ShowReloadingComponentDataToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.visitWebsiteItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.WhatsNewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.checkForNewReleaseItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.aboutItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.statusStrip = New System.Windows.Forms.StatusStrip()
+        Me.statusLabel1 = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.statusLabel2 = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.statusLabel3 = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.dataGridView = New System.Windows.Forms.DataGridView()
+        Me.archiveContextMenu = New System.Windows.Forms.ContextMenuStrip(Me._components)
+        Me.editItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.deleteItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.archiveItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.duplicateItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.folderBrowserDialog = New System.Windows.Forms.FolderBrowserDialog()
+        Me.openFileDialog = New System.Windows.Forms.OpenFileDialog()
+        Me.subMenuStrip = New System.Windows.Forms.ToolStrip()
+        Me.addButton = New System.Windows.Forms.ToolStripButton()
+        Me.editButton = New System.Windows.Forms.ToolStripButton()
+        Me.deleteButton = New System.Windows.Forms.ToolStripButton()
+        Me.mainSeparator6 = New System.Windows.Forms.ToolStripSeparator()
+        Me.editColumnsButton = New System.Windows.Forms.ToolStripButton()
+        Me.showArchiveButton = New System.Windows.Forms.ToolStripButton()
+        Me.tsbExport = New System.Windows.Forms.ToolStripDropDownButton()
+        Me.CSVForSpreadsheetsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CSVForSpreadsheetsBelowColumnsOnlyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HTMLReportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HTMLReportSelectedItemOnlyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.archiveButton = New System.Windows.Forms.ToolStripButton()
+        Me.printDropDown = New System.Windows.Forms.ToolStripDropDownButton()
+        Me.previewItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.printItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator9 = New System.Windows.Forms.ToolStripSeparator()
+        Me.txtSearch = New System.Windows.Forms.ToolStripTextBox()
+        Me.btnSearch = New System.Windows.Forms.ToolStripButton()
+        Me.saveFileDialog = New System.Windows.Forms.SaveFileDialog()
+        Me.unArchiveContextMenu = New System.Windows.Forms.ContextMenuStrip(Me._components)
+        Me.viewEditItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.unArchiveItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.deleteItem2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.duplicateItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HelpProvider1 = New System.Windows.Forms.HelpProvider()
+        Me.BackgroundWorker1 = New System.ComponentModel.BackgroundWorker()
+        Me.mainToolStrip.SuspendLayout()
+        Me.utilitiesContextMenu.SuspendLayout()
+        Me.statusStrip.SuspendLayout()
+        CType(Me.dataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.archiveContextMenu.SuspendLayout()
+        Me.subMenuStrip.SuspendLayout()
+        Me.unArchiveContextMenu.SuspendLayout()
         Me.SuspendLayout()
-        'MainToolStrip
-        Me.MainToolStrip.AllowMerge = False
-        Me.MainToolStrip.AutoSize = False
-        Me.MainToolStrip.BackColor = System.Drawing.Color.Transparent
-        Me.MainToolStrip.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
-        Me.MainToolStrip.ImageScalingSize = New System.Drawing.Size(125, 100)
-        Me.MainToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SecondToolbarButton, Me.ToolbarSeparatorB, Me.AmmunitionButton, Me.ToolbarSeparatorC, Me.FourthToolbarButton, Me.ToolbarSeparatorD, Me.FifthToolbarButton, Me.ToolbarSeparatorA, Me.ThirdToolbarButton, Me.ToolbarSeparatorE, Me.ComponentsButton, Me.Separator8, Me.DropDownButton})
-        Me.MainToolStrip.Location = New System.Drawing.Point(0, 0)
-        Me.MainToolStrip.Name = "tsMain"
-        Me.MainToolStrip.Size = New System.Drawing.Size(974, 80)
-        Me.MainToolStrip.Stretch = True
-        Me.MainToolStrip.TabIndex = 0
-        Me.MainToolStrip.Text = "ToolStrip1"
-        'SecondToolbarButton
-        Me.SecondToolbarButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.SecondToolbarButton.Image = ImageResources.GetBitmap23()
-        Me.SecondToolbarButton.ImageTransparentColor = System.Drawing.Color.White
-        Me.SecondToolbarButton.Name = "bSelectTargetFolder"
-        Me.SecondToolbarButton.Size = New System.Drawing.Size(129, 77)
-        Me.SecondToolbarButton.Text = "Select Pictures to View"
-        'ToolbarSeparatorB
-        Me.ToolbarSeparatorB.Name = "ToolStripSeparator4"
-        Me.ToolbarSeparatorB.Size = New System.Drawing.Size(6, 80)
-        'AmmunitionButton
-        Me.AmmunitionButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.AmmunitionButton.Image = ImageResources.GetBitmap4()
-        Me.AmmunitionButton.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.AmmunitionButton.Name = "bProcessPic"
-        Me.AmmunitionButton.Size = New System.Drawing.Size(129, 77)
-        Me.AmmunitionButton.Text = "Process Selected Pic"
-        'ToolbarSeparatorC
-        Me.ToolbarSeparatorC.Name = "ToolStripSeparator5"
-        Me.ToolbarSeparatorC.Size = New System.Drawing.Size(6, 80)
-        'FourthToolbarButton
-        Me.FourthToolbarButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.FourthToolbarButton.Image = ImageResources.GetBitmap2()
-        Me.FourthToolbarButton.ImageTransparentColor = System.Drawing.Color.White
-        Me.FourthToolbarButton.Name = "bRenamePics"
-        Me.FourthToolbarButton.Size = New System.Drawing.Size(129, 77)
-        Me.FourthToolbarButton.Text = "Rename Selected File(s)"
-        'ToolbarSeparatorD
-        Me.ToolbarSeparatorD.Name = "ToolStripSeparator7"
-        Me.ToolbarSeparatorD.Size = New System.Drawing.Size(6, 80)
-        'FifthToolbarButton
-        Me.FifthToolbarButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.FifthToolbarButton.Image = ImageResources.GetBitmap17()
-        Me.FifthToolbarButton.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.FifthToolbarButton.Name = "bCreateContactSheet"
-        Me.FifthToolbarButton.Size = New System.Drawing.Size(129, 77)
-        Me.FifthToolbarButton.Text = "Create Contact Sheet"
-        'ToolbarSeparatorA
-        Me.ToolbarSeparatorA.Name = "ToolStripSeparator8"
-        Me.ToolbarSeparatorA.Size = New System.Drawing.Size(6, 80)
-        'ThirdToolbarButton
-        Me.ThirdToolbarButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ThirdToolbarButton.Image = ImageResources.GetBitmap25()
-        Me.ThirdToolbarButton.ImageTransparentColor = System.Drawing.Color.White
-        Me.ThirdToolbarButton.Name = "bSendPics"
-        Me.ThirdToolbarButton.Size = New System.Drawing.Size(129, 77)
-        Me.ThirdToolbarButton.Text = "Send Pics to Services"
-        'ToolbarSeparatorE
-        Me.ToolbarSeparatorE.Name = "ToolStripSeparator6"
-        Me.ToolbarSeparatorE.Size = New System.Drawing.Size(6, 80)
-        'ComponentsButton
-        Me.ComponentsButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ComponentsButton.Image = ImageResources.GetBitmap12()
-        Me.ComponentsButton.ImageTransparentColor = System.Drawing.Color.White
-        Me.ComponentsButton.Name = "bGeoTagPics"
-        Me.ComponentsButton.Size = New System.Drawing.Size(129, 77)
-        Me.ComponentsButton.Text = "Geotag Selected Pics"
-        Me.ComponentsButton.ToolTipText = ""
-        'Separator8
-        Me.Separator8.Name = "ToolStripSeparator9"
-        Me.Separator8.Size = New System.Drawing.Size(6, 80)
-        'DropDownButton
-        Me.DropDownButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.DropDownButton.DropDown = Me.ContextMenu
-        Me.DropDownButton.Image = ImageResources.GetBitmap27()
-        Me.DropDownButton.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.DropDownButton.Name = "ddTools"
-        Me.DropDownButton.Size = New System.Drawing.Size(138, 77)
-        Me.DropDownButton.Text = "Tools"
-        Me.DropDownButton.ToolTipText = "Access Non File-Based Functionality"
-        'ContextMenu
-        Me.ContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HelpMenuItem, Me.FirstMenuItem, Me.ExportMenuItem, Me.SecondMenuItem, Me.PreferencesMenuItem, Me.WebsiteMenuItem, Me.WhatsNewMenuItem, Me.CheckUpdatesMenuItem, Me.SettingsMenuItem})
-        Me.ContextMenu.Name = "cmsTools"
-        Me.ContextMenu.OwnerItem = Me.DropDownButton
-        Me.ContextMenu.Size = New System.Drawing.Size(195, 202)
-        'HelpMenuItem
-        Me.HelpMenuItem.Name = "mnuDownloadFiles"
-        Me.HelpMenuItem.Size = New System.Drawing.Size(194, 22)
-        Me.HelpMenuItem.Text = "Download Pictures"
-        'FirstMenuItem
-        Me.FirstMenuItem.Name = "mnuResizeFiles"
-        Me.FirstMenuItem.Size = New System.Drawing.Size(194, 22)
-        Me.FirstMenuItem.Text = "Reduce Pictures"
-        'ExportMenuItem
-        Me.ExportMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BackupMenuItem, Me.ImportMenuItem, Me.CloseMenuItem, Me.ResetDataMenuItem})
-        Me.ExportMenuItem.Name = "mnuRotatePics"
-        Me.ExportMenuItem.Size = New System.Drawing.Size(194, 22)
-        Me.ExportMenuItem.Text = "Rotate Pictures"
-        'BackupMenuItem
-        Me.BackupMenuItem.Name = "mnuPrintPics"
-        Me.BackupMenuItem.Size = New System.Drawing.Size(168, 22)
-        Me.BackupMenuItem.Text = "Print Pictures..."
-        'ImportMenuItem
-        Me.ImportMenuItem.Name = "mnuRenamePics"
-        Me.ImportMenuItem.Size = New System.Drawing.Size(168, 22)
-        Me.ImportMenuItem.Text = "Rename Pictures..."
-        'CloseMenuItem
-        Me.CloseMenuItem.Name = "mnuCreateContactSheet"
-        Me.CloseMenuItem.Size = New System.Drawing.Size(168, 22)
-        Me.CloseMenuItem.Text = "Create Contact Sheet..."
-        'ResetDataMenuItem
-        Me.ResetDataMenuItem.Name = "mnuGeotagPictures"
-        Me.ResetDataMenuItem.Size = New System.Drawing.Size(168, 22)
-        Me.ResetDataMenuItem.Text = "Geotag Pictures"
-        'SecondMenuItem
-        Me.SecondMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TenthMenuItem, Me.SeventhMenuItem, Me.ClearHistoryMenuItem, Me.NinthMenuItem, Me.SixthMenuItem, Me.BrassMenuItem, Me.EditFiltersMenuItem, Me.FourthMenuItem, Me.SaveFileMenuItem, Me.ThirdMenuItem, Me.EditLayoutsMenuItem, Me.OpenFileMenuItem, Me.EighthMenuItem, Me.FifthMenuItem, Me.EditStylesMenuItem, Me.LubeMenuItem, Me.EditFormatsMenuItem, Me.MiscComponentMenuItem, Me.EditFieldsMenuItem, Me.PowderTypeMenuItem, Me.PrimerListMenuItem, Me.EditRulesMenuItem, Me.EleventhMenuItem, Me.StatusTypesMenuItem, Me.StockTypesMenuItem, Me.EditTypesMenuItem, Me.LanguageMenuItem, Me.WadTypesMenuItem, Me.MenuSeparator, Me.AboutMenuItem})
-        Me.SecondMenuItem.Name = "mnuTimeshiftPics"
-        Me.SecondMenuItem.Size = New System.Drawing.Size(194, 22)
-        Me.SecondMenuItem.Text = "Modify Capture Time"
-        'TenthMenuItem
-        Me.TenthMenuItem.Name = "mnuCreateBoard"
-        Me.TenthMenuItem.Size = New System.Drawing.Size(243, 22)
-        Me.TenthMenuItem.Text = "Create Pictures for board"
-        'SeventhMenuItem
-        Me.SeventhMenuItem.Name = "mnuWriteBoardToCamera"
-        Me.SeventhMenuItem.Size = New System.Drawing.Size(243, 22)
-        Me.SeventhMenuItem.Text = "Write board to camera"
-        'ClearHistoryMenuItem
-        Me.ClearHistoryMenuItem.Name = "mnuBurnPicstoCD"
-        Me.ClearHistoryMenuItem.Size = New System.Drawing.Size(243, 22)
-        Me.ClearHistoryMenuItem.Text = "Burn Pics to CD"
-        'NinthMenuItem
-        Me.NinthMenuItem.Name = "mnuDeletePictures"
-        Me.NinthMenuItem.Size = New System.Drawing.Size(243, 22)
-        Me.NinthMenuItem.Text = "DeletePictures"
-        'SixthMenuItem
-        Me.SixthMenuItem.Name = "mnuOpenPictures"
-        Me.SixthMenuItem.Size = New System.Drawing.Size(243, 22)
-        Me.SixthMenuItem.Text = "Open"
-        'BrassMenuItem
-        Me.BrassMenuItem.Name = "mnuOpenWithWindows"
-        Me.BrassMenuItem.Size = New System.Drawing.Size(243, 22)
-        Me.BrassMenuItem.Text = "Open with Windows Photo Viewer"
-        'EditFiltersMenuItem
-        Me.EditFiltersMenuItem.Name = "mnuOpenWith"
-        Me.EditFiltersMenuItem.Size = New System.Drawing.Size(243, 22)
-        Me.EditFiltersMenuItem.Text = "Open with..."
-        'FourthMenuItem
-        Me.FourthMenuItem.Name = ""
-        Me.FourthMenuItem.Size = New System.Drawing.Size(243, 22)
-        Me.FourthMenuItem.Text = ""
-        'SaveFileMenuItem
-        Me.SaveFileMenuItem.Name = ""
-        Me.SaveFileMenuItem.Size = New System.Drawing.Size(243, 22)
-        Me.SaveFileMenuItem.Text = ""
-        'ThirdMenuItem
-        Me.ThirdMenuItem.Name = ""
-        Me.ThirdMenuItem.Size = New System.Drawing.Size(243, 22)
-        Me.ThirdMenuItem.Text = ""
-        'EditLayoutsMenuItem
-        Me.EditLayoutsMenuItem.Name = ""
-        Me.EditLayoutsMenuItem.Size = New System.Drawing.Size(243, 22)
-        Me.EditLayoutsMenuItem.Text = ""
-        'OpenFileMenuItem
-        Me.OpenFileMenuItem.Name = ""
-        Me.OpenFileMenuItem.Size = New System.Drawing.Size(243, 22)
-        Me.OpenFileMenuItem.Text = ""
-        'EighthMenuItem
-        Me.EighthMenuItem.Name = ""
-        Me.EighthMenuItem.Size = New System.Drawing.Size(243, 22)
-        Me.EighthMenuItem.Text = ""
-        'FifthMenuItem
-        Me.FifthMenuItem.Name = ""
-        Me.FifthMenuItem.Size = New System.Drawing.Size(243, 22)
-        Me.FifthMenuItem.Text = ""
-        'EditStylesMenuItem
-        Me.EditStylesMenuItem.Name = ""
-        Me.EditStylesMenuItem.Size = New System.Drawing.Size(243, 22)
-        Me.EditStylesMenuItem.Text = ""
-        'LubeMenuItem
-        Me.LubeMenuItem.Name = ""
-        Me.LubeMenuItem.Size = New System.Drawing.Size(243, 22)
-        Me.LubeMenuItem.Text = ""
-        'EditFormatsMenuItem
-        Me.EditFormatsMenuItem.Name = ""
-        Me.EditFormatsMenuItem.Size = New System.Drawing.Size(243, 22)
-        Me.EditFormatsMenuItem.Text = ""
-        'MiscComponentMenuItem
-        Me.MiscComponentMenuItem.Name = ""
-        Me.MiscComponentMenuItem.Size = New System.Drawing.Size(243, 22)
-        Me.MiscComponentMenuItem.Text = ""
-        'EditFieldsMenuItem
-        Me.EditFieldsMenuItem.Name = ""
-        Me.EditFieldsMenuItem.Size = New System.Drawing.Size(243, 22)
-        Me.EditFieldsMenuItem.Text = ""
-        'PowderTypeMenuItem
-        Me.PowderTypeMenuItem.Name = ""
-        Me.PowderTypeMenuItem.Size = New System.Drawing.Size(243, 22)
-        Me.PowderTypeMenuItem.Text = ""
-        'PrimerListMenuItem
-        Me.PrimerListMenuItem.Name = ""
-        Me.PrimerListMenuItem.Size = New System.Drawing.Size(243, 22)
-        Me.PrimerListMenuItem.Text = ""
-        'EditRulesMenuItem
-        Me.EditRulesMenuItem.Name = ""
-        Me.EditRulesMenuItem.Size = New System.Drawing.Size(243, 22)
-        Me.EditRulesMenuItem.Text = ""
-        'EleventhMenuItem
-        Me.EleventhMenuItem.Name = ""
-        Me.EleventhMenuItem.Size = New System.Drawing.Size(243, 22)
-        Me.EleventhMenuItem.Text = ""
-        'StatusTypesMenuItem
-        Me.StatusTypesMenuItem.Name = ""
-        Me.StatusTypesMenuItem.Size = New System.Drawing.Size(243, 22)
-        Me.StatusTypesMenuItem.Text = ""
-        'StockTypesMenuItem
-        Me.StockTypesMenuItem.Name = ""
-        Me.StockTypesMenuItem.Size = New System.Drawing.Size(243, 22)
-        Me.StockTypesMenuItem.Text = ""
-        'EditTypesMenuItem
-        Me.EditTypesMenuItem.Name = ""
-        Me.EditTypesMenuItem.Size = New System.Drawing.Size(243, 22)
-        Me.EditTypesMenuItem.Text = ""
-        'LanguageMenuItem
-        Me.LanguageMenuItem.Name = ""
-        Me.LanguageMenuItem.Size = New System.Drawing.Size(243, 22)
-        Me.LanguageMenuItem.Text = ""
-        'WadTypesMenuItem
-        Me.WadTypesMenuItem.Name = ""
-        Me.WadTypesMenuItem.Size = New System.Drawing.Size(243, 22)
-        Me.WadTypesMenuItem.Text = ""
-        'MenuSeparator
-        Me.MenuSeparator.Name = "ToolStripMenuItem2"
-        Me.MenuSeparator.Size = New System.Drawing.Size(240, 6)
-        'AboutMenuItem
-        Me.AboutMenuItem.Name = ""
-        Me.AboutMenuItem.Size = New System.Drawing.Size(243, 22)
-        Me.AboutMenuItem.Text = ""
-        'PreferencesMenuItem
-        Me.PreferencesMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FirstPreferenceMenuItem, Me.ShowReloadingComponentDataMenuItem})
-        Me.PreferencesMenuItem.Name = "mnuPreferences"
-        Me.PreferencesMenuItem.Size = New System.Drawing.Size(194, 22)
-        Me.PreferencesMenuItem.Text = "Preferences"
-        'FirstPreferenceMenuItem
-        Me.FirstPreferenceMenuItem.CheckOnClick = True
-        Me.FirstPreferenceMenuItem.Name = "mnuAppPref"
-        Me.FirstPreferenceMenuItem.Size = New System.Drawing.Size(253, 22)
-        Me.FirstPreferenceMenuItem.Text = "Show ShotWorks Preferences"
-        'ShowReloadingComponentDataMenuItem
-        Me.ShowReloadingComponentDataMenuItem.CheckOnClick = True
-        Me.ShowReloadingComponentDataMenuItem.Name = "mnuFileLocations"
-        Me.ShowReloadingComponentDataMenuItem.Size = New System.Drawing.Size(253, 22)
-        Me.ShowReloadingComponentDataMenuItem.Text = "Manage Product Template File Location"
-        'WebsiteMenuItem
-        Me.WebsiteMenuItem.Name = ""
-        Me.WebsiteMenuItem.Size = New System.Drawing.Size(194, 22)
-        Me.WebsiteMenuItem.Text = ""
-        'WhatsNewMenuItem
-        Me.WhatsNewMenuItem.Name = ""
-        Me.WhatsNewMenuItem.Size = New System.Drawing.Size(194, 22)
-        Me.WhatsNewMenuItem.Text = ""
-        'CheckUpdatesMenuItem
-        Me.CheckUpdatesMenuItem.Name = ""
-        Me.CheckUpdatesMenuItem.Size = New System.Drawing.Size(194, 22)
-        Me.CheckUpdatesMenuItem.Text = ""
-        'SettingsMenuItem
-        Me.SettingsMenuItem.Name = ""
-        Me.SettingsMenuItem.Size = New System.Drawing.Size(194, 22)
-        Me.SettingsMenuItem.Text = ""
-        'MainStatusStrip
-        Me.MainStatusStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.StatusMessageLabel, Me.StatusTimeLabel, Me.StatusCountLabel})
-        Me.MainStatusStrip.Location = New System.Drawing.Point(0, 540)
-        Me.MainStatusStrip.Name = "ssStatus"
-        Me.MainStatusStrip.Padding = New System.Windows.Forms.Padding(1, 0, 16, 0)
-        Me.MainStatusStrip.Size = New System.Drawing.Size(974, 22)
-        Me.MainStatusStrip.TabIndex = 1
-        Me.MainStatusStrip.Text = "ssStatus"
-        'StatusMessageLabel
-        Me.StatusMessageLabel.Name = "tsslStatus"
-        Me.StatusMessageLabel.Size = New System.Drawing.Size(120, 17)
-        Me.StatusMessageLabel.Text = "tsslStatus"
-        'StatusTimeLabel
-        Me.StatusTimeLabel.Name = "tsslTotalFiles"
-        Me.StatusTimeLabel.Size = New System.Drawing.Size(717, 17)
-        Me.StatusTimeLabel.Spring = True
-        Me.StatusTimeLabel.Text = "tsslTotalFiles"
-        'StatusCountLabel
-        Me.StatusCountLabel.Name = "tsslSelectionInfo"
-        Me.StatusCountLabel.Size = New System.Drawing.Size(120, 17)
-        Me.StatusCountLabel.Text = "tsslSelectionInfo"
-        Me.StatusCountLabel.TextDirection = System.Windows.Forms.ToolStripTextDirection.Horizontal
-        'ItemsGrid
-        Me.ItemsGrid.AllowUserToAddRows = False
-        Me.ItemsGrid.AllowUserToDeleteRows = False
-        Me.ItemsGrid.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.ItemsGrid.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
-        Me.ItemsGrid.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.AllCells
-        Me.ItemsGrid.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.ItemsGrid.Location = New System.Drawing.Point(0, 113)
-        Me.ItemsGrid.MultiSelect = False
-        Me.ItemsGrid.Name = "dgvPics"
-        Me.ItemsGrid.ReadOnly = True
-        Me.ItemsGrid.RowHeadersVisible = False
-        Me.ItemsGrid.RowTemplate.ContextMenuStrip = Me.TrayContextMenu
-        Me.ItemsGrid.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.ItemsGrid.Size = New System.Drawing.Size(972, 416)
-        Me.ItemsGrid.TabIndex = 2
-        'TrayContextMenu
-        Me.TrayContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ShowWindowMenuItem, Me.NotifyMenuItem, Me.HideWindowMenuItem, Me.TrayAboutMenuItem})
-        Me.TrayContextMenu.Name = "cmsTools"
-        Me.TrayContextMenu.ShowImageMargin = False
-        Me.TrayContextMenu.Size = New System.Drawing.Size(106, 92)
-        'ShowWindowMenuItem
-        Me.ShowWindowMenuItem.Name = "mnuGotoLoc"
-        Me.ShowWindowMenuItem.Size = New System.Drawing.Size(105, 22)
-        Me.ShowWindowMenuItem.Text = "Goto File"
-        'NotifyMenuItem
-        Me.NotifyMenuItem.Name = "mnuPreview"
-        Me.NotifyMenuItem.Size = New System.Drawing.Size(105, 22)
-        Me.NotifyMenuItem.Text = "Preview"
-        'HideWindowMenuItem
-        Me.HideWindowMenuItem.Name = "mnuRenameFiles"
-        Me.HideWindowMenuItem.Size = New System.Drawing.Size(105, 22)
-        Me.HideWindowMenuItem.Text = "Rename"
-        'TrayAboutMenuItem
-        Me.TrayAboutMenuItem.Name = "mnuOptions"
-        Me.TrayAboutMenuItem.Size = New System.Drawing.Size(105, 22)
-        Me.TrayAboutMenuItem.Text = "Options..."
-        'ToolbarStrip
-        Me.ToolbarStrip.AutoSize = False
-        Me.ToolbarStrip.BackColor = System.Drawing.Color.Transparent
-        Me.ToolbarStrip.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
-        Me.ToolbarStrip.ImageScalingSize = New System.Drawing.Size(25, 25)
-        Me.ToolbarStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SixthToolbarButton, Me.SeventhToolbarButton, Me.EighthToolbarButton, Me.ToolbarSeparatorF, Me.NinthToolbarButton, Me.TenthToolbarButton, Me.ExportDropDownButton, Me.EleventhToolbarButton, Me.ToolsDropDownButton, Me.Separator9, Me.SearchTextBox, Me.SearchButton})
-        Me.ToolbarStrip.Location = New System.Drawing.Point(0, 80)
-        Me.ToolbarStrip.Name = "toolstripFind"
-        Me.ToolbarStrip.Size = New System.Drawing.Size(974, 30)
-        Me.ToolbarStrip.TabIndex = 4
-        Me.ToolbarStrip.Text = "ToolStrip1"
-        'SixthToolbarButton
-        Me.SixthToolbarButton.Image = ImageResources.GetBitmap3()
-        Me.SixthToolbarButton.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.SixthToolbarButton.Name = "bFindReset"
-        Me.SixthToolbarButton.Size = New System.Drawing.Size(58, 27)
-        Me.SixthToolbarButton.Text = "Reset"
-        'SeventhToolbarButton
-        Me.SeventhToolbarButton.Image = ImageResources.GetBitmap18()
-        Me.SeventhToolbarButton.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.SeventhToolbarButton.Name = "bFindPrev"
-        Me.SeventhToolbarButton.Size = New System.Drawing.Size(92, 27)
-        Me.SeventhToolbarButton.Text = "Goto File"
-        'EighthToolbarButton
-        Me.EighthToolbarButton.Image = ImageResources.GetBitmap9()
-        Me.EighthToolbarButton.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.EighthToolbarButton.Name = "FindDel0"
-        Me.EighthToolbarButton.Size = New System.Drawing.Size(69, 27)
-        Me.EighthToolbarButton.Text = "Rename"
-        'ToolbarSeparatorF
-        Me.ToolbarSeparatorF.Name = "ToolStripSeparator11"
-        Me.ToolbarSeparatorF.Size = New System.Drawing.Size(6, 30)
-        'NinthToolbarButton
-        Me.NinthToolbarButton.Image = ImageResources.GetBitmap24()
-        Me.NinthToolbarButton.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.NinthToolbarButton.Name = "bFindNext"
-        Me.NinthToolbarButton.Size = New System.Drawing.Size(107, 27)
-        Me.NinthToolbarButton.Text = "Find Next"
-        'TenthToolbarButton
-        Me.TenthToolbarButton.Image = ImageResources.GetBitmap11()
-        Me.TenthToolbarButton.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.TenthToolbarButton.Name = "FindDel1"
-        Me.TenthToolbarButton.Size = New System.Drawing.Size(147, 27)
-        Me.TenthToolbarButton.Text = "Sort/Find Options"
-        'ExportDropDownButton
-        Me.ExportDropDownButton.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CsvForSpreadsheetsMenuItem, Me.CsvBelowColumnsMenuItem, Me.HtmlReportMenuItem, Me.HtmlReportSelectedItemMenuItem})
-        Me.ExportDropDownButton.Image = ImageResources.GetBitmap19()
-        Me.ExportDropDownButton.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ExportDropDownButton.Name = "bFindAttribute"
-        Me.ExportDropDownButton.Size = New System.Drawing.Size(80, 27)
-        Me.ExportDropDownButton.Text = "Filename"
-        Me.ExportDropDownButton.ToolTipText = "Select Sort/Find Operator"
-        'CsvForSpreadsheetsMenuItem
-        Me.CsvForSpreadsheetsMenuItem.Name = "bFindMode"
-        Me.CsvForSpreadsheetsMenuItem.Size = New System.Drawing.Size(307, 22)
-        Me.CsvForSpreadsheetsMenuItem.Text = "Normal Mode"
-        'CsvBelowColumnsMenuItem
-        Me.CsvBelowColumnsMenuItem.Name = "bFindDateSort"
-        Me.CsvBelowColumnsMenuItem.Size = New System.Drawing.Size(307, 22)
-        Me.CsvBelowColumnsMenuItem.Text = "Optimized for Date-Sorting"
-        'HtmlReportMenuItem
-        Me.HtmlReportMenuItem.Name = "bFindAndSort"
-        Me.HtmlReportMenuItem.Size = New System.Drawing.Size(307, 22)
-        Me.HtmlReportMenuItem.Text = "Find(And), Sort"
-        'HtmlReportSelectedItemMenuItem
-        Me.HtmlReportSelectedItemMenuItem.Name = "bFindOrSort"
-        Me.HtmlReportSelectedItemMenuItem.Size = New System.Drawing.Size(307, 22)
-        Me.HtmlReportSelectedItemMenuItem.Text = "Find(Or), Sort"
-        'EleventhToolbarButton
-        Me.EleventhToolbarButton.Image = ImageResources.GetBitmap8()
-        Me.EleventhToolbarButton.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.EleventhToolbarButton.Name = "bCancelFind"
-        Me.EleventhToolbarButton.Size = New System.Drawing.Size(76, 27)
-        Me.EleventhToolbarButton.Text = "Preview"
-        Me.EleventhToolbarButton.ToolTipText = "Cancel Find Operation"
-        Me.EleventhToolbarButton.Visible = False
-        'ToolsDropDownButton
-        Me.ToolsDropDownButton.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PrintPreviewMenuItem, Me.PrintMenuItem})
-        Me.ToolsDropDownButton.Image = ImageResources.GetBitmap20()
-        Me.ToolsDropDownButton.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolsDropDownButton.Name = "mnuHistory"
-        Me.ToolsDropDownButton.Size = New System.Drawing.Size(101, 27)
-        Me.ToolsDropDownButton.Text = "Navigate"
-        Me.ToolsDropDownButton.ToolTipText = "Navigate History"
-        'PrintPreviewMenuItem
-        Me.PrintPreviewMenuItem.Name = "mnuNavigateHistoryBack"
-        Me.PrintPreviewMenuItem.Size = New System.Drawing.Size(115, 22)
-        Me.PrintPreviewMenuItem.Text = "Go Back"
-        'PrintMenuItem
-        Me.PrintMenuItem.Name = "mnuNavigateHistoryForward"
-        Me.PrintMenuItem.Size = New System.Drawing.Size(115, 22)
-        Me.PrintMenuItem.Text = "Go Forward"
-        'Separator9
-        Me.Separator9.Name = ""
-        Me.Separator9.Size = New System.Drawing.Size(6, 30)
-        'SearchTextBox
-        Me.SearchTextBox.Name = "FindValue"
-        Me.SearchTextBox.Size = New System.Drawing.Size(100, 30)
-        Me.SearchTextBox.ToolTipText = "File System Path to Find"
-        'SearchButton
-        Me.SearchButton.BackColor = System.Drawing.Color.Transparent
-        Me.SearchButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.SearchButton.Image = ImageResources.GetBitmap22()
-        Me.SearchButton.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.SearchButton.Name = "bFindToggleSlideshow"
-        Me.SearchButton.Size = New System.Drawing.Size(29, 27)
-        Me.SearchButton.Text = "File System Path to Find"
-        'NotifyContextMenu
-        Me.NotifyContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TrayShowMenuItem, Me.TrayExitMenuItem, Me.TrayHideMenuItem, Me.TraySettingsMenuItem})
-        Me.NotifyContextMenu.Name = "cmsTools"
-        Me.NotifyContextMenu.ShowImageMargin = False
-        Me.NotifyContextMenu.Size = New System.Drawing.Size(110, 92)
-        'TrayShowMenuItem
-        Me.TrayShowMenuItem.Name = "mnuSelectAll"
-        Me.TrayShowMenuItem.Size = New System.Drawing.Size(109, 22)
-        Me.TrayShowMenuItem.Text = "Goto File"
-        'TrayExitMenuItem
-        Me.TrayExitMenuItem.Name = "mnuUnselectAll"
-        Me.TrayExitMenuItem.Size = New System.Drawing.Size(109, 22)
-        Me.TrayExitMenuItem.Text = "Unselect All"
-        'TrayHideMenuItem
-        Me.TrayHideMenuItem.Name = "mnuRotateLeft"
-        Me.TrayHideMenuItem.Size = New System.Drawing.Size(109, 22)
-        Me.TrayHideMenuItem.Text = "Rename"
-        'TraySettingsMenuItem
-        Me.TraySettingsMenuItem.Name = "mnuRotateRight"
-        Me.TraySettingsMenuItem.Size = New System.Drawing.Size(109, 22)
-        Me.TraySettingsMenuItem.Text = "Options..."
+        'mainToolStrip
+        Me.mainToolStrip.AllowMerge = False
+        Me.mainToolStrip.AutoSize = False
+        Me.mainToolStrip.BackColor = System.Drawing.Color.Transparent
+        Me.mainToolStrip.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+        Me.mainToolStrip.ImageScalingSize = New System.Drawing.Size(125, 100)
+        Me.mainToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.firearmsButton, Me.mainSeparator1, Me.ammunitionButton, Me.mainSeparator2, Me.accessoriesButton, Me.mainSeparator4, Me.maintenanceButton, Me.mainSeparator5, Me.targetsButton, Me.mainSeparator3, Me.tsbComponents, Me.ToolStripSeparator8, Me.utilitiesDropDown})
+        Me.mainToolStrip.Location = New System.Drawing.Point(0, 0)
+        Me.mainToolStrip.Name = "mainToolStrip"
+        Me.mainToolStrip.Size = New System.Drawing.Size(974, 80)
+        Me.mainToolStrip.Stretch = True
+        Me.mainToolStrip.TabIndex = 0
+        Me.mainToolStrip.Text = "ToolStrip1"
+        'firearmsButton
+        Me.firearmsButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.ImageAndText
+        Me.firearmsButton.Image = ImageResources.GetBitmap23()
+        Me.firearmsButton.ImageTransparentColor = System.Drawing.Color.White
+        Me.firearmsButton.Name = "firearmsButton"
+        Me.firearmsButton.Size = New System.Drawing.Size(129, 77)
+        Me.firearmsButton.Text = "Firearms"
+        'mainSeparator1
+        Me.mainSeparator1.Name = "mainSeparator1"
+        Me.mainSeparator1.Size = New System.Drawing.Size(6, 80)
+        'ammunitionButton
+        Me.ammunitionButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.ImageAndText
+        Me.ammunitionButton.Image = ImageResources.GetBitmap4()
+        Me.ammunitionButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ammunitionButton.Name = "ammunitionButton"
+        Me.ammunitionButton.Size = New System.Drawing.Size(129, 77)
+        Me.ammunitionButton.Text = "Ammunition"
+        'mainSeparator2
+        Me.mainSeparator2.Name = "mainSeparator2"
+        Me.mainSeparator2.Size = New System.Drawing.Size(6, 80)
+        'accessoriesButton
+        Me.accessoriesButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.ImageAndText
+        Me.accessoriesButton.Image = ImageResources.GetBitmap2()
+        Me.accessoriesButton.ImageTransparentColor = System.Drawing.Color.White
+        Me.accessoriesButton.Name = "accessoriesButton"
+        Me.accessoriesButton.Size = New System.Drawing.Size(129, 77)
+        Me.accessoriesButton.Text = "Accessories"
+        'mainSeparator4
+        Me.mainSeparator4.Name = "mainSeparator4"
+        Me.mainSeparator4.Size = New System.Drawing.Size(6, 80)
+        'maintenanceButton
+        Me.maintenanceButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.ImageAndText
+        Me.maintenanceButton.Image = ImageResources.GetBitmap17()
+        Me.maintenanceButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.maintenanceButton.Name = "maintenanceButton"
+        Me.maintenanceButton.Size = New System.Drawing.Size(129, 77)
+        Me.maintenanceButton.Text = "Maintenance"
+        'mainSeparator5
+        Me.mainSeparator5.Name = "mainSeparator5"
+        Me.mainSeparator5.Size = New System.Drawing.Size(6, 80)
+        'targetsButton
+        Me.targetsButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.ImageAndText
+        Me.targetsButton.Image = ImageResources.GetBitmap25()
+        Me.targetsButton.ImageTransparentColor = System.Drawing.Color.White
+        Me.targetsButton.Name = "targetsButton"
+        Me.targetsButton.Size = New System.Drawing.Size(129, 77)
+        Me.targetsButton.Text = "Targets"
+        'mainSeparator3
+        Me.mainSeparator3.Name = "mainSeparator3"
+        Me.mainSeparator3.Size = New System.Drawing.Size(6, 80)
+        'tsbComponents
+        Me.tsbComponents.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.ImageAndText
+        Me.tsbComponents.Image = ImageResources.GetBitmap12()
+        Me.tsbComponents.ImageTransparentColor = System.Drawing.Color.White
+        Me.tsbComponents.Name = "tsbComponents"
+        Me.tsbComponents.Size = New System.Drawing.Size(129, 77)
+        Me.tsbComponents.Text = "Reloading Components"
+        Me.tsbComponents.ToolTipText = ""
+        'ToolStripSeparator8
+        Me.ToolStripSeparator8.Name = "ToolStripSeparator8"
+        Me.ToolStripSeparator8.Size = New System.Drawing.Size(6, 80)
+        'utilitiesDropDown
+        Me.utilitiesDropDown.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.ImageAndText
+        Me.utilitiesDropDown.DropDown = Me.utilitiesContextMenu
+        Me.utilitiesDropDown.Image = ImageResources.GetBitmap27()
+        Me.utilitiesDropDown.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.utilitiesDropDown.Name = "utilitiesDropDown"
+        Me.utilitiesDropDown.Size = New System.Drawing.Size(138, 77)
+        Me.utilitiesDropDown.Text = "Utilities"
+        Me.utilitiesDropDown.ToolTipText = "Utilities"
+        'utilitiesContextMenu
+        Me.utilitiesContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.helpItem, Me.changePasswordItem, Me.dataItem, Me.editListsItem, Me.PreferencesToolStripMenuItem, Me.visitWebsiteItem, Me.WhatsNewToolStripMenuItem, Me.checkForNewReleaseItem, Me.aboutItem})
+        Me.utilitiesContextMenu.Name = "utilitiesContextMenu"
+        Me.utilitiesContextMenu.OwnerItem = Me.utilitiesDropDown
+        Me.utilitiesContextMenu.Size = New System.Drawing.Size(195, 202)
+        'helpItem
+        Me.helpItem.Name = "helpItem"
+        Me.helpItem.Size = New System.Drawing.Size(194, 22)
+        Me.helpItem.Text = "Help"
+        'changePasswordItem
+        Me.changePasswordItem.Name = "changePasswordItem"
+        Me.changePasswordItem.Size = New System.Drawing.Size(194, 22)
+        Me.changePasswordItem.Text = "Change Password"
+        'dataItem
+        Me.dataItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.backupDataItem, Me.restoreDataItem, Me.clearDataItem, Me.rollbackChangesItem})
+        Me.dataItem.Name = "dataItem"
+        Me.dataItem.Size = New System.Drawing.Size(194, 22)
+        Me.dataItem.Text = "Data"
+        'backupDataItem
+        Me.backupDataItem.Name = "backupDataItem"
+        Me.backupDataItem.Size = New System.Drawing.Size(168, 22)
+        Me.backupDataItem.Text = "Backup Data"
+        'restoreDataItem
+        Me.restoreDataItem.Name = "restoreDataItem"
+        Me.restoreDataItem.Size = New System.Drawing.Size(168, 22)
+        Me.restoreDataItem.Text = "Restore Data"
+        'clearDataItem
+        Me.clearDataItem.Name = "clearDataItem"
+        Me.clearDataItem.Size = New System.Drawing.Size(168, 22)
+        Me.clearDataItem.Text = "Clear Data"
+        'rollbackChangesItem
+        Me.rollbackChangesItem.Name = "rollbackChangesItem"
+        Me.rollbackChangesItem.Size = New System.Drawing.Size(168, 22)
+        Me.rollbackChangesItem.Text = "Rollback Changes"
+        'editListsItem
+        Me.editListsItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.accessoryManufacturersItem, Me.accessoryTypesItem, Me.ammunitionManufacturersItem, Me.ammunitionTypesItem, Me.bulletManufacturerItem, Me.BrassToolStripMenuItem, Me.caliberListItem, Me.caseTypeItem, Me.conditionListItem, Me.countryListItem, Me.directionsItem, Me.finishListItem, Me.firearmManufacturersItem, Me.firearmTypesItem, Me.lightConditionsItem, Me.LubeToolStripMenuItem, Me.maintenanceTypesItem, Me.MiscComponentToolStripMenuItem, Me.peopleItem, Me.PowderTypeToolStripMenuItem, Me.PrimerListToolStripMenuItem, Me.rankingsItem, Me.sightListItem, Me.StatusTypesToolStripMenuItem, Me.StockTypesToolStripMenuItem, Me.storageLocationsItem, Me.targetTypesItem, Me.WadTypesToolStripMenuItem, Me.mainSeparator7, Me.reloadAllDefaultsItem})
+        Me.editListsItem.Name = "editListsItem"
+        Me.editListsItem.Size = New System.Drawing.Size(194, 22)
+        Me.editListsItem.Text = "Edit Lists"
+        'accessoryManufacturersItem
+        Me.accessoryManufacturersItem.Name = "accessoryManufacturersItem"
+        Me.accessoryManufacturersItem.Size = New System.Drawing.Size(243, 22)
+        Me.accessoryManufacturersItem.Text = "Accessory Manufacturers"
+        'accessoryTypesItem
+        Me.accessoryTypesItem.Name = "accessoryTypesItem"
+        Me.accessoryTypesItem.Size = New System.Drawing.Size(243, 22)
+        Me.accessoryTypesItem.Text = "Accessory Types"
+        'ammunitionManufacturersItem
+        Me.ammunitionManufacturersItem.Name = "ammunitionManufacturersItem"
+        Me.ammunitionManufacturersItem.Size = New System.Drawing.Size(243, 22)
+        Me.ammunitionManufacturersItem.Text = "Ammunition Manufacturers"
+        'ammunitionTypesItem
+        Me.ammunitionTypesItem.Name = "ammunitionTypesItem"
+        Me.ammunitionTypesItem.Size = New System.Drawing.Size(243, 22)
+        Me.ammunitionTypesItem.Text = "Ammunition Types"
+        'bulletManufacturerItem
+        Me.bulletManufacturerItem.Name = "bulletManufacturerItem"
+        Me.bulletManufacturerItem.Size = New System.Drawing.Size(243, 22)
+        Me.bulletManufacturerItem.Text = "Bullet Manufacturers"
+        'BrassToolStripMenuItem
+        Me.BrassToolStripMenuItem.Name = "BrassToolStripMenuItem"
+        Me.BrassToolStripMenuItem.Size = New System.Drawing.Size(243, 22)
+        Me.BrassToolStripMenuItem.Text = "Brass"
+        'caliberListItem
+        Me.caliberListItem.Name = "caliberListItem"
+        Me.caliberListItem.Size = New System.Drawing.Size(243, 22)
+        Me.caliberListItem.Text = "Calibers"
+        'caseTypeItem
+        Me.caseTypeItem.Name = "caseTypeItem"
+        Me.caseTypeItem.Size = New System.Drawing.Size(243, 22)
+        Me.caseTypeItem.Text = "Case Types"
+        'conditionListItem
+        Me.conditionListItem.Name = "conditionListItem"
+        Me.conditionListItem.Size = New System.Drawing.Size(243, 22)
+        Me.conditionListItem.Text = "Conditions"
+        'countryListItem
+        Me.countryListItem.Name = "countryListItem"
+        Me.countryListItem.Size = New System.Drawing.Size(243, 22)
+        Me.countryListItem.Text = "Countries"
+        'directionsItem
+        Me.directionsItem.Name = "directionsItem"
+        Me.directionsItem.Size = New System.Drawing.Size(243, 22)
+        Me.directionsItem.Text = "Directions"
+        'finishListItem
+        Me.finishListItem.Name = "finishListItem"
+        Me.finishListItem.Size = New System.Drawing.Size(243, 22)
+        Me.finishListItem.Text = "Finishes"
+        'firearmManufacturersItem
+        Me.firearmManufacturersItem.Name = "firearmManufacturersItem"
+        Me.firearmManufacturersItem.Size = New System.Drawing.Size(243, 22)
+        Me.firearmManufacturersItem.Text = "Firearm Manufacturers"
+        'firearmTypesItem
+        Me.firearmTypesItem.Name = "firearmTypesItem"
+        Me.firearmTypesItem.Size = New System.Drawing.Size(243, 22)
+        Me.firearmTypesItem.Text = "Firearm Types"
+        'lightConditionsItem
+        Me.lightConditionsItem.Name = "lightConditionsItem"
+        Me.lightConditionsItem.Size = New System.Drawing.Size(243, 22)
+        Me.lightConditionsItem.Text = "Light Conditions"
+        'LubeToolStripMenuItem
+        Me.LubeToolStripMenuItem.Name = "LubeToolStripMenuItem"
+        Me.LubeToolStripMenuItem.Size = New System.Drawing.Size(243, 22)
+        Me.LubeToolStripMenuItem.Text = "Lube"
+        'maintenanceTypesItem
+        Me.maintenanceTypesItem.Name = "maintenanceTypesItem"
+        Me.maintenanceTypesItem.Size = New System.Drawing.Size(243, 22)
+        Me.maintenanceTypesItem.Text = "Maintenance Types"
+        'MiscComponentToolStripMenuItem
+        Me.MiscComponentToolStripMenuItem.Name = "MiscComponentToolStripMenuItem"
+        Me.MiscComponentToolStripMenuItem.Size = New System.Drawing.Size(243, 22)
+        Me.MiscComponentToolStripMenuItem.Text = "Misc Component"
+        'peopleItem
+        Me.peopleItem.Name = "peopleItem"
+        Me.peopleItem.Size = New System.Drawing.Size(243, 22)
+        Me.peopleItem.Text = "People"
+        'PowderTypeToolStripMenuItem
+        Me.PowderTypeToolStripMenuItem.Name = "PowderTypeToolStripMenuItem"
+        Me.PowderTypeToolStripMenuItem.Size = New System.Drawing.Size(243, 22)
+        Me.PowderTypeToolStripMenuItem.Text = "Powder Types"
+        'PrimerListToolStripMenuItem
+        Me.PrimerListToolStripMenuItem.Name = "PrimerListToolStripMenuItem"
+        Me.PrimerListToolStripMenuItem.Size = New System.Drawing.Size(243, 22)
+        Me.PrimerListToolStripMenuItem.Text = "Primer List"
+        'rankingsItem
+        Me.rankingsItem.Name = "rankingsItem"
+        Me.rankingsItem.Size = New System.Drawing.Size(243, 22)
+        Me.rankingsItem.Text = "Rankings"
+        'sightListItem
+        Me.sightListItem.Name = "sightListItem"
+        Me.sightListItem.Size = New System.Drawing.Size(243, 22)
+        Me.sightListItem.Text = "Sight List"
+        'StatusTypesToolStripMenuItem
+        Me.StatusTypesToolStripMenuItem.Name = "StatusTypesToolStripMenuItem"
+        Me.StatusTypesToolStripMenuItem.Size = New System.Drawing.Size(243, 22)
+        Me.StatusTypesToolStripMenuItem.Text = "Status Types"
+        'StockTypesToolStripMenuItem
+        Me.StockTypesToolStripMenuItem.Name = "StockTypesToolStripMenuItem"
+        Me.StockTypesToolStripMenuItem.Size = New System.Drawing.Size(243, 22)
+        Me.StockTypesToolStripMenuItem.Text = "Stock Types"
+        'storageLocationsItem
+        Me.storageLocationsItem.Name = "storageLocationsItem"
+        Me.storageLocationsItem.Size = New System.Drawing.Size(243, 22)
+        Me.storageLocationsItem.Text = "Storage Locations"
+        'targetTypesItem
+        Me.targetTypesItem.Name = "targetTypesItem"
+        Me.targetTypesItem.Size = New System.Drawing.Size(243, 22)
+        Me.targetTypesItem.Text = "Target Types"
+        'WadTypesToolStripMenuItem
+        Me.WadTypesToolStripMenuItem.Name = "WadTypesToolStripMenuItem"
+        Me.WadTypesToolStripMenuItem.Size = New System.Drawing.Size(243, 22)
+        Me.WadTypesToolStripMenuItem.Text = "Wad Types"
+        'mainSeparator7
+        Me.mainSeparator7.Name = "mainSeparator7"
+        Me.mainSeparator7.Size = New System.Drawing.Size(240, 6)
+        'reloadAllDefaultsItem
+        Me.reloadAllDefaultsItem.Name = "reloadAllDefaultsItem"
+        Me.reloadAllDefaultsItem.Size = New System.Drawing.Size(243, 22)
+        Me.reloadAllDefaultsItem.Text = "Reload All Defaults"
+        'PreferencesToolStripMenuItem
+        Me.PreferencesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AutomaticBackupsToolStripMenuItem, Me.ShowReloadingComponentDataToolStripMenuItem})
+        Me.PreferencesToolStripMenuItem.Name = "PreferencesToolStripMenuItem"
+        Me.PreferencesToolStripMenuItem.Size = New System.Drawing.Size(194, 22)
+        Me.PreferencesToolStripMenuItem.Text = "Preferences"
+        'AutomaticBackupsToolStripMenuItem
+        Me.AutomaticBackupsToolStripMenuItem.CheckOnClick = True
+        Me.AutomaticBackupsToolStripMenuItem.Name = "AutomaticBackupsToolStripMenuItem"
+        Me.AutomaticBackupsToolStripMenuItem.Size = New System.Drawing.Size(253, 22)
+        Me.AutomaticBackupsToolStripMenuItem.Text = "Automatic Backups"
+        'ShowReloadingComponentDataToolStripMenuItem
+        Me.ShowReloadingComponentDataToolStripMenuItem.CheckOnClick = True
+        Me.ShowReloadingComponentDataToolStripMenuItem.Name = "ShowReloadingComponentDataToolStripMenuItem"
+        Me.ShowReloadingComponentDataToolStripMenuItem.Size = New System.Drawing.Size(253, 22)
+        Me.ShowReloadingComponentDataToolStripMenuItem.Text = "Show Reloading Component Data"
+        'visitWebsiteItem
+        Me.visitWebsiteItem.Name = "visitWebsiteItem"
+        Me.visitWebsiteItem.Size = New System.Drawing.Size(194, 22)
+        Me.visitWebsiteItem.Text = "Visit Website"
+        'WhatsNewToolStripMenuItem
+        Me.WhatsNewToolStripMenuItem.Name = "WhatsNewToolStripMenuItem"
+        Me.WhatsNewToolStripMenuItem.Size = New System.Drawing.Size(194, 22)
+        Me.WhatsNewToolStripMenuItem.Text = "What's New"
+        'checkForNewReleaseItem
+        Me.checkForNewReleaseItem.Name = "checkForNewReleaseItem"
+        Me.checkForNewReleaseItem.Size = New System.Drawing.Size(194, 22)
+        Me.checkForNewReleaseItem.Text = "Check for New Release"
+        'aboutItem
+        Me.aboutItem.Name = "aboutItem"
+        Me.aboutItem.Size = New System.Drawing.Size(194, 22)
+        Me.aboutItem.Text = "About"
+        'statusStrip
+        Me.statusStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.statusLabel1, Me.statusLabel2, Me.statusLabel3})
+        Me.statusStrip.Location = New System.Drawing.Point(0, 540)
+        Me.statusStrip.Name = "statusStrip"
+        Me.statusStrip.Padding = New System.Windows.Forms.Padding(1, 0, 16, 0)
+        Me.statusStrip.Size = New System.Drawing.Size(974, 22)
+        Me.statusStrip.TabIndex = 1
+        Me.statusStrip.Text = "ssStatus"
+        'statusLabel1
+        Me.statusLabel1.Name = "statusLabel1"
+        Me.statusLabel1.Size = New System.Drawing.Size(120, 17)
+        Me.statusLabel1.Text = "tsslStatus"
+        'statusLabel2
+        Me.statusLabel2.Name = "statusLabel2"
+        Me.statusLabel2.Size = New System.Drawing.Size(717, 17)
+        Me.statusLabel2.Spring = True
+        Me.statusLabel2.Text = "tsslTotalFiles"
+        'statusLabel3
+        Me.statusLabel3.Name = "statusLabel3"
+        Me.statusLabel3.Size = New System.Drawing.Size(120, 17)
+        Me.statusLabel3.Text = "tsslSelectionInfo"
+        Me.statusLabel3.TextDirection = System.Windows.Forms.ToolStripTextDirection.Horizontal
+        'dataGridView
+        Me.dataGridView.AllowUserToAddRows = False
+        Me.dataGridView.AllowUserToDeleteRows = False
+        Me.dataGridView.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.dataGridView.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
+        Me.dataGridView.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.AllCells
+        Me.dataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.dataGridView.Location = New System.Drawing.Point(0, 113)
+        Me.dataGridView.MultiSelect = False
+        Me.dataGridView.Name = "dataGridView"
+        Me.dataGridView.ReadOnly = True
+        Me.dataGridView.RowHeadersVisible = False
+        Me.dataGridView.RowTemplate.ContextMenuStrip = Me.archiveContextMenu
+        Me.dataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.dataGridView.Size = New System.Drawing.Size(972, 416)
+        Me.dataGridView.TabIndex = 2
+        'archiveContextMenu
+        Me.archiveContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.editItem, Me.deleteItem, Me.archiveItem, Me.duplicateItem})
+        Me.archiveContextMenu.Name = "archiveContextMenu"
+        Me.archiveContextMenu.ShowImageMargin = False
+        Me.archiveContextMenu.Size = New System.Drawing.Size(106, 92)
+        'editItem
+        Me.editItem.Name = "editItem"
+        Me.editItem.Size = New System.Drawing.Size(105, 22)
+        Me.editItem.Text = "Edit"
+        'deleteItem
+        Me.deleteItem.Name = "deleteItem"
+        Me.deleteItem.Size = New System.Drawing.Size(105, 22)
+        Me.deleteItem.Text = "Delete"
+        'archiveItem
+        Me.archiveItem.Name = "archiveItem"
+        Me.archiveItem.Size = New System.Drawing.Size(105, 22)
+        Me.archiveItem.Text = "Archive"
+        'duplicateItem
+        Me.duplicateItem.Name = "duplicateItem"
+        Me.duplicateItem.Size = New System.Drawing.Size(105, 22)
+        Me.duplicateItem.Text = "Duplicate"
+        'subMenuStrip
+        Me.subMenuStrip.AutoSize = False
+        Me.subMenuStrip.BackColor = System.Drawing.Color.Transparent
+        Me.subMenuStrip.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+        Me.subMenuStrip.ImageScalingSize = New System.Drawing.Size(25, 25)
+        Me.subMenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.addButton, Me.editButton, Me.deleteButton, Me.mainSeparator6, Me.editColumnsButton, Me.showArchiveButton, Me.tsbExport, Me.archiveButton, Me.printDropDown, Me.ToolStripSeparator9, Me.txtSearch, Me.btnSearch})
+        Me.subMenuStrip.Location = New System.Drawing.Point(0, 80)
+        Me.subMenuStrip.Name = "subMenuStrip"
+        Me.subMenuStrip.Size = New System.Drawing.Size(974, 30)
+        Me.subMenuStrip.TabIndex = 4
+        Me.subMenuStrip.Text = "ToolStrip1"
+        'addButton
+        Me.addButton.Image = ImageResources.GetBitmap3()
+        Me.addButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.addButton.Name = "addButton"
+        Me.addButton.Size = New System.Drawing.Size(58, 27)
+        Me.addButton.Text = "Add"
+        'editButton
+        Me.editButton.Image = ImageResources.GetBitmap18()
+        Me.editButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.editButton.Name = "editButton"
+        Me.editButton.Size = New System.Drawing.Size(92, 27)
+        Me.editButton.Text = "Edit"
+        'deleteButton
+        Me.deleteButton.Image = ImageResources.GetBitmap9()
+        Me.deleteButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.deleteButton.Name = "deleteButton"
+        Me.deleteButton.Size = New System.Drawing.Size(69, 27)
+        Me.deleteButton.Text = "Delete"
+        'mainSeparator6
+        Me.mainSeparator6.Name = "mainSeparator6"
+        Me.mainSeparator6.Size = New System.Drawing.Size(6, 30)
+        'editColumnsButton
+        Me.editColumnsButton.Image = ImageResources.GetBitmap24()
+        Me.editColumnsButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.editColumnsButton.Name = "editColumnsButton"
+        Me.editColumnsButton.Size = New System.Drawing.Size(107, 27)
+        Me.editColumnsButton.Text = "Edit Columns"
+        'showArchiveButton
+        Me.showArchiveButton.Image = ImageResources.GetBitmap11()
+        Me.showArchiveButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.showArchiveButton.Name = "showArchiveButton"
+        Me.showArchiveButton.Size = New System.Drawing.Size(147, 27)
+        Me.showArchiveButton.Text = "Show Archived"
+        'tsbExport
+        Me.tsbExport.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CSVForSpreadsheetsToolStripMenuItem, Me.CSVForSpreadsheetsBelowColumnsOnlyToolStripMenuItem, Me.HTMLReportToolStripMenuItem, Me.HTMLReportSelectedItemOnlyToolStripMenuItem})
+        Me.tsbExport.Image = ImageResources.GetBitmap19()
+        Me.tsbExport.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tsbExport.Name = "tsbExport"
+        Me.tsbExport.Size = New System.Drawing.Size(80, 27)
+        Me.tsbExport.Text = "Export"
+        Me.tsbExport.ToolTipText = "Export"
+        'CSVForSpreadsheetsToolStripMenuItem
+        Me.CSVForSpreadsheetsToolStripMenuItem.Name = "CSVForSpreadsheetsToolStripMenuItem"
+        Me.CSVForSpreadsheetsToolStripMenuItem.Size = New System.Drawing.Size(307, 22)
+        Me.CSVForSpreadsheetsToolStripMenuItem.Text = "CSV For Spreadsheets"
+        'CSVForSpreadsheetsBelowColumnsOnlyToolStripMenuItem
+        Me.CSVForSpreadsheetsBelowColumnsOnlyToolStripMenuItem.Name = "CSVForSpreadsheetsBelowColumnsOnlyToolStripMenuItem"
+        Me.CSVForSpreadsheetsBelowColumnsOnlyToolStripMenuItem.Size = New System.Drawing.Size(307, 22)
+        Me.CSVForSpreadsheetsBelowColumnsOnlyToolStripMenuItem.Text = "CSV For Spreadsheets (Below Columns Only)"
+        'HTMLReportToolStripMenuItem
+        Me.HTMLReportToolStripMenuItem.Name = "HTMLReportToolStripMenuItem"
+        Me.HTMLReportToolStripMenuItem.Size = New System.Drawing.Size(307, 22)
+        Me.HTMLReportToolStripMenuItem.Text = "HTML Report"
+        'HTMLReportSelectedItemOnlyToolStripMenuItem
+        Me.HTMLReportSelectedItemOnlyToolStripMenuItem.Name = "HTMLReportSelectedItemOnlyToolStripMenuItem"
+        Me.HTMLReportSelectedItemOnlyToolStripMenuItem.Size = New System.Drawing.Size(307, 22)
+        Me.HTMLReportSelectedItemOnlyToolStripMenuItem.Text = "HTML Report (Selected Item Only)"
+        'archiveButton
+        Me.archiveButton.Image = ImageResources.GetBitmap8()
+        Me.archiveButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.archiveButton.Name = "archiveButton"
+        Me.archiveButton.Size = New System.Drawing.Size(76, 27)
+        Me.archiveButton.Text = "Archive"
+        Me.archiveButton.ToolTipText = "Archive"
+        Me.archiveButton.Visible = False
+        'printDropDown
+        Me.printDropDown.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.previewItem, Me.printItem})
+        Me.printDropDown.Image = ImageResources.GetBitmap20()
+        Me.printDropDown.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.printDropDown.Name = "printDropDown"
+        Me.printDropDown.Size = New System.Drawing.Size(101, 27)
+        Me.printDropDown.Text = "Print"
+        Me.printDropDown.ToolTipText = "Print"
+        'previewItem
+        Me.previewItem.Name = "previewItem"
+        Me.previewItem.Size = New System.Drawing.Size(115, 22)
+        Me.previewItem.Text = "Print Preview"
+        'printItem
+        Me.printItem.Name = "printItem"
+        Me.printItem.Size = New System.Drawing.Size(115, 22)
+        Me.printItem.Text = "Print"
+        'ToolStripSeparator9
+        Me.ToolStripSeparator9.Name = "ToolStripSeparator9"
+        Me.ToolStripSeparator9.Size = New System.Drawing.Size(6, 30)
+        'txtSearch
+        Me.txtSearch.Name = "txtSearch"
+        Me.txtSearch.Size = New System.Drawing.Size(100, 30)
+        Me.txtSearch.ToolTipText = "Search"
+        'btnSearch
+        Me.btnSearch.BackColor = System.Drawing.Color.Transparent
+        Me.btnSearch.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.btnSearch.Image = ImageResources.GetBitmap22()
+        Me.btnSearch.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btnSearch.Name = "btnSearch"
+        Me.btnSearch.Size = New System.Drawing.Size(29, 27)
+        Me.btnSearch.Text = "Search"
+        'unArchiveContextMenu
+        Me.unArchiveContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.viewEditItem, Me.unArchiveItem, Me.deleteItem2, Me.duplicateItem1})
+        Me.unArchiveContextMenu.Name = "unArchiveContextMenu"
+        Me.unArchiveContextMenu.ShowImageMargin = False
+        Me.unArchiveContextMenu.Size = New System.Drawing.Size(110, 92)
+        'viewEditItem
+        Me.viewEditItem.Name = "viewEditItem"
+        Me.viewEditItem.Size = New System.Drawing.Size(109, 22)
+        Me.viewEditItem.Text = "View/Edit"
+        'unArchiveItem
+        Me.unArchiveItem.Name = "unArchiveItem"
+        Me.unArchiveItem.Size = New System.Drawing.Size(109, 22)
+        Me.unArchiveItem.Text = "Unarchive"
+        'deleteItem2
+        Me.deleteItem2.Name = "deleteItem2"
+        Me.deleteItem2.Size = New System.Drawing.Size(109, 22)
+        Me.deleteItem2.Text = "Delete"
+        'duplicateItem1
+        Me.duplicateItem1.Name = "duplicateItem1"
+        Me.duplicateItem1.Size = New System.Drawing.Size(109, 22)
+        Me.duplicateItem1.Text = "Duplicate"
         'FMain
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 15.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(974, 562)
-        Me.Controls.Add(Me.ToolbarStrip)
-        Me.Controls.Add(Me.ItemsGrid)
-        Me.Controls.Add(Me.MainStatusStrip)
-        Me.Controls.Add(Me.MainToolStrip)
+        Me.Controls.Add(Me.subMenuStrip)
+        Me.Controls.Add(Me.dataGridView)
+        Me.Controls.Add(Me.statusStrip)
+        Me.Controls.Add(Me.mainToolStrip)
         Me.Font = New System.Drawing.Font("Calibri", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HelpProvider.SetHelpString(Me, "")
+        Me.HelpProvider1.SetHelpString(Me, "")
         Me.KeyPreview = True
         Me.MinimumSize = New System.Drawing.Size(990, 600)
         Me.Name = "FMain"
-        Me.HelpProvider.SetShowHelp(Me, True)
+        Me.HelpProvider1.SetShowHelp(Me, True)
         Me.Text = "ShotWorks"
-        Me.MainToolStrip.ResumeLayout(False)
-        Me.MainToolStrip.PerformLayout()
-        Me.ContextMenu.ResumeLayout(False)
-        Me.MainStatusStrip.ResumeLayout(False)
-        Me.MainStatusStrip.PerformLayout()
-        CType(Me.ItemsGrid, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.TrayContextMenu.ResumeLayout(False)
-        Me.ToolbarStrip.ResumeLayout(False)
-        Me.ToolbarStrip.PerformLayout()
-        Me.NotifyContextMenu.ResumeLayout(False)
+        Me.mainToolStrip.ResumeLayout(False)
+        Me.mainToolStrip.PerformLayout()
+        Me.utilitiesContextMenu.ResumeLayout(False)
+        Me.statusStrip.ResumeLayout(False)
+        Me.statusStrip.PerformLayout()
+        CType(Me.dataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.archiveContextMenu.ResumeLayout(False)
+        Me.subMenuStrip.ResumeLayout(False)
+        Me.subMenuStrip.PerformLayout()
+        Me.unArchiveContextMenu.ResumeLayout(False)
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

@@ -10,112 +10,14 @@ Partial Public Class FMain
     Public Property IsLoaded As Boolean = False
     Private WithEvents _clearSearchTimer As New System.Windows.Forms.Timer()
     Private _selectedIndex As Integer = -1
+    ' The shipped attribute types and item types, named like the default lists RegisterTables loads.
+    Private ReadOnly BulletSizeFile As String = System.IO.Path.ChangeExtension(Globals.StorageData.GetTable02().TableName, ResourceStrings.aap(618664502))
+    Private ReadOnly CaseLengthFile As String = System.IO.Path.ChangeExtension(Globals.StorageData.GetTable04().TableName, ResourceStrings.aap(618664502))
+    ' Selects the attributes of one item; {0} is its id.
+    Private Const CurrentItemCondition As String = "ItemID = {0}"
+    ' File name of the automatic backup; {0} is the date.
+    Private Const cBackup_Name_Format As String = "Backup-{0}.tgz"
     Private _components As System.ComponentModel.IContainer
-    Friend WithEvents _mainToolStrip As System.Windows.Forms.ToolStrip
-    Friend WithEvents _statusStrip As System.Windows.Forms.StatusStrip
-    Friend WithEvents _ammunitionButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents _firearmsButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents _targetsButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents _dataGridView As System.Windows.Forms.DataGridView
-    Friend WithEvents _mainSeparator1 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _mainSeparator2 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _mainSeparator3 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _utilitiesDropDown As System.Windows.Forms.ToolStripDropDownButton
-    Friend WithEvents _utilitiesContextMenu As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents _changePasswordItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _folderBrowserDialog As System.Windows.Forms.FolderBrowserDialog
-    Friend WithEvents _openFileDialog As System.Windows.Forms.OpenFileDialog
-    Friend WithEvents _accessoriesButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents _mainSeparator4 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _idColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents _makeColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents _modelColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents _caliberColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents _serialNumberColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents _roundCountColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents _maintenanceButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents _mainSeparator5 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _editListsItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _countryListItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _caliberListItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _subMenuStrip As System.Windows.Forms.ToolStrip
-    Friend WithEvents _addButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents _editButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents _deleteButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents _editColumnsButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents _showArchiveButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents _archiveButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents _firearmTypesItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _mainSeparator6 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _ammunitionTypesItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _accessoryTypesItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _firearmManufacturersItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _ammunitionManufacturersItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _accessoryManufacturersItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _sightListItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _finishListItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _conditionListItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _storageLocationsItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _saveFileDialog As System.Windows.Forms.SaveFileDialog
-    Friend WithEvents _dataItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _backupDataItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _restoreDataItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _clearDataItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _rollbackChangesItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _printDropDown As System.Windows.Forms.ToolStripDropDownButton
-    Friend WithEvents _previewItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _printItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _aboutItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _maintenanceTypesItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _helpItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _peopleItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _visitWebsiteItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _archiveContextMenu As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents _editItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _deleteItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _archiveItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _unArchiveContextMenu As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents _viewEditItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _unArchiveItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _deleteItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _duplicateItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _duplicateItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _directionsItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _lightConditionsItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _targetTypesItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _statusLabel1 As System.Windows.Forms.ToolStripStatusLabel
-    Friend WithEvents _statusLabel2 As System.Windows.Forms.ToolStripStatusLabel
-    Friend WithEvents _statusLabel3 As System.Windows.Forms.ToolStripStatusLabel
-    Friend WithEvents _checkForNewReleaseItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _rankingsItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _mainSeparator7 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _reloadAllDefaultsItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _caseTypeItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _bulletManufacturerItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _powderTypeItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _primerListItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _wadTypesItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _preferencesItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _automaticBackupsItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _statusTypesItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _helpProvider As System.Windows.Forms.HelpProvider
-    Friend WithEvents _whatsNewItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _stockTypesItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _exportDropDown As System.Windows.Forms.ToolStripDropDownButton
-    Friend WithEvents _csvForSpreadsheetsItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _htmlReportItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _htmlReportSelectedItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _componentsButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents _mainSeparator8 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _brassItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _lubeItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _miscComponentItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _showReloadingComponentDataItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _csvBelowColumnsMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _backgroundWorker As BackgroundWorker
-    Friend WithEvents _searchTextBox As System.Windows.Forms.ToolStripTextBox
-    Friend WithEvents _searchButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents _mainSeparator9 As System.Windows.Forms.ToolStripSeparator
 
     Public Sub New()
         InitializeComponent()
@@ -124,7 +26,7 @@ Partial Public Class FMain
     Private Sub sTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _clearSearchTimer.Tick
         ' Stopping first makes each Start clear the label only once.
         _clearSearchTimer.Stop()
-        _statusLabel3.Text = String.Empty
+        statusLabel3.Text = String.Empty
     End Sub
 
     Private Sub OnFormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
@@ -139,6 +41,7 @@ Partial Public Class FMain
             If FRegister.ShowDialog <> System.Windows.Forms.DialogResult.OK Then
                 Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
                 Me.Close()
+                Exit Sub
             End If
         End If
 
@@ -189,7 +92,7 @@ Partial Public Class FMain
         AppStartup2.LogMessage(Me.Name, "OnStart Load Complete")
         For Each tables As DataTable In Globals.StorageData.GetTables()
             ' Every prefixed table is sorted by name except the data-types and copy-fields
-            ' tables. The locations table gets its own sort on State below.
+            ' tables. The locations table gets its own sort below, by its one field.
             If tables.TableName.StartsWith(sConst.cTable_Prefix) Then
                 Select Case tables.TableName
                     Case sConst.cTable_Data_Types, sConst.cTable_Copy_Fields
@@ -198,7 +101,7 @@ Partial Public Class FMain
                 End Select
             End If
         Next
-        Globals.StorageData.GetTable03().DefaultView.Sort = sConst.cTable_Locations_Fields.State.ToString
+        Globals.StorageData.GetTable25().DefaultView.Sort = sConst.cField_Data_Name
         AppStartup2.LogMessage(Me.Name, "OnStart Grid Layout")
         If String.IsNullOrEmpty(SettingsAccessor.GetSettings().LastMenu) = False Then
             Try
@@ -212,7 +115,7 @@ Partial Public Class FMain
         Try
             ' IIf evaluates both arguments, so both bitmaps are always fetched. It returns
             ' Object, hence the CType.
-            _showArchiveButton.Image = CType(IIf(SettingsAccessor.GetSettings().ShowArchivedItems, ImageResources.GetBitmap10(), ImageResources.GetBitmap11()), System.Drawing.Image)
+            showArchiveButton.Image = CType(IIf(SettingsAccessor.GetSettings().ShowArchivedItems, ImageResources.GetBitmap10(), ImageResources.GetBitmap11()), System.Drawing.Image)
         Catch Ex As Exception
             AppStartup2.LogMessage(Me.Name, "Unable to get archived image", Ex.Message)
         End Try
@@ -248,21 +151,21 @@ Partial Public Class FMain
             End Try
         End If
 
-        Me._statusLabel1.Text = String.Empty
-        Me._statusLabel2.Text = String.Empty
-        Me._statusLabel3.Text = String.Empty
+        Me.statusLabel1.Text = String.Empty
+        Me.statusLabel2.Text = String.Empty
+        Me.statusLabel3.Text = String.Empty
         LoadItemGrid()
         ' The menu is given the drop-down button's width so it lines up under the button.
-        _utilitiesContextMenu.Width = _utilitiesDropDown.Width
+        utilitiesContextMenu.Width = utilitiesDropDown.Width
         AppStartup2.LogMessage(Me.Name, "OnStart Last menu")
-        Me._automaticBackupsItem.Checked = SettingsAccessor.GetSettings().AutoBackup
-        Me._showReloadingComponentDataItem.Checked = SettingsAccessor.GetSettings().ShowReloadingComponentData
+        Me.AutomaticBackupsToolStripMenuItem.Checked = SettingsAccessor.GetSettings().AutoBackup
+        Me.ShowReloadingComponentDataToolStripMenuItem.Checked = SettingsAccessor.GetSettings().ShowReloadingComponentData
 
         ResizeFormToFit(Nothing, Nothing)
 
         AppStartup2.LogMessage(Me.Name, "OnStart Last menu set")
 
-        For Each c As String In Globals.Storage.folders(String.Empty)
+        For Each c As String In Globals.Storage.ListDirectories(String.Empty)
             ' Only folders with numeric names are treated as item folders. Any failure, such
             ' as a value too large for CInt, is swallowed and skips the rest of that folder
             ' only.
@@ -271,7 +174,7 @@ Partial Public Class FMain
                     ' The file names are copied into a new list before anything is deleted.
                     Dim ql As New List(Of String)
 
-                    ql.AddRange(Globals.Storage.files(c))
+                    ql.AddRange(Globals.Storage.ListFiles(c))
                     ' A file with the image extension is deleted unless a file named as its
                     ' name without that extension is in the same folder. List.Contains
                     ' compares ordinally and case-sensitively, and Option Compare Text does
@@ -281,13 +184,13 @@ Partial Public Class FMain
                         ' sConst.cImage_Extension has to be upper case to match.
                         If System.IO.Path.GetExtension(FileName).ToUpperInvariant = sConst.cImage_Extension AndAlso
                         Not ql.Contains(System.IO.Path.GetFileNameWithoutExtension(FileName)) Then
-                            Globals.Storage.delete(System.IO.Path.Combine(c, FileName))
+                            Globals.Storage.DeletePath(System.IO.Path.Combine(c, FileName))
                         End If
                     Next
                     ' Any folder whose number has no row in table 03 is removed as a whole,
                     ' including files kept above.
-                    If (Globals.StorageData.GetTable03().FindByfnID(CInt(c))) Is Nothing Then
-                        Globals.Storage.delete_folder(c)
+                    If (Globals.StorageData.GetTable03().FindByID(CInt(c))) Is Nothing Then
+                        Globals.Storage.DeleteDirectoryRecursive(c)
                     End If
                 Catch Ex As Exception
                 End Try
@@ -297,7 +200,7 @@ Partial Public Class FMain
         ' as cleared above.
         If AppStartup2.Session.DataChanged() = False Then
             AppStartup2.LogMessage(Me.Name, "Data Not Changed")
-            Me._statusLabel1.Text = "Data Not Changed"
+            Me.statusLabel1.Text = "Data Not Changed"
         End If
 
         ' The status label is cleared 5000 ms, five seconds, after the timer is started.
@@ -324,7 +227,7 @@ Partial Public Class FMain
                     ' The short date follows the current culture. Slashes are replaced because
                     ' they are not allowed in file names; other separators are left as they
                     ' are.
-                    f.rfdSF.FileName = System.IO.Path.Combine(SettingsAccessor.GetSettings().LastBackupLocation, String.Format(System.Globalization.CultureInfo.InvariantCulture, cBackup_Name_Format, DateTime.Today.ToShortDateString.Replace("/"c, "-"c)))
+                    f.SaveFileDialog1.FileName = System.IO.Path.Combine(SettingsAccessor.GetSettings().LastBackupLocation, String.Format(System.Globalization.CultureInfo.InvariantCulture, cBackup_Name_Format, DateTime.Today.ToShortDateString.Replace("/"c, "-"c)))
                     f.Action = FBackupRestore.BackupRestoreAction.AutoBackup
                     f.ShowDialog()
                 End Using
@@ -341,7 +244,7 @@ Partial Public Class FMain
         End If
     End Sub
 
-    Private Sub SaveDataInBackground(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+    Private Sub SaveDataInBackground(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         AppStartup2.LogMessage(Me.Name, "Save Options File")
         Try
             SettingsAccessor.GetSettings().Data = DataSetXmlHelper.GetDataSetXml(Globals.StorageData)
@@ -358,6 +261,6 @@ Partial Public Class FMain
     End Sub
 
     Private Sub StartBackgroundSave()
-        _backgroundWorker.RunWorkerAsync()
+        BackgroundWorker1.RunWorkerAsync()
     End Sub
 End Class

@@ -16,7 +16,7 @@ Public Class FReport
         SaveFileDialog1.InitialDirectory = FileIO.SpecialDirectories.Desktop
         ' The last report location is reused only while its folder still exists; otherwise the
         ' dialog starts on the Desktop.
-        If SettingsAccessor.GetSettings().ReportLocation <> String.Empty AndAlso AppServices.GetMainInstance().FileSystem.DirectoryExists(System.IO.Path.GetDirectoryName(SettingsAccessor.GetSettings().ReportLocation)) Then
+        If SettingsAccessor.GetSettings().ReportLocation <> String.Empty AndAlso My.Computer.FileSystem.DirectoryExists(System.IO.Path.GetDirectoryName(SettingsAccessor.GetSettings().ReportLocation)) Then
             SaveFileDialog1.InitialDirectory = System.IO.Path.GetDirectoryName(SettingsAccessor.GetSettings().ReportLocation)
             SaveFileDialog1.FileName = System.IO.Path.GetFileName(SettingsAccessor.GetSettings().ReportLocation)
         End If
@@ -25,7 +25,7 @@ Public Class FReport
         If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' Saves the HTML currently shown in the preview, so the file matches what the user
             ' saw.
-            AppServices.GetMainInstance().FileSystem.WriteAllText(SaveFileDialog1.FileName, Me.WebBrowser1.DocumentText, False)
+            My.Computer.FileSystem.WriteAllText(SaveFileDialog1.FileName, Me.WebBrowser1.DocumentText, False)
             SettingsAccessor.GetSettings().ReportLocation = SaveFileDialog1.FileName
             SettingsAccessor.GetSettings().ReportTitle = txtReportName.Text
             ' The custom stylesheet path is remembered only while the box is checked. An empty
@@ -53,7 +53,7 @@ Public Class FReport
         SaveFileDialog1.Filter = "XSL File (*.xsl)|*.xsl|All files (*.*)|*.*"
         If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             Try
-                AppServices.GetMainInstance().FileSystem.WriteAllText(SaveFileDialog1.FileName, EmbeddedResources.ReadResourceText(ResourceStrings.aap(618662656)), False)
+                My.Computer.FileSystem.WriteAllText(SaveFileDialog1.FileName, EmbeddedResources.ReadResourceText(ResourceStrings.aap(618662656)), False)
             Catch ex As Exception
                 PSTaskDialog.cTaskDialog.ShowCommandBox(Me, "Error", ResourceStrings.aap(618683357), ex.Message, ResourceStrings.aap(618668012), False)
                 ' If the stylesheet cannot be written, the data export is skipped as well.
@@ -67,7 +67,7 @@ Public Class FReport
             SaveFileDialog1.Filter = ResourceStrings.aap(618683234)
             If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
                 Try
-                    AppServices.GetMainInstance().FileSystem.WriteAllText(SaveFileDialog1.FileName, ClsXSLtStyleSheet.BuildReportXml(Me.ReportDataTable, Me.ItemType, txtReportName.Text), False)
+                    My.Computer.FileSystem.WriteAllText(SaveFileDialog1.FileName, ClsXSLtStyleSheet.BuildReportXml(Me.ReportDataTable, Me.ItemType, txtReportName.Text), False)
                 Catch ex As Exception
                     PSTaskDialog.cTaskDialog.ShowCommandBox(Me, "Error", ResourceStrings.aap(618683357), ex.Message, ResourceStrings.aap(618668012), False)
                 End Try
@@ -80,7 +80,7 @@ Public Class FReport
 
         ' A remembered stylesheet that no longer exists is ignored, and the box stays unchecked.
         If Not String.IsNullOrEmpty(SettingsAccessor.GetSettings().ReportCustomStyleSheetLocation) Then
-            If AppServices.GetMainInstance().FileSystem.FileExists(SettingsAccessor.GetSettings().ReportCustomStyleSheetLocation) Then
+            If My.Computer.FileSystem.FileExists(SettingsAccessor.GetSettings().ReportCustomStyleSheetLocation) Then
                 txtCustomXSLTFilename.Text = SettingsAccessor.GetSettings().ReportCustomStyleSheetLocation
                 CheckBox1.Checked = True
             End If

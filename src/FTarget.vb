@@ -29,13 +29,13 @@ Public Class FTarget
 
     Private Sub FTarget_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' For example, with Id 0 the title becomes "<product> - New Target".
-        Me.Text = String.Format(Globalization.CultureInfo.CurrentCulture, "{0} - {1} {2}", AppServices.GetApplicationHost().Info.ProductName, IIf(Me.Id = 0, "New", "Update").ToString, Me.Text)
+        Me.Text = String.Format(Globalization.CultureInfo.CurrentCulture, "{0} - {1} {2}", My.Application.Info.ProductName, IIf(Me.Id = 0, "New", "Update").ToString, Me.Text)
         Me.Icon = ImageResources.GetIcon3()
         Using dt As New WaitCursorScope(Me)
             For Each oControl As Control In SearchInControls(Me)
                 If oControl.Tag IsNot Nothing Then
                     Dim strTag As String = oControl.Tag.ToString
-                    Dim dr As StorageDataSet.AttributeTypeRow = Globals.StorageData.GetTable02().FindByItemTypeAttributeType(ItemType.ToString, strTag)
+                    Dim dr As StorageDataSet.AttributeTypeRow = Globals.StorageData.GetTable02().FindByKeys(ItemType.ToString, strTag)
                     If dr IsNot Nothing Then Me.ToolTip1.SetToolTip(oControl, dr.ToolTip)
                 End If
                 ' This is an exact type test, so controls derived from ComboBox are skipped.
@@ -49,13 +49,13 @@ Public Class FTarget
             Next
 
             With Globals.StorageData
-                cboAssociatedWithFirearm.DataSource = .GetTable03().Select("ItemType='firearm'")
+                cboAssociatedWithFirearm.DataSource = .GetTable03().Select(String.Format("[{0}]='firearm'", .GetTable03().SecondTextColumn.ColumnName))
                 cboAssociatedWithFirearm.DisplayMember = "Name"
                 cboAssociatedWithFirearm.ValueMember = "ID"
-                cboAssociatedWithAmmo.DataSource = .GetTable03().Select("ItemType='ammunition'")
+                cboAssociatedWithAmmo.DataSource = .GetTable03().Select(String.Format("[{0}]='ammunition'", .GetTable03().SecondTextColumn.ColumnName))
                 cboAssociatedWithAmmo.DisplayMember = "Name"
                 cboAssociatedWithAmmo.ValueMember = "ID"
-                clbAccessories.DataSource = .GetTable03().Select("ItemType='accessory'")
+                clbAccessories.DataSource = .GetTable03().Select(String.Format("[{0}]='accessory'", .GetTable03().SecondTextColumn.ColumnName))
                 clbAccessories.DisplayMember = "Name"
                 clbAccessories.ValueMember = "ID"
                 cboAssignedTo.DataSource = .GetTable21()
@@ -135,7 +135,7 @@ Public Class FTarget
             dAttributes.Add(drAttribute.AttributeType, drAttribute.Value)
         Next
         'Get the member ammunition, firearm, accessories.
-        For Each drRelationship As StorageDataSet.ItemRelationshipRow In Globals.StorageData.GetTable05().Select(String.Format(Globalization.CultureInfo.CurrentCulture, "ParentID={0}", drItem.ID))
+        For Each drRelationship As StorageDataSet.ItemRelationshipRow In Globals.StorageData.GetTable05().Select(String.Format(Globalization.CultureInfo.CurrentCulture, "ItemID={0}", drItem.ID))
             Dim drItemRow As StorageDataSet.ItemRow = Globals.StorageData.GetTable03().FindByID(drRelationship.ChildID)
             Select Case drRelationship.ChildItemType
                 Case Globals.tabletype.firearm.ToString
@@ -165,15 +165,15 @@ Public Class FTarget
         'Save this item into the basic items table if necessary
         If ItemID = 0 Then
             'This is a new item
-            ItemID = CType(Globals.StorageData.GetTable03().LoadDataRow(New Object() {Nothing, Me.txtName.Text, ItemType.ToString}, True)("ID"), Integer)
-            Globals.Storage.LogEvent("New target", Id.ToString(Globalization.CultureInfo.InvariantCulture))
+            ItemID = CType(Globals.StorageData.GetTable03().LoadDataRow(New Object() {Nothing, Me.txtName.Text, ItemType.ToString}, True)(Globals.StorageData.GetTable03().IdColumn), Integer)
+            AppStartup2.LogMessage("New target", Id.ToString(Globalization.CultureInfo.InvariantCulture))
         Else
             'old item
             Globals.StorageData.GetTable03().FindByID(ItemID).Name = Me.txtName.Text
         End If
 
         'Update the item relationships table
-        Dim irs As DataRow() = Globals.StorageData.GetTable05().Select(String.Format(Globalization.CultureInfo.CurrentCulture, "ParentID={0}", ItemID))
+        Dim irs As DataRow() = Globals.StorageData.GetTable05().Select(String.Format(Globalization.CultureInfo.CurrentCulture, "ItemID={0}", ItemID))
         ' All links for this item are removed and rebuilt from the form, so an accessory that has
         ' been unchecked loses its link.
         For i As Integer = 0 To irs.Length - 1
@@ -200,9 +200,9 @@ Public Class FTarget
             If oControl.Tag IsNot Nothing AndAlso Not String.IsNullOrEmpty(oControl.Tag.ToString) Then
                 Dim strName As String = oControl.Tag.ToString
                 Dim strValue As String = oControl.Text
-                Dim attributes As StorageDataSet.AttributeTypeRow = Globals.StorageData.GetTable02().FindByItemTypeAttributeType(ItemType.ToString, strName)
+                Dim attributes As StorageDataSet.AttributeTypeRow = Globals.StorageData.GetTable02().FindByKeys(ItemType.ToString, strName)
                 If attributes IsNot Nothing Then
-                    Dim attr As StorageDataSet.AttributeRow = Globals.StorageData.GetTable01().FindByItemIDItemTypeAttributeType(ItemID, ItemType.ToString, strName)
+                    Dim attr As StorageDataSet.AttributeRow = Globals.StorageData.GetTable01().FindAttributeRow(ItemID, ItemType.ToString, strName)
                     If attr IsNot Nothing Then
                         ' A blank or whitespace-only value removes an attribute that is already
                         ' stored.
@@ -295,7 +295,7 @@ Public Class FTarget
             ' become columns, and each tag must be unique or Columns.Add throws.
             Dim txtBox As Control = Me.GetNextControl(Me, True)
             Do While txtBox IsNot Nothing
-                If txtBox.Tag IsNot Nothing AndAlso Not String.IsNullOrEmpty(txtBox.Tag.ToString) AndAlso Globals.StorageData.GetTable02().FindByItemTypeAttributeType(ItemType.ToString, txtBox.Tag.ToString) IsNot Nothing Then
+                If txtBox.Tag IsNot Nothing AndAlso Not String.IsNullOrEmpty(txtBox.Tag.ToString) AndAlso Globals.StorageData.GetTable02().FindByKeys(ItemType.ToString, txtBox.Tag.ToString) IsNot Nothing Then
                     dt.Columns.Add(txtBox.Tag.ToString)
                     dr.Item(txtBox.Tag.ToString) = txtBox.Text
                 End If

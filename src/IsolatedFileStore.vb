@@ -30,9 +30,12 @@ Friend NotInheritable Class IsolatedFileStore
 
     Friend Overrides Function GetRootDirectory() As String
         Try
-            ' Reads a non-public field of the store; any failure, including the field not
-            ' existing, returns Nothing, and the rename methods build on this path.
-            Return store.GetType.GetField("m_InfoFile", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(store).ToString
+            ' Reads a non-public member of the store: the field on the .NET Framework, the Root
+            ' property under Mono. Any other failure returns Nothing, and the rename methods build
+            ' on this path.
+            Dim field As Reflection.FieldInfo = store.GetType.GetField("m_InfoFile", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            If field Is Nothing Then Return store.GetType.GetProperty("Root", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(store, Nothing).ToString
+            Return field.GetValue(store).ToString
         Catch ex As Exception
             Return Nothing
         End Try

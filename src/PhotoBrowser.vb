@@ -116,10 +116,10 @@ Public NotInheritable Class PhotoBrowser
       ' Clearing the strip drops the selection, and this call disables the selection-dependent
       ' buttons.
       Filmstrip1_PictureSelected(Nothing, Nothing)
-      Dim folders As New List(Of String)(Globals.Storage.GetDirectories(String.Empty))
+      Dim folders As New List(Of String)(Globals.Storage.ListDirectories(String.Empty))
       ' A page with no folder has nothing stored yet, so the strip is left empty.
       If folders.Contains(_pageIndex.ToString(CultureInfo.InvariantCulture)) Then
-        For Each fileName As String In Globals.Storage.GetFiles(_pageIndex.ToString(CultureInfo.InvariantCulture))
+        For Each fileName As String In Globals.Storage.ListFiles(_pageIndex.ToString(CultureInfo.InvariantCulture))
           If Array.IndexOf(Filmstrip1.ImageExtensions, Path.GetExtension(fileName).ToUpperInvariant()) > -1 Then
             Try
               Dim picture As New PictureInfo
@@ -127,20 +127,20 @@ Public NotInheritable Class PhotoBrowser
               picture.SetName(Path.GetFileNameWithoutExtension(fileName))
               ' With a stored thumbnail, only the thumbnail is decoded here. The full image stays
               ' unloaded until view, preview or print loads it on demand.
-              If Globals.Storage.GetFiles(_pageIndex.ToString(CultureInfo.InvariantCulture)).IndexOf(fileName & ".thumb") > -1 Then
+              If Globals.Storage.ListFiles(_pageIndex.ToString(CultureInfo.InvariantCulture)).IndexOf(fileName & ".thumb") > -1 Then
                 Try
                   ' If decryption or decoding fails, the stored bytes are read again as plain
                   ' image data.
-                  picture.SetThumbnail(Image.FromStream(Globals.Session.Decrypt(Globals.Storage.ReadFile(picture.GetFileName() & ".thumb"))))
+                  picture.SetThumbnail(Image.FromStream(Globals.Session.DecryptStream(Globals.Storage.ReadStream(picture.GetFileName() & ".thumb"))))
                 Catch ex As Exception
-                  picture.SetThumbnail(Image.FromStream(Globals.Storage.ReadFile(picture.GetFileName() & ".thumb")))
+                  picture.SetThumbnail(Image.FromStream(Globals.Storage.ReadStream(picture.GetFileName() & ".thumb")))
                 End Try
                 Filmstrip1.AddPicture(picture)
               Else
                 Try
-                  picture.SetImage(Image.FromStream(Globals.Session.Decrypt(Globals.Storage.ReadFile(picture.GetFileName()))))
+                  picture.SetImage(Image.FromStream(Globals.Session.DecryptStream(Globals.Storage.ReadStream(picture.GetFileName()))))
                 Catch ex As Exception
-                  picture.SetImage(Image.FromStream(Globals.Storage.ReadFile(picture.GetFileName())))
+                  picture.SetImage(Image.FromStream(Globals.Storage.ReadStream(picture.GetFileName())))
                 End Try
                 ' Without a stored thumbnail, the full image is decoded. Its thumbnail is then
                 ' saved encrypted, in the photo's own format, so later loads can skip the full
@@ -148,7 +148,7 @@ Public NotInheritable Class PhotoBrowser
                 Filmstrip1.AddPicture(picture)
                 Using ms As New MemoryStream
                   picture.GetThumbnail().Save(ms, picture.GetImage().RawFormat)
-                  Globals.Storage.WriteFile(picture.GetFileName() & ".thumb", Globals.Session.Encrypt(ms))
+                  Globals.Storage.WriteStream(picture.GetFileName() & ".thumb", Globals.Session.EncryptStream(ms))
                 End Using
               End If
             Catch ex As Exception
@@ -181,7 +181,7 @@ Public NotInheritable Class PhotoBrowser
           Using ms As New MemoryStream
             ' The photo is saved again in its own format before it is encrypted into page storage.
             photo.Save(ms, photo.RawFormat)
-            Globals.Storage.WriteFile(String.Format(CultureInfo.CurrentCulture, "{0}/{1}", _pageIndex, New FileInfo(fileName).Name), Globals.Session.Encrypt(ms))
+            Globals.Storage.WriteStream(String.Format(CultureInfo.CurrentCulture, "{0}/{1}", _pageIndex, New FileInfo(fileName).Name), Globals.Session.EncryptStream(ms))
           End Using
           photo.Dispose()
         Catch ex As Exception
@@ -191,7 +191,7 @@ Public NotInheritable Class PhotoBrowser
       Else
         Try
           Using fs As New FileStream(fileName, FileMode.Open, FileAccess.Read)
-            Globals.Storage.WriteFile(String.Format(CultureInfo.CurrentCulture, "{0}/{1}", _pageIndex, New FileInfo(fileName).Name), Globals.Session.Encrypt(fs))
+            Globals.Storage.WriteStream(String.Format(CultureInfo.CurrentCulture, "{0}/{1}", _pageIndex, New FileInfo(fileName).Name), Globals.Session.EncryptStream(fs))
           End Using
         Catch ex As Exception
           AppStartup2.LogMessage(New String() {Me.Name, "File import failed", ex.Message})
@@ -206,8 +206,8 @@ Public NotInheritable Class PhotoBrowser
   Private Shared Sub DeletePictureFiles(ByVal fileName As String)
     ' The thumbnail cache is removed together with the file so it cannot stay behind without its
     ' file.
-    Globals.Storage.DeleteFile(fileName)
-    Globals.Storage.DeleteFile(fileName & ".thumb")
+    Globals.Storage.DeletePath(fileName)
+    Globals.Storage.DeletePath(fileName & ".thumb")
   End Sub
 
   Private Sub ToolStripButton4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton4.Click
@@ -224,9 +224,9 @@ Public NotInheritable Class PhotoBrowser
         Using viewer As New FViewPhoto
           If Filmstrip1.GetSelectedPictureInfo().GetImage() Is Nothing Then
             Try
-              Filmstrip1.GetSelectedPictureInfo().SetImage(Image.FromStream(Globals.Session.Decrypt(Globals.Storage.ReadFile(Filmstrip1.GetSelectedPictureInfo().GetFileName()))))
+              Filmstrip1.GetSelectedPictureInfo().SetImage(Image.FromStream(Globals.Session.DecryptStream(Globals.Storage.ReadStream(Filmstrip1.GetSelectedPictureInfo().GetFileName()))))
             Catch ex As Exception
-              Filmstrip1.GetSelectedPictureInfo().SetImage(Image.FromStream(Globals.Storage.ReadFile(Filmstrip1.GetSelectedPictureInfo().GetFileName())))
+              Filmstrip1.GetSelectedPictureInfo().SetImage(Image.FromStream(Globals.Storage.ReadStream(Filmstrip1.GetSelectedPictureInfo().GetFileName())))
             End Try
           End If
           viewer.SetPhotoFileName(Filmstrip1.GetSelectedPictureInfo().GetFileName())
@@ -245,7 +245,7 @@ Public NotInheritable Class PhotoBrowser
         Dim tempFile As String = Path.Combine(Path.GetTempPath(), Path.GetFileName(Filmstrip1.GetSelectedPictureInfo().GetFileName()))
         Dim lastWrite As DateTime
         Using fs As New FileStream(tempFile, FileMode.Create)
-          AppStartup2.CopyStream(Globals.Session.Decrypt(Globals.Storage.ReadFile(Filmstrip1.GetSelectedPictureInfo().GetFileName())), fs)
+          AppStartup2.CopyStream(Globals.Session.DecryptStream(Globals.Storage.ReadStream(Filmstrip1.GetSelectedPictureInfo().GetFileName())), fs)
         End Using
         ' The write time taken just after the copy lets the code detect edits made in the external
         ' program. A changed file is imported again under the same name into this page.
@@ -282,9 +282,9 @@ Public NotInheritable Class PhotoBrowser
       Using viewer As New FViewPhoto
         If Filmstrip1.GetSelectedPictureInfo().GetImage() Is Nothing Then
           Try
-            Filmstrip1.GetSelectedPictureInfo().SetImage(Image.FromStream(Globals.Session.Decrypt(Globals.Storage.ReadFile(Filmstrip1.GetSelectedPictureInfo().GetFileName()))))
+            Filmstrip1.GetSelectedPictureInfo().SetImage(Image.FromStream(Globals.Session.DecryptStream(Globals.Storage.ReadStream(Filmstrip1.GetSelectedPictureInfo().GetFileName()))))
           Catch ex As Exception
-            Filmstrip1.GetSelectedPictureInfo().SetImage(Image.FromStream(Globals.Storage.ReadFile(Filmstrip1.GetSelectedPictureInfo().GetFileName())))
+            Filmstrip1.GetSelectedPictureInfo().SetImage(Image.FromStream(Globals.Storage.ReadStream(Filmstrip1.GetSelectedPictureInfo().GetFileName())))
           End Try
         End If
         viewer.SetPhotoImage(Filmstrip1.GetSelectedPictureInfo().GetImage())
@@ -300,7 +300,7 @@ Public NotInheritable Class PhotoBrowser
         Me.Cursor = Cursors.WaitCursor
         Dim tempFile As String = Path.Combine(Path.GetTempPath(), Path.GetFileName(Filmstrip1.GetSelectedPictureInfo().GetFileName()))
         Using fs As New FileStream(tempFile, FileMode.Create)
-          AppStartup2.CopyStream(Globals.Session.Decrypt(Globals.Storage.ReadFile(Filmstrip1.GetSelectedPictureInfo().GetFileName())), fs)
+          AppStartup2.CopyStream(Globals.Session.DecryptStream(Globals.Storage.ReadStream(Filmstrip1.GetSelectedPictureInfo().GetFileName())), fs)
         End Using
         Using proc As New Process
           proc.StartInfo.UseShellExecute = True
@@ -322,9 +322,9 @@ Public NotInheritable Class PhotoBrowser
       Using viewer As New FViewPhoto
         If Filmstrip1.GetSelectedPictureInfo().GetImage() Is Nothing Then
           Try
-            Filmstrip1.GetSelectedPictureInfo().SetImage(Image.FromStream(Globals.Session.Decrypt(Globals.Storage.ReadFile(Filmstrip1.GetSelectedPictureInfo().GetFileName()))))
+            Filmstrip1.GetSelectedPictureInfo().SetImage(Image.FromStream(Globals.Session.DecryptStream(Globals.Storage.ReadStream(Filmstrip1.GetSelectedPictureInfo().GetFileName()))))
           Catch ex As Exception
-            Filmstrip1.GetSelectedPictureInfo().SetImage(Image.FromStream(Globals.Storage.ReadFile(Filmstrip1.GetSelectedPictureInfo().GetFileName())))
+            Filmstrip1.GetSelectedPictureInfo().SetImage(Image.FromStream(Globals.Storage.ReadStream(Filmstrip1.GetSelectedPictureInfo().GetFileName())))
           End Try
         End If
         viewer.SetPhotoImage(Filmstrip1.GetSelectedPictureInfo().GetImage())
@@ -356,9 +356,9 @@ Public NotInheritable Class PhotoBrowser
     Printphoto = Filmstrip1.Pictures(PrintIndex)
     If Printphoto.GetImage() Is Nothing Then
       Try
-        Printphoto.SetImage(System.Drawing.Image.FromStream(Globals.Session.Decrypt(Globals.Storage.ReadFile(Printphoto.GetFileName()))))
+        Printphoto.SetImage(System.Drawing.Image.FromStream(Globals.Session.DecryptStream(Globals.Storage.ReadStream(Printphoto.GetFileName()))))
       Catch ex As Exception
-        Printphoto.SetImage(System.Drawing.Image.FromStream(Globals.Storage.ReadFile(Printphoto.GetFileName())))
+        Printphoto.SetImage(System.Drawing.Image.FromStream(Globals.Storage.ReadStream(Printphoto.GetFileName())))
       End Try
     End If
 

@@ -124,16 +124,16 @@ Friend NotInheritable Class ThumbnailGallery
                 End If
             Else
                 Try
-                    ' Files with other extensions take their thumbnail from ImageConverter.acy
+                    ' Files with other extensions take their thumbnail from ImageConverter.GetFileIcon
                     ' instead of decoding the image.
-                    picture.SetThumbnail(ImageConverter.acy(picture.GetFileName(), ImageConverter.ConvertOption.Large, String.Empty).ToBitmap())
+                    picture.SetThumbnail(ImageConverter.GetFileIcon(picture.GetFileName(), ImageConverter.ConvertOption.Large, String.Empty).ToBitmap())
                 Catch ex As Exception
                 End Try
             End If
         End If
 
         ' The width is recomputed from the thumbnail itself, so cached thumbnails and those from
-        ' acy also get thumbHeight.
+        ' GetFileIcon also get thumbHeight.
         ratio = Convert.ToSingle(picture.GetThumbnail().Width) / Convert.ToSingle(picture.GetThumbnail().Height)
         thumbWidth = Convert.ToInt32(Convert.ToSingle(thumbHeight) * ratio)
         pb.Size = New System.Drawing.Size(thumbWidth, thumbHeight)

@@ -1,0 +1,44 @@
+''' <summary>
+''' Edits one lookup list in place: rows are added in the grid's last line, renamed in their cell
+''' and removed with Delete. OK keeps the changes, Cancel or closing the window drops them.
+''' </summary>
+Public Class FEditTypes
+
+    Private typesTable As DataTable
+
+    Friend Sub SetTypesTable(ByVal table As DataTable)
+        typesTable = table
+    End Sub
+
+    Private Sub FEditTypes_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+        Me.Text = My.Application.Info.ProductName
+        Me.Icon = ImageResources.GetIcon3()
+        TypesGrid.DataSource = typesTable
+    End Sub
+
+    Private Sub Delete_Button_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Delete_Button.Click
+        For Each row As DataGridViewRow In TypesGrid.SelectedRows
+            If Not row.IsNewRow Then TypesGrid.Rows.Remove(row)
+        Next
+    End Sub
+
+    Private Sub OK_Button_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OK_Button.Click
+        If TypesGrid.EndEdit() Then
+            Me.BindingContext(typesTable).EndCurrentEdit()
+            typesTable.AcceptChanges()
+            Me.DialogResult = DialogResult.OK
+        End If
+    End Sub
+
+    Private Sub FEditTypes_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        If Me.DialogResult <> DialogResult.OK Then
+            Me.BindingContext(typesTable).CancelCurrentEdit()
+            typesTable.RejectChanges()
+        End If
+    End Sub
+
+    Private Sub TypesGrid_DataError(ByVal sender As Object, ByVal e As DataGridViewDataErrorEventArgs) Handles TypesGrid.DataError
+        ' A name that is already in the list breaks the table's key; the edit stays open to correct it.
+        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation, Me.Text)
+    End Sub
+End Class
