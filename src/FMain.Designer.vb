@@ -128,7 +128,7 @@ Partial Class FMain
         Me.mainToolStrip.TabIndex = 0
         Me.mainToolStrip.Text = "ToolStrip1"
         'firearmsButton
-        Me.firearmsButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.ImageAndText
+        Me.firearmsButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
         Me.firearmsButton.Image = ImageResources.GetBitmap23()
         Me.firearmsButton.ImageTransparentColor = System.Drawing.Color.White
         Me.firearmsButton.Name = "firearmsButton"
@@ -138,7 +138,7 @@ Partial Class FMain
         Me.mainSeparator1.Name = "mainSeparator1"
         Me.mainSeparator1.Size = New System.Drawing.Size(6, 80)
         'ammunitionButton
-        Me.ammunitionButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.ImageAndText
+        Me.ammunitionButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
         Me.ammunitionButton.Image = ImageResources.GetBitmap4()
         Me.ammunitionButton.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ammunitionButton.Name = "ammunitionButton"
@@ -148,7 +148,7 @@ Partial Class FMain
         Me.mainSeparator2.Name = "mainSeparator2"
         Me.mainSeparator2.Size = New System.Drawing.Size(6, 80)
         'accessoriesButton
-        Me.accessoriesButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.ImageAndText
+        Me.accessoriesButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
         Me.accessoriesButton.Image = ImageResources.GetBitmap2()
         Me.accessoriesButton.ImageTransparentColor = System.Drawing.Color.White
         Me.accessoriesButton.Name = "accessoriesButton"
@@ -158,7 +158,7 @@ Partial Class FMain
         Me.mainSeparator4.Name = "mainSeparator4"
         Me.mainSeparator4.Size = New System.Drawing.Size(6, 80)
         'maintenanceButton
-        Me.maintenanceButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.ImageAndText
+        Me.maintenanceButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
         Me.maintenanceButton.Image = ImageResources.GetBitmap17()
         Me.maintenanceButton.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.maintenanceButton.Name = "maintenanceButton"
@@ -168,7 +168,7 @@ Partial Class FMain
         Me.mainSeparator5.Name = "mainSeparator5"
         Me.mainSeparator5.Size = New System.Drawing.Size(6, 80)
         'targetsButton
-        Me.targetsButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.ImageAndText
+        Me.targetsButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
         Me.targetsButton.Image = ImageResources.GetBitmap25()
         Me.targetsButton.ImageTransparentColor = System.Drawing.Color.White
         Me.targetsButton.Name = "targetsButton"
@@ -178,7 +178,7 @@ Partial Class FMain
         Me.mainSeparator3.Name = "mainSeparator3"
         Me.mainSeparator3.Size = New System.Drawing.Size(6, 80)
         'tsbComponents
-        Me.tsbComponents.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.ImageAndText
+        Me.tsbComponents.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
         Me.tsbComponents.Image = ImageResources.GetBitmap12()
         Me.tsbComponents.ImageTransparentColor = System.Drawing.Color.White
         Me.tsbComponents.Name = "tsbComponents"
@@ -189,7 +189,7 @@ Partial Class FMain
         Me.ToolStripSeparator8.Name = "ToolStripSeparator8"
         Me.ToolStripSeparator8.Size = New System.Drawing.Size(6, 80)
         'utilitiesDropDown
-        Me.utilitiesDropDown.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.ImageAndText
+        Me.utilitiesDropDown.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
         Me.utilitiesDropDown.DropDown = Me.utilitiesContextMenu
         Me.utilitiesDropDown.Image = ImageResources.GetBitmap27()
         Me.utilitiesDropDown.ImageTransparentColor = System.Drawing.Color.Magenta
@@ -546,7 +546,7 @@ Partial Class FMain
         Me.txtSearch.ToolTipText = "Search"
         'btnSearch
         Me.btnSearch.BackColor = System.Drawing.Color.Transparent
-        Me.btnSearch.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.btnSearch.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.ImageAndText
         Me.btnSearch.Image = ImageResources.GetBitmap22()
         Me.btnSearch.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.btnSearch.Name = "btnSearch"

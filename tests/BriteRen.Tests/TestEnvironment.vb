@@ -1,0 +1,141 @@
+Imports System.IO
+
+''' <summary>
+''' Puts the program's shared state where the program itself puts it at start: a file store in the
+''' folder beside the executable that selects it, an opened key, the shipped default lists, a
+''' session, and settings read from that (empty) store.
+''' </summary>
+Friend Module TestEnvironment
+
+    Friend Const Password As String = "correct horse"
+    Private key As KeyProtector
+
+    Friend ReadOnly Property StoreFolder As String
+        Get
+            Return Path.Combine(Path.GetDirectoryName(GetType(FMain).Assembly.Location), R._11)
+        End Get
+    End Property
+
+    Friend Sub Reset()
+        If Directory.Exists(StoreFolder) Then Directory.Delete(StoreFolder, True)
+        Directory.CreateDirectory(StoreFolder)
+        Globals.Storage = New FileSettingsStore()
+        SettingsAccessor.GetSettings().Reload()
+        If key Is Nothing Then key = New KeyProtector(String.Empty, Password, "BriteRen")
+        Globals.Session = key
+        Globals.StorageData = New StorageDataSet()
+        DataTableLoader.FillRowsFromResource(Globals.StorageData.GetTable02(), IO.Path.ChangeExtension(Globals.StorageData.GetTable02().TableName, ResourceStrings.aap(618664502)))
+        DataTableLoader.FillRowsFromResource(Globals.StorageData.GetTable04(), IO.Path.ChangeExtension(Globals.StorageData.GetTable04().TableName, ResourceStrings.aap(618664502)))
+        DataTableLoader.RegisterTables()
+        AppStartup2.Session = New SessionInfo()
+    End Sub
+
+    ''' <summary>Stores the key as a returning user has it, so FMain asks for Password.</summary>
+    Friend Sub SetReturningUser()
+        SettingsAccessor.GetSettings().EKey = key.GetEncryptedKey()
+        SettingsAccessor.GetSettings().Save()
+    End Sub
+
+    ''' <summary>Adds an item with attributes the way the editors save them; returns its id.</summary>
+    Friend Function AddItem(ByVal kind As String, ByVal name As String, ParamArray attributes As String()) As Integer
+        Dim id As Integer = CInt(Globals.StorageData.GetTable03().LoadDataRow(New Object() {Nothing, name, kind}, True)(Globals.StorageData.GetTable03().IdColumn))
+        For i As Integer = 0 To attributes.Length - 2 Step 2
+            Globals.StorageData.GetTable01().LoadDataRow(New Object() {id, kind, attributes(i), attributes(i + 1)}, True)
+        Next
+        Globals.StorageData.AcceptChanges()
+        Return id
+    End Function
+
+    ''' <summary>The first button or tool strip button, at any depth, whose text (without "&amp;") is text.</summary>
+    Friend Function FindButton(ByVal parent As Control, ByVal text As String) As Object
+        For Each c As Control In parent.Controls
+            If TypeOf c Is ButtonBase AndAlso c.Text.Replace("&", "") = text Then Return c
+            If TypeOf c Is ToolStrip Then
+                For Each item As ToolStripItem In AllItems(CType(c, ToolStrip).Items)
+                    If item.Text.Replace("&", "") = text Then Return item
+                Next
+            End If
+            Dim found As Object = FindButton(c, text)
+            If found IsNot Nothing Then Return found
+        Next
+        Return Nothing
+    End Function
+
+    Private Function AllItems(ByVal items As ToolStripItemCollection) As List(Of ToolStripItem)
+        Dim list As New List(Of ToolStripItem)
+        For Each item As ToolStripItem In items
+            list.Add(item)
+            If TypeOf item Is ToolStripDropDownItem Then list.AddRange(AllItems(CType(item, ToolStripDropDownItem).DropDownItems))
+        Next
+        Return list
+    End Function
+
+    Friend Sub Click(ByVal parent As Control, ByVal text As String)
+        Dim target As Object = FindButton(parent, text)
+        Assert.True(target IsNot Nothing, "no button " & text)
+        target.PerformClick()
+    End Sub
+End Module
+
+''' <summary>
+''' Answers the modal dialogs a handler opens, in order: each step waits for a shown dialog that it
+''' matches and acts on it, as a user would (type into boxes, click a button).
+''' </summary>
+Friend NotInheritable Class DialogDriver
+    Implements IDisposable
+
+    Private ReadOnly steps As New Queue(Of KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form)))
+    Private ReadOnly ticker As New Timer()
+    Private handled As Form
+    Friend ReadOnly Seen As New List(Of String)
+
+    Friend Sub New()
+        ticker.Interval = 25
+        AddHandler ticker.Tick, AddressOf OnTick
+        ticker.Start()
+    End Sub
+
+    ''' <summary>Clicks the button named text in the next dialog that has one.</summary>
+    Friend Function Click(ByVal text As String) As DialogDriver
+        Return Answer(Function(f) FindButton(f, text) IsNot Nothing, Sub(f) TestEnvironment.Click(f, text))
+    End Function
+
+    Friend Function Answer(Of T As Form)(ByVal act As Action(Of T)) As DialogDriver
+        Return Answer(Function(f) TypeOf f Is T, Sub(f) act(CType(f, T)))
+    End Function
+
+    Friend Function Answer(ByVal match As Func(Of Form, Boolean), ByVal act As Action(Of Form)) As DialogDriver
+        steps.Enqueue(New KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form))(match, act))
+        Return Me
+    End Function
+
+    Friend ReadOnly Property Pending As Integer
+        Get
+            Return steps.Count
+        End Get
+    End Property
+
+    Private Sub OnTick(ByVal sender As Object, ByVal e As EventArgs)
+        If steps.Count = 0 Then Return
+        If handled IsNot Nothing AndAlso handled.Visible AndAlso Not handled.IsDisposed Then Return
+        handled = Nothing
+        Dim open As New List(Of Form)
+        For Each f As Form In Application.OpenForms
+            open.Add(f)
+        Next
+        For i As Integer = open.Count - 1 To 0 Step -1
+            Dim f As Form = open(i)
+            If f.Visible AndAlso f.Modal AndAlso steps.Peek().Key.Invoke(f) Then
+                handled = f
+                Seen.Add(f.GetType().Name & ": " & f.Text)
+                steps.Dequeue().Value.Invoke(f)
+                Exit For
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        ticker.Stop()
+        ticker.Dispose()
+    End Sub
+End Class
