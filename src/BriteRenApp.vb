@@ -125,6 +125,19 @@ Module AppStartup2
                 CopyStream(EmbeddedResources.GetResourceStream(R._1), stream)
             End Using
         End If
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            ' Mono's Help.ShowHelp only starts a CHM viewer (chmsee, or $MONO_HELP_VIEWER) with
+            ' "file::/topic". The help file is one HTML page with an anchor per topic, so the
+            ' desktop's opener shows it in the browser; browsers take a local page as HTML by its
+            ' extension, hence the .html copy.
+            Try
+                IO.File.Copy(s_tempHelpFilePath, s_tempHelpFilePath & ".html", True)
+                Process.Start("xdg-open", """" & New Uri(s_tempHelpFilePath & ".html").AbsoluteUri & "#" & param & """")
+            Catch ex As Exception
+                MessageBox.Show(owner, ex.Message, My.Application.Info.ProductName)
+            End Try
+            Return
+        End If
         Help.ShowHelp(owner, s_tempHelpFilePath, param)
     End Sub
 
@@ -174,10 +187,11 @@ Public NotInheritable Class WebTextDownloader
     End Sub
 
     Friend Shared Function Download(ByVal url As Uri) As String
-        Dim request As HttpWebRequest = DirectCast(WebRequest.Create(url), HttpWebRequest)
+        ' WebRequest, not HttpWebRequest, so a file: address (a site kept in a folder) works too.
+        Dim request As WebRequest = WebRequest.Create(url)
         request.Method = "GET"
 
-        Dim response As HttpWebResponse = DirectCast(request.GetResponse, HttpWebResponse)
+        Dim response As WebResponse = request.GetResponse
         Dim responseStream As IO.Stream = response.GetResponseStream
         Dim bufferSize As Integer = &H2000
         Dim buffer(bufferSize) As Byte

@@ -15,9 +15,11 @@ Public NotInheritable Class FAboutBox
         ' Initialize all of the text displayed on the About Box.
         Me.LabelProductName.Text = My.Application.Info.ProductName
         Dim version As String = My.Application.Info.Version.ToString()
-        If (System.Deployment.Application.ApplicationDeployment.IsNetworkDeployed) Then
-            version = System.Deployment.Application.ApplicationDeployment.CurrentDeployment.CurrentVersion.ToString() + ".Beta  ; Build: " + version
-        End If
+        Try
+            version = DeployedVersion(version)
+        Catch ex As TypeLoadException
+            ' Mono's System.Deployment has no ApplicationDeployment; the assembly version stands.
+        End Try
         Me.LabelVersion.Text = String.Format(System.Globalization.CultureInfo.CurrentCulture, "Version {0}", version)
         Me.LabelCopyright.Text = My.Application.Info.Copyright
         Me.TextBoxDescription.Text = My.Application.Info.Description
@@ -38,12 +40,28 @@ Public NotInheritable Class FAboutBox
         End Select
     End Sub
 
+    ''' <summary>
+    ''' Kept out of Load, so a runtime without ApplicationDeployment fails only this call.
+    ''' </summary>
+    <System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.NoInlining)>
+    Private Shared Function DeployedVersion(ByVal version As String) As String
+        If (System.Deployment.Application.ApplicationDeployment.IsNetworkDeployed) Then
+            version = System.Deployment.Application.ApplicationDeployment.CurrentDeployment.CurrentVersion.ToString() + ".Beta  ; Build: " + version
+        End If
+        Return version
+    End Function
+
     Private Sub OKButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OKButton.Click
         Me.Close()
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        ' The shown link text is fixed; the click opens Globals.WebsiteUri, not that text.
-        System.Diagnostics.Process.Start(Globals.WebsiteUri.AbsoluteUri)
+        ' The shown link text is fixed; the click opens Globals.WebsiteUri, not that text. A
+        ' failure gets the same message as Visit website instead of ending the program.
+        Try
+            System.Diagnostics.Process.Start(Globals.WebsiteUri.AbsoluteUri)
+        Catch ex As Exception
+            PSTaskDialog.cTaskDialog.MessageBox(ResourceStrings.aap(618669343), ResourceStrings.aap(618674936), ResourceStrings.aap(618674869), PSTaskDialog.eTaskDialogButtons.OK, PSTaskDialog.eSysIcons.Error)
+        End Try
     End Sub
 End Class

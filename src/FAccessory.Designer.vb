@@ -141,7 +141,7 @@ Partial Class FAccessory
         'Label1
         '
         Me.Label1.AutoSize = True
-        Me.Label1.Location = New System.Drawing.Point(67, 22)
+        Me.Label1.Location = New System.Drawing.Point(80, 22)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(24, 13)
         Me.Label1.TabIndex = 0
@@ -149,15 +149,15 @@ Partial Class FAccessory
         '
         'txtName
         '
-        Me.txtName.Location = New System.Drawing.Point(97, 19)
+        Me.txtName.Location = New System.Drawing.Point(110, 19)
         Me.txtName.Name = "txtName"
-        Me.txtName.Size = New System.Drawing.Size(201, 20)
+        Me.txtName.Size = New System.Drawing.Size(188, 20)
         Me.txtName.TabIndex = 1
         '
         'Label2
         '
         Me.Label2.AutoSize = True
-        Me.Label2.Location = New System.Drawing.Point(22, 48)
+        Me.Label2.Location = New System.Drawing.Point(35, 48)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(69, 13)
         Me.Label2.TabIndex = 2
@@ -166,16 +166,16 @@ Partial Class FAccessory
         'cboManufacturer
         '
         Me.cboManufacturer.FormattingEnabled = True
-        Me.cboManufacturer.Location = New System.Drawing.Point(97, 45)
+        Me.cboManufacturer.Location = New System.Drawing.Point(110, 45)
         Me.cboManufacturer.Name = "cboManufacturer"
-        Me.cboManufacturer.Size = New System.Drawing.Size(201, 21)
+        Me.cboManufacturer.Size = New System.Drawing.Size(188, 21)
         Me.cboManufacturer.TabIndex = 3
         Me.cboManufacturer.Tag = "Manufacturer"
         '
         'Label3
         '
         Me.Label3.AutoSize = True
-        Me.Label3.Location = New System.Drawing.Point(61, 74)
+        Me.Label3.Location = New System.Drawing.Point(74, 74)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(30, 13)
         Me.Label3.TabIndex = 4
@@ -183,16 +183,16 @@ Partial Class FAccessory
         '
         'txtModel
         '
-        Me.txtModel.Location = New System.Drawing.Point(97, 71)
+        Me.txtModel.Location = New System.Drawing.Point(110, 71)
         Me.txtModel.Name = "txtModel"
-        Me.txtModel.Size = New System.Drawing.Size(201, 20)
+        Me.txtModel.Size = New System.Drawing.Size(188, 20)
         Me.txtModel.TabIndex = 5
         Me.txtModel.Tag = "Model"
         '
         'Label4
         '
         Me.Label4.AutoSize = True
-        Me.Label4.Location = New System.Drawing.Point(67, 100)
+        Me.Label4.Location = New System.Drawing.Point(80, 100)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(24, 13)
         Me.Label4.TabIndex = 6
@@ -201,16 +201,16 @@ Partial Class FAccessory
         'cboType
         '
         Me.cboType.FormattingEnabled = True
-        Me.cboType.Location = New System.Drawing.Point(97, 97)
+        Me.cboType.Location = New System.Drawing.Point(110, 97)
         Me.cboType.Name = "cboType"
-        Me.cboType.Size = New System.Drawing.Size(201, 21)
+        Me.cboType.Size = New System.Drawing.Size(188, 21)
         Me.cboType.TabIndex = 7
         Me.cboType.Tag = "Type"
         '
         'Label5
         '
         Me.Label5.AutoSize = True
-        Me.Label5.Location = New System.Drawing.Point(16, 126)
+        Me.Label5.Location = New System.Drawing.Point(29, 126)
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(75, 13)
         Me.Label5.TabIndex = 8
@@ -218,16 +218,16 @@ Partial Class FAccessory
         '
         'txtSerialNumber
         '
-        Me.txtSerialNumber.Location = New System.Drawing.Point(97, 123)
+        Me.txtSerialNumber.Location = New System.Drawing.Point(110, 123)
         Me.txtSerialNumber.Name = "txtSerialNumber"
-        Me.txtSerialNumber.Size = New System.Drawing.Size(201, 20)
+        Me.txtSerialNumber.Size = New System.Drawing.Size(188, 20)
         Me.txtSerialNumber.TabIndex = 9
         Me.txtSerialNumber.Tag = "Serial Number"
         '
         'Label6
         '
         Me.Label6.AutoSize = True
-        Me.Label6.Location = New System.Drawing.Point(44, 152)
+        Me.Label6.Location = New System.Drawing.Point(57, 152)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(47, 13)
         Me.Label6.TabIndex = 10
@@ -235,16 +235,16 @@ Partial Class FAccessory
         '
         'txtQuantity
         '
-        Me.txtQuantity.Location = New System.Drawing.Point(97, 149)
+        Me.txtQuantity.Location = New System.Drawing.Point(110, 149)
         Me.txtQuantity.Name = "txtQuantity"
-        Me.txtQuantity.Size = New System.Drawing.Size(201, 20)
+        Me.txtQuantity.Size = New System.Drawing.Size(188, 20)
         Me.txtQuantity.TabIndex = 11
         Me.txtQuantity.Tag = "Quantity"
         '
         'Label7
         '
         Me.Label7.AutoSize = True
-        Me.Label7.Location = New System.Drawing.Point(39, 178)
+        Me.Label7.Location = New System.Drawing.Point(52, 178)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(52, 13)
         Me.Label7.TabIndex = 12
@@ -253,16 +253,16 @@ Partial Class FAccessory
         'cboCondition
         '
         Me.cboCondition.FormattingEnabled = True
-        Me.cboCondition.Location = New System.Drawing.Point(97, 175)
+        Me.cboCondition.Location = New System.Drawing.Point(110, 175)
         Me.cboCondition.Name = "cboCondition"
-        Me.cboCondition.Size = New System.Drawing.Size(201, 21)
+        Me.cboCondition.Size = New System.Drawing.Size(188, 21)
         Me.cboCondition.TabIndex = 13
         Me.cboCondition.Tag = "Condition"
         '
         'Label8
         '
         Me.Label8.AutoSize = True
-        Me.Label8.Location = New System.Drawing.Point(55, 204)
+        Me.Label8.Location = New System.Drawing.Point(68, 204)
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(36, 13)
         Me.Label8.TabIndex = 14
@@ -271,16 +271,16 @@ Partial Class FAccessory
         'cboStatus
         '
         Me.cboStatus.FormattingEnabled = True
-        Me.cboStatus.Location = New System.Drawing.Point(97, 201)
+        Me.cboStatus.Location = New System.Drawing.Point(110, 201)
         Me.cboStatus.Name = "cboStatus"
-        Me.cboStatus.Size = New System.Drawing.Size(201, 21)
+        Me.cboStatus.Size = New System.Drawing.Size(188, 21)
         Me.cboStatus.TabIndex = 15
         Me.cboStatus.Tag = "Status"
         '
         'Label9
         '
         Me.Label9.AutoSize = True
-        Me.Label9.Location = New System.Drawing.Point(-1, 230)
+        Me.Label9.Location = New System.Drawing.Point(12, 230)
         Me.Label9.Name = "Label9"
         Me.Label9.Size = New System.Drawing.Size(92, 13)
         Me.Label9.TabIndex = 16
@@ -289,9 +289,9 @@ Partial Class FAccessory
         'cboStorageLocation
         '
         Me.cboStorageLocation.FormattingEnabled = True
-        Me.cboStorageLocation.Location = New System.Drawing.Point(97, 227)
+        Me.cboStorageLocation.Location = New System.Drawing.Point(110, 227)
         Me.cboStorageLocation.Name = "cboStorageLocation"
-        Me.cboStorageLocation.Size = New System.Drawing.Size(201, 21)
+        Me.cboStorageLocation.Size = New System.Drawing.Size(188, 21)
         Me.cboStorageLocation.TabIndex = 17
         Me.cboStorageLocation.Tag = "Storage Location"
         '

@@ -145,7 +145,7 @@ Partial Class FAmmunition
         'Label1
         '
         Me.Label1.AutoSize = True
-        Me.Label1.Location = New System.Drawing.Point(67, 22)
+        Me.Label1.Location = New System.Drawing.Point(80, 22)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(24, 13)
         Me.Label1.TabIndex = 0
@@ -153,15 +153,15 @@ Partial Class FAmmunition
         '
         'txtName
         '
-        Me.txtName.Location = New System.Drawing.Point(97, 19)
+        Me.txtName.Location = New System.Drawing.Point(110, 19)
         Me.txtName.Name = "txtName"
-        Me.txtName.Size = New System.Drawing.Size(201, 20)
+        Me.txtName.Size = New System.Drawing.Size(188, 20)
         Me.txtName.TabIndex = 1
         '
         'Label2
         '
         Me.Label2.AutoSize = True
-        Me.Label2.Location = New System.Drawing.Point(22, 48)
+        Me.Label2.Location = New System.Drawing.Point(35, 48)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(69, 13)
         Me.Label2.TabIndex = 2
@@ -170,16 +170,16 @@ Partial Class FAmmunition
         'cboManufacturer
         '
         Me.cboManufacturer.FormattingEnabled = True
-        Me.cboManufacturer.Location = New System.Drawing.Point(97, 45)
+        Me.cboManufacturer.Location = New System.Drawing.Point(110, 45)
         Me.cboManufacturer.Name = "cboManufacturer"
-        Me.cboManufacturer.Size = New System.Drawing.Size(201, 21)
+        Me.cboManufacturer.Size = New System.Drawing.Size(188, 21)
         Me.cboManufacturer.TabIndex = 3
         Me.cboManufacturer.Tag = "Manufacturer"
         '
         'Label3
         '
         Me.Label3.AutoSize = True
-        Me.Label3.Location = New System.Drawing.Point(50, 74)
+        Me.Label3.Location = New System.Drawing.Point(63, 74)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(41, 13)
         Me.Label3.TabIndex = 4
@@ -188,16 +188,16 @@ Partial Class FAmmunition
         'cboCaliber
         '
         Me.cboCaliber.FormattingEnabled = True
-        Me.cboCaliber.Location = New System.Drawing.Point(97, 71)
+        Me.cboCaliber.Location = New System.Drawing.Point(110, 71)
         Me.cboCaliber.Name = "cboCaliber"
-        Me.cboCaliber.Size = New System.Drawing.Size(201, 21)
+        Me.cboCaliber.Size = New System.Drawing.Size(188, 21)
         Me.cboCaliber.TabIndex = 5
         Me.cboCaliber.Tag = "Caliber"
         '
         'Label4
         '
         Me.Label4.AutoSize = True
-        Me.Label4.Location = New System.Drawing.Point(67, 100)
+        Me.Label4.Location = New System.Drawing.Point(80, 100)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(24, 13)
         Me.Label4.TabIndex = 6
@@ -206,16 +206,16 @@ Partial Class FAmmunition
         'cboType
         '
         Me.cboType.FormattingEnabled = True
-        Me.cboType.Location = New System.Drawing.Point(97, 97)
+        Me.cboType.Location = New System.Drawing.Point(110, 97)
         Me.cboType.Name = "cboType"
-        Me.cboType.Size = New System.Drawing.Size(201, 21)
+        Me.cboType.Size = New System.Drawing.Size(188, 21)
         Me.cboType.TabIndex = 7
         Me.cboType.Tag = "Type"
         '
         'Label5
         '
         Me.Label5.AutoSize = True
-        Me.Label5.Location = New System.Drawing.Point(16, 126)
+        Me.Label5.Location = New System.Drawing.Point(29, 126)
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(75, 13)
         Me.Label5.TabIndex = 8
@@ -223,16 +223,16 @@ Partial Class FAmmunition
         '
         'txtBulletWeight
         '
-        Me.txtBulletWeight.Location = New System.Drawing.Point(97, 123)
+        Me.txtBulletWeight.Location = New System.Drawing.Point(110, 123)
         Me.txtBulletWeight.Name = "txtBulletWeight"
-        Me.txtBulletWeight.Size = New System.Drawing.Size(201, 20)
+        Me.txtBulletWeight.Size = New System.Drawing.Size(188, 20)
         Me.txtBulletWeight.TabIndex = 9
         Me.txtBulletWeight.Tag = "Bullet Weight"
         '
         'Label6
         '
         Me.Label6.AutoSize = True
-        Me.Label6.Location = New System.Drawing.Point(44, 152)
+        Me.Label6.Location = New System.Drawing.Point(57, 152)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(47, 13)
         Me.Label6.TabIndex = 10
@@ -240,16 +240,16 @@ Partial Class FAmmunition
         '
         'txtQuantity
         '
-        Me.txtQuantity.Location = New System.Drawing.Point(97, 149)
+        Me.txtQuantity.Location = New System.Drawing.Point(110, 149)
         Me.txtQuantity.Name = "txtQuantity"
-        Me.txtQuantity.Size = New System.Drawing.Size(201, 20)
+        Me.txtQuantity.Size = New System.Drawing.Size(188, 20)
         Me.txtQuantity.TabIndex = 11
         Me.txtQuantity.Tag = "Quantity"
         '
         'Label7
         '
         Me.Label7.AutoSize = True
-        Me.Label7.Location = New System.Drawing.Point(55, 178)
+        Me.Label7.Location = New System.Drawing.Point(68, 178)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(36, 13)
         Me.Label7.TabIndex = 12
@@ -258,16 +258,16 @@ Partial Class FAmmunition
         'cboStatus
         '
         Me.cboStatus.FormattingEnabled = True
-        Me.cboStatus.Location = New System.Drawing.Point(97, 175)
+        Me.cboStatus.Location = New System.Drawing.Point(110, 175)
         Me.cboStatus.Name = "cboStatus"
-        Me.cboStatus.Size = New System.Drawing.Size(201, 21)
+        Me.cboStatus.Size = New System.Drawing.Size(188, 21)
         Me.cboStatus.TabIndex = 13
         Me.cboStatus.Tag = "Status"
         '
         'Label8
         '
         Me.Label8.AutoSize = True
-        Me.Label8.Location = New System.Drawing.Point(-1, 204)
+        Me.Label8.Location = New System.Drawing.Point(12, 204)
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(92, 13)
         Me.Label8.TabIndex = 14
@@ -276,9 +276,9 @@ Partial Class FAmmunition
         'cboStorageLocation
         '
         Me.cboStorageLocation.FormattingEnabled = True
-        Me.cboStorageLocation.Location = New System.Drawing.Point(97, 201)
+        Me.cboStorageLocation.Location = New System.Drawing.Point(110, 201)
         Me.cboStorageLocation.Name = "cboStorageLocation"
-        Me.cboStorageLocation.Size = New System.Drawing.Size(201, 21)
+        Me.cboStorageLocation.Size = New System.Drawing.Size(188, 21)
         Me.cboStorageLocation.TabIndex = 15
         Me.cboStorageLocation.Tag = "Storage Location"
         '

@@ -29,13 +29,11 @@ Public Class FBackupRestore
       End Set
    End Property
 
-   Private Sub FBackupRestore_Activated(ByVal sender As Object, _
-                                           ByVal e As EventArgs) Handles Me.Activated
-      ' Detached on first activation so the work runs once; later activations, such as returning
-      ' from a message box, would otherwise start it again.
-      RemoveHandler Me.Activated, AddressOf FBackupRestore_Activated
-      ' Load runs before the first Activated, so a canceled file dialog closes the form without
-      ' doing any work.
+   Private Sub FBackupRestore_Shown(ByVal sender As Object, _
+                                           ByVal e As EventArgs) Handles Me.Shown
+      ' Shown comes once, after the first display, so the work runs once. (Activated could come
+      ' again after a message box, and under Mono with no window manager it never comes.)
+      ' Load runs before Shown, so a canceled file dialog closes the form without doing any work.
       If m_Canceled Then
          Me.Close()
          Return
@@ -81,8 +79,9 @@ Public Class FBackupRestore
 
                If .ShowDialog() <> DialogResult.OK Then
                   m_Canceled = True
+               Else
+                  SettingsAccessor.GetSettings().LastBackupLocation = System.IO.Path.GetDirectoryName(.FileName)
                End If
-               SettingsAccessor.GetSettings().LastBackupLocation = System.IO.Path.GetDirectoryName(.FileName)
             End With
          Case BackupRestoreAction.Restore
             With Me.OpenFileDialog1
@@ -131,7 +130,7 @@ Public Class FBackupRestore
                          Now, String.Empty)
             Me.Label1.Text = String.Format(CultureInfo.CurrentCulture, _
                                            text, _
-                                           "Unpacking " & filename)
+                                           "Creating backup " & filename)
 
             ' Value must not go above Maximum, or the progress bar throws.
             If Me.ProgressBar1.Value + 1 <= Me.ProgressBar1.Maximum Then
@@ -246,7 +245,7 @@ Public Class FBackupRestore
             Dim reader As New TarReader(inputStream)
             Me.Label1.Text = String.Format(CultureInfo.CurrentCulture, _
                                            text, _
-                                           "Creating backup")
+                                           "Unpacking")
             Application.DoEvents()
             Do While reader.MoveNext(False)
                Me.Label1.Text = String.Format(CultureInfo.CurrentCulture, _

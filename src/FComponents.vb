@@ -62,7 +62,7 @@ Public Class FComponents
                     Dim cbo As ComboBox = CType(ctl, ComboBox)
                     cbo.AutoCompleteMode = AutoCompleteMode.Suggest
                     cbo.AutoCompleteSource = AutoCompleteSource.ListItems
-                    cbo.ValueMember = "Id"
+                    cbo.ValueMember = sConst.cField_Data_Name
                     cbo.SelectedIndex = -1
                 End If
             Next
@@ -230,6 +230,8 @@ Public Class FComponents
             _id = CType(StorageData.GetTable03().LoadDataRow(New Object() {Nothing, txtName.Text, adaptertype.ToString()}, True)(StorageData.GetTable03().IdColumn), Integer)
             StorageData.GetTable01().LoadDataRow(New Object() {_id, adaptertype.ToString(), "ItemType", ItemTypeType.ToString()}, True)
             AppStartup2.LogMessage("New Component", Id.ToString(CultureInfo.InvariantCulture))
+            ' Files added before the first save went to the strip's page 0; they move to the new id.
+            Globals.Storage.RenameDirectory("0", Id.ToString(CultureInfo.InvariantCulture))
         Else
             StorageData.GetTable03().FindByID(_id).Name = txtName.Text
         End If

@@ -24,12 +24,18 @@ Partial Class FEditTypes
         Me.Cancel_Button = New System.Windows.Forms.Button()
         Me.OK_Button = New System.Windows.Forms.Button()
         Me.Delete_Button = New System.Windows.Forms.Button()
+        Me.AddPanel = New System.Windows.Forms.FlowLayoutPanel()
+        Me.NewEntryBox = New System.Windows.Forms.TextBox()
+        Me.Add_Button = New System.Windows.Forms.Button()
         CType(Me.TypesGrid, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ButtonPanel.SuspendLayout()
+        Me.AddPanel.SuspendLayout()
         Me.SuspendLayout()
         '
         'TypesGrid
         '
+        ' Rows are added through the box below: Mono's grid fails when its new-row line is committed.
+        Me.TypesGrid.AllowUserToAddRows = False
         Me.TypesGrid.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.TypesGrid.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TypesGrid.Name = "TypesGrid"
@@ -66,6 +72,26 @@ Partial Class FEditTypes
         Me.Delete_Button.TabIndex = 1
         Me.Delete_Button.Text = "Delete"
         '
+        'AddPanel
+        '
+        Me.AddPanel.AutoSize = True
+        Me.AddPanel.Controls.Add(Me.NewEntryBox)
+        Me.AddPanel.Controls.Add(Me.Add_Button)
+        Me.AddPanel.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.AddPanel.Name = "AddPanel"
+        '
+        'NewEntryBox
+        '
+        Me.NewEntryBox.Name = "NewEntryBox"
+        Me.NewEntryBox.TabIndex = 4
+        Me.NewEntryBox.Width = 200
+        '
+        'Add_Button
+        '
+        Me.Add_Button.Name = "Add_Button"
+        Me.Add_Button.TabIndex = 5
+        Me.Add_Button.Text = "Add"
+        '
         'FEditTypes
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -73,6 +99,7 @@ Partial Class FEditTypes
         Me.CancelButton = Me.Cancel_Button
         Me.ClientSize = New System.Drawing.Size(320, 360)
         Me.Controls.Add(Me.TypesGrid)
+        Me.Controls.Add(Me.AddPanel)
         Me.Controls.Add(Me.ButtonPanel)
         Me.MinimizeBox = False
         Me.Name = "FEditTypes"
@@ -81,6 +108,8 @@ Partial Class FEditTypes
         Me.Text = "Edit List"
         CType(Me.TypesGrid, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ButtonPanel.ResumeLayout(False)
+        Me.AddPanel.ResumeLayout(False)
+        Me.AddPanel.PerformLayout()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -90,4 +119,7 @@ Partial Class FEditTypes
     Friend WithEvents Cancel_Button As System.Windows.Forms.Button
     Friend WithEvents OK_Button As System.Windows.Forms.Button
     Friend WithEvents Delete_Button As System.Windows.Forms.Button
+    Friend WithEvents AddPanel As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents NewEntryBox As System.Windows.Forms.TextBox
+    Friend WithEvents Add_Button As System.Windows.Forms.Button
 End Class

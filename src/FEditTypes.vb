@@ -1,6 +1,6 @@
 ''' <summary>
-''' Edits one lookup list in place: rows are added in the grid's last line, renamed in their cell
-''' and removed with Delete. OK keeps the changes, Cancel or closing the window drops them.
+''' Edits one lookup list in place: rows are added with the box and Add, renamed in their cell and
+''' removed with Delete. OK keeps the changes, Cancel or closing the window drops them.
 ''' </summary>
 Public Class FEditTypes
 
@@ -17,9 +17,20 @@ Public Class FEditTypes
     End Sub
 
     Private Sub Delete_Button_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Delete_Button.Click
-        For Each row As DataGridViewRow In TypesGrid.SelectedRows
-            If Not row.IsNewRow Then TypesGrid.Rows.Remove(row)
+        ' The bound row is deleted, not the grid's row: under Mono removing a grid row leaves the data.
+        For Each row As DataGridViewRow In TypesGrid.SelectedRows.Cast(Of DataGridViewRow)().ToArray()
+            CType(row.DataBoundItem, DataRowView).Delete()
         Next
+    End Sub
+
+    Private Sub Add_Button_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Add_Button.Click
+        If NewEntryBox.Text.Trim().Length = 0 Then Return
+        Try
+            typesTable.Rows.Add(NewEntryBox.Text.Trim())
+            NewEntryBox.Clear()
+        Catch ex As ConstraintException
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, Me.Text)
+        End Try
     End Sub
 
     Private Sub OK_Button_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OK_Button.Click

@@ -131,6 +131,8 @@ Public Class FFirearm
             'This is a new item
             ItemID = CType(Globals.StorageData.GetTable03().LoadDataRow(New Object() {Nothing, Me.txtName.Text, ItemType.ToString}, True)(Globals.StorageData.GetTable03().IdColumn), Integer)
             AppStartup2.LogMessage("New firearm", Id.ToString(CultureInfo.InvariantCulture))
+            ' Files added before the first save went to the strip's page 0; they move to the new id.
+            Globals.Storage.RenameDirectory("0", Id.ToString(CultureInfo.InvariantCulture))
         Else
             Globals.StorageData.GetTable03().FindByID(ItemID).Name = Me.txtName.Text
         End If

@@ -243,11 +243,13 @@ Partial Public Class FMain
             Dim id As Integer = CInt(dataGridView.CurrentRow.Cells("DB ID").Value)
             ' id is an Integer, so concatenating it into the filter needs no quoting.
             For Each row As StorageDataSet.ItemRelationshipRow In Globals.StorageData.GetTable05().Select("ItemId=" & id)
-                If Globals.StorageData.GetTable03().FindByID(row.ChildID).ItemType = Globals.tabletype.maintenance.ToString Then
+                ' A linked item deleted earlier leaves its link row behind: only the link goes then.
+                Dim linked As StorageDataSet.ItemRow = Globals.StorageData.GetTable03().FindByID(row.ChildID)
+                If linked IsNot Nothing AndAlso linked.ItemType = Globals.tabletype.maintenance.ToString Then
                     For Each child As StorageDataSet.AttributeRow In Globals.StorageData.GetTable01().Select(String.Format(CultureInfo.CurrentCulture, CurrentItemCondition, row.ChildID))
                         child.Delete()
                     Next
-                    Globals.StorageData.GetTable03().FindByID(row.ChildID).Delete()
+                    linked.Delete()
                 End If
                 row.Delete()
             Next

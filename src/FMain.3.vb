@@ -8,6 +8,9 @@ Partial Public Class FMain
     Inherits Form
 
 #Region "MISC Private Vars"
+    ' The grid's hidden Archived and Sort_Order columns go by the keys the grid events read them by.
+    Private Shared ReadOnly ArchivedColumn As String = ResourceStrings.GetString(618665156)
+    Private Shared ReadOnly SortOrderColumn As String = ResourceStrings.GetString(618675406)
 #End Region
 
 #Region "Fill Grid"
@@ -20,10 +23,10 @@ Partial Public Class FMain
                 ' The primary key on DB ID is what lets ApplySortOrder locate each row with
                 ' Rows.Find.
                 dtTable.PrimaryKey = New DataColumn() {dtTable.Columns("DB ID")}
-                dtTable.Columns.Add("Archived")
+                dtTable.Columns.Add(ArchivedColumn)
                 ' Sort_Order is typed Integer so the grid sorts it numerically. The grid always
                 ' sorts on this hidden column, never on the visible one.
-                dtTable.Columns.Add("Sort_Order", GetType(Integer))
+                dtTable.Columns.Add(SortOrderColumn, GetType(Integer))
                 dtTable.Columns.Add("Name")
 
                 ' Extra columns follow DisplayOrder. Any column whose name contains DATE, in any
@@ -57,7 +60,7 @@ Partial Public Class FMain
                     Dim r As DataRow = dtTable.NewRow()
                     r("DB ID") = i.ID
                     r("Name") = i.Name
-                    r("Archived") = i.Archived
+                    r(ArchivedColumn) = IIf(i.Archived, ResourceStrings.GetString(618675397), i.Archived)
 
                     For Each c As DataColumn In dtTable.Columns
                         Dim attVal As StorageDataSet.AttributeRow = Globals.StorageData.GetTable01().FindAttributeRow(i.ID, CurrentTable.ToString, c.ColumnName)
@@ -98,9 +101,9 @@ Partial Public Class FMain
                     .DataSource = Nothing
                     .DataSource = dtTable
 
-                    .Columns("Archived").Visible = False
+                    .Columns(ArchivedColumn).Visible = False
                     .Columns("DB ID").Visible = False
-                    .Columns("Sort_Order").Visible = False
+                    .Columns(SortOrderColumn).Visible = False
 
 
                     For Each c As DataGridViewColumn In .Columns
@@ -117,7 +120,7 @@ Partial Public Class FMain
                             ' The rows are ordered by Sort_Order, but the glyph goes on
                             ' SortedColumn. Direction must parse as a ListSortDirection name, or
                             ' the whole step is skipped.
-                            .Sort(.Columns("Sort_Order"), CType([Enum].Parse(GetType(ComponentModel.ListSortDirection), Globals.StorageData.GetTable07().FindByKey(CurrentTable.ToString).Direction), ComponentModel.ListSortDirection))
+                            .Sort(.Columns(SortOrderColumn), CType([Enum].Parse(GetType(ComponentModel.ListSortDirection), Globals.StorageData.GetTable07().FindByKey(CurrentTable.ToString).Direction), ComponentModel.ListSortDirection))
                             Select Case CType([Enum].Parse(GetType(ComponentModel.ListSortDirection), Globals.StorageData.GetTable07().FindByKey(CurrentTable.ToString).Direction), ComponentModel.ListSortDirection)
                                 Case Is = ComponentModel.ListSortDirection.Ascending
                                     .Columns(Globals.StorageData.GetTable07().FindByKey(CurrentTable.ToString).SortedColumn).HeaderCell.SortGlyphDirection = SortOrder.Ascending
@@ -315,7 +318,7 @@ Partial Public Class FMain
             For Each s As String In SortOrder
                 ' The part after Chr(254) is the DB ID used to find the row.
                 Dim DataRow As DataRow = dt.Rows.Find(s.Split(Chr(254))(1))
-                DataRow("Sort_Order") = i
+                DataRow(SortOrderColumn) = i
                 i += 1
                 ' Accepting each change keeps the row unchanged after its Sort_Order is written.
                 DataRow.AcceptChanges()

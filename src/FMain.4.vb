@@ -120,9 +120,12 @@ Partial Class FMain
     ' rather than the previous selection.
     If e.Button = System.Windows.Forms.MouseButtons.Right Then
       Dim hit As System.Windows.Forms.DataGridView.HitTestInfo = dataGridView.HitTest(e.X, e.Y)
+      ' Mono opens only the grid's own menu, never a row's, so the grid takes the clicked row's menu.
+      dataGridView.ContextMenuStrip = Nothing
       ' A hit on the header or on empty space has RowIndex -1 and is ignored.
       If hit.RowIndex >= 0 And hit.RowIndex < dataGridView.Rows.Count Then
         dataGridView.Rows(hit.RowIndex).Selected = True
+        dataGridView.ContextMenuStrip = dataGridView.Rows(hit.RowIndex).ContextMenuStrip
         Dim lastCell As Integer = dataGridView.Rows(hit.RowIndex).Cells.Count - 1
         ' Moving the current cell into the clicked row keeps the current row in step with the
         ' selection.

@@ -542,6 +542,8 @@ Partial Class FMain
         Me.ToolStripSeparator9.Size = New System.Drawing.Size(6, 30)
         'txtSearch
         Me.txtSearch.Name = "txtSearch"
+        ' Mono sizes a tool strip text box by its box's preferred width, which is 0 there.
+        Me.txtSearch.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         Me.txtSearch.Size = New System.Drawing.Size(100, 30)
         Me.txtSearch.ToolTipText = "Search"
         'btnSearch

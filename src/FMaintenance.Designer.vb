@@ -131,7 +131,7 @@ Partial Class FMaintenance
         'Label1
         '
         Me.Label1.AutoSize = True
-        Me.Label1.Location = New System.Drawing.Point(67, 22)
+        Me.Label1.Location = New System.Drawing.Point(80, 22)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(24, 13)
         Me.Label1.TabIndex = 0
@@ -139,15 +139,15 @@ Partial Class FMaintenance
         '
         'txtName
         '
-        Me.txtName.Location = New System.Drawing.Point(97, 19)
+        Me.txtName.Location = New System.Drawing.Point(110, 19)
         Me.txtName.Name = "txtName"
-        Me.txtName.Size = New System.Drawing.Size(201, 20)
+        Me.txtName.Size = New System.Drawing.Size(188, 20)
         Me.txtName.TabIndex = 1
         '
         'Label2
         '
         Me.Label2.AutoSize = True
-        Me.Label2.Location = New System.Drawing.Point(67, 48)
+        Me.Label2.Location = New System.Drawing.Point(80, 48)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(24, 13)
         Me.Label2.TabIndex = 2
@@ -155,7 +155,7 @@ Partial Class FMaintenance
         '
         'DateControl1
         '
-        Me.DateControl1.Location = New System.Drawing.Point(97, 45)
+        Me.DateControl1.Location = New System.Drawing.Point(110, 45)
         Me.DateControl1.Name = "DateControl1"
         Me.DateControl1.Size = New System.Drawing.Size(126, 20)
         Me.DateControl1.TabIndex = 3
@@ -164,7 +164,7 @@ Partial Class FMaintenance
         'Label3
         '
         Me.Label3.AutoSize = True
-        Me.Label3.Location = New System.Drawing.Point(50, 74)
+        Me.Label3.Location = New System.Drawing.Point(63, 74)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(41, 13)
         Me.Label3.TabIndex = 4
@@ -173,16 +173,16 @@ Partial Class FMaintenance
         'cboAssociatedWithFirearm
         '
         Me.cboAssociatedWithFirearm.FormattingEnabled = True
-        Me.cboAssociatedWithFirearm.Location = New System.Drawing.Point(97, 71)
+        Me.cboAssociatedWithFirearm.Location = New System.Drawing.Point(110, 71)
         Me.cboAssociatedWithFirearm.Name = "cboAssociatedWithFirearm"
-        Me.cboAssociatedWithFirearm.Size = New System.Drawing.Size(201, 21)
+        Me.cboAssociatedWithFirearm.Size = New System.Drawing.Size(188, 21)
         Me.cboAssociatedWithFirearm.TabIndex = 5
         Me.cboAssociatedWithFirearm.Tag = "Firearm"
         '
         'Label4
         '
         Me.Label4.AutoSize = True
-        Me.Label4.Location = New System.Drawing.Point(67, 100)
+        Me.Label4.Location = New System.Drawing.Point(80, 100)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(24, 13)
         Me.Label4.TabIndex = 6
@@ -191,16 +191,16 @@ Partial Class FMaintenance
         'cboMaintenanceType
         '
         Me.cboMaintenanceType.FormattingEnabled = True
-        Me.cboMaintenanceType.Location = New System.Drawing.Point(97, 97)
+        Me.cboMaintenanceType.Location = New System.Drawing.Point(110, 97)
         Me.cboMaintenanceType.Name = "cboMaintenanceType"
-        Me.cboMaintenanceType.Size = New System.Drawing.Size(201, 21)
+        Me.cboMaintenanceType.Size = New System.Drawing.Size(188, 21)
         Me.cboMaintenanceType.TabIndex = 7
         Me.cboMaintenanceType.Tag = "Maintenance Type"
         '
         'Label5
         '
         Me.Label5.AutoSize = True
-        Me.Label5.Location = New System.Drawing.Point(22, 126)
+        Me.Label5.Location = New System.Drawing.Point(35, 126)
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(69, 13)
         Me.Label5.TabIndex = 8
@@ -209,16 +209,16 @@ Partial Class FMaintenance
         'cboPerformedBy
         '
         Me.cboPerformedBy.FormattingEnabled = True
-        Me.cboPerformedBy.Location = New System.Drawing.Point(97, 123)
+        Me.cboPerformedBy.Location = New System.Drawing.Point(110, 123)
         Me.cboPerformedBy.Name = "cboPerformedBy"
-        Me.cboPerformedBy.Size = New System.Drawing.Size(201, 21)
+        Me.cboPerformedBy.Size = New System.Drawing.Size(188, 21)
         Me.cboPerformedBy.TabIndex = 9
         Me.cboPerformedBy.Tag = "Performed By"
         '
         'Label6
         '
         Me.Label6.AutoSize = True
-        Me.Label6.Location = New System.Drawing.Point(22, 152)
+        Me.Label6.Location = New System.Drawing.Point(35, 152)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(69, 13)
         Me.Label6.TabIndex = 10
@@ -226,16 +226,16 @@ Partial Class FMaintenance
         '
         'txtRoundsFired
         '
-        Me.txtRoundsFired.Location = New System.Drawing.Point(97, 149)
+        Me.txtRoundsFired.Location = New System.Drawing.Point(110, 149)
         Me.txtRoundsFired.Name = "txtRoundsFired"
-        Me.txtRoundsFired.Size = New System.Drawing.Size(201, 20)
+        Me.txtRoundsFired.Size = New System.Drawing.Size(188, 20)
         Me.txtRoundsFired.TabIndex = 11
         Me.txtRoundsFired.Tag = "Rounds Fired"
         '
         'Label7
         '
         Me.Label7.AutoSize = True
-        Me.Label7.Location = New System.Drawing.Point(67, 178)
+        Me.Label7.Location = New System.Drawing.Point(80, 178)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(24, 13)
         Me.Label7.TabIndex = 12
@@ -243,9 +243,9 @@ Partial Class FMaintenance
         '
         'txtCost
         '
-        Me.txtCost.Location = New System.Drawing.Point(97, 175)
+        Me.txtCost.Location = New System.Drawing.Point(110, 175)
         Me.txtCost.Name = "txtCost"
-        Me.txtCost.Size = New System.Drawing.Size(201, 20)
+        Me.txtCost.Size = New System.Drawing.Size(188, 20)
         Me.txtCost.TabIndex = 13
         Me.txtCost.Tag = "Cost"
         '

@@ -17,7 +17,10 @@ Public Class FRenameBox
         Dim page As String = Path.GetDirectoryName(FileName)
         Dim newName As String = txtName.Text.Trim() & Path.GetExtension(FileName)
         Dim siblings As List(Of String) = Globals.Storage.ListFiles(page)
-        If txtName.Text.Trim().Length = 0 OrElse newName.IndexOfAny(Path.GetInvalidFileNameChars()) >= 0 OrElse newName.Contains("\") Then
+        If newName = Path.GetFileName(FileName) Then
+            ' The name was left as it was: nothing to rename.
+            Me.DialogResult = DialogResult.Cancel
+        ElseIf txtName.Text.Trim().Length = 0 OrElse newName.IndexOfAny(Path.GetInvalidFileNameChars()) >= 0 OrElse newName.Contains("\") Then
             lblMessage.Text = "Enter a name that can be used for a file."
         ElseIf siblings.Contains(newName) Then
             lblMessage.Text = "Another file already has that name."

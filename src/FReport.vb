@@ -12,6 +12,17 @@ Public Class FReport
     ''' </summary>
     Private blPreviewRefreshOK As Boolean = False
 
+    ''' <summary>
+    ''' The HTML last built for the preview; Save writes this. A WebBrowser without an engine
+    ''' (Mono) ignores DocumentText and gives back an empty string.
+    ''' </summary>
+    Private reportHtml As String = String.Empty
+
+    Private Sub ShowPreview(ByVal html As String)
+        reportHtml = html
+        Me.WebBrowser1.DocumentText = html
+    End Sub
+
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         SaveFileDialog1.InitialDirectory = FileIO.SpecialDirectories.Desktop
         ' The last report location is reused only while its folder still exists; otherwise the
@@ -25,7 +36,7 @@ Public Class FReport
         If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' Saves the HTML currently shown in the preview, so the file matches what the user
             ' saw.
-            My.Computer.FileSystem.WriteAllText(SaveFileDialog1.FileName, Me.WebBrowser1.DocumentText, False)
+            My.Computer.FileSystem.WriteAllText(SaveFileDialog1.FileName, reportHtml, False)
             SettingsAccessor.GetSettings().ReportLocation = SaveFileDialog1.FileName
             SettingsAccessor.GetSettings().ReportTitle = txtReportName.Text
             ' The custom stylesheet path is remembered only while the box is checked. An empty
@@ -112,7 +123,7 @@ Public Class FReport
 
     Private Sub RefreshPreview()
         Try
-            Me.WebBrowser1.DocumentText = ClsXSLtStyleSheet.RebuildStyleSheetAndDataAlt(Me.ReportDataTable, Me.ItemType, txtReportName.Text, txtCustomXSLTFilename.Text)
+            ShowPreview(ClsXSLtStyleSheet.RebuildStyleSheetAndDataAlt(Me.ReportDataTable, Me.ItemType, txtReportName.Text, txtCustomXSLTFilename.Text))
         Catch ex As Exception
             PSTaskDialog.cTaskDialog.ShowCommandBox(Me, "Error", "There was an error creating the report.", ex.Message, ResourceStrings.aap(618668012), False)
             ' Clearing the path and unchecking falls back to the default stylesheet, so a bad XSL
@@ -145,14 +156,14 @@ Public Class FReport
             Label2.Enabled = False
             Button2.Enabled = False
             txtCustomXSLTFilename.Enabled = False
-            Me.WebBrowser1.DocumentText = ClsXSLtStyleSheet.RebuildStyleSheetAndDataAlt(Me.ReportDataTable, Me.ItemType, txtReportName.Text, String.Empty)
+            ShowPreview(ClsXSLtStyleSheet.RebuildStyleSheetAndDataAlt(Me.ReportDataTable, Me.ItemType, txtReportName.Text, String.Empty))
         End If
 
     End Sub
 
     Private Sub txtReportName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtReportName.TextChanged
         If blPreviewRefreshOK Then
-            Me.WebBrowser1.DocumentText = ClsXSLtStyleSheet.RebuildStyleSheetAndDataAlt(Me.ReportDataTable, Me.ItemType, txtReportName.Text, String.Empty)
+            ShowPreview(ClsXSLtStyleSheet.RebuildStyleSheetAndDataAlt(Me.ReportDataTable, Me.ItemType, txtReportName.Text, If(CheckBox1.Checked, txtCustomXSLTFilename.Text, String.Empty)))
         End If
     End Sub
 
@@ -161,7 +172,7 @@ Public Class FReport
         blPreviewRefreshOK = True
         ' When the box is checked, the custom preview was already built through Load.
         If Not CheckBox1.Checked Then
-            Me.WebBrowser1.DocumentText = ClsXSLtStyleSheet.RebuildStyleSheetAndDataAlt(Me.ReportDataTable, Me.ItemType, txtReportName.Text, String.Empty)
+            ShowPreview(ClsXSLtStyleSheet.RebuildStyleSheetAndDataAlt(Me.ReportDataTable, Me.ItemType, txtReportName.Text, String.Empty))
         End If
     End Sub
 

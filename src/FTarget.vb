@@ -43,7 +43,7 @@ Public Class FTarget
                     Dim cboBox As ComboBox = CType(oControl, ComboBox)
                     cboBox.AutoCompleteMode = AutoCompleteMode.SuggestAppend
                     cboBox.AutoCompleteSource = AutoCompleteSource.ListItems
-                    cboBox.ValueMember = "ID"
+                    cboBox.ValueMember = sConst.cField_Data_Name
                     cboBox.SelectedIndex = -1
                 End If
             Next
@@ -167,6 +167,8 @@ Public Class FTarget
             'This is a new item
             ItemID = CType(Globals.StorageData.GetTable03().LoadDataRow(New Object() {Nothing, Me.txtName.Text, ItemType.ToString}, True)(Globals.StorageData.GetTable03().IdColumn), Integer)
             AppStartup2.LogMessage("New target", Id.ToString(Globalization.CultureInfo.InvariantCulture))
+            ' Files added before the first save went to the strip's page 0; they move to the new id.
+            Globals.Storage.RenameDirectory("0", Id.ToString(Globalization.CultureInfo.InvariantCulture))
         Else
             'old item
             Globals.StorageData.GetTable03().FindByID(ItemID).Name = Me.txtName.Text

@@ -1,5 +1,4 @@
 Imports System.Globalization
-Imports System.IO
 Imports System.Windows.Forms
 Imports Xunit
 
@@ -8,27 +7,13 @@ Imports Xunit
 Public Class ItemEditorTests
 
     ''' <summary>
-    ''' A fresh data set with the shipped attribute types, one caliber and two firearms.
+    ''' A fresh store and data set with the shipped attribute types, plus one caliber.
     ''' </summary>
     Private Shared Sub Prepare()
-        If Globals.Storage Is Nothing Then Globals.Storage = New FileSettingsStore()
-        Dim data As New StorageDataSet()
-        Globals.StorageData = data
-        DataTableLoader.FillRowsFromResource(data.GetTable02(), Path.ChangeExtension(data.GetTable02().TableName, ResourceStrings.aap(618664502)))
-        data.GetTable10().LoadDataRow(New Object() {".308 Win"}, True)
-        data.AcceptChanges()
+        TestEnvironment.Reset()
+        Globals.StorageData.GetTable10().LoadDataRow(New Object() {".308 Win"}, True)
+        Globals.StorageData.AcceptChanges()
     End Sub
-
-    Private Shared Function AddItem(ByVal name As String, ByVal kind As String, ByVal ParamArray attributes As String()) As Integer
-        With Globals.StorageData
-            Dim id As Integer = CInt(.GetTable03().LoadDataRow(New Object() {Nothing, name, kind}, True)(.GetTable03().IdColumn))
-            For i As Integer = 0 To attributes.Length - 1 Step 2
-                .GetTable01().LoadDataRow(New Object() {id, kind, attributes(i), attributes(i + 1)}, True)
-            Next
-            .AcceptChanges()
-            Return id
-        End With
-    End Function
 
     Private Shared Function Attribute(ByVal id As Integer, ByVal kind As String, ByVal name As String) As String
         Dim row As StorageDataSet.AttributeRow = Globals.StorageData.GetTable01().FindAttributeRow(id, kind, name)
@@ -43,8 +28,7 @@ Public Class ItemEditorTests
             form.Show()
             Application.DoEvents()
             fill(form)
-            ' The WithEvents field is reached through its Friend property.
-            DirectCast(form.GetType().GetProperty("ToolStripButton1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(form), ToolStripButton).PerformClick()
+            TestEnvironment.Click(form, "Save and Close")
             Assert.Equal(DialogResult.OK, form.DialogResult)
             Return CInt(CallByName(form, "Id", CallType.Get))
         End Using
@@ -55,11 +39,12 @@ Public Class ItemEditorTests
         Prepare()
         Dim id As Integer = SaveThrough(New FFirearm(),
             Sub(f)
-                Assert.Equal(".308 Win", f.cboCaliber.GetItemText(f.cboCaliber.Items(0)))
+                ' The list shows its names, not the row objects.
+                Assert.True(f.cboCaliber.FindStringExact(".308 Win") >= 0)
                 Assert.Equal(String.Empty, f.cboCaliber.Text)
                 f.txtName.Text = "Deer rifle"
                 f.txtModel.Text = "M70"
-                f.cboCaliber.Text = "7mm-08"
+                f.cboCaliber.Text = "6.5 Test Magnum"
                 f.txtSerialNumber.Text = "G123"
             End Sub)
         Assert.True(id > 0)
@@ -67,17 +52,17 @@ Public Class ItemEditorTests
         Assert.Equal("Deer rifle", item.Name)
         Assert.Equal("firearm", item.ItemType)
         Assert.Equal("M70", Attribute(id, "firearm", "Model"))
-        Assert.Equal("7mm-08", Attribute(id, "firearm", "Caliber"))
+        Assert.Equal("6.5 Test Magnum", Attribute(id, "firearm", "Caliber"))
         Assert.Equal("G123", Attribute(id, "firearm", "Serial Number"))
         Assert.Equal(Today.ToString("d", AppStartup2.DateCulture), Attribute(id, "firearm", "Purchased on"))
         Assert.Null(Attribute(id, "firearm", "Notes"))
-        Assert.NotNull(Globals.StorageData.GetTable10().Rows.Find("7mm-08"))
+        Assert.NotNull(Globals.StorageData.GetTable10().Rows.Find("6.5 Test Magnum"))
     End Sub
 
     <Fact>
     Public Sub AccessoryBlankValueDeletesStoredAttribute()
         Prepare()
-        Dim id As Integer = AddItem("Scope", "accessory", "Model", "VX-3", "Quantity", "2")
+        Dim id As Integer = AddItem("accessory", "Scope", "Model", "VX-3", "Quantity", "2")
         Dim saved As Integer = SaveThrough(New FAccessory() With {.Id = id},
             Sub(f)
                 Assert.Equal("Scope", f.txtName.Text)
@@ -92,7 +77,7 @@ Public Class ItemEditorTests
     <Fact>
     Public Sub AmmunitionDuplicateGetsNewIdAndSameAttributes()
         Prepare()
-        Dim id As Integer = AddItem("Box A", "ammunition", "Caliber", ".308 Win", "Quantity", "20", "Purchased on", "01/02/2020")
+        Dim id As Integer = AddItem("ammunition", "Box A", "Caliber", ".308 Win", "Quantity", "20", "Purchased on", "01/02/2020")
         Dim copy As Integer = SaveThrough(New FAmmunition() With {.Id = id, .Duplicate = True},
             Sub(f)
                 Assert.Equal(String.Empty, f.txtName.Text)
@@ -111,8 +96,8 @@ Public Class ItemEditorTests
     <Fact>
     Public Sub MaintenanceLinkIsStoredFromTheFirearmAndRebuiltOnSave()
         Prepare()
-        Dim rifle As Integer = AddItem("Rifle", "firearm")
-        Dim pistol As Integer = AddItem("Pistol", "firearm")
+        Dim rifle As Integer = AddItem("firearm", "Rifle")
+        Dim pistol As Integer = AddItem("firearm", "Pistol")
         Dim links As Func(Of Integer, StorageDataSet.ItemRelationshipRow()) =
             Function(m) Globals.StorageData.GetTable05().Select(String.Format(CultureInfo.InvariantCulture, "ParentItemID={0}", m)).Cast(Of StorageDataSet.ItemRelationshipRow)().ToArray()
 

@@ -116,9 +116,9 @@ Friend NotInheritable Class DialogDriver
     End Property
 
     Private Sub OnTick(ByVal sender As Object, ByVal e As EventArgs)
+        CancelForgotten()
         If steps.Count = 0 Then Return
         If handled IsNot Nothing AndAlso handled.Visible AndAlso Not handled.IsDisposed Then Return
-        handled = Nothing
         Dim open As New List(Of Form)
         For Each f As Form In Application.OpenForms
             open.Add(f)
@@ -127,11 +127,38 @@ Friend NotInheritable Class DialogDriver
             Dim f As Form = open(i)
             If f.Visible AndAlso f.Modal AndAlso steps.Peek().Key.Invoke(f) Then
                 handled = f
+                waiting.Remove(f)
+                ' A dialog shown again (FPassword runs its steps in one instance) is a new step.
+                AddHandler f.VisibleChanged, AddressOf OnHidden
                 Seen.Add(f.GetType().Name & ": " & f.Text)
                 steps.Dequeue().Value.Invoke(f)
                 Exit For
             End If
         Next
+    End Sub
+
+    Private ReadOnly waiting As New Dictionary(Of Form, Date)
+
+    ''' <summary>A dialog no step answers within 20 seconds is cancelled, so a test fails instead of hanging.</summary>
+    Private Sub CancelForgotten()
+        For Each f As Form In Application.OpenForms
+            If f.Visible AndAlso f.Modal AndAlso f IsNot handled Then
+                If Not waiting.ContainsKey(f) Then waiting(f) = Date.Now
+                If (Date.Now - waiting(f)).TotalSeconds > 20 Then
+                    Seen.Add("unanswered " & f.GetType().Name & ": " & f.Text)
+                    waiting.Remove(f)
+                    f.DialogResult = DialogResult.Cancel
+                    Exit For
+                End If
+            End If
+        Next
+    End Sub
+
+    Private Sub OnHidden(ByVal sender As Object, ByVal e As EventArgs)
+        Dim f As Form = CType(sender, Form)
+        If f.Visible Then Return
+        RemoveHandler f.VisibleChanged, AddressOf OnHidden
+        If handled Is f Then handled = Nothing
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
