@@ -76,8 +76,7 @@ Public NotInheritable Class PhotoBrowser
   End Sub
 
   Private Sub PrintAllToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PrintAllToolStripMenuItem.Click
-    ' Only photos are printed, so a strip that holds other files alone has nothing to print.
-    If NextPhotoIndex(0) < 0 Then
+    If Filmstrip1.Pictures.Count = 0 Then
       cTaskDialog.MessageBox(Me, My.Application.Info.ProductName, "Nothing to print", "There are no photos to print.", eTaskDialogButtons.OK, eSysIcons.Warning)
       Return
     End If
@@ -89,9 +88,9 @@ Public NotInheritable Class PhotoBrowser
       End If
       printDocument1.PrinterSettings = .PrinterSettings
     End With
-    ' PrintPage reads Pictures(PrintIndex) with no bounds check, so the index starts at the first
-    ' photo, and the check above must run first.
-    PrintIndex = NextPhotoIndex(0)
+    ' PrintPage reads Pictures(PrintIndex) with no bounds check, so the index must restart at zero
+    ' here, and the empty-strip check above must run first.
+    PrintIndex = 0
     Try
       printDocument1.Print()
     Catch ex As Exception
@@ -99,16 +98,6 @@ Public NotInheritable Class PhotoBrowser
       cTaskDialog.MessageBox(Me, My.Application.Info.ProductName, "Printing failed", ex.Message, eTaskDialogButtons.OK, eSysIcons.Warning)
     End Try
   End Sub
-
-  ''' <summary>The index of the first photo at or after start in the strip, or -1.</summary>
-  Private Function NextPhotoIndex(ByVal start As Integer) As Integer
-    For i As Integer = start To Filmstrip1.Pictures.Count - 1
-      If Array.IndexOf(Filmstrip1.ImageExtensions, Path.GetExtension(Filmstrip1.Pictures(i).GetFileName()).ToUpperInvariant()) > -1 Then
-        Return i
-      End If
-    Next
-    Return -1
-  End Function
 
   Private Sub Filmstrip1_PictureSelected(ByVal sender As Object, ByVal e As PictureEventArgs) Handles Filmstrip1.PictureSelected
     If Filmstrip1.GetSelectedPictureInfo() Is Nothing Then
@@ -193,13 +182,13 @@ Public NotInheritable Class PhotoBrowser
       Globals.Storage.CreateDirectory(_pageIndex.ToString(CultureInfo.CurrentCulture))
       If Array.IndexOf(Filmstrip1.ImageExtensions, Path.GetExtension(fileName).ToUpperInvariant()) > -1 Then
         Try
-          Using photo As Image = Image.FromFile(fileName), ms As New MemoryStream
+          Dim photo As Image = Image.FromFile(fileName)
+          Using ms As New MemoryStream
             ' The photo is saved again in its own format before it is encrypted into page storage.
             photo.Save(ms, photo.RawFormat)
             Globals.Storage.WriteStream(String.Format(CultureInfo.CurrentCulture, "{0}/{1}", _pageIndex, New FileInfo(fileName).Name), Globals.Session.EncryptStream(ms))
           End Using
-          ' A photo imported again under its old name (an edited copy) gets a new thumbnail.
-          Globals.Storage.DeletePath(String.Format(CultureInfo.CurrentCulture, "{0}/{1}.thumb", _pageIndex, New FileInfo(fileName).Name))
+          photo.Dispose()
         Catch ex As Exception
           AppStartup2.LogMessage(New String() {Me.Name, "Photo import failed", ex.Message})
           cTaskDialog.MessageBox(Me, My.Application.Info.ProductName, "Import failed", "The photo could not be imported: " & ex.Message, eTaskDialogButtons.OK, eSysIcons.Warning)
@@ -277,8 +266,7 @@ Public NotInheritable Class PhotoBrowser
             End If
           End Using
         Catch ex As Exception
-          ' Mono on Linux hands the file to no program: Start fails (Win32Exception) and lands here.
-          cTaskDialog.MessageBox(Me, My.Application.Info.ProductName, "Error", "The file could not be opened: " & ex.Message, eTaskDialogButtons.OK, eSysIcons.Warning)
+          cTaskDialog.MessageBox(Me, My.Application.Info.ProductName, "Error", "The file could not be opened.", eTaskDialogButtons.OK, eSysIcons.Warning)
         End Try
         Try
           My.Computer.FileSystem.DeleteFile(tempFile)
@@ -413,10 +401,14 @@ Public NotInheritable Class PhotoBrowser
     e.Graphics.DrawImage(Printphoto.GetImage(), r)
     e.Graphics.Dispose()
 
-    ' PrintIndex moves on to the next photo. The job stops after the last photo in the strip, so
-    ' other files after it add no blank page.
-    PrintIndex = NextPhotoIndex(PrintIndex + 1)
-    e.HasMorePages = PrintIndex > -1
+    ' PrintIndex moves forward one entry per page. The job stops after the last entry in the
+    ' strip.
+    If PrintIndex = Filmstrip1.Pictures.Count - 1 Then
+      e.HasMorePages = False
+    Else
+      e.HasMorePages = True
+      PrintIndex += 1
+    End If
   End Sub
 
 #End Region

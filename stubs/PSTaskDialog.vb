@@ -50,7 +50,7 @@ Namespace Global.PSTaskDialog
             For Each r As DialogResult In results
                 names.Add(If(buttons = eTaskDialogButtons.Close, "Close", r.ToString()))
             Next
-            Dim chosen As Integer = Show(owner, title, mainInstruction, content, names.ToArray(), mainIcon)
+            Dim chosen As Integer = Show(owner, title, mainInstruction, content, names.ToArray(), mainIcon, 0)
             If chosen < 0 Then Return DialogResult.Cancel
             Return results(chosen)
         End Function
@@ -62,7 +62,7 @@ Namespace Global.PSTaskDialog
         Public Shared Function ShowCommandBox(ByVal owner As IWin32Window, ByVal title As String, ByVal mainInstruction As String, ByVal content As String, ByVal expandedInfo As String, ByVal footer As String, ByVal verificationText As String, ByVal commandButtons As String, ByVal showCancelButton As Boolean, ByVal mainIcon As eSysIcons, ByVal footerIcon As eSysIcons, ByVal defaultIndex As Integer) As Integer
             Dim commands As New List(Of String)(If(commandButtons, String.Empty).Split(New Char() {"|"c, ";"c}, StringSplitOptions.RemoveEmptyEntries))
             If showCancelButton Then commands.Add("Cancel")
-            Dim chosen As Integer = Show(owner, title, mainInstruction, content & If(String.IsNullOrEmpty(footer), String.Empty, vbCrLf & footer), commands.ToArray(), mainIcon)
+            Dim chosen As Integer = Show(owner, title, mainInstruction, content & If(String.IsNullOrEmpty(footer), String.Empty, vbCrLf & footer), commands.ToArray(), mainIcon, defaultIndex)
             If showCancelButton AndAlso chosen = commands.Count - 1 Then Return -1
             Return chosen
         End Function
@@ -75,8 +75,8 @@ Namespace Global.PSTaskDialog
             Return ShowCommandBox(owner, title, mainInstruction, content, commandButtons, showCancelButton, 0)
         End Function
 
-        ''' <summary>Shows the texts with one button per entry; returns the index clicked, or -1.</summary>
-        Private Shared Function Show(ByVal owner As IWin32Window, ByVal title As String, ByVal mainInstruction As String, ByVal content As String, ByVal buttons As String(), ByVal icon As eSysIcons) As Integer
+        ''' <summary>Shows the texts with one button per entry, Enter choosing the default one; returns the index clicked, or -1.</summary>
+        Private Shared Function Show(ByVal owner As IWin32Window, ByVal title As String, ByVal mainInstruction As String, ByVal content As String, ByVal buttons As String(), ByVal icon As eSysIcons, ByVal defaultIndex As Integer) As Integer
             Dim chosen As Integer = -1
             Using dialog As New Form()
                 dialog.Text = title
@@ -114,6 +114,10 @@ Namespace Global.PSTaskDialog
                                                  dialog.DialogResult = DialogResult.OK
                                              End Sub
                     layout.Controls.Add(button)
+                    If i = defaultIndex Then
+                        dialog.AcceptButton = button
+                        dialog.ActiveControl = button
+                    End If
                 Next
                 dialog.Controls.Add(layout)
                 dialog.ShowDialog(owner)
