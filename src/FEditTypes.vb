@@ -13,7 +13,8 @@ Public Class FEditTypes
     Private Sub FEditTypes_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         Me.Text = My.Application.Info.ProductName
         Me.Icon = ImageResources.GetIcon3()
-        TypesGrid.DataSource = typesTable
+        ' An unsorted view: under Mono the grid fails when an edit moves its row in a sorted view.
+        TypesGrid.DataSource = New DataView(typesTable)
     End Sub
 
     Private Sub Delete_Button_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Delete_Button.Click
@@ -35,7 +36,7 @@ Public Class FEditTypes
 
     Private Sub OK_Button_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OK_Button.Click
         If TypesGrid.EndEdit() Then
-            Me.BindingContext(typesTable).EndCurrentEdit()
+            Me.BindingContext(TypesGrid.DataSource).EndCurrentEdit()
             typesTable.AcceptChanges()
             Me.DialogResult = DialogResult.OK
         End If
@@ -43,7 +44,7 @@ Public Class FEditTypes
 
     Private Sub FEditTypes_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
         If Me.DialogResult <> DialogResult.OK Then
-            Me.BindingContext(typesTable).CancelCurrentEdit()
+            Me.BindingContext(TypesGrid.DataSource).CancelCurrentEdit()
             typesTable.RejectChanges()
         End If
     End Sub

@@ -104,6 +104,7 @@ Namespace Global.PSTaskDialog
                     text.Text = content
                     layout.Controls.Add(text)
                 End If
+                dialog.Controls.Add(layout)
                 For i As Integer = 0 To buttons.Length - 1
                     Dim button As New Button()
                     button.AutoSize = True
@@ -119,7 +120,6 @@ Namespace Global.PSTaskDialog
                         dialog.ActiveControl = button
                     End If
                 Next
-                dialog.Controls.Add(layout)
                 dialog.ShowDialog(owner)
             End Using
             Return chosen

@@ -162,9 +162,10 @@ Public Class MainWindowTests
                                            list.SetItemChecked(list.Items.IndexOf("Model"), True)
                                            list.SetItemChecked(list.Items.IndexOf("Serial Number"), True)
                                            list.SelectedItem = "Serial Number"
-                                           While list.Items.IndexOf("Serial Number") > list.Items.IndexOf("Model")
+                                           For i As Integer = 1 To list.Items.Count
+                                               If list.Items.IndexOf("Serial Number") < list.Items.IndexOf("Model") Then Exit For
                                                f.Button1.PerformClick()
-                                           End While
+                                           Next
                                            f.OK_Button.PerformClick()
                                        End Sub)
         main.editColumnsButton.PerformClick()
@@ -289,7 +290,7 @@ Public Class MainWindowTests
             Using lists As New DialogDriver()
                 For i As Integer = 1 To 2
                     lists.Answer(Of FEditTypes)(Sub(f)
-                                                    opened.Add(CType(f.TypesGrid.DataSource, DataTable))
+                                                    opened.Add(CType(f.TypesGrid.DataSource, DataView).Table)
                                                     f.Cancel_Button.PerformClick()
                                                 End Sub)
                 Next
@@ -310,21 +311,23 @@ Public Class MainWindowTests
     <Fact>
     Public Sub EditListAddsRenamesAndDeletesOnOKAndCancelDropsTheEdits()
         Dim calibers As DataTable = Globals.StorageData.GetTable10()
+        Dim refused As Boolean = False
         Open()
         driver.Answer(Of FEditTypes)(Sub(f)
                                          f.NewEntryBox.Text = "7mm Test"
                                          f.Add_Button.PerformClick()
-                                         f.NewEntryBox.Text = ".308 Winchester"
+                                         f.NewEntryBox.Text = "9mm Luger"
                                          Using duplicate As New DialogDriver()
                                              duplicate.Click("OK")
                                              f.Add_Button.PerformClick()
-                                             Assert.Equal(0, duplicate.Pending)
+                                             refused = duplicate.Pending = 0
                                          End Using
                                          EditEntry(f, ".45 ACP", "45 Auto")
                                          EditEntry(f, "12 Gauge", Nothing)
                                          f.OK_Button.PerformClick()
                                      End Sub)
         main.caliberListItem.PerformClick()
+        Assert.True(refused, "a duplicate entry is refused with a message")
         Dim kept As String() = {".22 LR", ".223 Remington", ".308 Winchester", "45 Auto", "7mm Test", "9mm Luger"}
         Assert.Equal(kept, Entries(calibers))
         Assert.Null(calibers.GetChanges())
@@ -467,7 +470,7 @@ Public Class MainWindowTests
         driver.Click("Close")
         main.addButton.PerformClick()
         Assert.Equal(0, driver.Pending)
-        Assert.Equal(2, driver.Seen.Count - 1)
+        Assert.Equal(3, driver.Seen.Count)
         Assert.StartsWith("Form: " & ResourceStrings.GetString(618674514), driver.Seen.Last())
         Assert.Equal(3, Globals.StorageData.GetTable03().Rows.Count)
     End Sub
@@ -548,17 +551,20 @@ Public Class MainWindowTests
     <Fact>
     Public Sub SavedColumnsComeBackFirstInTheirOrderAndUncheckedOnesAreDropped()
         ShowColumns("firearm", "Caliber", "Model", "Notes")
+        Dim listed As String() = Nothing, checkedFirst As String() = Nothing
         Open()
         driver.Answer(Of FEditColumns)(Sub(f)
                                            Dim list As CheckedListBox = f.CheckedListBox1
-                                           Assert.Equal({"Caliber", "Model", "Notes"}, list.CheckedItems.Cast(Of String)())
-                                           Assert.Equal({"Caliber", "Model", "Notes"}, list.Items.Cast(Of String)().Take(3))
+                                           listed = list.Items.Cast(Of String)().Take(3).ToArray()
+                                           checkedFirst = list.CheckedItems.Cast(Of String)().ToArray()
                                            list.SetItemChecked(2, False)
                                            list.SelectedItem = "Caliber"
                                            f.Button2.PerformClick()
                                            f.OK_Button.PerformClick()
                                        End Sub)
         main.editColumnsButton.PerformClick()
+        Assert.Equal({"Caliber", "Model", "Notes"}, listed)
+        Assert.Equal({"Caliber", "Model", "Notes"}, checkedFirst)
         Assert.Equal({"Name", "Model", "Caliber"}, ShownColumns())
         Dim saved = Globals.StorageData.GetTable06().Select("", Globals.StorageData.GetTable06().GetTypeColumn().ColumnName).Cast(Of StorageDataSet.ColumnListingRow)()
         Assert.Equal({"Model", "Caliber"}, saved.Select(Function(r) r.ColumnName))

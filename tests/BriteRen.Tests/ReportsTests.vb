@@ -21,7 +21,7 @@ Public Class ReportsTests
         Return main
     End Function
 
-    '''<summary>Two firearms; returns the first one's id.</summary>
+    ''' <summary>Two firearms; returns the first one's id.</summary>
     Private Shared Function AddTwoFirearms() As Integer
         TestEnvironment.Reset()
         TestEnvironment.SetReturningUser()
@@ -83,6 +83,7 @@ Public Class ReportsTests
         Assert.Equal("""24""""""", all(1).Split(","c)(barrel))
         Assert.StartsWith("""Rifle A"","""",""M70"",", all(1))
         Assert.StartsWith("""Pistol, B"","""",""P226"",", all(2))
+        ' The comma inside "Pistol, B" moves a plain split by one.
         Assert.Equal("""900""", all(2).Split(","c)(rounds + 1))
 
         ' Only the visible grid columns, each line ending with the delimiter.
@@ -289,33 +290,6 @@ Public Class ReportsTests
             TestEnvironment.Click(main, "What's New")
             Assert.Equal(0, driver.Pending)
         End Using
-    End Sub
-
-    <Fact>
-    Public Sub ProbeEditors()
-        AddTwoFirearms()
-        Dim log As String = ""
-        Using driver As New DialogDriver()
-            For Each ed As Form In New Form() {New FTarget(), New FComponents()}
-                Using ed
-                    ed.Show()
-                    driver.Answer(Of FReport)(Sub(f)
-                                                  log &= ed.GetType().Name & ": " & f.ItemType & " cols " & f.ReportDataTable.Columns.Count & " rows " & f.ReportDataTable.Rows.Count & ": "
-                                                  For Each c As DataColumn In f.ReportDataTable.Columns
-                                                      log &= c.ColumnName & "=" & f.ReportDataTable.Rows(0)(c).ToString() & "; "
-                                                  Next
-                                                  log &= vbLf
-                                                  f.Cancel_Button.PerformClick()
-                                              End Sub)
-                    Try
-                        TestEnvironment.Click(ed, "Report")
-                    Catch ex As Exception
-                        log &= ex.ToString() & vbLf
-                    End Try
-                End Using
-            Next
-        End Using
-        File.WriteAllText("/tmp/rpt-probe/editors.txt", log)
     End Sub
 
     ''' <summary>

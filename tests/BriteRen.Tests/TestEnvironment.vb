@@ -17,6 +17,8 @@ Friend Module TestEnvironment
     End Property
 
     Friend Sub Reset()
+        ' Mono's file dialogs refuse to work while the desktop folder they start in is missing.
+        Directory.CreateDirectory(Path.Combine(Environment.GetEnvironmentVariable("HOME"), "Desktop"))
         If Directory.Exists(StoreFolder) Then Directory.Delete(StoreFolder, True)
         Directory.CreateDirectory(StoreFolder)
         Globals.Storage = New FileSettingsStore()
@@ -63,9 +65,9 @@ Friend Module TestEnvironment
 
     Private Function AllItems(ByVal items As ToolStripItemCollection) As List(Of ToolStripItem)
         Dim list As New List(Of ToolStripItem)
-        For Each item As ToolStripItem In items
+        For Each item As ToolStripItem In items.Cast(Of ToolStripItem)().ToList()
             list.Add(item)
-            If TypeOf item Is ToolStripDropDownItem Then list.AddRange(AllItems(CType(item, ToolStripDropDownItem).DropDownItems))
+            If TypeOf item Is ToolStripDropDownItem AndAlso CType(item, ToolStripDropDownItem).HasDropDownItems Then list.AddRange(AllItems(CType(item, ToolStripDropDownItem).DropDownItems))
         Next
         Return list
     End Function
@@ -127,7 +129,7 @@ Friend NotInheritable Class DialogDriver
             Dim f As Form = open(i)
             If f.Visible AndAlso f.Modal AndAlso steps.Peek().Key.Invoke(f) Then
                 handled = f
-                waiting.Remove(f)
+                waiting(f) = Date.Now
                 ' A dialog shown again (FPassword runs its steps in one instance) is a new step.
                 AddHandler f.VisibleChanged, AddressOf OnHidden
                 Seen.Add(f.GetType().Name & ": " & f.Text)
@@ -139,10 +141,10 @@ Friend NotInheritable Class DialogDriver
 
     Private ReadOnly waiting As New Dictionary(Of Form, Date)
 
-    ''' <summary>A dialog no step answers within 20 seconds is cancelled, so a test fails instead of hanging.</summary>
+    ''' <summary>A dialog still open 20 seconds after it was shown or answered is cancelled, so a test fails instead of hanging.</summary>
     Private Sub CancelForgotten()
         For Each f As Form In Application.OpenForms
-            If f.Visible AndAlso f.Modal AndAlso f IsNot handled Then
+            If f.Visible AndAlso f.Modal Then
                 If Not waiting.ContainsKey(f) Then waiting(f) = Date.Now
                 If (Date.Now - waiting(f)).TotalSeconds > 20 Then
                     Seen.Add("unanswered " & f.GetType().Name & ": " & f.Text)
