@@ -18,6 +18,8 @@ Namespace Global
                     Return vbLf
                 Case 618663942
                     Return vbCr
+                Case 618683063, 618683234 ' file dialog filters (FReport): a token is no filter, so none
+                    Return String.Empty
             End Select
             Return id.ToString(CultureInfo.InvariantCulture)
         End Function

@@ -127,7 +127,7 @@ Public Class ReportsTests
         Assert.Equal(tables(0).Columns.Count, tables(2).Columns.Count)
     End Sub
 
-    <Fact(Skip:="Needs stubs/HiddenStrings.vb to give the save dialog's filter ids 618683063/618683234 a neutral (empty) filter; today the token is an invalid filter and Save throws.")>
+    <Fact>
     Public Sub SavedReportIsThePreviewEvenWithACustomStyleSheet()
         AddTwoFirearms()
         Dim folder As String = NewFolder()
