@@ -113,7 +113,6 @@ Partial Public Class FMain
                     Next
 
                     .ClearSelection()
-                    .AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
 
                     If Globals.StorageData.GetTable07().FindByKey(CurrentTable.ToString) IsNot Nothing = True Then
                         Try
