@@ -35,7 +35,9 @@ Public Class FFirearm
 
     Private Sub FFirearm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' For example, with Id 0 the title becomes "<product> - New Firearm".
-        Me.Id = ItemEditor.LoadEditor(Me, ItemType, Me.Id, Me.Duplicate, Me.txtName, Me.DateControl1, Me.ToolTip1, AddressOf BindLists)
+        ItemEditor.LoadEditor(Me, ItemType, Me.Id, Me.Duplicate, Me.txtName, Me.DateControl1, Me.ToolTip1, AddressOf BindLists)
+        ' A duplicate keeps the loaded values but is saved as a new item.
+        If Me.Duplicate Then Me.Id = 0
     End Sub
 
     ''' <summary>

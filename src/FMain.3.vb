@@ -113,6 +113,7 @@ Partial Public Class FMain
                     Next
 
                     .ClearSelection()
+                    .AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
 
                     If Globals.StorageData.GetTable07().FindByKey(CurrentTable.ToString) IsNot Nothing = True Then
                         Try

@@ -36,7 +36,9 @@ Public Class FMaintenance
     Private Sub FMaintenance_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' For example, with Id 0 the title becomes "<product> - New Maintenance". A duplicate
         ' keeps its firearm.
-        Me.Id = ItemEditor.LoadEditor(Me, ItemType, Me.Id, Me.Duplicate, Me.txtName, Me.DateControl1, Me.ToolTip1, AddressOf BindLists, AddressOf LoadFirearmLink)
+        ItemEditor.LoadEditor(Me, ItemType, Me.Id, Me.Duplicate, Me.txtName, Me.DateControl1, Me.ToolTip1, AddressOf BindLists, AddressOf LoadFirearmLink)
+        ' A duplicate keeps the loaded values but is saved as a new item.
+        If Me.Duplicate Then Me.Id = 0
     End Sub
 
     ''' <summary>

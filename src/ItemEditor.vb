@@ -29,11 +29,9 @@ Friend NotInheritable Class ItemEditor
     ''' autocomplete and before their first row is unselected again.</param>
     ''' <param name="loadLinks">Nothing, or loads what the editor stores outside the attributes. It
     ''' runs for a stored item only, after its attributes are shown, and gets its id.</param>
-    ''' <returns>The Id the editor goes on with: 0 for a duplicate, so that saving creates a new item;
-    ''' otherwise itemId.</returns>
-    Friend Shared Function LoadEditor(ByVal form As Form, ByVal itemType As Globals.tabletype, ByVal itemId As Integer, ByVal duplicate As Boolean,
+    Friend Shared Sub LoadEditor(ByVal form As Form, ByVal itemType As Globals.tabletype, ByVal itemId As Integer, ByVal duplicate As Boolean,
                                       ByVal nameBox As TextBox, ByVal dateBox As DateControl, ByVal toolTip As ToolTip,
-                                      ByVal bindLists As Action, Optional ByVal loadLinks As Action(Of Integer) = Nothing) As Integer
+                                      ByVal bindLists As Action, Optional ByVal loadLinks As Action(Of Integer) = Nothing)
         form.Text = String.Format(Globalization.CultureInfo.CurrentCulture, "{0} - {1} {2}", My.Application.Info.ProductName, IIf(itemId = 0, "New", "Update").ToString, form.Text)
         form.Icon = ImageResources.GetIcon3()
         Using New WaitCursorScope(form)
@@ -74,8 +72,7 @@ Friend NotInheritable Class ItemEditor
             ' New items and duplicates start with today's date.
             If itemId = 0 AndAlso dateBox.Text.Length = 0 Then dateBox.SetDate(Today)
         End Using
-        Return itemId
-    End Function
+    End Sub
 
     ''' <summary>
     ''' The list tables name their one column through a hidden id; sConst.cField_Data_Name is

@@ -128,6 +128,8 @@ Friend NotInheritable Class DialogDriver
         For i As Integer = open.Count - 1 To 0 Step -1
             Dim f As Form = open(i)
             If f.Visible AndAlso f.Modal AndAlso steps.Peek().Key.Invoke(f) Then
+                ' A dialog is answered from the tick after it is first seen, so not while its Load still runs.
+                If seenOnce.Add(f) Then Exit For
                 handled = f
                 waiting(f) = Date.Now
                 ' A dialog shown again (FPassword runs its steps in one instance) is a new step.
@@ -140,6 +142,7 @@ Friend NotInheritable Class DialogDriver
     End Sub
 
     Private ReadOnly waiting As New Dictionary(Of Form, Date)
+    Private ReadOnly seenOnce As New HashSet(Of Form)
 
     ''' <summary>A dialog still open 20 seconds after it was shown or answered is cancelled, so a test fails instead of hanging.</summary>
     Private Sub CancelForgotten()
@@ -160,6 +163,7 @@ Friend NotInheritable Class DialogDriver
         Dim f As Form = CType(sender, Form)
         If f.Visible Then Return
         RemoveHandler f.VisibleChanged, AddressOf OnHidden
+        seenOnce.Remove(f)
         If handled Is f Then handled = Nothing
     End Sub
 
