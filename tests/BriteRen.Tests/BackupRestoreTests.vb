@@ -169,10 +169,7 @@ Public Class BackupRestoreTests
         SettingsAccessor.GetSettings().AutoBackup = True
         SettingsAccessor.GetSettings().Save()
         Using driver As New DialogDriver(), main As New FMain()
-            driver.Answer(Of FPassword)(Sub(f)
-                                            f.txtNew.Text = TestEnvironment.Password
-                                            f.OK_Button.PerformClick()
-                                        End Sub)
+            driver.EnterPassword()
             main.Show()
             Assert.True(main.IsLoaded)
             main.Close()

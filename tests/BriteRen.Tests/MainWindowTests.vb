@@ -29,10 +29,7 @@ Public Class MainWindowTests
     ''' <summary>Starts the main window as a returning user who types the right password.</summary>
     Private Sub Open()
         main = New FMain()
-        driver.Answer(Of FPassword)(Sub(f)
-                                        f.txtNew.Text = TestEnvironment.Password
-                                        f.OK_Button.PerformClick()
-                                    End Sub)
+        driver.EnterPassword()
         main.Show()
         Application.DoEvents()
         Assert.True(main.IsLoaded)

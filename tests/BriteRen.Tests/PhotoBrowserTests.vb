@@ -147,10 +147,7 @@ Public Class PhotoBrowserTests
         Store(noItem & "/manual.txt", "left behind")
 
         Using driver As New DialogDriver(), main As New FMain()
-            driver.Answer(Of FPassword)(Sub(f)
-                                            f.txtNew.Text = TestEnvironment.Password
-                                            f.OK_Button.PerformClick()
-                                        End Sub)
+            driver.EnterPassword()
             main.Show()
             Assert.Equal(0, driver.Pending)
         End Using

@@ -12,10 +12,7 @@ Public Class ReportsTests
     Private Shared Function OpenMain(ByVal driver As DialogDriver) As FMain
         SettingsAccessor.GetSettings().Data = DataSetXmlHelper.GetDataSetXml(Globals.StorageData)
         Dim main As New FMain()
-        driver.Answer(Of FPassword)(Sub(f)
-                                        f.txtNew.Text = TestEnvironment.Password
-                                        f.OK_Button.PerformClick()
-                                    End Sub)
+        driver.EnterPassword()
         main.Show()
         Assert.True(main.IsLoaded)
         Return main

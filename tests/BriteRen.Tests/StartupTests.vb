@@ -27,10 +27,7 @@ Public Class StartupTests
         TestEnvironment.Reset()
         TestEnvironment.SetReturningUser()
         Using driver As New DialogDriver(), main As New FMain()
-            driver.Answer(Of FPassword)(Sub(f)
-                                            f.txtNew.Text = TestEnvironment.Password
-                                            f.OK_Button.PerformClick()
-                                        End Sub)
+            driver.EnterPassword()
             main.Show()
             TestEnvironment.AddItem("firearm", "Carbine", "Serial Number", "C-77")
             main.Close()
@@ -40,10 +37,7 @@ Public Class StartupTests
         Globals.StorageData = New StorageDataSet()
         SettingsAccessor.GetSettings().Reload()
         Using driver As New DialogDriver(), main As New FMain()
-            driver.Answer(Of FPassword)(Sub(f)
-                                            f.txtNew.Text = TestEnvironment.Password
-                                            f.OK_Button.PerformClick()
-                                        End Sub)
+            driver.EnterPassword()
             main.Show()
             Assert.Equal({"Carbine"}, main.dataGridView.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells("Name").Value.ToString()).ToArray())
         End Using

@@ -102,6 +102,14 @@ Friend NotInheritable Class DialogDriver
         Return Answer(Function(f) FindButton(f, text) IsNot Nothing, Sub(f) TestEnvironment.Click(f, text))
     End Function
 
+    ''' <summary>Types the right password into the next password dialog, as a returning user.</summary>
+    Friend Function EnterPassword() As DialogDriver
+        Return Answer(Of FPassword)(Sub(f)
+                                        f.txtNew.Text = TestEnvironment.Password
+                                        f.OK_Button.PerformClick()
+                                    End Sub)
+    End Function
+
     Friend Function Answer(Of T As Form)(ByVal act As Action(Of T)) As DialogDriver
         Return Answer(Function(f) TypeOf f Is T, Sub(f) act(CType(f, T)))
     End Function
