@@ -122,4 +122,50 @@ Public Class ItemEditorTests
         Assert.Equal("Pistol", Attribute(id, "maintenance", "Firearm"))
     End Sub
 
+    <Fact>
+    Public Sub TargetLinksItsFirearmAndRebuildsTheLinksOnSave()
+        Prepare()
+        Dim rifle As Integer = AddItem("firearm", "Rifle")
+        Dim pistol As Integer = AddItem("firearm", "Pistol")
+        Dim id As Integer = SaveThrough(New FTarget(),
+            Sub(f)
+                f.txtName.Text = "Range day"
+                f.txtDistance.Text = "100"
+                f.cboAssociatedWithFirearm.SelectedIndex = f.cboAssociatedWithFirearm.FindStringExact("Rifle")
+            End Sub)
+        Assert.Equal("100", Attribute(id, "target", "Distance"))
+        Assert.Equal({rifle}, Links(id))
+
+        SaveThrough(New FTarget() With {.Id = id},
+            Sub(f)
+                Assert.Equal("Rifle", f.cboAssociatedWithFirearm.Text)
+                f.cboAssociatedWithFirearm.SelectedIndex = f.cboAssociatedWithFirearm.FindStringExact("Pistol")
+            End Sub)
+        Assert.Equal({pistol}, Links(id))
+    End Sub
+
+    <Fact>
+    Public Sub ComponentKeepsTheKindChosenWhenItIsAdded()
+        Prepare()
+        Dim id As Integer
+        Using driver As New DialogDriver()
+            driver.Answer(Of FReloadingType)(Sub(f)
+                                                 f.TypeList.SelectedItem = FReloadingType.ItemType.Powder
+                                                 f.OK_Button.PerformClick()
+                                             End Sub)
+            id = SaveThrough(New FComponents(),
+                Sub(f)
+                    f.txtName.Text = "Rifle powder"
+                    f.txtModel.Text = "4064"
+                End Sub)
+            Assert.Equal(0, driver.Pending)
+        End Using
+        Assert.Equal("components", Globals.StorageData.GetTable03().FindByID(id).ItemType)
+        Assert.Equal("Powder", Attribute(id, "components", "ItemType"))
+        Assert.Equal("4064", Attribute(id, "components", "Model"))
+    End Sub
+
+    Private Shared Function Links(ByVal id As Integer) As Integer()
+        Return Globals.StorageData.GetTable05().Select("ItemID=" & id).Cast(Of StorageDataSet.ItemRelationshipRow)().Select(Function(r) r.ChildID).ToArray()
+    End Function
 End Class
