@@ -56,12 +56,7 @@ Public NotInheritable Class FAboutBox
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        ' The shown link text is fixed; the click opens Globals.WebsiteUri, not that text. A
-        ' failure gets the same message as Visit website instead of ending the program.
-        Try
-            System.Diagnostics.Process.Start(Globals.WebsiteUri.AbsoluteUri)
-        Catch ex As Exception
-            PSTaskDialog.cTaskDialog.MessageBox(ResourceStrings.aap(618669343), ResourceStrings.aap(618674936), ResourceStrings.aap(618674869), PSTaskDialog.eTaskDialogButtons.OK, PSTaskDialog.eSysIcons.Error)
-        End Try
+        ' The shown link text is fixed; the click opens Globals.WebsiteUri, not that text.
+        System.Diagnostics.Process.Start(Globals.WebsiteUri.AbsoluteUri)
     End Sub
 End Class

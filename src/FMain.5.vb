@@ -80,52 +80,42 @@ Partial Class FMain
     End Sub
 
     Private Sub previewItem_Click(sender As Object, e As EventArgs) Handles previewItem.Click
-        ' Without a printer (Mono needs one even for a preview) the page settings throw; the
-        ' reason is shown instead of ending the program.
-        Try
-            ' The preview and print handlers differ only in the PrintAction passed at the end, so the
-            ' page setup should be changed in both together.
-            Using printer As New DataGridPrinter(dataGridView)
-                With printer
-                    ' This document is created only to borrow its default margins for the landscape
-                    ' page settings.
-                    Dim doc As New PrintDocument()
-                    Dim settings As New PageSettings()
-                    settings.Landscape = True
-                    settings.Margins = doc.DefaultPageSettings.Margins
-                    .SetCenterAlign(True)
-                    .SetPageSettings(settings)
-                    .SetPrintColor(Color.Red)
-                    .SetPrintFont(New Font(ResourceStrings.aap(618662595), 16.0F, FontStyle.Bold, GraphicsUnit.Point))
-                    ' Invariant casing keeps the header the same whatever the user's culture is.
-                    .SetHeaderText(CurrentTable.ToString().ToUpperInvariant())
-                    .Print2(Me, PrintAction.PrintToPreview)
-                End With
-            End Using
-        Catch ex As Exception
-            PSTaskDialog.cTaskDialog.MessageBox(Me, My.Application.Info.ProductName, ex.Message, String.Empty, PSTaskDialog.eTaskDialogButtons.OK, PSTaskDialog.eSysIcons.Error)
-        End Try
+        ' The preview and print handlers differ only in the PrintAction passed at the end, so the
+        ' page setup should be changed in both together.
+        Using printer As New DataGridPrinter(dataGridView)
+            With printer
+                ' This document is created only to borrow its default margins for the landscape
+                ' page settings.
+                Dim doc As New PrintDocument()
+                Dim settings As New PageSettings()
+                settings.Landscape = True
+                settings.Margins = doc.DefaultPageSettings.Margins
+                .SetCenterAlign(True)
+                .SetPageSettings(settings)
+                .SetPrintColor(Color.Red)
+                .SetPrintFont(New Font(ResourceStrings.aap(618662595), 16.0F, FontStyle.Bold, GraphicsUnit.Point))
+                ' Invariant casing keeps the header the same whatever the user's culture is.
+                .SetHeaderText(CurrentTable.ToString().ToUpperInvariant())
+                .Print2(Me, PrintAction.PrintToPreview)
+            End With
+        End Using
     End Sub
 
     Private Sub printItem_Click(sender As Object, e As EventArgs) Handles printItem.Click
-        Try
-            Using printer As New DataGridPrinter(dataGridView)
-                With printer
-                    Dim doc As New PrintDocument()
-                    Dim settings As New PageSettings()
-                    settings.Landscape = True
-                    settings.Margins = doc.DefaultPageSettings.Margins
-                    .SetCenterAlign(True)
-                    .SetPageSettings(settings)
-                    .SetPrintColor(Color.Red)
-                    .SetPrintFont(New Font(ResourceStrings.aap(618662595), 16.0F, FontStyle.Bold, GraphicsUnit.Point))
-                    .SetHeaderText(CurrentTable.ToString().ToUpperInvariant())
-                    .Print2(Me, PrintAction.PrintToPrinter)
-                End With
-            End Using
-        Catch ex As Exception
-            PSTaskDialog.cTaskDialog.MessageBox(Me, My.Application.Info.ProductName, ex.Message, String.Empty, PSTaskDialog.eTaskDialogButtons.OK, PSTaskDialog.eSysIcons.Error)
-        End Try
+        Using printer As New DataGridPrinter(dataGridView)
+            With printer
+                Dim doc As New PrintDocument()
+                Dim settings As New PageSettings()
+                settings.Landscape = True
+                settings.Margins = doc.DefaultPageSettings.Margins
+                .SetCenterAlign(True)
+                .SetPageSettings(settings)
+                .SetPrintColor(Color.Red)
+                .SetPrintFont(New Font(ResourceStrings.aap(618662595), 16.0F, FontStyle.Bold, GraphicsUnit.Point))
+                .SetHeaderText(CurrentTable.ToString().ToUpperInvariant())
+                .Print2(Me, PrintAction.PrintToPrinter)
+            End With
+        End Using
     End Sub
 
     Private Sub maintenanceTypesItem_Click(sender As Object, e As EventArgs) Handles maintenanceTypesItem.Click

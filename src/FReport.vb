@@ -163,7 +163,7 @@ Public Class FReport
 
     Private Sub txtReportName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtReportName.TextChanged
         If blPreviewRefreshOK Then
-            ShowPreview(ClsXSLtStyleSheet.RebuildStyleSheetAndDataAlt(Me.ReportDataTable, Me.ItemType, txtReportName.Text, If(CheckBox1.Checked, txtCustomXSLTFilename.Text, String.Empty)))
+            ShowPreview(ClsXSLtStyleSheet.RebuildStyleSheetAndDataAlt(Me.ReportDataTable, Me.ItemType, txtReportName.Text, String.Empty))
         End If
     End Sub
 

@@ -82,21 +82,16 @@ Public NotInheritable Class PhotoBrowser
     End If
     With printDialog1
       .UseEXDialog = True
-      .Document = printDocument1
       If .ShowDialog() <> DialogResult.OK Then
         Return
       End If
       printDocument1.PrinterSettings = .PrinterSettings
+      .Document = printDocument1
     End With
     ' PrintPage reads Pictures(PrintIndex) with no bounds check, so the index must restart at zero
     ' here, and the empty-strip check above must run first.
     PrintIndex = 0
-    Try
-      printDocument1.Print()
-    Catch ex As Exception
-      ' With no printer installed (Mono without CUPS printers) Print throws.
-      cTaskDialog.MessageBox(Me, My.Application.Info.ProductName, "Printing failed", ex.Message, eTaskDialogButtons.OK, eSysIcons.Warning)
-    End Try
+    printDocument1.Print()
   End Sub
 
   Private Sub Filmstrip1_PictureSelected(ByVal sender As Object, ByVal e As PictureEventArgs) Handles Filmstrip1.PictureSelected
@@ -307,20 +302,15 @@ Public NotInheritable Class PhotoBrowser
         Using fs As New FileStream(tempFile, FileMode.Create)
           AppStartup2.CopyStream(Globals.Session.DecryptStream(Globals.Storage.ReadStream(Filmstrip1.GetSelectedPictureInfo().GetFileName())), fs)
         End Using
-        Try
-          Using proc As New Process
-            proc.StartInfo.UseShellExecute = True
-            proc.StartInfo.FileName = tempFile
-            ' Files that are not photos are printed by the shell through their associated program.
-            ' Photos are printed by the viewer below.
-            proc.StartInfo.Verb = "Print..."
-            proc.Start()
-            proc.WaitForExit()
-          End Using
-        Catch ex As Exception
-          ' As for viewing: Mono on Linux has no shell to print through, so Start fails.
-          cTaskDialog.MessageBox(Me, My.Application.Info.ProductName, "Error", "The file could not be printed: " & ex.Message, eTaskDialogButtons.OK, eSysIcons.Warning)
-        End Try
+        Using proc As New Process
+          proc.StartInfo.UseShellExecute = True
+          proc.StartInfo.FileName = tempFile
+          ' Files that are not photos are printed by the shell through their associated program.
+          ' Photos are printed by the viewer below.
+          proc.StartInfo.Verb = "Print..."
+          proc.Start()
+          proc.WaitForExit()
+        End Using
         Try
           My.Computer.FileSystem.DeleteFile(tempFile)
         Catch ex As Exception

@@ -5,21 +5,16 @@
 Namespace Global.PSTaskDialog
 
     Public Enum eTaskDialogButtons
-        YesNo
-        YesNoCancel
-        OKCancel
         OK
         Close
-        Cancel
-        None
     End Enum
 
+    ''' <summary>The callers also cast 4 to an icon: that is Shield.</summary>
     Public Enum eSysIcons
         Information
-        Question
         Warning
         [Error]
-        Shield
+        Shield = 4
     End Enum
 
     Public NotInheritable Class cTaskDialog
@@ -31,28 +26,10 @@ Namespace Global.PSTaskDialog
         Public Shared Property ForceEmulationMode As Boolean = True
 
         Public Shared Function MessageBox(ByVal owner As IWin32Window, ByVal title As String, ByVal mainInstruction As String, ByVal content As String, ByVal buttons As eTaskDialogButtons, ByVal mainIcon As eSysIcons) As DialogResult
-            Dim results As DialogResult()
-            Select Case buttons
-                Case eTaskDialogButtons.YesNo
-                    results = {DialogResult.Yes, DialogResult.No}
-                Case eTaskDialogButtons.YesNoCancel
-                    results = {DialogResult.Yes, DialogResult.No, DialogResult.Cancel}
-                Case eTaskDialogButtons.OKCancel
-                    results = {DialogResult.OK, DialogResult.Cancel}
-                Case eTaskDialogButtons.OK
-                    results = {DialogResult.OK}
-                Case eTaskDialogButtons.Close, eTaskDialogButtons.Cancel
-                    results = {DialogResult.Cancel}
-                Case Else
-                    results = {}
-            End Select
-            Dim names As New List(Of String)
-            For Each r As DialogResult In results
-                names.Add(If(buttons = eTaskDialogButtons.Close, "Close", r.ToString()))
-            Next
-            Dim chosen As Integer = Show(owner, title, mainInstruction, content, names.ToArray(), mainIcon, 0)
+            Dim result As DialogResult = If(buttons = eTaskDialogButtons.OK, DialogResult.OK, DialogResult.Cancel)
+            Dim chosen As Integer = Show(owner, title, mainInstruction, content, New String() {buttons.ToString()}, mainIcon, 0)
             If chosen < 0 Then Return DialogResult.Cancel
-            Return results(chosen)
+            Return result
         End Function
 
         Public Shared Function MessageBox(ByVal title As String, ByVal mainInstruction As String, ByVal content As String, ByVal buttons As eTaskDialogButtons, ByVal mainIcon As eSysIcons) As DialogResult

@@ -90,6 +90,9 @@ Public Class BackupRestoreTests
         TestEnvironment.SetReturningUser()
         Dim id As Integer = TestEnvironment.AddItem("firearm", "Backed up rifle")
         AddPhoto(id, "front.jpg", Encoding.ASCII.GetBytes("front photo"))
+        ' A name past the 100 bytes of a plain tar header, and an empty file.
+        AddPhoto(id, New String("x"c, 120) & ".jpg", Encoding.ASCII.GetBytes("long name"))
+        AddPhoto(id, "empty.txt", New Byte() {})
         Dim backup As String = Path.Combine(folder, "Backup.tgz")
         Using driver As New DialogDriver()
             FileDialog(driver, backup, "Save")

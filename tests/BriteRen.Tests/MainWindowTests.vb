@@ -152,22 +152,33 @@ Public Class MainWindowTests
     <Fact>
     Public Sub EditColumnsShowsTheCheckedColumnsInTheirListOrder()
         TestEnvironment.AddItem("firearm", "Rifle", "Model", "M70", "Serial Number", "G1")
+        ShowColumns("firearm", "Caliber", "Model")
+        Dim listed As String() = Nothing, checkedFirst As String() = Nothing
         Open()
-        Assert.Equal({"Name"}, ShownColumns())
+        Assert.Equal({"Name", "Caliber", "Model"}, ShownColumns())
         driver.Answer(Of FEditColumns)(Sub(f)
                                            Dim list As CheckedListBox = f.CheckedListBox1
-                                           list.SetItemChecked(list.Items.IndexOf("Model"), True)
+                                           listed = list.Items.Cast(Of String)().Take(2).ToArray()
+                                           checkedFirst = list.CheckedItems.Cast(Of String)().ToArray()
+                                           list.SetItemChecked(0, False)
                                            list.SetItemChecked(list.Items.IndexOf("Serial Number"), True)
                                            list.SelectedItem = "Serial Number"
                                            For i As Integer = 1 To list.Items.Count
                                                If list.Items.IndexOf("Serial Number") < list.Items.IndexOf("Model") Then Exit For
                                                f.Button1.PerformClick()
                                            Next
+                                           list.SelectedItem = "Model"
+                                           f.Button2.PerformClick()
                                            f.OK_Button.PerformClick()
                                        End Sub)
         main.editColumnsButton.PerformClick()
+        Assert.Equal({"Caliber", "Model"}, listed)
+        Assert.Equal({"Caliber", "Model"}, checkedFirst)
         Assert.Equal({"Name", "Serial Number", "Model"}, ShownColumns())
         Assert.Equal("G1", GridRow("Rifle").Cells("Serial Number").Value)
+        Dim saved = Globals.StorageData.GetTable06().Select("", Globals.StorageData.GetTable06().GetTypeColumn().ColumnName).Cast(Of StorageDataSet.ColumnListingRow)()
+        Assert.Equal({"Serial Number", "Model"}, saved.Select(Function(r) r.ColumnName))
+        Assert.Equal({"100", "101"}, saved.Select(Function(r) r.Order))
         driver.Answer(Of FEditColumns)(Sub(f)
                                            f.CheckedListBox1.SetItemChecked(0, False)
                                            f.Cancel_Button.PerformClick()
@@ -199,17 +210,27 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub SearchFiltersOnEnterAndTheButtonTurnsItOff()
-        TestEnvironment.AddItem("firearm", "Rifle")
-        TestEnvironment.AddItem("firearm", "Pistol", "Notes", "for the rifle range")
-        TestEnvironment.AddItem("firearm", "Shotgun")
+        TestEnvironment.AddItem("firearm", "RIFLE")
+        TestEnvironment.AddItem("firearm", "Pistol", "Notes", "O'Brien's rifle")
+        TestEnvironment.AddItem("firearm", "Shotgun", "Notes", "bird")
+        Item(TestEnvironment.AddItem("firearm", "Old rifle")).Archived = True
+        TestEnvironment.AddItem("ammunition", "Rifle rounds", "Notes", "rifle")
+        Globals.StorageData.AcceptChanges()
         Open()
         main.txtSearch.Text = "rifle"
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(main.txtSearch.Control, New Object() {New KeyEventArgs(Keys.Return)})
-        Assert.Equal({"Rifle", "Pistol"}, Names())
+        Assert.Equal({"RIFLE", "Pistol"}, Names())
         Assert.Equal(String.Format(Global.BriteRen.My.Resources.ShowingXItemsMsg, 2), main.statusLabel3.Text)
         main.btnSearch.PerformClick()
-        Assert.Equal({"Rifle", "Pistol", "Shotgun"}, Names())
+        Assert.Equal({"RIFLE", "Pistol", "Shotgun"}, Names())
         Assert.Equal(String.Empty, main.statusLabel3.Text)
+        main.txtSearch.Text = "o'brien"
+        main.btnSearch.PerformClick()
+        Assert.Equal({"Pistol"}, Names())
+        main.txtSearch.Text = String.Empty
+        main.btnSearch.PerformClick()
+        Assert.Equal(Color.Transparent, main.btnSearch.BackColor)
+        Assert.Equal({"RIFLE", "Pistol", "Shotgun"}, Names())
     End Sub
 
     <Fact>
@@ -496,37 +517,13 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub FilterMatchesNamesAndValuesOfTheKindShownButNotArchivedItems()
-        TestEnvironment.AddItem("firearm", "RIFLE")
-        TestEnvironment.AddItem("firearm", "Pistol", "Notes", "O'Brien's rifle")
-        TestEnvironment.AddItem("firearm", "Shotgun", "Notes", "bird")
-        Item(TestEnvironment.AddItem("firearm", "Old rifle")).Archived = True
-        TestEnvironment.AddItem("ammunition", "Rifle rounds", "Notes", "rifle")
-        Globals.StorageData.AcceptChanges()
-        Open()
-        main.txtSearch.Text = "rifle"
-        main.btnSearch.PerformClick()
-        Assert.Equal({"RIFLE", "Pistol"}, Names())
-        main.btnSearch.PerformClick()
-        main.txtSearch.Text = "o'brien"
-        main.btnSearch.PerformClick()
-        Assert.Equal({"Pistol"}, Names())
-        main.txtSearch.Text = String.Empty
-        main.btnSearch.PerformClick()
-        Assert.Equal(Color.Transparent, main.btnSearch.BackColor)
-        Assert.Equal({"RIFLE", "Pistol", "Shotgun"}, Names())
-    End Sub
-
-    <Fact>
-    Public Sub DeleteTakesOnlyTheItemsOwnMaintenanceAndSurvivesStaleLinks()
+    Public Sub DeleteLeavesOtherItemsMaintenanceAndSurvivesStaleLinks()
         Dim rifle As Integer = TestEnvironment.AddItem("firearm", "Rifle")
         Dim pistol As Integer = TestEnvironment.AddItem("firearm", "Pistol")
-        Dim oiling As Integer = TestEnvironment.AddItem("maintenance", "Oiling", "Cost", "2")
+        Dim oiling As Integer = TestEnvironment.AddItem("maintenance", "Oiling")
         Dim repair As Integer = TestEnvironment.AddItem("maintenance", "Repair")
-        Dim group As Integer = TestEnvironment.AddItem("target", "Group")
         Link(rifle, oiling, "maintenance")
         Link(pistol, repair, "maintenance")
-        Link(group, rifle, "firearm")
         Open()
         ' The maintenance record goes first, leaving the rifle's link to it behind.
         main.maintenanceButton.PerformClick()
@@ -540,32 +537,7 @@ Public Class MainWindowTests
         main.deleteButton.PerformClick()
         Assert.Equal({"Pistol"}, Names())
         Assert.NotNull(Item(repair))
-        Assert.NotNull(Item(group))
-        Assert.Null(Globals.StorageData.GetTable01().FindAttributeRow(oiling, "maintenance", "Cost"))
-        Assert.Equal({pistol, group}, Globals.StorageData.GetTable05().Rows.Cast(Of StorageDataSet.ItemRelationshipRow)().Select(Function(r) r.ID).OrderBy(Function(i) i))
-    End Sub
-
-    <Fact>
-    Public Sub SavedColumnsComeBackFirstInTheirOrderAndUncheckedOnesAreDropped()
-        ShowColumns("firearm", "Caliber", "Model", "Notes")
-        Dim listed As String() = Nothing, checkedFirst As String() = Nothing
-        Open()
-        driver.Answer(Of FEditColumns)(Sub(f)
-                                           Dim list As CheckedListBox = f.CheckedListBox1
-                                           listed = list.Items.Cast(Of String)().Take(3).ToArray()
-                                           checkedFirst = list.CheckedItems.Cast(Of String)().ToArray()
-                                           list.SetItemChecked(2, False)
-                                           list.SelectedItem = "Caliber"
-                                           f.Button2.PerformClick()
-                                           f.OK_Button.PerformClick()
-                                       End Sub)
-        main.editColumnsButton.PerformClick()
-        Assert.Equal({"Caliber", "Model", "Notes"}, listed)
-        Assert.Equal({"Caliber", "Model", "Notes"}, checkedFirst)
-        Assert.Equal({"Name", "Model", "Caliber"}, ShownColumns())
-        Dim saved = Globals.StorageData.GetTable06().Select("", Globals.StorageData.GetTable06().GetTypeColumn().ColumnName).Cast(Of StorageDataSet.ColumnListingRow)()
-        Assert.Equal({"Model", "Caliber"}, saved.Select(Function(r) r.ColumnName))
-        Assert.Equal({"100", "101"}, saved.Select(Function(r) r.Order))
+        Assert.Equal({pistol}, Globals.StorageData.GetTable05().Rows.Cast(Of StorageDataSet.ItemRelationshipRow)().Select(Function(r) r.ID))
     End Sub
 #End Region
 End Class

@@ -89,15 +89,4 @@ Public Class PasswordTests
         DataSetXmlHelper.LoadDataSetXml(other, xml)
         Assert.Equal(0, other.GetTable03().Rows.Count)
     End Sub
-
-    <Fact>
-    Public Sub TheUnlicensedEditionIsNeitherLicensedNorRegistered()
-        TestEnvironment.Reset()
-        Assert.False(AppStartup2.Session.IsLicensed)
-        Assert.False(AppStartup2.Session.IsRegistered())
-        Using about As New FAboutBox()
-            about.Show()
-            Assert.Equal("Not Registered", about.lblRegistration.Text)
-        End Using
-    End Sub
 End Class

@@ -1,4 +1,3 @@
-Imports System.Drawing.Printing
 Imports System.IO
 
 ''' <summary>
@@ -132,31 +131,26 @@ Public Class ReportsTests
         File.WriteAllText(xsl, "<xsl:stylesheet version=""1.0"" xmlns:xsl=""http://www.w3.org/1999/XSL/Transform""><xsl:output method=""text""/>" &
                           "<xsl:template match=""/report"">custom:<xsl:value-of select=""title""/>:<xsl:value-of select=""count(row)""/></xsl:template></xsl:stylesheet>")
         SettingsAccessor.GetSettings().ReportLocation = Path.Combine(folder, "last.html")
-        Using driver As New DialogDriver(), main As FMain = OpenMain(driver), nested As New NestedDialogs()
+        Using driver As New DialogDriver(), main As FMain = OpenMain(driver)
             For Each custom As Boolean In New Boolean() {False, True}
                 Dim report As String = Path.Combine(folder, custom & ".html")
-                Dim title As String = If(custom, "Other", "My guns")
-                nested.Answer(Function(f) TypeOf f Is FReport,
-                              Sub(f)
-                                  Dim r As FReport = CType(f, FReport)
-                                  If custom Then
-                                      r.txtCustomXSLTFilename.Text = xsl
-                                      r.CheckBox1.Checked = True
-                                  End If
-                              End Sub)
-                ' A title typed once the form is shown rebuilds the preview (next tick).
-                nested.Answer(Function(f) TypeOf f Is FReport,
-                              Sub(f)
-                                  Dim r As FReport = CType(f, FReport)
-                                  r.txtReportName.Text = title
-                                  r.BeginInvoke(New Action(AddressOf r.OK_Button.PerformClick))
-                              End Sub)
-                nested.Answer(AddressOf IsSaveDialog, Sub(f) SaveAs(f, report))
-                nested.Answer(Function(f) TestEnvironment.FindButton(f, ResourceStrings.aap(618668012)) IsNot Nothing, Sub(f) TestEnvironment.Click(f, ResourceStrings.aap(618668012)))
+                ' The title typed in the first report is remembered for the second. OK is posted,
+                ' so that this step returns before the save dialog's loop starts.
+                driver.Answer(Of FReport)(Sub(r)
+                                              If custom Then
+                                                  r.txtCustomXSLTFilename.Text = xsl
+                                                  r.CheckBox1.Checked = True
+                                              Else
+                                                  r.txtReportName.Text = "My guns"
+                                              End If
+                                              r.BeginInvoke(New Action(AddressOf r.OK_Button.PerformClick))
+                                          End Sub)
+                driver.Answer(AddressOf IsSaveDialog, Sub(f) SaveAs(f, report))
+                driver.Click(ResourceStrings.aap(618668012))
                 TestEnvironment.Click(main, "HTML Report")
-                Assert.Equal(0, nested.Pending)
+                Assert.Equal(0, driver.Pending)
                 If custom Then
-                    Assert.Equal("custom:Other:2", File.ReadAllText(report))
+                    Assert.Equal("custom:My guns:2", File.ReadAllText(report))
                 Else
                     Dim html As String = File.ReadAllText(report)
                     Assert.Contains("<title>My guns</title>", html)
@@ -177,16 +171,6 @@ Public Class ReportsTests
         Next
         Dim pages As Integer = 0
         Using driver As New DialogDriver(), main As FMain = OpenMain(driver)
-            If PrinterSettings.InstalledPrinters.Count = 0 Then
-                ' Mono lays out even a preview on an installed printer; without one the reason is
-                ' shown, not thrown.
-                driver.Answer(Function(f) Shows(f, "Error: No printers are installed."), Sub(f) TestEnvironment.Click(f, "OK"))
-                driver.Answer(Function(f) Shows(f, "Error: No printers are installed."), Sub(f) TestEnvironment.Click(f, "OK"))
-                TestEnvironment.Click(main, "Print Preview")
-                main.printItem.PerformClick()
-                Assert.Equal(0, driver.Pending)
-                Return
-            End If
             driver.Answer(Of PrintPreviewDialog)(Sub(f)
                                                      ' StartPage stops at the last page.
                                                      Application.DoEvents()
@@ -199,6 +183,28 @@ Public Class ReportsTests
         End Using
         ' About 35 rows fit on a landscape page.
         Assert.InRange(pages, 2, 5)
+    End Sub
+
+    <Fact>
+    Public Sub PrintSendsTheGridToTheDefaultPrinter()
+        ' The default printer is a cups-pdf queue (.ci/run), which writes each job to ~/PDF.
+        Dim output As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Directory.CreateDirectory(output)
+        Dim before As New HashSet(Of String)(Directory.GetFiles(output))
+        AddTwoFirearms()
+        Using driver As New DialogDriver(), main As FMain = OpenMain(driver)
+            driver.Answer(Function(f) f.Text = "Print", Sub(f) TestEnvironment.Click(f, "OK"))
+            main.printItem.PerformClick()
+            Assert.True(driver.Pending = 0, String.Join(", ", driver.Seen))
+        End Using
+        Dim watch As Stopwatch = Stopwatch.StartNew()
+        Dim printed As String() = {}
+        While printed.Length = 0 AndAlso watch.ElapsedMilliseconds < 30000
+            Threading.Thread.Sleep(200)
+            printed = Directory.GetFiles(output, "*.pdf").Where(Function(f) Not before.Contains(f) AndAlso New FileInfo(f).Length > 0).ToArray()
+        End While
+        Assert.Single(printed)
+        Assert.StartsWith("%PDF", File.ReadAllText(printed(0)))
     End Sub
 
     <Fact>
@@ -288,48 +294,4 @@ Public Class ReportsTests
             Assert.Equal(0, driver.Pending)
         End Using
     End Sub
-
-    ''' <summary>
-    ''' Answers dialogs opened from inside another dialog, which DialogDriver waits out: each step
-    ''' acts on the newest open form it matches. A step must post (BeginInvoke) a click that opens a
-    ''' dialog, so that it returns before that dialog's loop starts.
-    ''' </summary>
-    Private NotInheritable Class NestedDialogs
-        Implements IDisposable
-
-        Private ReadOnly steps As New Queue(Of KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form)))
-        Private ReadOnly ticker As New Timer()
-
-        Friend Sub New()
-            ticker.Interval = 25
-            AddHandler ticker.Tick, AddressOf OnTick
-            ticker.Start()
-        End Sub
-
-        Friend Sub Answer(ByVal match As Func(Of Form, Boolean), ByVal act As Action(Of Form))
-            steps.Enqueue(New KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form))(match, act))
-        End Sub
-
-        Friend ReadOnly Property Pending As Integer
-            Get
-                Return steps.Count
-            End Get
-        End Property
-
-        Private Sub OnTick(ByVal sender As Object, ByVal e As EventArgs)
-            If steps.Count = 0 Then Return
-            For i As Integer = Application.OpenForms.Count - 1 To 0 Step -1
-                Dim f As Form = Application.OpenForms(i)
-                If f.Visible AndAlso steps.Peek().Key.Invoke(f) Then
-                    steps.Dequeue().Value.Invoke(f)
-                    Exit For
-                End If
-            Next
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            ticker.Stop()
-            ticker.Dispose()
-        End Sub
-    End Class
 End Class

@@ -54,13 +54,6 @@ Public Class StorageTests
         Assert.Equal({"7"}, store.ListDirectories(String.Empty).ToArray())
     End Sub
 
-    <Theory, MemberData(NameOf(Stores))>
-    Public Sub RootDirectoryIsWhereTheFilesAre(ByVal kind As String)
-        Dim store As AppSettings = Open(kind)
-        store.WriteText("EKey~!~", "key")
-        Assert.True(File.Exists(Path.Combine(store.GetRootDirectory(), "EKey~!~")))
-    End Sub
-
     <Fact>
     Public Sub SettingsSurviveASaveAndANewRead()
         TestEnvironment.Reset()

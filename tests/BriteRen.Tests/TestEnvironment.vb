@@ -81,7 +81,9 @@ End Module
 
 ''' <summary>
 ''' Answers the modal dialogs a handler opens, in order: each step waits for a shown dialog that it
-''' matches and acts on it, as a user would (type into boxes, click a button).
+''' matches and acts on it, as a user would (type into boxes, click a button). A dialog opened from
+''' a dialog that a step answered is answered too; such a step posts (BeginInvoke) the click that
+''' opens it, so that the step returns before that dialog's loop starts.
 ''' </summary>
 Friend NotInheritable Class DialogDriver
     Implements IDisposable
@@ -128,14 +130,13 @@ Friend NotInheritable Class DialogDriver
     Private Sub OnTick(ByVal sender As Object, ByVal e As EventArgs)
         CancelForgotten()
         If steps.Count = 0 Then Return
-        If handled IsNot Nothing AndAlso handled.Visible AndAlso Not handled.IsDisposed Then Return
         Dim open As New List(Of Form)
         For Each f As Form In Application.OpenForms
             open.Add(f)
         Next
         For i As Integer = open.Count - 1 To 0 Step -1
             Dim f As Form = open(i)
-            If f.Visible AndAlso f.Modal AndAlso steps.Peek().Key.Invoke(f) Then
+            If f.Visible AndAlso f.Modal AndAlso f IsNot handled AndAlso steps.Peek().Key.Invoke(f) Then
                 ' A dialog is answered from the tick after it is first seen, so not while its Load still runs.
                 If seenOnce.Add(f) Then Exit For
                 handled = f
