@@ -195,7 +195,7 @@ Public Class ReportsTests
         Using driver As New DialogDriver(), main As FMain = OpenMain(driver)
             driver.Answer(Function(f) f.Text = "Print", Sub(f) TestEnvironment.Click(f, "OK"))
             main.printItem.PerformClick()
-            Assert.True(driver.Pending = 0, String.Join(", ", driver.Seen))
+            Assert.Equal(0, driver.Pending)
         End Using
         Dim watch As Stopwatch = Stopwatch.StartNew()
         Dim printed As String() = {}
@@ -205,6 +205,7 @@ Public Class ReportsTests
         End While
         Assert.Single(printed)
         Assert.StartsWith("%PDF", File.ReadAllText(printed(0)))
+        File.Delete(printed(0))
     End Sub
 
     <Fact>
