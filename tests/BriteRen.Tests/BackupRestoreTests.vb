@@ -54,15 +54,6 @@ Public Class BackupRestoreTests
         Globals.Storage.WriteStream(id.ToString() & "/" & name, New MemoryStream(bytes))
     End Sub
 
-    ''' <summary>Types path into the file dialog's focused file name box and clicks button.</summary>
-    Private Shared Function FileDialog(ByVal driver As DialogDriver, ByVal path As String, ByVal button As String) As DialogDriver
-        Return driver.Answer(Function(f) f.GetType().Name = "DialogForm",
-                             Sub(f)
-                                 f.ActiveControl.Text = path
-                                 TestEnvironment.Click(f, button)
-                             End Sub)
-    End Function
-
     ''' <summary>Clicks OK in the message whose main text ends with instruction.</summary>
     Private Shared Function Message(ByVal driver As DialogDriver, ByVal instruction As String) As DialogDriver
         Return driver.Answer(Function(f) HasLabel(f, instruction), Sub(f) TestEnvironment.Click(f, "OK"))
@@ -95,7 +86,7 @@ Public Class BackupRestoreTests
         AddPhoto(id, "empty.txt", New Byte() {})
         Dim backup As String = Path.Combine(folder, "Backup.tgz")
         Using driver As New DialogDriver()
-            FileDialog(driver, backup, "Save")
+            driver.FileDialog(backup, "Save")
             Message(driver, "Backup created")
             Run(FBackupRestore.BackupRestoreAction.Backup, driver)
         End Using
@@ -110,7 +101,7 @@ Public Class BackupRestoreTests
         SettingsAccessor.GetSettings().Save()
 
         Using driver As New DialogDriver()
-            FileDialog(driver, backup, "Open")
+            driver.FileDialog(backup, "Open")
             Message(driver, "Backup Restored")
             Assert.Equal(DialogResult.OK, Run(FBackupRestore.BackupRestoreAction.Restore, driver))
         End Using
@@ -154,7 +145,7 @@ Public Class BackupRestoreTests
         End Using
 
         Using driver As New DialogDriver()
-            FileDialog(driver, archive, "Open")
+            driver.FileDialog(archive, "Open")
             Message(driver, "Backup Restored")
             Assert.Equal(DialogResult.OK, Run(FBackupRestore.BackupRestoreAction.Restore, driver))
         End Using
@@ -197,7 +188,7 @@ Public Class BackupRestoreTests
         End Using
         Dim backup As String = Path.Combine(folder, "Backup.tgz")
         Using driver As New DialogDriver()
-            FileDialog(driver, backup, "Save")
+            driver.FileDialog(backup, "Save")
             ' Reading a file past 2 GB into memory fails, which ends the backup.
             Message(driver, "Unable to create backup")
             Run(FBackupRestore.BackupRestoreAction.Backup, driver)

@@ -19,7 +19,7 @@ Public Class MainWindowTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         If main IsNot Nothing Then
-            WaitFor(Function() Not main.BackgroundWorker1.IsBusy)
+            TestEnvironment.WaitFor(Function() Not main.BackgroundWorker1.IsBusy)
             main.Dispose()
         End If
         driver.Dispose()
@@ -64,15 +64,6 @@ Public Class MainWindowTests
 
     Private Sub ClickHeader(ByVal column As String)
         RaiseGrid("OnColumnHeaderMouseClick", New DataGridViewCellMouseEventArgs(main.dataGridView.Columns(column).Index, -1, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)))
-    End Sub
-
-    Private Shared Sub WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal milliseconds As Integer = 10000)
-        Dim watch As Stopwatch = Stopwatch.StartNew()
-        While Not condition() AndAlso watch.ElapsedMilliseconds < milliseconds
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        End While
-        Assert.True(condition())
     End Sub
 
     ''' <summary>Renames a list entry by typing over its cell, or deletes it when text is Nothing.</summary>
@@ -259,18 +250,18 @@ Public Class MainWindowTests
         main.archiveItem.PerformClick()
         Assert.True(Item(id).Archived)
         Assert.Equal({"Pistol"}, Names())
-        WaitFor(Function() main.statusLabel3.Text = "Options have been saved" AndAlso Not main.BackgroundWorker1.IsBusy)
+        TestEnvironment.WaitFor(Function() main.statusLabel3.Text = "Options have been saved" AndAlso Not main.BackgroundWorker1.IsBusy)
         Assert.True(Saved().GetTable03().FindByID(id).Archived)
         Threading.Thread.Sleep(3000)
         Application.DoEvents()
         Assert.Equal("Options have been saved", main.statusLabel3.Text)
-        WaitFor(Function() main.statusLabel3.Text = String.Empty, 4000)
+        TestEnvironment.WaitFor(Function() main.statusLabel3.Text = String.Empty, 4000)
 
         main.showArchiveButton.PerformClick()
         SelectRow("Rifle")
         main.unArchiveItem.PerformClick()
         Assert.False(Item(id).Archived)
-        WaitFor(Function() Not main.BackgroundWorker1.IsBusy)
+        TestEnvironment.WaitFor(Function() Not main.BackgroundWorker1.IsBusy)
         Assert.False(Saved().GetTable03().FindByID(id).Archived)
     End Sub
 
@@ -295,7 +286,7 @@ Public Class MainWindowTests
         Assert.Equal(0, Globals.StorageData.GetTable01().Rows.Count)
         Assert.Equal(0, Globals.StorageData.GetTable05().Rows.Count)
         Assert.DoesNotContain(rifle.ToString(), Globals.Storage.ListDirectories(String.Empty))
-        WaitFor(Function() Not main.BackgroundWorker1.IsBusy)
+        TestEnvironment.WaitFor(Function() Not main.BackgroundWorker1.IsBusy)
         Assert.Null(Saved().GetTable03().FindByID(rifle))
     End Sub
 
@@ -387,7 +378,7 @@ Public Class MainWindowTests
         driver.Click("Delete")
         main.deleteButton.PerformClick()
         Assert.Empty(Names())
-        WaitFor(Function() Not main.BackgroundWorker1.IsBusy)
+        TestEnvironment.WaitFor(Function() Not main.BackgroundWorker1.IsBusy)
         driver.Click(ResourceStrings.aap(618669251))
         main.rollbackChangesItem.PerformClick()
         Assert.Equal({"Rifle"}, Names())
@@ -484,7 +475,7 @@ Public Class MainWindowTests
         main.addButton.PerformClick()
         Assert.Equal({"Rifle", "Pistol", "Shotgun"}, Names())
         Assert.Same(GridRow("Shotgun"), main.dataGridView.SelectedRows(0))
-        WaitFor(Function() Not main.BackgroundWorker1.IsBusy)
+        TestEnvironment.WaitFor(Function() Not main.BackgroundWorker1.IsBusy)
         driver.Click("Close")
         main.addButton.PerformClick()
         Assert.Equal(0, driver.Pending)
@@ -530,7 +521,7 @@ Public Class MainWindowTests
         SelectRow("Oiling")
         driver.Click("Delete")
         main.deleteButton.PerformClick()
-        WaitFor(Function() Not main.BackgroundWorker1.IsBusy)
+        TestEnvironment.WaitFor(Function() Not main.BackgroundWorker1.IsBusy)
         main.firearmsButton.PerformClick()
         SelectRow("Rifle")
         driver.Click("Delete")

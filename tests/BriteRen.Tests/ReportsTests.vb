@@ -28,18 +28,6 @@ Public Class ReportsTests
         Return id
     End Function
 
-    ''' <summary>Types path into the file name box of the (Mono) save dialog and clicks Save.</summary>
-    Private Shared Sub SaveAs(ByVal f As Form, ByVal path As String)
-        For Each c As Control In f.Controls
-            If TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then c.Text = path
-        Next
-        TestEnvironment.Click(f, "Save")
-    End Sub
-
-    Private Shared Function IsSaveDialog(ByVal f As Form) As Boolean
-        Return TypeOf TestEnvironment.FindButton(f, "Save") Is Button AndAlso TestEnvironment.FindButton(f, "Cancel") IsNot Nothing
-    End Function
-
     ''' <summary>True when a control at any depth shows exactly text (message boxes are labels).</summary>
     Private Shared Function Shows(ByVal parent As Control, ByVal text As String) As Boolean
         For Each c As Control In parent.Controls
@@ -60,9 +48,9 @@ Public Class ReportsTests
         Dim folder As String = NewFolder()
         SettingsAccessor.GetSettings().LastExportLocation = folder
         Using driver As New DialogDriver(), main As FMain = OpenMain(driver)
-            driver.Answer(AddressOf IsSaveDialog, Sub(f) SaveAs(f, Path.Combine(folder, "all.csv"))).Click("OK")
+            driver.FileDialog(Path.Combine(folder, "all.csv"), "Save").Click("OK")
             TestEnvironment.Click(main, "CSV For Spreadsheets")
-            driver.Answer(AddressOf IsSaveDialog, Sub(f) SaveAs(f, Path.Combine(folder, "shown.csv")))
+            driver.FileDialog(Path.Combine(folder, "shown.csv"), "Save")
             driver.Answer(Function(f) Shows(f, "Information: " & CommonStrings.ExportCompleteTaskCaption), Sub(f) TestEnvironment.Click(f, "OK"))
             TestEnvironment.Click(main, "CSV For Spreadsheets (Below Columns Only)")
             Assert.Equal(0, driver.Pending)
@@ -145,7 +133,7 @@ Public Class ReportsTests
                                               End If
                                               r.BeginInvoke(New Action(AddressOf r.OK_Button.PerformClick))
                                           End Sub)
-                driver.Answer(AddressOf IsSaveDialog, Sub(f) SaveAs(f, report))
+                driver.FileDialog(report, "Save")
                 driver.Click(ResourceStrings.aap(618668012))
                 TestEnvironment.Click(main, "HTML Report")
                 Assert.Equal(0, driver.Pending)
@@ -197,15 +185,12 @@ Public Class ReportsTests
             main.printItem.PerformClick()
             Assert.Equal(0, driver.Pending)
         End Using
-        Dim watch As Stopwatch = Stopwatch.StartNew()
-        Dim printed As String() = {}
-        While printed.Length = 0 AndAlso watch.ElapsedMilliseconds < 30000
-            Threading.Thread.Sleep(200)
-            printed = Directory.GetFiles(output, "*.pdf").Where(Function(f) Not before.Contains(f) AndAlso New FileInfo(f).Length > 0).ToArray()
-        End While
-        Assert.Single(printed)
-        Assert.StartsWith("%PDF", File.ReadAllText(printed(0)))
-        File.Delete(printed(0))
+        Dim printed As Func(Of String()) = Function() Directory.GetFiles(output, "*.pdf").Where(Function(f) Not before.Contains(f) AndAlso New FileInfo(f).Length > 0).ToArray()
+        TestEnvironment.WaitFor(Function() printed().Length > 0, 30000)
+        Dim files As String() = printed()
+        Assert.Single(files)
+        Assert.StartsWith("%PDF", File.ReadAllText(files(0)))
+        File.Delete(files(0))
     End Sub
 
     <Fact>
@@ -257,11 +242,7 @@ Public Class ReportsTests
                             TestEnvironment.Click(editor, "Help")
                         End Using
                     End If
-                    Dim waited As Integer = 0
-                    While Not File.Exists(opened) AndAlso waited < 5000
-                        Threading.Thread.Sleep(50)
-                        waited += 50
-                    End While
+                    TestEnvironment.WaitFor(Function() File.Exists(opened), 5000)
                     Assert.Equal(New Uri(helpFile).AbsoluteUri & "#" & topic, File.ReadAllText(opened))
                 Next
                 Assert.Equal(0, driver.Pending)

@@ -72,6 +72,16 @@ Friend Module TestEnvironment
         Return list
     End Function
 
+    ''' <summary>Lets the program run until condition holds, for at most milliseconds; fails if it never does.</summary>
+    Friend Sub WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal milliseconds As Integer = 10000)
+        Dim watch As Stopwatch = Stopwatch.StartNew()
+        While Not condition() AndAlso watch.ElapsedMilliseconds < milliseconds
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+        Assert.True(condition())
+    End Sub
+
     Friend Sub Click(ByVal parent As Control, ByVal text As String)
         Dim target As Object = FindButton(parent, text)
         Assert.True(target IsNot Nothing, "no button " & text)
@@ -102,6 +112,15 @@ Friend NotInheritable Class DialogDriver
     ''' <summary>Clicks the button named text in the next dialog that has one.</summary>
     Friend Function Click(ByVal text As String) As DialogDriver
         Return Answer(Function(f) FindButton(f, text) IsNot Nothing, Sub(f) TestEnvironment.Click(f, text))
+    End Function
+
+    ''' <summary>Types path into the focused file name box of the next (Mono) file dialog with the button, and clicks it.</summary>
+    Friend Function FileDialog(ByVal path As String, ByVal button As String) As DialogDriver
+        Return Answer(Function(f) f.GetType().Name = "DialogForm" AndAlso FindButton(f, button) IsNot Nothing,
+                      Sub(f)
+                          f.ActiveControl.Text = path
+                          TestEnvironment.Click(f, button)
+                      End Sub)
     End Function
 
     ''' <summary>Types the right password into the next password dialog, as a returning user.</summary>
