@@ -54,11 +54,7 @@ Public Class FViewPhoto
         Using dialog As New PrintDialog()
             dialog.Document = PhotoDocument
             If dialog.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
-            Try
-                PhotoDocument.Print()
-            Catch ex As Exception
-                MsgBox(ex.Message, MsgBoxStyle.Exclamation, My.Application.Info.ProductName)
-            End Try
+            PhotoDocument.Print()
         End Using
     End Sub
 
