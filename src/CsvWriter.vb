@@ -83,8 +83,8 @@ Public NotInheritable Class CsvWriter
                 Else
                     sbRes.Append(Me.GetQuote() & tmp & Me.GetQuote())
                 End If
-                ' A delimiter follows every field including the last, so every line ends with one.
-                sbRes.Append(Me.GetDelimiter())
+                ' A delimiter follows every field except the last, so no line ends with one.
+                If dc.Ordinal < dt.Columns.Count - 1 Then sbRes.Append(Me.GetDelimiter())
             Next
             sbRes.AppendLine()
         Next
@@ -98,7 +98,7 @@ Public NotInheritable Class CsvWriter
 
             tmp = tmp.Replace(Me.GetQuote().ToString, Me.GetQuote().ToString & Me.GetQuote().ToString)
             sbRes.Append(Me.GetQuote() & tmp & Me.GetQuote())
-            sbRes.Append(Me.GetDelimiter())
+            If dc.Ordinal < dt.Columns.Count - 1 Then sbRes.Append(Me.GetDelimiter())
         Next
         sbRes.AppendLine()
     End Sub

@@ -70,8 +70,8 @@ Public Class ReportsTests
         ' The comma inside "Pistol, B" moves a plain split by one.
         Assert.Equal("""900""", all(2).Split(","c)(rounds + 1))
 
-        ' Only the visible grid columns, each line ending with the delimiter.
-        Assert.Equal(New String() {"""Name"",""Model"",", """Rifle A"",""M70"",", """Pistol, B"",""P226"","}, File.ReadAllLines(Path.Combine(folder, "shown.csv")))
+        ' Only the visible grid columns, with no delimiter after the last field.
+        Assert.Equal(New String() {"""Name"",""Model""", """Rifle A"",""M70""", """Pistol, B"",""P226"""}, File.ReadAllLines(Path.Combine(folder, "shown.csv")))
         Directory.Delete(folder, True)
     End Sub
 
