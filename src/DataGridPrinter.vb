@@ -120,12 +120,13 @@ Friend NotInheritable Class DataGridPrinter
                 isFirstPrintOfCurrentDocument = True
                 pageCount = 0
                 Using ctrlTemp As New Control
-                    Dim g As Graphics = ctrlTemp.CreateGraphics
-                    ' Each call adds one to numPage; after the last band, PrintGrid copies it into
-                    ' pageCount and resets numPage to 0.
-                    While PrintNextPage(g)
-                        'counting the pages
-                    End While
+                    Using g As Graphics = ctrlTemp.CreateGraphics
+                        ' Each call adds one to numPage; after the last band, PrintGrid copies it into
+                        ' pageCount and resets numPage to 0.
+                        While PrintNextPage(g)
+                            'counting the pages
+                        End While
+                    End Using
                 End Using
                 crntRowIndexPrinted = 0
                 isFirstPrintOfCurrentDocument = False
@@ -161,8 +162,8 @@ Friend NotInheritable Class DataGridPrinter
                         If fnt Is Nothing Then fnt = dgv.DefaultCellStyle.Font
 
                         If TypeOf dgv.Rows(rowIndex).Cells(colIndex) Is DataGridViewImageCell Then
-                            If Not dgv.Rows(crntRowIndexPrinted).Cells(colIndex).Value Is Nothing Then
-                                Dim image As Image = DirectCast(dgv.Rows(crntRowIndexPrinted).Cells(colIndex).Value, Image)
+                            If Not dgv.Rows(rowIndex).Cells(colIndex).Value Is Nothing Then
+                                Dim image As Image = DirectCast(dgv.Rows(rowIndex).Cells(colIndex).Value, Image)
                                 sizF = image.Size
                             End If
                         Else
@@ -261,7 +262,9 @@ Friend NotInheritable Class DataGridPrinter
                 strFormat.Trimming = StringTrimming.None
                 strFormat.FormatFlags = StringFormatFlags.NoWrap Or StringFormatFlags.LineLimit Or StringFormatFlags.NoClip
                 strFormat.Alignment = StringAlignment.Far
-                g.DrawString(strPageNum, fnt, New SolidBrush(Color.Black), rfc, strFormat)
+                Using blackBrush As New SolidBrush(Color.Black)
+                    g.DrawString(strPageNum, fnt, blackBrush, rfc, strFormat)
+                End Using
 
                 gridHeight += g.MeasureString(strPageNum, fnt).Height
                 fnt.Dispose()
@@ -281,7 +284,9 @@ Friend NotInheritable Class DataGridPrinter
                 End If
 
                 Dim rfc As RectangleF = New RectangleF(leftMargin, gridHeight, docWidth - rightMargin - leftMargin, g.MeasureString(headerText, headerFont).Height)
-                g.DrawString(headerText, headerFont, New SolidBrush(headerColor), rfc, strFormat)
+                Using headerBrush As New SolidBrush(headerColor)
+                    g.DrawString(headerText, headerFont, headerBrush, rfc, strFormat)
+                End Using
 
                 gridHeight += g.MeasureString(headerText, headerFont).Height
                 strFormat.Dispose()
@@ -329,7 +334,7 @@ Friend NotInheritable Class DataGridPrinter
 
                     g.DrawString(dgv.Columns(jc).HeaderText, fnt2, br, rect, strF)
 
-                    If dgv.RowHeadersBorderStyle <> DataGridViewHeaderBorderStyle.None Then
+                    If dgv.ColumnHeadersBorderStyle <> DataGridViewHeaderBorderStyle.None Then
                         g.DrawRectangle(gp, left, gridHeight, width, colHdrHeight)
                     End If
 
@@ -430,14 +435,20 @@ Friend NotInheritable Class DataGridPrinter
                         End If
                     Next
 
+                    cellsBrush.Dispose()
+                    backColorBrush.Dispose()
+                    altBackColorBrush.Dispose()
+
                     gridHeight += arrRowsHeights(crntRowIndexPrinted)
 
                     ' Checked after the row is drawn, so the row that crosses the limit is still
                     ' printed here and the next page starts at the following row. Example:
-                    ' docHeight 1100, top 75 and bottom 125 give a limit of 900.
-                    If CInt(gridHeight) > docHeight - topMargin - bottomMargin Then
+                    ' docHeight 1100 and bottom 125 give a limit of 975.
+                    If CInt(gridHeight) > docHeight - bottomMargin Then
                         crntRowIndexPrinted += 1
                         morePages = True
+                        gridPen.Dispose()
+                        stringFormat.Dispose()
                         Return morePages
                     End If
                 End If
@@ -447,6 +458,7 @@ Friend NotInheritable Class DataGridPrinter
 
             ' Band finished, so rows restart at 0 for the next band.
             gridPen.Dispose()
+            stringFormat.Dispose()
             crntRowIndexPrinted = 0
             intColumnToDraw += 1
 
@@ -466,21 +478,12 @@ Friend NotInheritable Class DataGridPrinter
         End Function
 
         ''' <summary>
-        ''' Called once per page. Any exception returns False, which stops the counting loop or ends
-        ''' the print job.
+        ''' Called once per page. Any exception is passed on to the caller.
         ''' </summary>
         Friend Function PrintNextPage(ByVal g As Graphics) As Boolean
-            Dim morePages As Boolean
-
-            Try
-                Calculations(g)
-                PrintBegin(g)
-                morePages = PrintGrid(g)
-            Catch ex As Exception
-                morePages = False
-            End Try
-
-            Return morePages
+            Calculations(g)
+            PrintBegin(g)
+            Return PrintGrid(g)
         End Function
 
         ''' <summary>
@@ -522,7 +525,7 @@ Friend NotInheritable Class DataGridPrinter
         ''' </summary>
         Friend Shared Function MeasureStringHeight(ByVal str As String, ByVal fnt As Font, ByVal width As Single, ByVal maxWidth As Single, ByVal stringFormat As StringFormat, ByVal g As Graphics) As Single
             Dim mSize As SizeF = New SizeF(width, maxWidth)
-            If str = "Both" Then
+            If String.IsNullOrEmpty(str) Then
                 mSize.Height = 0
             Else
                 mSize = g.MeasureString(str, fnt, mSize, stringFormat)
@@ -673,17 +676,18 @@ Friend NotInheritable Class DataGridPrinter
                 .Height = 600
                 .ShowIcon = False
 
-                ' Create new class to handle page printing
-                mPrintingClass = New PagePaginator(mDataGrid, mDoc, GetCenterAlign(), GetPrintHeader(), GetHeaderText(), GetPrintFont(), GetPrintColor(), GetPrintPageLabel(), GetPaginateFirst(), GetPageLabel())
-
                 If IsNothing(mPageSettings) Then
                     ' Margins are in hundredths of an inch, so 40 is 0.4 inch.
                     mDoc.DefaultPageSettings.Margins = New Drawing.Printing.Margins(40, 40, 40, 40)
                 End If
 
+                ' Create new class to handle page printing
+                mPrintingClass = New PagePaginator(mDataGrid, mDoc, GetCenterAlign(), GetPrintHeader(), GetHeaderText(), GetPrintFont(), GetPrintColor(), GetPrintPageLabel(), GetPaginateFirst(), GetPageLabel())
+
                 ' The preview dialog renders the pages itself through PrintPage.
                 If .ShowDialog(owner) = System.Windows.Forms.DialogResult.OK Then
                     ' Dispose of preview and free memory
+                    .Dispose()
                     mPreviewDlg = Nothing
                 Else
                     Return
