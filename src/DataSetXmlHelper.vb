@@ -10,16 +10,13 @@ Friend NotInheritable Class DataSetXmlHelper
             ' document.
             doc.XmlResolver = Nothing
             doc.LoadXml(xml)
-            Try
-                Globals.Session.DecryptXmlDocument(doc)
-                Using reader As New System.Xml.XmlNodeReader(doc)
-                    ' The data set is cleared only after DecryptXmlDocument has run, and then refilled. Null or
-                    ' empty input leaves it unchanged.
-                    dataSet.Clear()
-                    dataSet.ReadXml(reader)
-                End Using
-            Catch ex As Exception
-            End Try
+            Globals.Session.DecryptXmlDocument(doc)
+            Using reader As New System.Xml.XmlNodeReader(doc)
+                ' The data set is cleared only after DecryptXmlDocument has run, and then refilled. Null or
+                ' empty input leaves it unchanged.
+                dataSet.Clear()
+                dataSet.ReadXml(reader)
+            End Using
         End If
     End Sub
 

@@ -86,7 +86,7 @@ Public Class PasswordTests
 
         Globals.Session = New KeyProtector(String.Empty, "someone else", "BriteRen")
         Dim other As New StorageDataSet()
-        DataSetXmlHelper.LoadDataSetXml(other, xml)
+        Assert.ThrowsAny(Of Security.Cryptography.CryptographicException)(Sub() DataSetXmlHelper.LoadDataSetXml(other, xml))
         Assert.Equal(0, other.GetTable03().Rows.Count)
     End Sub
 End Class
