@@ -17,7 +17,9 @@ Friend NotInheritable Class EmbeddedResources
 		Return finalNames.ToArray()
 	End Function
 	Friend Shared Function ReadResourceText(name As String) As String
-		Return (New System.IO.StreamReader(GetResourceStream(name))).ReadToEnd()
+		Using reader As New System.IO.StreamReader(GetResourceStream(name))
+			Return reader.ReadToEnd()
+		End Using
 	End Function
 	Friend Shared Function GetResourceStream(name As String) As IO.Stream
 		Dim runningAssembly As System.Reflection.Assembly = System.Reflection.Assembly.GetExecutingAssembly()
