@@ -31,6 +31,7 @@ Friend NotInheritable Class KeyProtector
 
     Friend Sub LoadEncryptedKey(ByVal text As String)
         LoadKey(text)
+        m_cryptoText = text
     End Sub
 
     Friend Sub SetPassword(ByVal text As String)
