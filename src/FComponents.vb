@@ -5,6 +5,7 @@ Public Class FComponents
     Dim _id As Integer = 0
     Private adaptertype As tabletype = tabletype.components
     Dim ItemTypeType As FReloadingType.ItemType = FReloadingType.ItemType.Brass
+    Private _websiteFont As Font
 
     Property Duplicate As Boolean = False
 
@@ -251,7 +252,7 @@ Public Class FComponents
                         Else
                             ar.Value = sValue
                         End If
-                    Else
+                    ElseIf Not String.IsNullOrEmpty(sValue.Trim) Then
                         StorageData.GetTable01().LoadDataRow(New Object() {_id, adaptertype.ToString, sTag, sValue}, True)
                     End If
                     If ctl.GetType Is GetType(ComboBox) Then
@@ -296,18 +297,25 @@ Public Class FComponents
             OK = uriResult.IsWellFormedOriginalString() And (uriResult.Scheme = Uri.UriSchemeHttp Or uriResult.Scheme = Uri.UriSchemeHttps)
             If OK Then
                 txtWebsite.ForeColor = Color.Blue
-                txtWebsite.Font = New Font(txtWebsite.Font.Name, txtWebsite.Font.Size, FontStyle.Underline)
+                SetWebsiteFont(FontStyle.Underline)
                 ToolTip1.SetToolTip(txtWebsite, "Double click link to open")
             Else
                 txtWebsite.ForeColor = txtName.ForeColor
-                txtWebsite.Font = New Font(txtWebsite.Font.Name, txtWebsite.Font.Size, FontStyle.Regular)
+                SetWebsiteFont(FontStyle.Regular)
                 ToolTip1.SetToolTip(txtWebsite, String.Empty)
             End If
         Catch ex As Exception
             txtWebsite.ForeColor = txtName.ForeColor
-            txtWebsite.Font = New Font(txtWebsite.Font.Name, txtWebsite.Font.Size, FontStyle.Regular)
+            SetWebsiteFont(FontStyle.Regular)
             ToolTip1.SetToolTip(txtWebsite, String.Empty)
         End Try
+    End Sub
+
+    Private Sub SetWebsiteFont(style As FontStyle)
+        Dim oldFont As Font = _websiteFont
+        _websiteFont = New Font(txtWebsite.Font.Name, txtWebsite.Font.Size, style)
+        txtWebsite.Font = _websiteFont
+        If oldFont IsNot Nothing Then oldFont.Dispose()
     End Sub
 
     Private Sub txtWebsite_DoubleClick(sender As Object, e As EventArgs) Handles txtWebsite.DoubleClick

@@ -163,6 +163,7 @@ Public Class ItemEditorTests
         Assert.Equal("components", Globals.StorageData.GetTable03().FindByID(id).ItemType)
         Assert.Equal("Powder", Attribute(id, "components", "ItemType"))
         Assert.Equal("4064", Attribute(id, "components", "Model"))
+        Assert.Null(Attribute(id, "components", "Lot Number"))
     End Sub
 
     Private Shared Function Links(ByVal id As Integer) As Integer()
