@@ -76,7 +76,7 @@ Public NotInheritable Class PhotoBrowser
   End Sub
 
   Private Sub PrintAllToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PrintAllToolStripMenuItem.Click
-    If Filmstrip1.Pictures.Count = 0 Then
+    If NextPhotoIndex(0) = -1 Then
       cTaskDialog.MessageBox(Me, My.Application.Info.ProductName, "Nothing to print", "There are no photos to print.", eTaskDialogButtons.OK, eSysIcons.Warning)
       Return
     End If
@@ -152,6 +152,7 @@ Public NotInheritable Class PhotoBrowser
                 End Using
               End If
             Catch ex As Exception
+              AppStartup2.LogMessage(New String() {Me.Name, "Photo load failed", fileName, ex.Message})
             End Try
           ElseIf Path.GetExtension(fileName).ToUpperInvariant() <> ".THUMB" Then
             Try
@@ -177,13 +178,13 @@ Public NotInheritable Class PhotoBrowser
       Globals.Storage.CreateDirectory(_pageIndex.ToString(CultureInfo.CurrentCulture))
       If Array.IndexOf(Filmstrip1.ImageExtensions, Path.GetExtension(fileName).ToUpperInvariant()) > -1 Then
         Try
-          Dim photo As Image = Image.FromFile(fileName)
-          Using ms As New MemoryStream
-            ' The photo is saved again in its own format before it is encrypted into page storage.
-            photo.Save(ms, photo.RawFormat)
-            Globals.Storage.WriteStream(String.Format(CultureInfo.CurrentCulture, "{0}/{1}", _pageIndex, New FileInfo(fileName).Name), Globals.Session.EncryptStream(ms))
+          Using photo As Image = Image.FromFile(fileName)
+            Using ms As New MemoryStream
+              ' The photo is saved again in its own format before it is encrypted into page storage.
+              photo.Save(ms, photo.RawFormat)
+              Globals.Storage.WriteStream(String.Format(CultureInfo.CurrentCulture, "{0}/{1}", _pageIndex, New FileInfo(fileName).Name), Globals.Session.EncryptStream(ms))
+            End Using
           End Using
-          photo.Dispose()
         Catch ex As Exception
           AppStartup2.LogMessage(New String() {Me.Name, "Photo import failed", ex.Message})
           cTaskDialog.MessageBox(Me, My.Application.Info.ProductName, "Import failed", "The photo could not be imported: " & ex.Message, eTaskDialogButtons.OK, eSysIcons.Warning)
@@ -302,15 +303,19 @@ Public NotInheritable Class PhotoBrowser
         Using fs As New FileStream(tempFile, FileMode.Create)
           AppStartup2.CopyStream(Globals.Session.DecryptStream(Globals.Storage.ReadStream(Filmstrip1.GetSelectedPictureInfo().GetFileName())), fs)
         End Using
-        Using proc As New Process
-          proc.StartInfo.UseShellExecute = True
-          proc.StartInfo.FileName = tempFile
-          ' Files that are not photos are printed by the shell through their associated program.
-          ' Photos are printed by the viewer below.
-          proc.StartInfo.Verb = "Print..."
-          proc.Start()
-          proc.WaitForExit()
-        End Using
+        Try
+          Using proc As New Process
+            proc.StartInfo.UseShellExecute = True
+            proc.StartInfo.FileName = tempFile
+            ' Files that are not photos are printed by the shell through their associated program.
+            ' Photos are printed by the viewer below.
+            proc.StartInfo.Verb = "print"
+            proc.Start()
+            proc.WaitForExit()
+          End Using
+        Catch ex As Exception
+          cTaskDialog.MessageBox(Me, My.Application.Info.ProductName, "Error", "The file could not be printed.", eTaskDialogButtons.OK, eSysIcons.Warning)
+        End Try
         Try
           My.Computer.FileSystem.DeleteFile(tempFile)
         Catch ex As Exception
@@ -333,6 +338,15 @@ Public NotInheritable Class PhotoBrowser
       End Using
     End If
   End Sub
+
+  Private Function NextPhotoIndex(ByVal start As Integer) As Integer
+    For i As Integer = start To Filmstrip1.Pictures.Count - 1
+      If Array.IndexOf(Filmstrip1.ImageExtensions, Path.GetExtension(Filmstrip1.Pictures(i).GetFileName()).ToUpperInvariant()) <> -1 Then
+        Return i
+      End If
+    Next
+    Return -1
+  End Function
 
   Private Sub printDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles printDocument1.PrintPage
     Dim Printphoto As PictureInfo
@@ -391,9 +405,9 @@ Public NotInheritable Class PhotoBrowser
     e.Graphics.DrawImage(Printphoto.GetImage(), r)
     e.Graphics.Dispose()
 
-    ' PrintIndex moves forward one entry per page. The job stops after the last entry in the
+    ' PrintIndex moves forward one entry per page. The job stops after the last photo in the
     ' strip.
-    If PrintIndex = Filmstrip1.Pictures.Count - 1 Then
+    If NextPhotoIndex(PrintIndex + 1) = -1 Then
       e.HasMorePages = False
     Else
       e.HasMorePages = True

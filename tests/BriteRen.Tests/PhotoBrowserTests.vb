@@ -132,6 +132,13 @@ Public Class PhotoBrowserTests
         Using thumb As Image = Image.FromStream(Globals.Session.DecryptStream(Globals.Storage.ReadStream(page & "/range.shot.thumb")))
             Assert.True(thumb.Height > thumb.Width)
         End Using
+
+        ' Without the made-up extension no entry is a photo: Print All says so and opens no print dialog.
+        Using strip As New HostedStrip(id), driver As New DialogDriver()
+            driver.Click("OK")
+            strip.Browser.PrintAllToolStripMenuItem.PerformClick()
+            Assert.StartsWith("Form: ", Assert.Single(driver.Seen))
+        End Using
     End Sub
 
     <Fact>
