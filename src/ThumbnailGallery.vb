@@ -29,8 +29,8 @@ Friend NotInheritable Class ThumbnailGallery
     End Sub
 
     Private Sub ThumbnailGallery_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
-        If Not Me.DesignMode Then
-            ' Pictures added before Load are dropped from the list and the map.
+        If Not Me.DesignMode AndAlso picturesList Is Nothing Then
+            ' A list set to Nothing before Load is replaced by an empty one, together with the map.
             picturesList = New System.Collections.ObjectModel.Collection(Of PictureInfo)()
             pictureMap = New Dictionary(Of PictureBox, PictureInfo)()
         End If
@@ -83,6 +83,9 @@ Friend NotInheritable Class ThumbnailGallery
         pictureMap.Clear()
         thumbnailCount = 0
         selectedPictureBox = Nothing
+        For i As Integer = ThumbnailPanel.Controls.Count - 1 To 0 Step -1
+            ThumbnailPanel.Controls(i).Dispose()
+        Next
         ThumbnailPanel.Controls.Clear()
     End Sub
 
@@ -128,6 +131,8 @@ Friend NotInheritable Class ThumbnailGallery
                     ' instead of decoding the image.
                     picture.SetThumbnail(ImageConverter.GetFileIcon(picture.GetFileName(), ImageConverter.ConvertOption.Large, String.Empty).ToBitmap())
                 Catch ex As Exception
+                    pb.Dispose()
+                    Exit Sub
                 End Try
             End If
         End If
