@@ -213,7 +213,7 @@ Public Class FTarget
                         Else
                             attr.Value = strValue
                         End If
-                    Else
+                    ElseIf Not String.IsNullOrEmpty(strValue.Trim) Then
                         Globals.StorageData.GetTable01().LoadDataRow(New Object() {ItemID, ItemType.ToString, strName, strValue}, True)
                     End If
                     If oControl.GetType Is GetType(ComboBox) Then

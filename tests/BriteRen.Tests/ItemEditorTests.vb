@@ -134,6 +134,8 @@ Public Class ItemEditorTests
                 f.cboAssociatedWithFirearm.SelectedIndex = f.cboAssociatedWithFirearm.FindStringExact("Rifle")
             End Sub)
         Assert.Equal("100", Attribute(id, "target", "Distance"))
+        ' A field left empty stores no attribute.
+        Assert.Null(Attribute(id, "target", "Witness"))
         Assert.Equal({rifle}, Links(id))
 
         SaveThrough(New FTarget() With {.Id = id},
