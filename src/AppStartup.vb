@@ -4,6 +4,6 @@ Friend Module AppStartup
     ''' </summary>
     <System.STAThread()> _
     Private Sub StartApplication()
-        AppStartup2.Main()
+        BriteRenApp.Main()
     End Sub
 End Module

@@ -16,16 +16,16 @@ Public NotInheritable Class ApplicationSettingsProvider
     Private mProvider As AppSettings
 
     ''' <summary>
-    ''' The folder beside the executable that makes AppStartup2 choose the file store (R._11)
+    ''' The folder beside the executable that makes BriteRenApp choose the file store (R._11)
     ''' selects it here too; otherwise settings go to isolated storage.
     ''' </summary>
     Public Sub New()
         If My.Computer.FileSystem.DirectoryExists(IO.Path.Combine(My.Application.Info.DirectoryPath, R._11)) Then
             mProvider = New FileSettingsStore()
-            AppStartup2.LogMessage(New String() {"XMLSettingsProvider", "Logging Enabled #1"})
+            BriteRenApp.LogMessage(New String() {"XMLSettingsProvider", "Logging Enabled #1"})
         Else
             mProvider = New IsolatedFileStore()
-            AppStartup2.LogMessage(New String() {"XMLSettingsProvider", "Logging Disabled"})
+            BriteRenApp.LogMessage(New String() {"XMLSettingsProvider", "Logging Disabled"})
         End If
     End Sub
 
@@ -69,7 +69,7 @@ Public NotInheritable Class ApplicationSettingsProvider
                     values.Add(value)
                 End If
             End With
-            AppStartup2.LogMessage(New String() {"GetPropertyValues - setting.Name", setting.Name})
+            BriteRenApp.LogMessage(New String() {"GetPropertyValues - setting.Name", setting.Name})
         Next
 
         Return values
@@ -88,7 +88,7 @@ Public NotInheritable Class ApplicationSettingsProvider
                 Else
                     .WriteText(value.Name & "~!~", value.SerializedValue.ToString)
                 End If
-                AppStartup2.LogMessage(New String() {"SetPropertyValues - value.Name", value.Name})
+                BriteRenApp.LogMessage(New String() {"SetPropertyValues - value.Name", value.Name})
             Next
         End With
     End Sub

@@ -1,6 +1,6 @@
 Imports System.Diagnostics, System.Threading, System.IO, System.Globalization, System.Net
 
-Module AppStartup2
+Module BriteRenApp
     Private s_tempHelpFilePath As String = Path.Combine(Path.GetTempPath(), R._1)
     Friend Session As SessionInfo
     Friend DateCulture As CultureInfo = DirectCast(Thread.CurrentThread.CurrentCulture.Clone(), CultureInfo)

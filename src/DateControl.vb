@@ -2,7 +2,7 @@ Imports System.ComponentModel
 Imports System.Globalization
 
 ''' <summary>
-''' A date that may be left empty. Text carries the date as a short date in AppStartup2.DateCulture,
+''' A date that may be left empty. Text carries the date as a short date in BriteRenApp.DateCulture,
 ''' or String.Empty when no date is set; the editors load and save it through Text like any other
 ''' tagged control. The inner picker has no Tag, so the editors skip it.
 ''' </summary>
@@ -28,13 +28,13 @@ Public Class DateControl
     Public Overrides Property Text As String
         Get
             If Not picker.Checked Then Return String.Empty
-            Return picker.Value.ToString("d", AppStartup2.DateCulture)
+            Return picker.Value.ToString("d", BriteRenApp.DateCulture)
         End Get
         Set(ByVal value As String)
             Dim parsed As Date
             If String.IsNullOrEmpty(value) Then
                 picker.Checked = False
-            ElseIf Date.TryParse(value, AppStartup2.DateCulture, DateTimeStyles.None, parsed) OrElse Date.TryParse(value, AppStartup2.BackupCulture, DateTimeStyles.None, parsed) Then
+            ElseIf Date.TryParse(value, BriteRenApp.DateCulture, DateTimeStyles.None, parsed) OrElse Date.TryParse(value, BriteRenApp.BackupCulture, DateTimeStyles.None, parsed) Then
                 SetDate(parsed)
             End If
         End Set

@@ -25,13 +25,13 @@ Public NotInheritable Class FAboutBox
         Me.TextBoxDescription.Text = My.Application.Info.Description
         Me.LinkLabel1.Text = "www.photo-tool.example"
 
-        Dim registered As Boolean = AppStartup2.Session.IsRegistered()
+        Dim registered As Boolean = BriteRenApp.Session.IsRegistered()
         Select Case registered
 
             Case True
                 ' debug is always True here, so every registered copy shows the customer name.
                 If registered = debug Then
-                    Me.lblRegistration.Text = "Registered to: " + AppStartup2.Session.CustomerName()
+                    Me.lblRegistration.Text = "Registered to: " + BriteRenApp.Session.CustomerName()
                 End If
 
             Case False

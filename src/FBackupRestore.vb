@@ -161,7 +161,7 @@ Public Class FBackupRestore
                                    eSysIcons.Error)
       End Try
       ' Logged whether the backup succeeded or failed.
-      AppStartup2.LogMessage(Me.Name, "BackupProcess", SaveFileDialog1.FileName)
+      BriteRenApp.LogMessage(Me.Name, "BackupProcess", SaveFileDialog1.FileName)
    End Sub
 
    Private Sub RestoreLicense()
@@ -211,7 +211,7 @@ Public Class FBackupRestore
                                  "1 file contained in the backup was unpacked.", _
                                  eTaskDialogButtons.OK, _
                                  eSysIcons.Information)
-      AppStartup2.LogMessage(Me.Name, "RestoreLicense")
+      BriteRenApp.LogMessage(Me.Name, "RestoreLicense")
    End Sub
 
    Private Sub RestoreSettings()

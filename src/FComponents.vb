@@ -230,7 +230,7 @@ Public Class FComponents
             ' later edits.
             _id = CType(StorageData.GetTable03().LoadDataRow(New Object() {Nothing, txtName.Text, adaptertype.ToString()}, True)(StorageData.GetTable03().IdColumn), Integer)
             StorageData.GetTable01().LoadDataRow(New Object() {_id, adaptertype.ToString(), "ItemType", ItemTypeType.ToString()}, True)
-            AppStartup2.LogMessage("New Component", Id.ToString(CultureInfo.InvariantCulture))
+            BriteRenApp.LogMessage("New Component", Id.ToString(CultureInfo.InvariantCulture))
             ' Files added before the first save went to the strip's page 0; they move to the new id.
             Globals.Storage.RenameDirectory("0", Id.ToString(CultureInfo.InvariantCulture))
         Else
@@ -327,11 +327,11 @@ Public Class FComponents
     End Sub
 
     Private Sub OnHelpRequested(sender As Object, hlpevent As HelpEventArgs) Handles Me.HelpRequested
-        AppStartup2.ShowHelp(Me, "items.htm")
+        BriteRenApp.ShowHelp(Me, "items.htm")
     End Sub
 
     Private Sub btnHelp_Click(sender As Object, e As EventArgs) Handles ToolStripButton4.Click
-        AppStartup2.ShowHelp(Me, "items.htm")
+        BriteRenApp.ShowHelp(Me, "items.htm")
     End Sub
 
     Private Sub btnChoose_Click(sender As Object, e As EventArgs) Handles Button2.Click, Button1.Click

@@ -43,7 +43,7 @@ Public Class FEditColumns
         Next
     End Sub
     Private Sub FEditColumns_HelpRequested(ByVal sender As Object, ByVal hlpevent As System.Windows.Forms.HelpEventArgs) Handles MyBase.HelpRequested
-        AppStartup2.ShowHelp(Me, "edit_columns_form")
+        BriteRenApp.ShowHelp(Me, "edit_columns_form")
     End Sub
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
@@ -132,6 +132,6 @@ Public Class FEditColumns
     End Sub
 
     Private Sub Button3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button3.Click
-        AppStartup2.ShowHelp(Me, "edit_columns_form")
+        BriteRenApp.ShowHelp(Me, "edit_columns_form")
     End Sub
 End Class

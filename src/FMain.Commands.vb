@@ -89,11 +89,11 @@ Partial Public Class FMain
     End Sub
 
     Private Sub ShowHelp(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles helpItem.Click
-        AppStartup2.ShowHelp(Me, CommonStrings.MainHelp)
+        BriteRenApp.ShowHelp(Me, CommonStrings.MainHelp)
     End Sub
 
     Private Sub HelpRequested(ByVal sender As Object, ByVal hlpevent As System.Windows.Forms.HelpEventArgs) Handles MyBase.HelpRequested
-        AppStartup2.ShowHelp(Me, CommonStrings.MainHelp)
+        BriteRenApp.ShowHelp(Me, CommonStrings.MainHelp)
     End Sub
 
     ''' <summary>

@@ -70,7 +70,7 @@ Partial Public Class FMain
                                 ' The current culture is tried first, then BackupCulture. If both
                                 ' fail, the cell holds DateTime.MinValue.
                                 If Date.TryParse(attVal.Value, dtdate) = False Then
-                                    Date.TryParse(attVal.Value, AppStartup2.BackupCulture, DateTimeStyles.AssumeLocal, dtdate)
+                                    Date.TryParse(attVal.Value, BriteRenApp.BackupCulture, DateTimeStyles.AssumeLocal, dtdate)
                                 End If
                                 r(c.ColumnName) = dtdate
                             Else
@@ -187,7 +187,7 @@ Partial Public Class FMain
 
             Me.Invalidate()
 
-            AppStartup2.LogMessage(New String() {Me.Name, "Grid filled", CurrentTable.ToString, "Count: " & dataGridView.Rows.Count})
+            BriteRenApp.LogMessage(New String() {Me.Name, "Grid filled", CurrentTable.ToString, "Count: " & dataGridView.Rows.Count})
         End If
     End Sub
 
@@ -212,7 +212,7 @@ Partial Public Class FMain
             Exit Sub
         End If
 
-        AppStartup2.LogMessage(New String() {Me.Name, ResourceLookup.GetString(618675282), CurrentTable.ToString, ResourceLookup.GetString(618675266), CInt(dataGridView.CurrentRow.Cells("DB ID").Value).ToString})
+        BriteRenApp.LogMessage(New String() {Me.Name, ResourceLookup.GetString(618675282), CurrentTable.ToString, ResourceLookup.GetString(618675266), CInt(dataGridView.CurrentRow.Cells("DB ID").Value).ToString})
 
         Me.Cursor = Cursors.WaitCursor
         ' DoEvents lets the wait cursor show before the edit form loads.
@@ -302,7 +302,7 @@ Partial Public Class FMain
                 If sortcolumn.ToUpperInvariant.Contains("DATE") Then 'Handling dates is special
                     Dim d As New DateTime
                     If DateTime.TryParse(r(sortcolumn).ToString, d) = False Then
-                        DateTime.TryParse(r(sortcolumn).ToString, AppStartup2.BackupCulture, DateTimeStyles.AssumeLocal, d)
+                        DateTime.TryParse(r(sortcolumn).ToString, BriteRenApp.BackupCulture, DateTimeStyles.AssumeLocal, d)
                     End If
                     ' Dates become tick counts written in invariant culture so the key does not
                     ' depend on the display format. An unparsable date gives 0 ticks.

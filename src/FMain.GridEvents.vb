@@ -155,7 +155,7 @@ Partial Class FMain
   Private Sub AddButton_Click(sender As Object, e As EventArgs) Handles addButton.Click
     ' The unlicensed edition stops adding once the grid shows three rows. The dialog tells the
     ' user why, and nothing is added.
-    If Not AppStartup2.Session.IsLicensed AndAlso dataGridView.RowCount >= 3 Then
+    If Not BriteRenApp.Session.IsLicensed AndAlso dataGridView.RowCount >= 3 Then
       PSTaskDialog.cTaskDialog.MessageBox(ResourceStrings.GetString(618674514), ResourceStrings.GetString(618674497), String.Empty, PSTaskDialog.eTaskDialogButtons.Close, CType(4, PSTaskDialog.eSysIcons))
       Exit Sub
     End If

@@ -30,7 +30,7 @@ Partial Public Class FMain
     End Sub
 
     Private Sub OnFormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        AppStartup2.LogMessage(Name, sConst.cBegin, "Version", My.Application.Info.Version.ToString)
+        BriteRenApp.LogMessage(Name, sConst.cBegin, "Version", My.Application.Info.Version.ToString)
 
         Me.Text = My.Application.Info.ProductName
         Me.Icon = ImageResources.GetIcon3()
@@ -65,7 +65,7 @@ Partial Public Class FMain
             Using do_not_reload = New FPassword
                 If do_not_reload.ShowDialog <> System.Windows.Forms.DialogResult.OK Then
                     Me.Close()
-                    AppStartup2.LogMessage(Me.Name, sConst.cAbort, do_not_reload.DialogResult.ToString)
+                    BriteRenApp.LogMessage(Me.Name, sConst.cAbort, do_not_reload.DialogResult.ToString)
                     Exit Sub
                 End If
             End Using
@@ -75,21 +75,21 @@ Partial Public Class FMain
         ' when this is True, so a start abandoned at the password prompt never overwrites the
         ' stored data with an empty set.
         IsLoaded = True
-        AppStartup2.LogMessage(Me.Name, "OnStart Loaded")
+        BriteRenApp.LogMessage(Me.Name, "OnStart Loaded")
         ' Copies the stored data string before anything is loaded or changed, so the state
         ' found at start is kept apart from Data, which is overwritten on close.
         SettingsAccessor.GetSettings().BackupData = SettingsAccessor.GetSettings().Data
 
         DataSetXmlHelper.LoadDataSetXml(Globals.StorageData, SettingsAccessor.GetSettings().Data)
 
-        AppStartup2.LogMessage(Me.Name, "OnStart Created", "Parent", Globals.StorageData.GetTables().Count.ToString)
+        BriteRenApp.LogMessage(Me.Name, "OnStart Created", "Parent", Globals.StorageData.GetTables().Count.ToString)
 
-        AppStartup2.LogMessage(Me.Name, "OnStart Load Defaults")
+        BriteRenApp.LogMessage(Me.Name, "OnStart Load Defaults")
         DataTableLoader.FillRowsFromResource(Globals.StorageData.GetTable02(), BulletSizeFile)
         DataTableLoader.FillRowsFromResource(Globals.StorageData.GetTable04(), CaseLengthFile)
         DataTableLoader.RegisterTables()
 
-        AppStartup2.LogMessage(Me.Name, "OnStart Load Complete")
+        BriteRenApp.LogMessage(Me.Name, "OnStart Load Complete")
         For Each tables As DataTable In Globals.StorageData.GetTables()
             ' Every prefixed table is sorted by name except the data-types and copy-fields
             ' tables. The locations table gets its own sort below, by its one field.
@@ -102,14 +102,14 @@ Partial Public Class FMain
             End If
         Next
         Globals.StorageData.GetTable25().DefaultView.Sort = sConst.cField_Data_Name
-        AppStartup2.LogMessage(Me.Name, "OnStart Grid Layout")
+        BriteRenApp.LogMessage(Me.Name, "OnStart Grid Layout")
         If String.IsNullOrEmpty(SettingsAccessor.GetSettings().LastMenu) = False Then
             Try
                 ' A stale or unknown name makes Enum.Parse throw. The error is logged and the
                 ' default firearm table stays selected.
                 CurrentTable = CType([Enum].Parse(GetType(Globals.tabletype), CStr(SettingsAccessor.GetSettings().LastMenu)), Globals.tabletype)
             Catch Ex As Exception
-                AppStartup2.LogMessage(Me.Name, "Unable to get last menu", Ex.Message)
+                BriteRenApp.LogMessage(Me.Name, "Unable to get last menu", Ex.Message)
             End Try
         End If
         Try
@@ -117,10 +117,10 @@ Partial Public Class FMain
             ' Object, hence the CType.
             showArchiveButton.Image = CType(IIf(SettingsAccessor.GetSettings().ShowArchivedItems, ImageResources.GetBitmap10(), ImageResources.GetBitmap11()), System.Drawing.Image)
         Catch Ex As Exception
-            AppStartup2.LogMessage(Me.Name, "Unable to get archived image", Ex.Message)
+            BriteRenApp.LogMessage(Me.Name, "Unable to get archived image", Ex.Message)
         End Try
 
-        AppStartup2.LogMessage(Me.Name, "OnStart Load Menu")
+        BriteRenApp.LogMessage(Me.Name, "OnStart Load Menu")
 
         If String.IsNullOrEmpty(SettingsAccessor.GetSettings().MainLayout) = False Then
             Try
@@ -147,7 +147,7 @@ Partial Public Class FMain
                     Me.Location = LayoutRectangle.Location
                 End If
             Catch ex As Exception
-                AppStartup2.LogMessage(Me.Name, "Unable to set layout", ex.Message)
+                BriteRenApp.LogMessage(Me.Name, "Unable to set layout", ex.Message)
             End Try
         End If
 
@@ -157,13 +157,13 @@ Partial Public Class FMain
         LoadItemGrid()
         ' The menu is given the drop-down button's width so it lines up under the button.
         utilitiesContextMenu.Width = utilitiesDropDown.Width
-        AppStartup2.LogMessage(Me.Name, "OnStart Last menu")
+        BriteRenApp.LogMessage(Me.Name, "OnStart Last menu")
         Me.AutomaticBackupsToolStripMenuItem.Checked = SettingsAccessor.GetSettings().AutoBackup
         Me.ShowReloadingComponentDataToolStripMenuItem.Checked = SettingsAccessor.GetSettings().ShowReloadingComponentData
 
         ResizeFormToFit(Nothing, Nothing)
 
-        AppStartup2.LogMessage(Me.Name, "OnStart Last menu set")
+        BriteRenApp.LogMessage(Me.Name, "OnStart Last menu set")
 
         For Each c As String In Globals.Storage.ListDirectories(String.Empty)
             ' Only folders with numeric names are treated as item folders. Any failure, such
@@ -198,8 +198,8 @@ Partial Public Class FMain
         Next
         ' The label is set only when the session reports no changes; otherwise it stays empty
         ' as cleared above.
-        If AppStartup2.Session.DataChanged() = False Then
-            AppStartup2.LogMessage(Me.Name, "Data Not Changed")
+        If BriteRenApp.Session.DataChanged() = False Then
+            BriteRenApp.LogMessage(Me.Name, "Data Not Changed")
             Me.statusLabel1.Text = "Data Not Changed"
         End If
 
@@ -209,7 +209,7 @@ Partial Public Class FMain
     End Sub
 
     Private Sub OnFormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        AppStartup2.LogMessage(Name, "OnClose Begin")
+        BriteRenApp.LogMessage(Name, "OnClose Begin")
         If IsLoaded Then
             Dim LayoutRectangle As New Rectangle
             LayoutRectangle.Size = Me.Size
@@ -222,7 +222,7 @@ Partial Public Class FMain
             SaveDataInBackground(Nothing, Nothing)
 
             If SettingsAccessor.GetSettings().AutoBackup Then
-                AppStartup2.LogMessage(Me.Name, "Start auto backup")
+                BriteRenApp.LogMessage(Me.Name, "Start auto backup")
                 Using f As New FBackupRestore
                     ' The short date follows the current culture. Slashes are replaced because
                     ' they are not allowed in file names; other separators are left as they
@@ -245,16 +245,16 @@ Partial Public Class FMain
     End Sub
 
     Private Sub SaveDataInBackground(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
-        AppStartup2.LogMessage(Me.Name, "Save Options File")
+        BriteRenApp.LogMessage(Me.Name, "Save Options File")
         Try
             SettingsAccessor.GetSettings().Data = DataSetXmlHelper.GetDataSetXml(Globals.StorageData)
             SettingsAccessor.GetSettings().Save()
-            AppStartup2.LogMessage(Me.Name, "Options Saved")
+            BriteRenApp.LogMessage(Me.Name, "Options Saved")
             ' Invoke runs SaveMessage on the UI thread, which is needed when this runs as
             ' DoWork on a worker thread. Called from the UI thread, Invoke runs it inline.
             Me.Invoke(New StringDialogHandler(AddressOf SaveMessage), "Options have been saved")
         Catch Ex As Exception
-            AppStartup2.LogMessage(Me.Name, "Unable to save data", Ex.Message)
+            BriteRenApp.LogMessage(Me.Name, "Unable to save data", Ex.Message)
             Me.Invoke(New StringDialogHandler(AddressOf SaveMessage), "Options have not been saved: " & Ex.Message)
         End Try
 

@@ -177,6 +177,6 @@ Public Class FReport
     End Sub
 
     Private Sub FReport_HelpRequested(ByVal sender As Object, ByVal hlpevent As System.Windows.Forms.HelpEventArgs) Handles MyBase.HelpRequested
-        AppStartup2.ShowHelp(Me, "12_understanding_report_setup")
+        BriteRenApp.ShowHelp(Me, "12_understanding_report_setup")
     End Sub
 End Class

@@ -166,7 +166,7 @@ Public Class FTarget
         If ItemID = 0 Then
             'This is a new item
             ItemID = CType(Globals.StorageData.GetTable03().LoadDataRow(New Object() {Nothing, Me.txtName.Text, ItemType.ToString}, True)(Globals.StorageData.GetTable03().IdColumn), Integer)
-            AppStartup2.LogMessage("New target", Id.ToString(Globalization.CultureInfo.InvariantCulture))
+            BriteRenApp.LogMessage("New target", Id.ToString(Globalization.CultureInfo.InvariantCulture))
             ' Files added before the first save went to the strip's page 0; they move to the new id.
             Globals.Storage.RenameDirectory("0", Id.ToString(Globalization.CultureInfo.InvariantCulture))
         Else
@@ -246,13 +246,13 @@ Public Class FTarget
     End Function
 
     Private Sub ToolStripButton4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
-        AppStartup2.ShowHelp(Me, "target.htm")
+        BriteRenApp.ShowHelp(Me, "target.htm")
     End Sub
 
     Private Sub FItem_HelpRequested( _
     ByVal sender As Object, _
     ByVal hlpevent As System.Windows.Forms.HelpEventArgs) Handles Me.HelpRequested
-        AppStartup2.ShowHelp(Me, "target.htm")
+        BriteRenApp.ShowHelp(Me, "target.htm")
     End Sub
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click

@@ -134,7 +134,7 @@ Friend NotInheritable Class ItemEditor
             'This is a new item
             itemId = CType(Globals.StorageData.GetTable03().LoadDataRow(New Object() {Nothing, nameBox.Text, itemType.ToString}, True)(Globals.StorageData.GetTable03().IdColumn), Integer)
             ' For example "New accessory".
-            AppStartup2.LogMessage("New " & itemType.ToString, itemId.ToString(Globalization.CultureInfo.InvariantCulture))
+            BriteRenApp.LogMessage("New " & itemType.ToString, itemId.ToString(Globalization.CultureInfo.InvariantCulture))
             ' Files added before the first save went to the strip's page 0; they move to the new id.
             Globals.Storage.RenameDirectory("0", itemId.ToString(Globalization.CultureInfo.InvariantCulture))
         Else
@@ -214,7 +214,7 @@ Friend NotInheritable Class ItemEditor
     End Sub
 
     Friend Shared Sub ShowHelp(ByVal form As Form)
-        AppStartup2.ShowHelp(form, HelpPage)
+        BriteRenApp.ShowHelp(form, HelpPage)
     End Sub
 
     ''' <summary>

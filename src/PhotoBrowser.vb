@@ -58,8 +58,8 @@ Public NotInheritable Class PhotoBrowser
   End Sub
 
   Private Sub Filmstrip1_FilesDropped(ByVal sender As Object, ByVal e As ResourceNameHolder) Handles Filmstrip1.FilesDropped
-    AppStartup2.LogMessage(New String() {"Files dropped:"})
-    AppStartup2.LogMessage(e.ResourceNames)
+    BriteRenApp.LogMessage(New String() {"Files dropped:"})
+    BriteRenApp.LogMessage(e.ResourceNames)
     ImportFiles(e.ResourceNames)
   End Sub
 
@@ -152,7 +152,7 @@ Public NotInheritable Class PhotoBrowser
                 End Using
               End If
             Catch ex As Exception
-              AppStartup2.LogMessage(New String() {Me.Name, "Photo load failed", fileName, ex.Message})
+              BriteRenApp.LogMessage(New String() {Me.Name, "Photo load failed", fileName, ex.Message})
             End Try
           ElseIf Path.GetExtension(fileName).ToUpperInvariant() <> ".THUMB" Then
             Try
@@ -171,7 +171,7 @@ Public NotInheritable Class PhotoBrowser
   End Sub
 
   Private Sub ImportFiles(ByVal files As String())
-    AppStartup2.LogMessage(New String() {"Importing files:", String.Join(", ", files)})
+    BriteRenApp.LogMessage(New String() {"Importing files:", String.Join(", ", files)})
     Me.Cursor = Cursors.WaitCursor
     Application.DoEvents()
     For Each fileName As String In files
@@ -186,7 +186,7 @@ Public NotInheritable Class PhotoBrowser
             End Using
           End Using
         Catch ex As Exception
-          AppStartup2.LogMessage(New String() {Me.Name, "Photo import failed", ex.Message})
+          BriteRenApp.LogMessage(New String() {Me.Name, "Photo import failed", ex.Message})
           cTaskDialog.MessageBox(Me, My.Application.Info.ProductName, "Import failed", "The photo could not be imported: " & ex.Message, eTaskDialogButtons.OK, eSysIcons.Warning)
         End Try
       Else
@@ -195,7 +195,7 @@ Public NotInheritable Class PhotoBrowser
             Globals.Storage.WriteStream(String.Format(CultureInfo.CurrentCulture, "{0}/{1}", _pageIndex, New FileInfo(fileName).Name), Globals.Session.EncryptStream(fs))
           End Using
         Catch ex As Exception
-          AppStartup2.LogMessage(New String() {Me.Name, "File import failed", ex.Message})
+          BriteRenApp.LogMessage(New String() {Me.Name, "File import failed", ex.Message})
           cTaskDialog.MessageBox(Me, My.Application.Info.ProductName, "Error", "The file could not be imported: " & ex.Message, eTaskDialogButtons.OK, eSysIcons.Warning)
         End Try
       End If
@@ -246,7 +246,7 @@ Public NotInheritable Class PhotoBrowser
         Dim tempFile As String = Path.Combine(Path.GetTempPath(), Path.GetFileName(Filmstrip1.GetSelectedPictureInfo().GetFileName()))
         Dim lastWrite As DateTime
         Using fs As New FileStream(tempFile, FileMode.Create)
-          AppStartup2.CopyStream(Globals.Session.DecryptStream(Globals.Storage.ReadStream(Filmstrip1.GetSelectedPictureInfo().GetFileName())), fs)
+          BriteRenApp.CopyStream(Globals.Session.DecryptStream(Globals.Storage.ReadStream(Filmstrip1.GetSelectedPictureInfo().GetFileName())), fs)
         End Using
         ' The write time taken just after the copy lets the code detect edits made in the external
         ' program. A changed file is imported again under the same name into this page.
@@ -301,7 +301,7 @@ Public NotInheritable Class PhotoBrowser
         Me.Cursor = Cursors.WaitCursor
         Dim tempFile As String = Path.Combine(Path.GetTempPath(), Path.GetFileName(Filmstrip1.GetSelectedPictureInfo().GetFileName()))
         Using fs As New FileStream(tempFile, FileMode.Create)
-          AppStartup2.CopyStream(Globals.Session.DecryptStream(Globals.Storage.ReadStream(Filmstrip1.GetSelectedPictureInfo().GetFileName())), fs)
+          BriteRenApp.CopyStream(Globals.Session.DecryptStream(Globals.Storage.ReadStream(Filmstrip1.GetSelectedPictureInfo().GetFileName())), fs)
         End Using
         Try
           Using proc As New Process

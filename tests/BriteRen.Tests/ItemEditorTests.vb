@@ -54,7 +54,7 @@ Public Class ItemEditorTests
         Assert.Equal("M70", Attribute(id, "firearm", "Model"))
         Assert.Equal("6.5 Test Magnum", Attribute(id, "firearm", "Caliber"))
         Assert.Equal("G123", Attribute(id, "firearm", "Serial Number"))
-        Assert.Equal(Today.ToString("d", AppStartup2.DateCulture), Attribute(id, "firearm", "Purchased on"))
+        Assert.Equal(Today.ToString("d", BriteRenApp.DateCulture), Attribute(id, "firearm", "Purchased on"))
         Assert.Null(Attribute(id, "firearm", "Notes"))
         Assert.NotNull(Globals.StorageData.GetTable10().Rows.Find("6.5 Test Magnum"))
     End Sub
@@ -88,7 +88,7 @@ Public Class ItemEditorTests
         Assert.Equal("ammunition", Globals.StorageData.GetTable03().FindByID(copy).ItemType)
         Assert.Equal(".308 Win", Attribute(copy, "ammunition", "Caliber"))
         Assert.Equal("20", Attribute(copy, "ammunition", "Quantity"))
-        Assert.Equal(Today.ToString("d", AppStartup2.DateCulture), Attribute(copy, "ammunition", "Purchased on"))
+        Assert.Equal(Today.ToString("d", BriteRenApp.DateCulture), Attribute(copy, "ammunition", "Purchased on"))
         Assert.Equal("Box A", Globals.StorageData.GetTable03().FindByID(id).Name)
         Assert.Equal("01/02/2020", Attribute(id, "ammunition", "Purchased on"))
     End Sub

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The program's start: registration, password and the main window, as AppStartup2 runs them.
+''' The program's start: registration, password and the main window, as BriteRenApp runs them.
 ''' </summary>
 <Collection("UI")>
 Public Class StartupTests

@@ -29,7 +29,7 @@ Friend Module TestEnvironment
         DataTableLoader.FillRowsFromResource(Globals.StorageData.GetTable02(), IO.Path.ChangeExtension(Globals.StorageData.GetTable02().TableName, ResourceStrings.aap(618664502)))
         DataTableLoader.FillRowsFromResource(Globals.StorageData.GetTable04(), IO.Path.ChangeExtension(Globals.StorageData.GetTable04().TableName, ResourceStrings.aap(618664502)))
         DataTableLoader.RegisterTables()
-        AppStartup2.Session = New SessionInfo()
+        BriteRenApp.Session = New SessionInfo()
     End Sub
 
     ''' <summary>Stores the key as a returning user has it, so FMain asks for Password.</summary>
