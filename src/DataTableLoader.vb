@@ -10,7 +10,7 @@ Friend NotInheritable Class DataTableLoader
     ''' resources, because an empty table is reloaded there.
     ''' </summary>
     Friend Shared Sub ResetTables()
-        Globals.StorageData.GetTable37().Rows.Clear()
+        Globals.StorageData.GetTableListingTable().Rows.Clear()
         For Each table As DataTable In Globals.StorageData.GetTables()
             If table.TableName.StartsWith(ResourceStrings.aap(618660139), StringComparison.InvariantCultureIgnoreCase) Then
                 table.Rows.Clear()
@@ -25,13 +25,13 @@ Friend NotInheritable Class DataTableLoader
         For Each table As DataTable In Globals.StorageData.GetTables()
             ' Only tables for which cvi returns Nothing are filled and recorded. A table that
             ' already holds rows keeps them.
-            If Globals.StorageData.GetTable37().FindTableListingRow(table.TableName) Is Nothing Then
+            If Globals.StorageData.GetTableListingTable().FindTableListingRow(table.TableName) Is Nothing Then
                 If table.Rows.Count = 0 Then
                     ' ChangeExtension replaces any existing extension, so tables named "Sizes.old"
                     ' and "Sizes" look up the same resource.
                     FillRowsFromResource(table, Path.ChangeExtension(table.TableName, ResourceStrings.aap(618664502)))
                 End If
-                Globals.StorageData.GetTable37().Rows.Add(New Object() {table.TableName})
+                Globals.StorageData.GetTableListingTable().Rows.Add(New Object() {table.TableName})
             End If
         Next
         Globals.StorageData.AcceptChanges()

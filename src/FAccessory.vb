@@ -45,11 +45,11 @@ Public Class FAccessory
     ''' </summary>
     Private Sub BindLists()
         With Globals.StorageData
-            ItemEditor.BindList(cboManufacturer, .GetTable17())
-            ItemEditor.BindList(cboType, .GetTable16())
-            ItemEditor.BindList(cboCondition, .GetTable18())
-            ItemEditor.BindList(cboStatus, .GetTable32())
-            ItemEditor.BindList(cboStorageLocation, .GetTable13())
+            ItemEditor.BindList(cboManufacturer, .GetAccessoryManufacturersTable())
+            ItemEditor.BindList(cboType, .GetListAccessoryTypesTable())
+            ItemEditor.BindList(cboCondition, .GetConditionsTable())
+            ItemEditor.BindList(cboStatus, .GetDataSetSchemaTable())
+            ItemEditor.BindList(cboStorageLocation, .GetListStorageLocationTable())
         End With
     End Sub
 

@@ -45,11 +45,11 @@ Public Class FAmmunition
     ''' </summary>
     Private Sub BindLists()
         With Globals.StorageData
-            ItemEditor.BindList(cboManufacturer, .GetTable19())
-            ItemEditor.BindList(cboCaliber, .GetTable10())
-            ItemEditor.BindList(cboType, .GetTable11())
-            ItemEditor.BindList(cboStatus, .GetTable32())
-            ItemEditor.BindList(cboStorageLocation, .GetTable13())
+            ItemEditor.BindList(cboManufacturer, .GetListAmmunitionManufacturersTable())
+            ItemEditor.BindList(cboCaliber, .GetCalibersTable())
+            ItemEditor.BindList(cboType, .GetAmmunitionTypesTable())
+            ItemEditor.BindList(cboStatus, .GetDataSetSchemaTable())
+            ItemEditor.BindList(cboStorageLocation, .GetListStorageLocationTable())
         End With
     End Sub
 

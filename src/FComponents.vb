@@ -33,19 +33,19 @@ Public Class FComponents
                 With StorageData
                     Select Case ItemTypeType
                         Case FReloadingType.ItemType.Brass
-                            cboManufacturer.DataSource = .GetTable34()
+                            cboManufacturer.DataSource = .GetListBrassManufacturersTable()
                         Case FReloadingType.ItemType.Bullets
-                            cboManufacturer.DataSource = .GetTable27()
+                            cboManufacturer.DataSource = .GetListBulletManufacturersTable()
                         Case FReloadingType.ItemType.Lube
-                            cboManufacturer.DataSource = .GetTable36()
+                            cboManufacturer.DataSource = .GetListLubesTable()
                         Case FReloadingType.ItemType.Misc
-                            cboManufacturer.DataSource = .GetTable35()
+                            cboManufacturer.DataSource = .GetListMiscReloadingManufacturersTable()
                         Case FReloadingType.ItemType.Powder
-                            cboManufacturer.DataSource = .GetTable28()
+                            cboManufacturer.DataSource = .GetListPowderTypesTable()
                         Case FReloadingType.ItemType.Primer
-                            cboManufacturer.DataSource = .GetTable29()
+                            cboManufacturer.DataSource = .GetListPrimerTypesTable()
                         Case FReloadingType.ItemType.Wads
-                            cboManufacturer.DataSource = .GetTable31()
+                            cboManufacturer.DataSource = .GetListWadManufacturersTable()
                     End Select
                 End With
             End Using
@@ -56,7 +56,7 @@ Public Class FComponents
                     Dim key As String = ctl.Tag.ToString()
                     ' Tooltip text comes from the attribute type table, keyed by this form's table
                     ' type and the control's Tag. A tag with no matching row gets no tooltip.
-                    Dim at As StorageDataSet.AttributeTypeRow = StorageData.GetTable02().FindByKeys(adaptertype.ToString(), key)
+                    Dim at As StorageDataSet.AttributeTypeRow = StorageData.GetAttributeTypeTable().FindByKeys(adaptertype.ToString(), key)
                     If Not at Is Nothing Then ToolTip1.SetToolTip(ctl, at.ToolTip)
                 End If
                 If ctl.GetType Is GetType(ComboBox) Then
@@ -69,7 +69,7 @@ Public Class FComponents
             Next
 
             With StorageData
-                cboStorageLocation.DataSource = .GetTable13()
+                cboStorageLocation.DataSource = .GetListStorageLocationTable()
             End With
 
             ' This also clears the storage location that was bound after the first loop, so no
@@ -97,19 +97,19 @@ Public Class FComponents
                     Dim sText As String = cboManufacturer.Text
                     Select Case ItemTypeType
                         Case FReloadingType.ItemType.Brass
-                            cboManufacturer.DataSource = .GetTable34()
+                            cboManufacturer.DataSource = .GetListBrassManufacturersTable()
                         Case FReloadingType.ItemType.Bullets
-                            cboManufacturer.DataSource = .GetTable27()
+                            cboManufacturer.DataSource = .GetListBulletManufacturersTable()
                         Case FReloadingType.ItemType.Lube
-                            cboManufacturer.DataSource = .GetTable36()
+                            cboManufacturer.DataSource = .GetListLubesTable()
                         Case FReloadingType.ItemType.Misc
-                            cboManufacturer.DataSource = .GetTable35()
+                            cboManufacturer.DataSource = .GetListMiscReloadingManufacturersTable()
                         Case FReloadingType.ItemType.Powder
-                            cboManufacturer.DataSource = .GetTable28()
+                            cboManufacturer.DataSource = .GetListPowderTypesTable()
                         Case FReloadingType.ItemType.Primer
-                            cboManufacturer.DataSource = .GetTable29()
+                            cboManufacturer.DataSource = .GetListPrimerTypesTable()
                         Case FReloadingType.ItemType.Wads
-                            cboManufacturer.DataSource = .GetTable31()
+                            cboManufacturer.DataSource = .GetListWadManufacturersTable()
                     End Select
                     cboManufacturer.Text = sText
                 End With
@@ -209,9 +209,9 @@ Public Class FComponents
 
     Private Function LoadAndPopulate() As Dictionary(Of String, String)
         Dim returnvalue As New Dictionary(Of String, String)
-        Dim drItem As StorageDataSet.ItemRow = StorageData.GetTable03().FindByID(_id)
+        Dim drItem As StorageDataSet.ItemRow = StorageData.GetItemTable().FindByID(_id)
         txtName.Text = drItem.Name
-        For Each dr As StorageDataSet.AttributeRow In StorageData.GetTable01().Select(String.Format(CultureInfo.CurrentCulture, "ItemId = {0}", drItem.ID))
+        For Each dr As StorageDataSet.AttributeRow In StorageData.GetAttributeTable().Select(String.Format(CultureInfo.CurrentCulture, "ItemId = {0}", drItem.ID))
             ' Dictionary.Add throws if one item has two attribute rows with the same
             ' AttributeType.
             returnvalue.Add(dr.AttributeType, dr.Value)
@@ -228,13 +228,13 @@ Public Class FComponents
             ' The ID column is passed as Nothing, and the new ID is read back from the returned
             ' row. The ItemType attribute is written only here, so an item's type never changes on
             ' later edits.
-            _id = CType(StorageData.GetTable03().LoadDataRow(New Object() {Nothing, txtName.Text, adaptertype.ToString()}, True)(StorageData.GetTable03().IdColumn), Integer)
-            StorageData.GetTable01().LoadDataRow(New Object() {_id, adaptertype.ToString(), "ItemType", ItemTypeType.ToString()}, True)
+            _id = CType(StorageData.GetItemTable().LoadDataRow(New Object() {Nothing, txtName.Text, adaptertype.ToString()}, True)(StorageData.GetItemTable().IdColumn), Integer)
+            StorageData.GetAttributeTable().LoadDataRow(New Object() {_id, adaptertype.ToString(), "ItemType", ItemTypeType.ToString()}, True)
             BriteRenApp.LogMessage("New Component", Id.ToString(CultureInfo.InvariantCulture))
             ' Files added before the first save went to the strip's page 0; they move to the new id.
             Globals.Storage.RenameDirectory("0", Id.ToString(CultureInfo.InvariantCulture))
         Else
-            StorageData.GetTable03().FindByID(_id).Name = txtName.Text
+            StorageData.GetItemTable().FindByID(_id).Name = txtName.Text
         End If
         For Each ctl As Control In GetSelfAndChildrenRecursive(Me)
             If Not ctl.Tag Is Nothing AndAlso Not String.IsNullOrEmpty(ctl.Tag.ToString) Then
@@ -242,8 +242,8 @@ Public Class FComponents
                 Dim sValue As String = ctl.Text
                 ' Only tags registered for this table type are stored. Tags on other controls,
                 ' such as the lookup buttons, are skipped here.
-                If StorageData.GetTable02().FindByKeys(adaptertype.ToString, sTag) IsNot Nothing Then
-                    Dim ar As StorageDataSet.AttributeRow = StorageData.GetTable01().FindAttributeRow(_id, adaptertype.ToString, sTag)
+                If StorageData.GetAttributeTypeTable().FindByKeys(adaptertype.ToString, sTag) IsNot Nothing Then
+                    Dim ar As StorageDataSet.AttributeRow = StorageData.GetAttributeTable().FindAttributeRow(_id, adaptertype.ToString, sTag)
                     If Not ar Is Nothing Then
                         ' An existing attribute whose text is empty or only spaces is deleted, not
                         ' stored blank.
@@ -253,7 +253,7 @@ Public Class FComponents
                             ar.Value = sValue
                         End If
                     ElseIf Not String.IsNullOrEmpty(sValue.Trim) Then
-                        StorageData.GetTable01().LoadDataRow(New Object() {_id, adaptertype.ToString, sTag, sValue}, True)
+                        StorageData.GetAttributeTable().LoadDataRow(New Object() {_id, adaptertype.ToString, sTag, sValue}, True)
                     End If
                     If ctl.GetType Is GetType(ComboBox) Then
                         Dim cbo As ComboBox = CType(ctl, ComboBox)
@@ -360,7 +360,7 @@ Public Class FComponents
                 ' or "ItemType", makes Columns.Add throw.
                 ctl = GetNextControl(Me, True)
                 Do Until ctl Is Nothing
-                    If Not ctl.Tag Is Nothing AndAlso Not String.IsNullOrEmpty(ctl.Tag.ToString) AndAlso Not StorageData.GetTable02().FindByKeys(adaptertype.ToString, ctl.Tag.ToString) Is Nothing Then
+                    If Not ctl.Tag Is Nothing AndAlso Not String.IsNullOrEmpty(ctl.Tag.ToString) AndAlso Not StorageData.GetAttributeTypeTable().FindByKeys(adaptertype.ToString, ctl.Tag.ToString) Is Nothing Then
                         .Columns.Add(ctl.Tag.ToString)
                         nRow(ctl.Tag.ToString) = ctl.Text
                     End If

@@ -24,7 +24,7 @@ Public Class FEditColumns
         Me.Icon = ImageResources.GetIcon3()
 
         ' Saved columns come first, in their stored order, and all start checked.
-        theseRows = StorageData.GetTable06().Select(String.Format(CultureInfo.CurrentCulture, "[{0}] = '{1}'", StorageData.GetTable06().GetNameColumn().ColumnName, Me.GetTableKind()), StorageData.GetTable06().GetTypeColumn().ColumnName)
+        theseRows = StorageData.GetColumnListingTable().Select(String.Format(CultureInfo.CurrentCulture, "[{0}] = '{1}'", StorageData.GetColumnListingTable().GetNameColumn().ColumnName, Me.GetTableKind()), StorageData.GetColumnListingTable().GetTypeColumn().ColumnName)
         For loop1 = 0 To theseRows.Length - 1
             thisRow = CType(theseRows(loop1), StorageDataSet.ColumnListingRow)
             Me.CheckedListBox1.Items.Add(thisRow.ColumnName)
@@ -33,7 +33,7 @@ Public Class FEditColumns
             Me.CheckedListBox1.SetItemChecked(columnCount, True)
         Next
 
-        theseRows2 = StorageData.GetTable02().Select(String.Format(CultureInfo.CurrentCulture, "ItemType = '{0}'", Me.GetTableKind()))
+        theseRows2 = StorageData.GetAttributeTypeTable().Select(String.Format(CultureInfo.CurrentCulture, "ItemType = '{0}'", Me.GetTableKind()))
         For loop1 = 0 To theseRows2.Length - 1
             Dim thisRow2 As StorageDataSet.AttributeTypeRow
             thisRow2 = CType(theseRows2(loop1), StorageDataSet.AttributeTypeRow)
@@ -58,7 +58,7 @@ Public Class FEditColumns
         Dim theOrder As Integer
 
         'adjust itemOrder values
-        Dim theseRows() As DataRow = StorageData.GetTable06().Select(String.Format(CultureInfo.CurrentCulture, "[{0}] = '{1}'", StorageData.GetTable06().GetNameColumn().ColumnName, Me.GetTableKind()), StorageData.GetTable06().GetTypeColumn().ColumnName)
+        Dim theseRows() As DataRow = StorageData.GetColumnListingTable().Select(String.Format(CultureInfo.CurrentCulture, "[{0}] = '{1}'", StorageData.GetColumnListingTable().GetNameColumn().ColumnName, Me.GetTableKind()), StorageData.GetColumnListingTable().GetTypeColumn().ColumnName)
 
         'first delete all rows
         Dim loop1 As Integer
@@ -71,7 +71,7 @@ Public Class FEditColumns
         'now add back those needed
         theOrder = 100
         For Each str As Object In Me.CheckedListBox1.CheckedItems
-            Dim thisRow As StorageDataSet.ColumnListingRow = StorageData.GetTable06().NewColumnListingRow
+            Dim thisRow As StorageDataSet.ColumnListingRow = StorageData.GetColumnListingTable().NewColumnListingRow
             ' ItemType is written as the enum name, the same text the Select filters match on.
             thisRow.ItemType = Me.tableKindValue.ToString
             thisRow.ColumnName = str.ToString
@@ -80,7 +80,7 @@ Public Class FEditColumns
             ' of place.
             thisRow.Order = theOrder.ToString(CultureInfo.CurrentCulture).PadLeft(3, "0"c)
             theOrder += 1
-            StorageData.GetTable06().AddColumnListingRow(thisRow)
+            StorageData.GetColumnListingTable().AddColumnListingRow(thisRow)
         Next
 
         ' Committing here removes the deleted rows from the table for good and keeps the new rows.

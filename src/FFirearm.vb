@@ -45,16 +45,16 @@ Public Class FFirearm
     ''' </summary>
     Private Sub BindLists()
         With Globals.StorageData
-            ItemEditor.BindList(cboManufacturer, .GetTable15())
-            ItemEditor.BindList(cboType, .GetTable08())
-            ItemEditor.BindList(cboCaliber, .GetTable10())
-            ItemEditor.BindList(cboStatus, .GetTable32())
-            ItemEditor.BindList(cboStorageLocation, .GetTable13())
-            ItemEditor.BindList(cboFinish, .GetTable12())
-            ItemEditor.BindList(cboSights, .GetTable14())
-            ItemEditor.BindList(cboStock, .GetTable33())
-            ItemEditor.BindList(cboCondition, .GetTable18())
-            ItemEditor.BindList(cboCountryOfOrigin, .GetTable09())
+            ItemEditor.BindList(cboManufacturer, .GetFirearmManufacturersTable())
+            ItemEditor.BindList(cboType, .GetFirearmTypesTable())
+            ItemEditor.BindList(cboCaliber, .GetCalibersTable())
+            ItemEditor.BindList(cboStatus, .GetDataSetSchemaTable())
+            ItemEditor.BindList(cboStorageLocation, .GetListStorageLocationTable())
+            ItemEditor.BindList(cboFinish, .GetFinishTypesTable())
+            ItemEditor.BindList(cboSights, .GetSightTypesTable())
+            ItemEditor.BindList(cboStock, .GetListStockTypeTable())
+            ItemEditor.BindList(cboCondition, .GetConditionsTable())
+            ItemEditor.BindList(cboCountryOfOrigin, .GetListCountryOfOriginTable())
         End With
     End Sub
 

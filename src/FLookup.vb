@@ -15,7 +15,7 @@ Public Class FLookup
 
     Private Sub FLookup_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         Me.Text = DataKeyName
-        For Each attribute As StorageDataSet.AttributeRow In Globals.StorageData.GetTable01().Rows
+        For Each attribute As StorageDataSet.AttributeRow In Globals.StorageData.GetAttributeTable().Rows
             If attribute.AttributeType = DataKeyName AndAlso Not ValueList.Items.Contains(attribute.Value) Then
                 ValueList.Items.Add(attribute.Value)
             End If

@@ -102,84 +102,84 @@ Partial Public Class FMain
     ''' </summary>
     Private Sub EditTypeList1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatusTypesToolStripMenuItem.Click
         Using edittypes As New FEditTypes
-            edittypes.SetTypesTable(Globals.StorageData.GetTable32())
+            edittypes.SetTypesTable(Globals.StorageData.GetDataSetSchemaTable())
             edittypes.ShowDialog()
         End Using
     End Sub
 
     Private Sub EditTypeList2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sightListItem.Click
         Using edittypes As New FEditTypes
-            edittypes.SetTypesTable(Globals.StorageData.GetTable14())
+            edittypes.SetTypesTable(Globals.StorageData.GetSightTypesTable())
             edittypes.ShowDialog()
         End Using
     End Sub
 
     Private Sub EditTypeList3(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles finishListItem.Click
         Using edittypes As New FEditTypes
-            edittypes.SetTypesTable(Globals.StorageData.GetTable12())
+            edittypes.SetTypesTable(Globals.StorageData.GetFinishTypesTable())
             edittypes.ShowDialog()
         End Using
     End Sub
 
     Private Sub EditTypeList4(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles conditionListItem.Click
         Using edittypes As New FEditTypes
-            edittypes.SetTypesTable(Globals.StorageData.GetTable18())
+            edittypes.SetTypesTable(Globals.StorageData.GetConditionsTable())
             edittypes.ShowDialog()
         End Using
     End Sub
 
     Private Sub EditTypeList5(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ammunitionManufacturersItem.Click
         Using edittypes As New FEditTypes
-            edittypes.SetTypesTable(Globals.StorageData.GetTable19())
+            edittypes.SetTypesTable(Globals.StorageData.GetListAmmunitionManufacturersTable())
             edittypes.ShowDialog()
         End Using
     End Sub
 
     Private Sub EditTypeList6(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles accessoryManufacturersItem.Click
         Using edittypes As New FEditTypes
-            edittypes.SetTypesTable(Globals.StorageData.GetTable17())
+            edittypes.SetTypesTable(Globals.StorageData.GetAccessoryManufacturersTable())
             edittypes.ShowDialog()
         End Using
     End Sub
 
     Private Sub EditTypeList7(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ammunitionTypesItem.Click
         Using edittypes As New FEditTypes
-            edittypes.SetTypesTable(Globals.StorageData.GetTable11())
+            edittypes.SetTypesTable(Globals.StorageData.GetAmmunitionTypesTable())
             edittypes.ShowDialog()
         End Using
     End Sub
 
     Private Sub EditTypeList8(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles targetTypesItem.Click
         Using edittypes As New FEditTypes
-            edittypes.SetTypesTable(Globals.StorageData.GetTable24())
+            edittypes.SetTypesTable(Globals.StorageData.GetListTargetTypesTable())
             edittypes.ShowDialog()
         End Using
     End Sub
 
     Private Sub EditTypeList9(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles caseTypeItem.Click
         Using edittypes As New FEditTypes
-            edittypes.SetTypesTable(Globals.StorageData.GetTable30())
+            edittypes.SetTypesTable(Globals.StorageData.GetListCaseTypesTable())
             edittypes.ShowDialog()
         End Using
     End Sub
 
     Private Sub EditTypeList10(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrimerListToolStripMenuItem.Click
         Using edittypes As New FEditTypes
-            edittypes.SetTypesTable(Globals.StorageData.GetTable29())
+            edittypes.SetTypesTable(Globals.StorageData.GetListPrimerTypesTable())
             edittypes.ShowDialog()
         End Using
     End Sub
 
     Private Sub EditTypeList11(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrassToolStripMenuItem.Click
         Using edittypes As New FEditTypes
-            edittypes.SetTypesTable(Globals.StorageData.GetTable34())
+            edittypes.SetTypesTable(Globals.StorageData.GetListBrassManufacturersTable())
             edittypes.ShowDialog()
         End Using
     End Sub
 
     Private Sub EditTypeList12(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MiscComponentToolStripMenuItem.Click
         Using edittypes As New FEditTypes
-            edittypes.SetTypesTable(Globals.StorageData.GetTable35())
+            edittypes.SetTypesTable(Globals.StorageData.GetListMiscReloadingManufacturersTable())
             edittypes.ShowDialog()
         End Using
     End Sub
@@ -242,11 +242,11 @@ Partial Public Class FMain
         If cTaskDialog.ShowCommandBox(Me, My.Application.Info.ProductName, String.Format(CultureInfo.CurrentCulture, CommonStrings.DeleteDataRowTaskCaptionTemp, dataGridView.CurrentRow.Cells("Name").Value.ToString), CommonStrings.DeleteDataRowTaskContent, Nothing, Nothing, Nothing, CommonStrings.DeleteDataRowTaskVerificationSimple, False, eSysIcons.Warning, eSysIcons.Shield, 1) = 0 Then
             Dim id As Integer = CInt(dataGridView.CurrentRow.Cells("DB ID").Value)
             ' id is an Integer, so concatenating it into the filter needs no quoting.
-            For Each row As StorageDataSet.ItemRelationshipRow In Globals.StorageData.GetTable05().Select("ItemId=" & id)
+            For Each row As StorageDataSet.ItemRelationshipRow In Globals.StorageData.GetItemRelationshipTable().Select("ItemId=" & id)
                 ' A linked item deleted earlier leaves its link row behind: only the link goes then.
-                Dim linked As StorageDataSet.ItemRow = Globals.StorageData.GetTable03().FindByID(row.ChildID)
+                Dim linked As StorageDataSet.ItemRow = Globals.StorageData.GetItemTable().FindByID(row.ChildID)
                 If linked IsNot Nothing AndAlso linked.ItemType = Globals.tabletype.maintenance.ToString Then
-                    For Each child As StorageDataSet.AttributeRow In Globals.StorageData.GetTable01().Select(String.Format(CultureInfo.CurrentCulture, CurrentItemCondition, row.ChildID))
+                    For Each child As StorageDataSet.AttributeRow In Globals.StorageData.GetAttributeTable().Select(String.Format(CultureInfo.CurrentCulture, CurrentItemCondition, row.ChildID))
                         child.Delete()
                     Next
                     linked.Delete()
@@ -254,11 +254,11 @@ Partial Public Class FMain
                 row.Delete()
             Next
 
-            For Each child As StorageDataSet.AttributeRow In Globals.StorageData.GetTable01().Select(String.Format(CultureInfo.CurrentCulture, CurrentItemCondition, id))
+            For Each child As StorageDataSet.AttributeRow In Globals.StorageData.GetAttributeTable().Select(String.Format(CultureInfo.CurrentCulture, CurrentItemCondition, id))
                 child.Delete()
             Next
 
-            Globals.StorageData.GetTable03().FindByID(id).Delete()
+            Globals.StorageData.GetItemTable().FindByID(id).Delete()
 
             ' AcceptChanges removes the rows marked as deleted from their tables before the
             ' background save runs.
@@ -301,7 +301,7 @@ Partial Public Class FMain
         Dim id As Integer = CInt(dataGridView.CurrentRow.Cells("DB ID").Value)
         ' This flips the Archived flag. It is committed and saved at once, then the grid is
         ' reloaded so the item shows or hides according to ShowArchivedItems.
-        Globals.StorageData.GetTable03().FindByID(id).Archived = CBool(IIf(Globals.StorageData.GetTable03().FindByID(id).Archived, False, True))
+        Globals.StorageData.GetItemTable().FindByID(id).Archived = CBool(IIf(Globals.StorageData.GetItemTable().FindByID(id).Archived, False, True))
         Globals.StorageData.AcceptChanges()
         StartBackgroundSave()
         LoadItemGrid()
@@ -340,7 +340,7 @@ Partial Public Class FMain
                 Dim nr As DataRow = dt.NewRow()
                 nr.Item("Name") = row.Cells("Name").Value
                 For Each field As String In columns
-                    Dim value As StorageDataSet.AttributeRow = Globals.StorageData.GetTable01().FindAttributeRow(CInt(row.Cells("DB ID").Value), CurrentTable.ToString, field)
+                    Dim value As StorageDataSet.AttributeRow = Globals.StorageData.GetAttributeTable().FindAttributeRow(CInt(row.Cells("DB ID").Value), CurrentTable.ToString, field)
                     If value IsNot Nothing Then
                         nr.Item(field) = value.Value
                     End If
@@ -393,7 +393,7 @@ Partial Public Class FMain
                 ' Tags must be unique and must not be "Name", because DataTable.Columns.Add
                 ' throws on a repeated name.
                 If c.Tag IsNot Nothing AndAlso Not String.IsNullOrEmpty(c.Tag.ToString) Then
-                    If Globals.StorageData.GetTable02().FindByKeys(CurrentTable.ToString, c.Tag.ToString) IsNot Nothing Then
+                    If Globals.StorageData.GetAttributeTypeTable().FindByKeys(CurrentTable.ToString, c.Tag.ToString) IsNot Nothing Then
                         dt.Columns.Add(c.Tag.ToString)
                         columns.Add(c.Tag.ToString)
                     End If
@@ -406,7 +406,7 @@ Partial Public Class FMain
                 Dim nr As DataRow = dt.NewRow
                 nr.Item("Name") = row.Cells("Name").Value
                 For Each field As String In columns
-                    Dim ar As StorageDataSet.AttributeRow = Globals.StorageData.GetTable01().FindAttributeRow(CInt(row.Cells("DB ID").Value), CurrentTable.ToString, field)
+                    Dim ar As StorageDataSet.AttributeRow = Globals.StorageData.GetAttributeTable().FindAttributeRow(CInt(row.Cells("DB ID").Value), CurrentTable.ToString, field)
                     If ar IsNot Nothing Then nr.Item(field) = ar.Value
                 Next
                 dt.Rows.Add(nr)

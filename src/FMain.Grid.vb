@@ -31,7 +31,7 @@ Partial Public Class FMain
 
                 ' Extra columns follow DisplayOrder. Any column whose name contains DATE, in any
                 ' case, is typed DateTime so dates sort and display as dates.
-                For Each r As StorageDataSet.ColumnListingRow In Globals.StorageData.GetTable06().Select(String.Format(CultureInfo.CurrentCulture, "[{0}] = '{1}'", Globals.StorageData.GetTable06().GetNameColumn().ColumnName, CurrentTable.ToString), Globals.StorageData.GetTable06().GetTypeColumn().ColumnName)
+                For Each r As StorageDataSet.ColumnListingRow In Globals.StorageData.GetColumnListingTable().Select(String.Format(CultureInfo.CurrentCulture, "[{0}] = '{1}'", Globals.StorageData.GetColumnListingTable().GetNameColumn().ColumnName, CurrentTable.ToString), Globals.StorageData.GetColumnListingTable().GetTypeColumn().ColumnName)
                     If r.ColumnName.ToUpperInvariant.Contains("DATE") Then
                         dtTable.Columns.Add(r.ColumnName, GetType(DateTime))
                     Else
@@ -46,7 +46,7 @@ Partial Public Class FMain
                         ' Quotes are doubled because the text goes into a DataTable.Select
                         ' expression. Text that still makes an invalid Like pattern throws, which
                         ' turns the filter off so every row is listed.
-                        For Each a As StorageDataSet.AttributeRow In Globals.StorageData.GetTable01().Select(String.Format(CultureInfo.CurrentCulture, "Value Like '%{0}%'", txtSearch.Text.Replace("'", "''")))
+                        For Each a As StorageDataSet.AttributeRow In Globals.StorageData.GetAttributeTable().Select(String.Format(CultureInfo.CurrentCulture, "Value Like '%{0}%'", txtSearch.Text.Replace("'", "''")))
                             AttribMatch.Add(a.ItemID)
                         Next
                     Catch ex As Exception
@@ -56,14 +56,14 @@ Partial Public Class FMain
                 End If
 
                 ' Archived items are excluded unless the ShowArchivedItems setting is on.
-                For Each i As StorageDataSet.ItemRow In Globals.StorageData.GetTable03().Select(String.Format(CultureInfo.CurrentCulture, "[{0}] = '{1}' {2}", Globals.StorageData.GetTable03().SecondTextColumn.ColumnName, CurrentTable.ToString, IIf(SettingsAccessor.GetSettings().ShowArchivedItems, String.Empty, " AND [" & Globals.StorageData.GetTable03().FlagColumn.ColumnName & "] = 0").ToString))
+                For Each i As StorageDataSet.ItemRow In Globals.StorageData.GetItemTable().Select(String.Format(CultureInfo.CurrentCulture, "[{0}] = '{1}' {2}", Globals.StorageData.GetItemTable().SecondTextColumn.ColumnName, CurrentTable.ToString, IIf(SettingsAccessor.GetSettings().ShowArchivedItems, String.Empty, " AND [" & Globals.StorageData.GetItemTable().FlagColumn.ColumnName & "] = 0").ToString))
                     Dim r As DataRow = dtTable.NewRow()
                     r("DB ID") = i.ID
                     r("Name") = i.Name
                     r(ArchivedColumn) = IIf(i.Archived, ResourceStrings.GetString(618675397), i.Archived)
 
                     For Each c As DataColumn In dtTable.Columns
-                        Dim attVal As StorageDataSet.AttributeRow = Globals.StorageData.GetTable01().FindAttributeRow(i.ID, CurrentTable.ToString, c.ColumnName)
+                        Dim attVal As StorageDataSet.AttributeRow = Globals.StorageData.GetAttributeTable().FindAttributeRow(i.ID, CurrentTable.ToString, c.ColumnName)
                         If attVal IsNot Nothing = True Then
                             If c.DataType Is GetType(DateTime) Then
                                 Dim dtdate As Date
@@ -90,8 +90,8 @@ Partial Public Class FMain
                 Next
                 dtTable.AcceptChanges()
 
-                If Globals.StorageData.GetTable07().FindByKey(CurrentTable.ToString) IsNot Nothing = True Then
-                    Dim sortcolumn As String = Globals.StorageData.GetTable07().FindByKey(CurrentTable.ToString).SortedColumn
+                If Globals.StorageData.GetColumnSortTable().FindByKey(CurrentTable.ToString) IsNot Nothing = True Then
+                    Dim sortcolumn As String = Globals.StorageData.GetColumnSortTable().FindByKey(CurrentTable.ToString).SortedColumn
                     ApplySortOrder(dtTable, sortcolumn)
                 End If
 
@@ -115,17 +115,17 @@ Partial Public Class FMain
                     .ClearSelection()
                     .AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
 
-                    If Globals.StorageData.GetTable07().FindByKey(CurrentTable.ToString) IsNot Nothing = True Then
+                    If Globals.StorageData.GetColumnSortTable().FindByKey(CurrentTable.ToString) IsNot Nothing = True Then
                         Try
                             ' The rows are ordered by Sort_Order, but the glyph goes on
                             ' SortedColumn. Direction must parse as a ListSortDirection name, or
                             ' the whole step is skipped.
-                            .Sort(.Columns(SortOrderColumn), CType([Enum].Parse(GetType(ComponentModel.ListSortDirection), Globals.StorageData.GetTable07().FindByKey(CurrentTable.ToString).Direction), ComponentModel.ListSortDirection))
-                            Select Case CType([Enum].Parse(GetType(ComponentModel.ListSortDirection), Globals.StorageData.GetTable07().FindByKey(CurrentTable.ToString).Direction), ComponentModel.ListSortDirection)
+                            .Sort(.Columns(SortOrderColumn), CType([Enum].Parse(GetType(ComponentModel.ListSortDirection), Globals.StorageData.GetColumnSortTable().FindByKey(CurrentTable.ToString).Direction), ComponentModel.ListSortDirection))
+                            Select Case CType([Enum].Parse(GetType(ComponentModel.ListSortDirection), Globals.StorageData.GetColumnSortTable().FindByKey(CurrentTable.ToString).Direction), ComponentModel.ListSortDirection)
                                 Case Is = ComponentModel.ListSortDirection.Ascending
-                                    .Columns(Globals.StorageData.GetTable07().FindByKey(CurrentTable.ToString).SortedColumn).HeaderCell.SortGlyphDirection = SortOrder.Ascending
+                                    .Columns(Globals.StorageData.GetColumnSortTable().FindByKey(CurrentTable.ToString).SortedColumn).HeaderCell.SortGlyphDirection = SortOrder.Ascending
                                 Case Is = ComponentModel.ListSortDirection.Descending
-                                    .Columns(Globals.StorageData.GetTable07().FindByKey(CurrentTable.ToString).SortedColumn).HeaderCell.SortGlyphDirection = SortOrder.Descending
+                                    .Columns(Globals.StorageData.GetColumnSortTable().FindByKey(CurrentTable.ToString).SortedColumn).HeaderCell.SortGlyphDirection = SortOrder.Descending
                             End Select
                         Catch ex As Exception
                             'The column we were sorting on isn't there, so we'll simply skip it

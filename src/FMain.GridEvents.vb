@@ -78,16 +78,16 @@ Partial Class FMain
       ' Each list has at most one saved setting. An unsorted grid removes it, an existing one is
       ' updated, and otherwise a new one is added.
       If dataGridView.SortOrder = System.Windows.Forms.SortOrder.None Then
-        If Globals.StorageData.GetTable07().FindByKey(CurrentTable.ToString()) IsNot Nothing Then
-          Globals.StorageData.GetTable07().FindByKey(CurrentTable.ToString()).Delete()
+        If Globals.StorageData.GetColumnSortTable().FindByKey(CurrentTable.ToString()) IsNot Nothing Then
+          Globals.StorageData.GetColumnSortTable().FindByKey(CurrentTable.ToString()).Delete()
         End If
-      ElseIf Globals.StorageData.GetTable07().FindByKey(CurrentTable.ToString()) IsNot Nothing Then
-        Globals.StorageData.GetTable07().FindByKey(CurrentTable.ToString()).SortedColumn = .Columns(e.ColumnIndex).Name
-        Globals.StorageData.GetTable07().FindByKey(CurrentTable.ToString()).Direction = .SortOrder.ToString()
+      ElseIf Globals.StorageData.GetColumnSortTable().FindByKey(CurrentTable.ToString()) IsNot Nothing Then
+        Globals.StorageData.GetColumnSortTable().FindByKey(CurrentTable.ToString()).SortedColumn = .Columns(e.ColumnIndex).Name
+        Globals.StorageData.GetColumnSortTable().FindByKey(CurrentTable.ToString()).Direction = .SortOrder.ToString()
       Else
         ' The values go in as table name, column name and direction. Passing True accepts the new
         ' row at once.
-        Globals.StorageData.GetTable07().LoadDataRow(New String() {CurrentTable.ToString(), .Columns(e.ColumnIndex).Name, .SortOrder.ToString()}, True)
+        Globals.StorageData.GetColumnSortTable().LoadDataRow(New String() {CurrentTable.ToString(), .Columns(e.ColumnIndex).Name, .SortOrder.ToString()}, True)
       End If
       ' AcceptChanges also finalises the Delete above, so the removed setting drops out of the
       ' table.
@@ -140,14 +140,14 @@ Partial Class FMain
     ' Each lookup list is edited in place in the shared data through the same dialog, and Using
     ' disposes the dialog when it closes.
     Using dlg As New FEditTypes()
-      dlg.SetTypesTable(Globals.StorageData.GetTable09())
+      dlg.SetTypesTable(Globals.StorageData.GetListCountryOfOriginTable())
       dlg.ShowDialog()
     End Using
   End Sub
 
   Private Sub CaliberListItem_Click(sender As Object, e As EventArgs) Handles caliberListItem.Click
     Using dlg As New FEditTypes()
-      dlg.SetTypesTable(Globals.StorageData.GetTable10())
+      dlg.SetTypesTable(Globals.StorageData.GetCalibersTable())
       dlg.ShowDialog()
     End Using
   End Sub
@@ -214,21 +214,21 @@ Partial Class FMain
 
   Private Sub FirearmTypesItem_Click(sender As Object, e As EventArgs) Handles firearmTypesItem.Click
     Using dlg As New FEditTypes()
-      dlg.SetTypesTable(Globals.StorageData.GetTable08())
+      dlg.SetTypesTable(Globals.StorageData.GetFirearmTypesTable())
       dlg.ShowDialog()
     End Using
   End Sub
 
   Private Sub AccessoryTypesItem_Click(sender As Object, e As EventArgs) Handles accessoryTypesItem.Click
     Using dlg As New FEditTypes()
-      dlg.SetTypesTable(Globals.StorageData.GetTable16())
+      dlg.SetTypesTable(Globals.StorageData.GetListAccessoryTypesTable())
       dlg.ShowDialog()
     End Using
   End Sub
 
   Private Sub FirearmManufacturersItem_Click(sender As Object, e As EventArgs) Handles firearmManufacturersItem.Click
     Using dlg As New FEditTypes()
-      dlg.SetTypesTable(Globals.StorageData.GetTable15())
+      dlg.SetTypesTable(Globals.StorageData.GetFirearmManufacturersTable())
       dlg.ShowDialog()
     End Using
   End Sub

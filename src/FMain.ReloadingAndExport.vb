@@ -38,14 +38,14 @@ Partial Public Class FMain
   ''' </summary>
   Private Sub PowderTypeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PowderTypeToolStripMenuItem.Click
     Using frm As New FEditTypes()
-      frm.SetTypesTable(Globals.StorageData.GetTable28())
+      frm.SetTypesTable(Globals.StorageData.GetListPowderTypesTable())
       frm.ShowDialog()
     End Using
   End Sub
 
   Private Sub WadTypesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WadTypesToolStripMenuItem.Click
     Using frm As New FEditTypes()
-      frm.SetTypesTable(Globals.StorageData.GetTable31())
+      frm.SetTypesTable(Globals.StorageData.GetListWadManufacturersTable())
       frm.ShowDialog()
     End Using
   End Sub
@@ -79,7 +79,7 @@ Partial Public Class FMain
 
   Private Sub StockTypesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles StockTypesToolStripMenuItem.Click
     Using frm As New FEditTypes()
-      frm.SetTypesTable(Globals.StorageData.GetTable33())
+      frm.SetTypesTable(Globals.StorageData.GetListStockTypeTable())
       frm.ShowDialog()
     End Using
   End Sub
@@ -118,7 +118,7 @@ Partial Public Class FMain
         ' in tab order after the first column.
         Dim ctl As Control = frm.GetNextControl(Me, True)
         While ctl IsNot Nothing
-          If ctl.Tag IsNot Nothing AndAlso Not String.IsNullOrEmpty(ctl.Tag.ToString()) AndAlso Globals.StorageData.GetTable02().FindByKeys(CurrentTable.ToString(), ctl.Tag.ToString()) IsNot Nothing Then
+          If ctl.Tag IsNot Nothing AndAlso Not String.IsNullOrEmpty(ctl.Tag.ToString()) AndAlso Globals.StorageData.GetAttributeTypeTable().FindByKeys(CurrentTable.ToString(), ctl.Tag.ToString()) IsNot Nothing Then
             dt.Columns.Add(ctl.Tag.ToString())
             columns.Add(ctl.Tag.ToString())
           End If
@@ -134,7 +134,7 @@ Partial Public Class FMain
           For Each columnName As String In columns
             ' Each value is looked up by item ID, table type and attribute name. If an item has no
             ' such attribute, its cell is left empty.
-            Dim attribute As StorageDataSet.AttributeRow = Globals.StorageData.GetTable01().FindAttributeRow(CInt(gridRow.Cells("DB ID").Value), CurrentTable.ToString(), columnName)
+            Dim attribute As StorageDataSet.AttributeRow = Globals.StorageData.GetAttributeTable().FindAttributeRow(CInt(gridRow.Cells("DB ID").Value), CurrentTable.ToString(), columnName)
             If attribute IsNot Nothing Then
               newRow(columnName) = attribute.Value
             End If
@@ -178,7 +178,7 @@ Partial Public Class FMain
         While ctl IsNot Nothing
           ' The columns are found the same way as for the CSV export, so the report and the
           ' spreadsheet share one column order.
-          If ctl.Tag IsNot Nothing AndAlso Not String.IsNullOrEmpty(ctl.Tag.ToString()) AndAlso Globals.StorageData.GetTable02().FindByKeys(CurrentTable.ToString(), ctl.Tag.ToString()) IsNot Nothing Then
+          If ctl.Tag IsNot Nothing AndAlso Not String.IsNullOrEmpty(ctl.Tag.ToString()) AndAlso Globals.StorageData.GetAttributeTypeTable().FindByKeys(CurrentTable.ToString(), ctl.Tag.ToString()) IsNot Nothing Then
             dt.Columns.Add(ctl.Tag.ToString())
             columns.Add(ctl.Tag.ToString())
           End If
@@ -189,7 +189,7 @@ Partial Public Class FMain
         Dim newRow As DataRow = dt.NewRow()
         newRow("Name") = gridRow.Cells("Name").Value
         For Each columnName As String In columns
-          Dim attribute As StorageDataSet.AttributeRow = Globals.StorageData.GetTable01().FindAttributeRow(CInt(gridRow.Cells("DB ID").Value), CurrentTable.ToString(), columnName)
+          Dim attribute As StorageDataSet.AttributeRow = Globals.StorageData.GetAttributeTable().FindAttributeRow(CInt(gridRow.Cells("DB ID").Value), CurrentTable.ToString(), columnName)
           If attribute IsNot Nothing Then
             newRow(columnName) = attribute.Value
           End If
@@ -207,7 +207,7 @@ Partial Public Class FMain
 
   Private Sub LubeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LubeToolStripMenuItem.Click
     Using frm As New FEditTypes()
-      frm.SetTypesTable(Globals.StorageData.GetTable36())
+      frm.SetTypesTable(Globals.StorageData.GetListLubesTable())
       frm.ShowDialog()
     End Using
   End Sub

@@ -50,7 +50,7 @@ Partial Class FMain
     ''' </summary>
     Private Sub storageLocationsItem_Click(sender As Object, e As EventArgs) Handles storageLocationsItem.Click
         Using dlg As New FEditTypes()
-            dlg.SetTypesTable(Globals.StorageData.GetTable13())
+            dlg.SetTypesTable(Globals.StorageData.GetListStorageLocationTable())
             dlg.ShowDialog()
         End Using
     End Sub
@@ -120,14 +120,14 @@ Partial Class FMain
 
     Private Sub maintenanceTypesItem_Click(sender As Object, e As EventArgs) Handles maintenanceTypesItem.Click
         Using dlg As New FEditTypes()
-            dlg.SetTypesTable(Globals.StorageData.GetTable20())
+            dlg.SetTypesTable(Globals.StorageData.GetListMaintenanceTypesTable())
             dlg.ShowDialog()
         End Using
     End Sub
 
     Private Sub peopleItem_Click(sender As Object, e As EventArgs) Handles peopleItem.Click
         Using dlg As New FEditTypes()
-            dlg.SetTypesTable(Globals.StorageData.GetTable21())
+            dlg.SetTypesTable(Globals.StorageData.GetPeopleTable())
             dlg.ShowDialog()
         End Using
     End Sub
@@ -146,14 +146,14 @@ Partial Class FMain
 
     Private Sub directionsItem_Click(sender As Object, e As EventArgs) Handles directionsItem.Click
         Using dlg As New FEditTypes()
-            dlg.SetTypesTable(Globals.StorageData.GetTable23())
+            dlg.SetTypesTable(Globals.StorageData.GetListDirectionTable())
             dlg.ShowDialog()
         End Using
     End Sub
 
     Private Sub lightConditionsItem_Click(sender As Object, e As EventArgs) Handles lightConditionsItem.Click
         Using dlg As New FEditTypes()
-            dlg.SetTypesTable(Globals.StorageData.GetTable22())
+            dlg.SetTypesTable(Globals.StorageData.GetLightConditionsTable())
             dlg.ShowDialog()
         End Using
     End Sub
@@ -188,14 +188,14 @@ Partial Class FMain
 
     Private Sub rankingsItem_Click(sender As Object, e As EventArgs) Handles rankingsItem.Click
         Using dlg As New FEditTypes()
-            dlg.SetTypesTable(Globals.StorageData.GetTable26())
+            dlg.SetTypesTable(Globals.StorageData.GetListRankingTypesTable())
             dlg.ShowDialog()
         End Using
     End Sub
 
     Private Sub bulletManufacturerItem_Click(sender As Object, e As EventArgs) Handles bulletManufacturerItem.Click
         Using dlg As New FEditTypes()
-            dlg.SetTypesTable(Globals.StorageData.GetTable27())
+            dlg.SetTypesTable(Globals.StorageData.GetListBulletManufacturersTable())
             dlg.ShowDialog()
         End Using
     End Sub

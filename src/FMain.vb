@@ -11,8 +11,8 @@ Partial Public Class FMain
     Private WithEvents _clearSearchTimer As New System.Windows.Forms.Timer()
     Private _selectedIndex As Integer = -1
     ' The shipped attribute types and item types, named like the default lists RegisterTables loads.
-    Private ReadOnly BulletSizeFile As String = System.IO.Path.ChangeExtension(Globals.StorageData.GetTable02().TableName, ResourceStrings.aap(618664502))
-    Private ReadOnly CaseLengthFile As String = System.IO.Path.ChangeExtension(Globals.StorageData.GetTable04().TableName, ResourceStrings.aap(618664502))
+    Private ReadOnly BulletSizeFile As String = System.IO.Path.ChangeExtension(Globals.StorageData.GetAttributeTypeTable().TableName, ResourceStrings.aap(618664502))
+    Private ReadOnly CaseLengthFile As String = System.IO.Path.ChangeExtension(Globals.StorageData.GetItemTypeTable().TableName, ResourceStrings.aap(618664502))
     ' Selects the attributes of one item; {0} is its id.
     Private Const CurrentItemCondition As String = "ItemID = {0}"
     ' File name of the automatic backup; {0} is the date.
@@ -85,8 +85,8 @@ Partial Public Class FMain
         BriteRenApp.LogMessage(Me.Name, "OnStart Created", "Parent", Globals.StorageData.GetTables().Count.ToString)
 
         BriteRenApp.LogMessage(Me.Name, "OnStart Load Defaults")
-        DataTableLoader.FillRowsFromResource(Globals.StorageData.GetTable02(), BulletSizeFile)
-        DataTableLoader.FillRowsFromResource(Globals.StorageData.GetTable04(), CaseLengthFile)
+        DataTableLoader.FillRowsFromResource(Globals.StorageData.GetAttributeTypeTable(), BulletSizeFile)
+        DataTableLoader.FillRowsFromResource(Globals.StorageData.GetItemTypeTable(), CaseLengthFile)
         DataTableLoader.RegisterTables()
 
         BriteRenApp.LogMessage(Me.Name, "OnStart Load Complete")
@@ -101,7 +101,7 @@ Partial Public Class FMain
                 End Select
             End If
         Next
-        Globals.StorageData.GetTable25().DefaultView.Sort = sConst.cField_Data_Name
+        Globals.StorageData.GetListLocationsTable().DefaultView.Sort = sConst.cField_Data_Name
         BriteRenApp.LogMessage(Me.Name, "OnStart Grid Layout")
         If String.IsNullOrEmpty(SettingsAccessor.GetSettings().LastMenu) = False Then
             Try
@@ -189,7 +189,7 @@ Partial Public Class FMain
                     Next
                     ' Any folder whose number has no row in table 03 is removed as a whole,
                     ' including files kept above.
-                    If (Globals.StorageData.GetTable03().FindByID(CInt(c))) Is Nothing Then
+                    If (Globals.StorageData.GetItemTable().FindByID(CInt(c))) Is Nothing Then
                         Globals.Storage.DeleteDirectoryRecursive(c)
                     End If
                 Catch Ex As Exception

@@ -46,9 +46,9 @@ Public Class FMaintenance
     ''' </summary>
     Private Sub BindLists()
         With Globals.StorageData
-            ItemEditor.BindList(cboMaintenanceType, .GetTable20())
-            ItemEditor.BindList(cboPerformedBy, .GetTable21())
-            cboAssociatedWithFirearm.DataSource = .GetTable03().Select(String.Format("[{0}]='firearm'", .GetTable03().SecondTextColumn.ColumnName))
+            ItemEditor.BindList(cboMaintenanceType, .GetListMaintenanceTypesTable())
+            ItemEditor.BindList(cboPerformedBy, .GetPeopleTable())
+            cboAssociatedWithFirearm.DataSource = .GetItemTable().Select(String.Format("[{0}]='firearm'", .GetItemTable().SecondTextColumn.ColumnName))
             cboAssociatedWithFirearm.DisplayMember = "Name"
             cboAssociatedWithFirearm.ValueMember = "ID"
         End With
@@ -60,8 +60,8 @@ Public Class FMaintenance
     ''' the stored name, which may be out of date after the firearm was renamed.
     ''' </summary>
     Private Sub LoadFirearmLink(ByVal id As Integer)
-        For Each drRelationship As StorageDataSet.ItemRelationshipRow In Globals.StorageData.GetTable05().Select(LinkFilter(id))
-            Dim drFirearm As StorageDataSet.ItemRow = Globals.StorageData.GetTable03().FindByID(drRelationship.ID)
+        For Each drRelationship As StorageDataSet.ItemRelationshipRow In Globals.StorageData.GetItemRelationshipTable().Select(LinkFilter(id))
+            Dim drFirearm As StorageDataSet.ItemRow = Globals.StorageData.GetItemTable().FindByID(drRelationship.ID)
             If drFirearm IsNot Nothing AndAlso Me.cboAssociatedWithFirearm.Items.Contains(drFirearm) Then Me.cboAssociatedWithFirearm.SelectedItem = drFirearm
         Next
     End Sub
@@ -71,12 +71,12 @@ Public Class FMaintenance
     ''' gets a new one. FMain deletes a firearm's maintenance through these rows.
     ''' </summary>
     Private Sub SaveFirearmLink(ByVal id As Integer)
-        For Each drRelationship As StorageDataSet.ItemRelationshipRow In Globals.StorageData.GetTable05().Select(LinkFilter(id))
-            Globals.StorageData.GetTable05().RemoveItemRelationshipRow(drRelationship)
+        For Each drRelationship As StorageDataSet.ItemRelationshipRow In Globals.StorageData.GetItemRelationshipTable().Select(LinkFilter(id))
+            Globals.StorageData.GetItemRelationshipTable().RemoveItemRelationshipRow(drRelationship)
         Next
         Dim drFirearm As StorageDataSet.ItemRow = SelectedFirearm()
         If drFirearm IsNot Nothing Then
-            Globals.StorageData.GetTable05().LoadDataRow(New Object() {drFirearm.ID, id, Globals.tabletype.maintenance.ToString}, LoadOption.OverwriteChanges)
+            Globals.StorageData.GetItemRelationshipTable().LoadDataRow(New Object() {drFirearm.ID, id, Globals.tabletype.maintenance.ToString}, LoadOption.OverwriteChanges)
         End If
     End Sub
 
@@ -84,7 +84,7 @@ Public Class FMaintenance
     ''' Selects the relationship rows that tie the record with this id to its firearm.
     ''' </summary>
     Private Shared Function LinkFilter(ByVal id As Integer) As String
-        With Globals.StorageData.GetTable05()
+        With Globals.StorageData.GetItemRelationshipTable()
             Return String.Format(Globalization.CultureInfo.InvariantCulture, "[{0}]={1} AND [{2}]='{3}'", .ItemTypeIdColumn.ColumnName, id, .LabelColumn.ColumnName, Globals.tabletype.maintenance.ToString)
         End With
     End Function

@@ -35,7 +35,7 @@ Public Class FTarget
             For Each oControl As Control In SearchInControls(Me)
                 If oControl.Tag IsNot Nothing Then
                     Dim strTag As String = oControl.Tag.ToString
-                    Dim dr As StorageDataSet.AttributeTypeRow = Globals.StorageData.GetTable02().FindByKeys(ItemType.ToString, strTag)
+                    Dim dr As StorageDataSet.AttributeTypeRow = Globals.StorageData.GetAttributeTypeTable().FindByKeys(ItemType.ToString, strTag)
                     If dr IsNot Nothing Then Me.ToolTip1.SetToolTip(oControl, dr.ToolTip)
                 End If
                 ' This is an exact type test, so controls derived from ComboBox are skipped.
@@ -49,25 +49,25 @@ Public Class FTarget
             Next
 
             With Globals.StorageData
-                cboAssociatedWithFirearm.DataSource = .GetTable03().Select(String.Format("[{0}]='firearm'", .GetTable03().SecondTextColumn.ColumnName))
+                cboAssociatedWithFirearm.DataSource = .GetItemTable().Select(String.Format("[{0}]='firearm'", .GetItemTable().SecondTextColumn.ColumnName))
                 cboAssociatedWithFirearm.DisplayMember = "Name"
                 cboAssociatedWithFirearm.ValueMember = "ID"
-                cboAssociatedWithAmmo.DataSource = .GetTable03().Select(String.Format("[{0}]='ammunition'", .GetTable03().SecondTextColumn.ColumnName))
+                cboAssociatedWithAmmo.DataSource = .GetItemTable().Select(String.Format("[{0}]='ammunition'", .GetItemTable().SecondTextColumn.ColumnName))
                 cboAssociatedWithAmmo.DisplayMember = "Name"
                 cboAssociatedWithAmmo.ValueMember = "ID"
-                clbAccessories.DataSource = .GetTable03().Select(String.Format("[{0}]='accessory'", .GetTable03().SecondTextColumn.ColumnName))
+                clbAccessories.DataSource = .GetItemTable().Select(String.Format("[{0}]='accessory'", .GetItemTable().SecondTextColumn.ColumnName))
                 clbAccessories.DisplayMember = "Name"
                 clbAccessories.ValueMember = "ID"
-                cboAssignedTo.DataSource = .GetTable21()
+                cboAssignedTo.DataSource = .GetPeopleTable()
                 ' Each direction combo gets its own DataView of the same table. Binding both to
                 ' the table itself would share one currency manager, so choosing a firing
                 ' direction would also change the wind direction.
-                cboFiringDirection.DataSource = New DataView(.GetTable23())
-                cboLight.DataSource = .GetTable22()
-                cboWindDirection.DataSource = New DataView(.GetTable23())
-                cboTargetType.DataSource = .GetTable24()
-                cboLocation.DataSource = .GetTable25()
-                cboRanking.DataSource = .GetTable26()
+                cboFiringDirection.DataSource = New DataView(.GetListDirectionTable())
+                cboLight.DataSource = .GetLightConditionsTable()
+                cboWindDirection.DataSource = New DataView(.GetListDirectionTable())
+                cboTargetType.DataSource = .GetListTargetTypesTable()
+                cboLocation.DataSource = .GetListLocationsTable()
+                cboRanking.DataSource = .GetListRankingTypesTable()
             End With
             ' Binding a DataSource selects the first row, so the selection is cleared again after
             ' binding. Autocomplete is switched off only while a list is open and restored to
@@ -125,18 +125,18 @@ Public Class FTarget
     End Sub
 
     Private Function LoadProperties() As Dictionary(Of String, String)
-        Dim drItem As StorageDataSet.ItemRow = Globals.StorageData.GetTable03().FindByID(ItemID)
+        Dim drItem As StorageDataSet.ItemRow = Globals.StorageData.GetItemTable().FindByID(ItemID)
         ' The name is stored on the item row, not as an attribute.
         Me.txtName.Text = drItem.Name 'Get the name
         Dim dAttributes As New Dictionary(Of String, String)
         'Get the attributes
-        For Each drAttribute As StorageDataSet.AttributeRow In Globals.StorageData.GetTable01().Select(String.Format(Globalization.CultureInfo.CurrentCulture, "ItemID={0}", drItem.ID))
+        For Each drAttribute As StorageDataSet.AttributeRow In Globals.StorageData.GetAttributeTable().Select(String.Format(Globalization.CultureInfo.CurrentCulture, "ItemID={0}", drItem.ID))
             ' Add throws if the same attribute type appears twice for one item.
             dAttributes.Add(drAttribute.AttributeType, drAttribute.Value)
         Next
         'Get the member ammunition, firearm, accessories.
-        For Each drRelationship As StorageDataSet.ItemRelationshipRow In Globals.StorageData.GetTable05().Select(String.Format(Globalization.CultureInfo.CurrentCulture, "ItemID={0}", drItem.ID))
-            Dim drItemRow As StorageDataSet.ItemRow = Globals.StorageData.GetTable03().FindByID(drRelationship.ChildID)
+        For Each drRelationship As StorageDataSet.ItemRelationshipRow In Globals.StorageData.GetItemRelationshipTable().Select(String.Format(Globalization.CultureInfo.CurrentCulture, "ItemID={0}", drItem.ID))
+            Dim drItemRow As StorageDataSet.ItemRow = Globals.StorageData.GetItemTable().FindByID(drRelationship.ChildID)
             Select Case drRelationship.ChildItemType
                 Case Globals.tabletype.firearm.ToString
                     If Me.cboAssociatedWithFirearm.Items.Contains(drItemRow.Name) Then
@@ -165,35 +165,35 @@ Public Class FTarget
         'Save this item into the basic items table if necessary
         If ItemID = 0 Then
             'This is a new item
-            ItemID = CType(Globals.StorageData.GetTable03().LoadDataRow(New Object() {Nothing, Me.txtName.Text, ItemType.ToString}, True)(Globals.StorageData.GetTable03().IdColumn), Integer)
+            ItemID = CType(Globals.StorageData.GetItemTable().LoadDataRow(New Object() {Nothing, Me.txtName.Text, ItemType.ToString}, True)(Globals.StorageData.GetItemTable().IdColumn), Integer)
             BriteRenApp.LogMessage("New target", Id.ToString(Globalization.CultureInfo.InvariantCulture))
             ' Files added before the first save went to the strip's page 0; they move to the new id.
             Globals.Storage.RenameDirectory("0", Id.ToString(Globalization.CultureInfo.InvariantCulture))
         Else
             'old item
-            Globals.StorageData.GetTable03().FindByID(ItemID).Name = Me.txtName.Text
+            Globals.StorageData.GetItemTable().FindByID(ItemID).Name = Me.txtName.Text
         End If
 
         'Update the item relationships table
-        Dim irs As DataRow() = Globals.StorageData.GetTable05().Select(String.Format(Globalization.CultureInfo.CurrentCulture, "ItemID={0}", ItemID))
+        Dim irs As DataRow() = Globals.StorageData.GetItemRelationshipTable().Select(String.Format(Globalization.CultureInfo.CurrentCulture, "ItemID={0}", ItemID))
         ' All links for this item are removed and rebuilt from the form, so an accessory that has
         ' been unchecked loses its link.
         For i As Integer = 0 To irs.Length - 1
             Dim dr As StorageDataSet.ItemRelationshipRow = CType(irs(i), StorageDataSet.ItemRelationshipRow)
-            Globals.StorageData.GetTable05().RemoveItemRelationshipRow(dr)
+            Globals.StorageData.GetItemRelationshipTable().RemoveItemRelationshipRow(dr)
         Next
         ' SelectedValue is set only when the text matches a list entry. Free text that matches no
         ' entry is saved as an attribute but creates no link.
         If Not String.IsNullOrEmpty(cboAssociatedWithFirearm.Text) And cboAssociatedWithFirearm.SelectedValue IsNot Nothing Then
-            Globals.StorageData.GetTable05().LoadDataRow(New Object() {Me.ItemID, cboAssociatedWithFirearm.SelectedValue, Globals.tabletype.firearm.ToString}, LoadOption.OverwriteChanges)
+            Globals.StorageData.GetItemRelationshipTable().LoadDataRow(New Object() {Me.ItemID, cboAssociatedWithFirearm.SelectedValue, Globals.tabletype.firearm.ToString}, LoadOption.OverwriteChanges)
         End If
         If Not String.IsNullOrEmpty(cboAssociatedWithAmmo.Text) And cboAssociatedWithAmmo.SelectedValue IsNot Nothing Then
-            Globals.StorageData.GetTable05().LoadDataRow(New Object() {Me.ItemID, cboAssociatedWithAmmo.SelectedValue, Globals.tabletype.ammunition.ToString}, LoadOption.OverwriteChanges)
+            Globals.StorageData.GetItemRelationshipTable().LoadDataRow(New Object() {Me.ItemID, cboAssociatedWithAmmo.SelectedValue, Globals.tabletype.ammunition.ToString}, LoadOption.OverwriteChanges)
         End If
 
         If clbAccessories.CheckedItems.Count > 0 Then
             For Each drItemRow As StorageDataSet.ItemRow In clbAccessories.CheckedItems
-                Globals.StorageData.GetTable05().LoadDataRow(New Object() {Me.ItemID, drItemRow.ID, Globals.tabletype.accessory.ToString}, LoadOption.OverwriteChanges)
+                Globals.StorageData.GetItemRelationshipTable().LoadDataRow(New Object() {Me.ItemID, drItemRow.ID, Globals.tabletype.accessory.ToString}, LoadOption.OverwriteChanges)
             Next
         End If
 
@@ -202,9 +202,9 @@ Public Class FTarget
             If oControl.Tag IsNot Nothing AndAlso Not String.IsNullOrEmpty(oControl.Tag.ToString) Then
                 Dim strName As String = oControl.Tag.ToString
                 Dim strValue As String = oControl.Text
-                Dim attributes As StorageDataSet.AttributeTypeRow = Globals.StorageData.GetTable02().FindByKeys(ItemType.ToString, strName)
+                Dim attributes As StorageDataSet.AttributeTypeRow = Globals.StorageData.GetAttributeTypeTable().FindByKeys(ItemType.ToString, strName)
                 If attributes IsNot Nothing Then
-                    Dim attr As StorageDataSet.AttributeRow = Globals.StorageData.GetTable01().FindAttributeRow(ItemID, ItemType.ToString, strName)
+                    Dim attr As StorageDataSet.AttributeRow = Globals.StorageData.GetAttributeTable().FindAttributeRow(ItemID, ItemType.ToString, strName)
                     If attr IsNot Nothing Then
                         ' A blank or whitespace-only value removes an attribute that is already
                         ' stored.
@@ -214,7 +214,7 @@ Public Class FTarget
                             attr.Value = strValue
                         End If
                     ElseIf Not String.IsNullOrEmpty(strValue.Trim) Then
-                        Globals.StorageData.GetTable01().LoadDataRow(New Object() {ItemID, ItemType.ToString, strName, strValue}, True)
+                        Globals.StorageData.GetAttributeTable().LoadDataRow(New Object() {ItemID, ItemType.ToString, strName, strValue}, True)
                     End If
                     If oControl.GetType Is GetType(ComboBox) Then
                         Dim cboBox As ComboBox = CType(oControl, ComboBox)
@@ -297,7 +297,7 @@ Public Class FTarget
             ' become columns, and each tag must be unique or Columns.Add throws.
             Dim txtBox As Control = Me.GetNextControl(Me, True)
             Do While txtBox IsNot Nothing
-                If txtBox.Tag IsNot Nothing AndAlso Not String.IsNullOrEmpty(txtBox.Tag.ToString) AndAlso Globals.StorageData.GetTable02().FindByKeys(ItemType.ToString, txtBox.Tag.ToString) IsNot Nothing Then
+                If txtBox.Tag IsNot Nothing AndAlso Not String.IsNullOrEmpty(txtBox.Tag.ToString) AndAlso Globals.StorageData.GetAttributeTypeTable().FindByKeys(ItemType.ToString, txtBox.Tag.ToString) IsNot Nothing Then
                     dt.Columns.Add(txtBox.Tag.ToString)
                     dr.Item(txtBox.Tag.ToString) = txtBox.Text
                 End If

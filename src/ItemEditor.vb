@@ -37,7 +37,7 @@ Friend NotInheritable Class ItemEditor
         Using New WaitCursorScope(form)
             For Each oControl As Control In SearchInControls(form)
                 If oControl.Tag IsNot Nothing Then
-                    Dim dr As StorageDataSet.AttributeTypeRow = Globals.StorageData.GetTable02().FindByKeys(itemType.ToString, oControl.Tag.ToString)
+                    Dim dr As StorageDataSet.AttributeTypeRow = Globals.StorageData.GetAttributeTypeTable().FindByKeys(itemType.ToString, oControl.Tag.ToString)
                     If dr IsNot Nothing Then toolTip.SetToolTip(oControl, dr.ToolTip)
                 End If
                 If oControl.GetType Is GetType(ComboBox) Then
@@ -100,11 +100,11 @@ Friend NotInheritable Class ItemEditor
     End Sub
 
     Private Shared Function LoadProperties(ByVal itemId As Integer, ByVal nameBox As TextBox) As Dictionary(Of String, String)
-        Dim drItem As StorageDataSet.ItemRow = Globals.StorageData.GetTable03().FindByID(itemId)
+        Dim drItem As StorageDataSet.ItemRow = Globals.StorageData.GetItemTable().FindByID(itemId)
         ' The name is stored on the item row, not as an attribute.
         nameBox.Text = drItem.Name
         Dim dAttributes As New Dictionary(Of String, String)
-        For Each drAttribute As StorageDataSet.AttributeRow In Globals.StorageData.GetTable01().Select(String.Format(Globalization.CultureInfo.InvariantCulture, "ItemID={0}", drItem.ID))
+        For Each drAttribute As StorageDataSet.AttributeRow In Globals.StorageData.GetAttributeTable().Select(String.Format(Globalization.CultureInfo.InvariantCulture, "ItemID={0}", drItem.ID))
             dAttributes(drAttribute.AttributeType) = drAttribute.Value
         Next
         Return dAttributes
@@ -132,13 +132,13 @@ Friend NotInheritable Class ItemEditor
     Private Shared Sub SaveInfo(ByVal form As Form, ByVal itemType As Globals.tabletype, ByRef itemId As Integer, ByVal nameBox As TextBox, ByVal saveLinks As Action(Of Integer))
         If itemId = 0 Then
             'This is a new item
-            itemId = CType(Globals.StorageData.GetTable03().LoadDataRow(New Object() {Nothing, nameBox.Text, itemType.ToString}, True)(Globals.StorageData.GetTable03().IdColumn), Integer)
+            itemId = CType(Globals.StorageData.GetItemTable().LoadDataRow(New Object() {Nothing, nameBox.Text, itemType.ToString}, True)(Globals.StorageData.GetItemTable().IdColumn), Integer)
             ' For example "New accessory".
             BriteRenApp.LogMessage("New " & itemType.ToString, itemId.ToString(Globalization.CultureInfo.InvariantCulture))
             ' Files added before the first save went to the strip's page 0; they move to the new id.
             Globals.Storage.RenameDirectory("0", itemId.ToString(Globalization.CultureInfo.InvariantCulture))
         Else
-            Globals.StorageData.GetTable03().FindByID(itemId).Name = nameBox.Text
+            Globals.StorageData.GetItemTable().FindByID(itemId).Name = nameBox.Text
         End If
         If saveLinks IsNot Nothing Then saveLinks(itemId)
 
@@ -149,15 +149,15 @@ Friend NotInheritable Class ItemEditor
                 Dim strValue As String = oControl.Text
                 ' Only tags with an attribute type for this kind are stored; the lookup buttons'
                 ' Tags name a control and are skipped here.
-                If Globals.StorageData.GetTable02().FindByKeys(itemType.ToString, strName) IsNot Nothing Then
-                    Dim attr As StorageDataSet.AttributeRow = Globals.StorageData.GetTable01().FindAttributeRow(itemId, itemType.ToString, strName)
+                If Globals.StorageData.GetAttributeTypeTable().FindByKeys(itemType.ToString, strName) IsNot Nothing Then
+                    Dim attr As StorageDataSet.AttributeRow = Globals.StorageData.GetAttributeTable().FindAttributeRow(itemId, itemType.ToString, strName)
                     If String.IsNullOrEmpty(strValue.Trim) Then
                         ' A blank value removes an attribute that is already stored.
                         If attr IsNot Nothing Then attr.Delete()
                     ElseIf attr IsNot Nothing Then
                         attr.Value = strValue
                     Else
-                        Globals.StorageData.GetTable01().LoadDataRow(New Object() {itemId, itemType.ToString, strName, strValue}, True)
+                        Globals.StorageData.GetAttributeTable().LoadDataRow(New Object() {itemId, itemType.ToString, strName, strValue}, True)
                     End If
                     ' A value typed into a list combo is added to that list for next time.
                     If oControl.GetType Is GetType(ComboBox) Then
@@ -185,7 +185,7 @@ Friend NotInheritable Class ItemEditor
             ' become columns.
             Dim ctl As Control = form.GetNextControl(form, True)
             Do While ctl IsNot Nothing
-                If ctl.Tag IsNot Nothing AndAlso Not String.IsNullOrEmpty(ctl.Tag.ToString) AndAlso Globals.StorageData.GetTable02().FindByKeys(itemType.ToString, ctl.Tag.ToString) IsNot Nothing Then
+                If ctl.Tag IsNot Nothing AndAlso Not String.IsNullOrEmpty(ctl.Tag.ToString) AndAlso Globals.StorageData.GetAttributeTypeTable().FindByKeys(itemType.ToString, ctl.Tag.ToString) IsNot Nothing Then
                     dt.Columns.Add(ctl.Tag.ToString)
                     dr.Item(ctl.Tag.ToString) = ctl.Text
                 End If

@@ -84,7 +84,7 @@ Partial Public NotInheritable Class StorageDataSet
     
     Private _table36 As ListLubesDataTable
     
-    Private _table37 As StorageTable37
+    Private _table37 As TableListingDataTable
     
     Private _relation01 As Global.System.Data.DataRelation
     
@@ -246,7 +246,7 @@ Partial Public NotInheritable Class StorageDataSet
                 MyBase.Tables.Add(New ListLubesDataTable(ds.Tables(ResourceLookup.GetString(618686141))))
             End If
             If (Not (ds.Tables(ResourceLookup.GetString(618685922))) Is Nothing) Then
-                MyBase.Tables.Add(New StorageTable37(ds.Tables(ResourceLookup.GetString(618685922))))
+                MyBase.Tables.Add(New TableListingDataTable(ds.Tables(ResourceLookup.GetString(618685922))))
             End If
             Me.DataSetName = ds.DataSetName
             Me.Prefix = ds.Prefix
@@ -265,151 +265,151 @@ Partial Public NotInheritable Class StorageDataSet
         AddHandler Me.GetRelations().CollectionChanged, schemaChangedHandler
     End Sub
     
-    Public Function GetTable01() As AttributeDataTable
+    Public Function GetAttributeTable() As AttributeDataTable
         Return Me._table01
     End Function
     
-    Public Function GetTable02() As AttributeTypeDataTable
+    Public Function GetAttributeTypeTable() As AttributeTypeDataTable
         Return Me._table02
     End Function
     
-    Public Function GetTable03() As ItemDataTable
+    Public Function GetItemTable() As ItemDataTable
         Return Me._table03
     End Function
     
-    Public Function GetTable04() As ItemTypeDataTable
+    Public Function GetItemTypeTable() As ItemTypeDataTable
         Return Me._table04
     End Function
     
-    Public Function GetTable05() As ItemRelationshipDataTable
+    Public Function GetItemRelationshipTable() As ItemRelationshipDataTable
         Return Me._table05
     End Function
     
-    Public Function GetTable06() As ColumnListingDataTable
+    Public Function GetColumnListingTable() As ColumnListingDataTable
         Return Me._table06
     End Function
     
-    Public Function GetTable07() As ColumnSortDataTable
+    Public Function GetColumnSortTable() As ColumnSortDataTable
         Return Me._table07
     End Function
     
-    Public Function GetTable08() As FirearmTypesDataTable
+    Public Function GetFirearmTypesTable() As FirearmTypesDataTable
         Return Me._table08
     End Function
     
-    Public Function GetTable09() As ListCountryOfOriginDataTable
+    Public Function GetListCountryOfOriginTable() As ListCountryOfOriginDataTable
         Return Me._table09
     End Function
     
-    Public Function GetTable10() As CalibersTable
+    Public Function GetCalibersTable() As CalibersTable
         Return Me._table10
     End Function
     
-    Public Function GetTable11() As AmmunitionTypesTable
+    Public Function GetAmmunitionTypesTable() As AmmunitionTypesTable
         Return Me._table11
     End Function
     
-    Public Function GetTable12() As FinishTypesTable
+    Public Function GetFinishTypesTable() As FinishTypesTable
         Return Me._table12
     End Function
     
-    Public Function GetTable13() As ListStorageLocationDataTable
+    Public Function GetListStorageLocationTable() As ListStorageLocationDataTable
         Return Me._table13
     End Function
     
-    Public Function GetTable14() As SightTypesDataTable
+    Public Function GetSightTypesTable() As SightTypesDataTable
         Return Me._table14
     End Function
     
-    Public Function GetTable15() As FirearmManufacturersDataTable
+    Public Function GetFirearmManufacturersTable() As FirearmManufacturersDataTable
         Return Me._table15
     End Function
     
-    Public Function GetTable16() As ListAccessoryTypesDataTable
+    Public Function GetListAccessoryTypesTable() As ListAccessoryTypesDataTable
         Return Me._table16
     End Function
     
-    Public Function GetTable17() As AccessoryManufacturersTable
+    Public Function GetAccessoryManufacturersTable() As AccessoryManufacturersTable
         Return Me._table17
     End Function
     
-    Public Function GetTable18() As ConditionsTable
+    Public Function GetConditionsTable() As ConditionsTable
         Return Me._table18
     End Function
     
-    Public Function GetTable19() As ListAmmunitionManufacturersDataTable
+    Public Function GetListAmmunitionManufacturersTable() As ListAmmunitionManufacturersDataTable
         Return Me._table19
     End Function
     
-    Public Function GetTable20() As ListMaintenanceTypesDataTable
+    Public Function GetListMaintenanceTypesTable() As ListMaintenanceTypesDataTable
         Return Me._table20
     End Function
     
-    Public Function GetTable21() As PeopleTable
+    Public Function GetPeopleTable() As PeopleTable
         Return Me._table21
     End Function
     
-    Public Function GetTable22() As LightConditionsTable
+    Public Function GetLightConditionsTable() As LightConditionsTable
         Return Me._table22
     End Function
     
-    Public Function GetTable23() As ListDirectionDataTable
+    Public Function GetListDirectionTable() As ListDirectionDataTable
         Return Me._table23
     End Function
     
-    Public Function GetTable24() As ListTargetTypesTable
+    Public Function GetListTargetTypesTable() As ListTargetTypesTable
         Return Me._table24
     End Function
     
-    Public Function GetTable25() As ListLocationsDataTable
+    Public Function GetListLocationsTable() As ListLocationsDataTable
         Return Me._table25
     End Function
     
-    Public Function GetTable26() As ListRankingTypesDataTable
+    Public Function GetListRankingTypesTable() As ListRankingTypesDataTable
         Return Me._table26
     End Function
     
-    Public Function GetTable27() As ListBulletManufacturersDataTable
+    Public Function GetListBulletManufacturersTable() As ListBulletManufacturersDataTable
         Return Me._table27
     End Function
     
-    Public Function GetTable28() As ListPowderTypesDataTable
+    Public Function GetListPowderTypesTable() As ListPowderTypesDataTable
         Return Me._table28
     End Function
     
-    Public Function GetTable29() As ListPrimerTypesDataTable
+    Public Function GetListPrimerTypesTable() As ListPrimerTypesDataTable
         Return Me._table29
     End Function
     
-    Public Function GetTable30() As ListCaseTypesDataTable
+    Public Function GetListCaseTypesTable() As ListCaseTypesDataTable
         Return Me._table30
     End Function
     
-    Public Function GetTable31() As ListWadManufacturersDataTable
+    Public Function GetListWadManufacturersTable() As ListWadManufacturersDataTable
         Return Me._table31
     End Function
     
-    Public Function GetTable32() As DataSetSchemaTable
+    Public Function GetDataSetSchemaTable() As DataSetSchemaTable
         Return Me._table32
     End Function
     
-    Public Function GetTable33() As ListStockTypeTable
+    Public Function GetListStockTypeTable() As ListStockTypeTable
         Return Me._table33
     End Function
     
-    Public Function GetTable34() As ListBrassManufacturersDataTable
+    Public Function GetListBrassManufacturersTable() As ListBrassManufacturersDataTable
         Return Me._table34
     End Function
     
-    Public Function GetTable35() As ListMiscReloadingManufacturersDataTable
+    Public Function GetListMiscReloadingManufacturersTable() As ListMiscReloadingManufacturersDataTable
         Return Me._table35
     End Function
     
-    Public Function GetTable36() As ListLubesDataTable
+    Public Function GetListLubesTable() As ListLubesDataTable
         Return Me._table36
     End Function
     
-    Public Function GetTable37() As StorageTable37
+    Public Function GetTableListingTable() As TableListingDataTable
         Return Me._table37
     End Function
     
@@ -579,7 +579,7 @@ Partial Public NotInheritable Class StorageDataSet
                 MyBase.Tables.Add(New ListLubesDataTable(ds.Tables(ResourceLookup.GetString(618686141))))
             End If
             If (Not (ds.Tables(ResourceLookup.GetString(618685922))) Is Nothing) Then
-                MyBase.Tables.Add(New StorageTable37(ds.Tables(ResourceLookup.GetString(618685922))))
+                MyBase.Tables.Add(New TableListingDataTable(ds.Tables(ResourceLookup.GetString(618685922))))
             End If
             Me.DataSetName = ds.DataSetName
             Me.Prefix = ds.Prefix
@@ -829,7 +829,7 @@ Partial Public NotInheritable Class StorageDataSet
                 Me._table36.InitVars
             End If
         End If
-        Me._table37 = CType(MyBase.Tables(ResourceLookup.GetString(618685922)),StorageTable37)
+        Me._table37 = CType(MyBase.Tables(ResourceLookup.GetString(618685922)),TableListingDataTable)
         If (initTable = true) Then
             If (Not (Me._table37) Is Nothing) Then
                 Me._table37.BindColumns
@@ -929,7 +929,7 @@ Partial Public NotInheritable Class StorageDataSet
         Me.Tables.Add(Me._table35)
         Me._table36 = New ListLubesDataTable()
         Me.Tables.Add(Me._table36)
-        Me._table37 = New StorageTable37()
+        Me._table37 = New TableListingDataTable()
         Me.Tables.Add(Me._table37)
         Me._relation01 = New Global.System.Data.DataRelation("RelationMaintenanceTypesSentFirearmsMaintenance", New Global.System.Data.DataColumn() {Me._table02.GetItemColumn(), Me._table02.GetNameColumn()}, New Global.System.Data.DataColumn() {Me._table01.GetSecondColumn(), Me._table01.GetThirdColumn()}, false)
         Me.GetRelations().Add(Me._relation01)
@@ -9772,7 +9772,7 @@ Partial Public NotInheritable Class StorageDataSet
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Public NotInheritable Class StorageTable37
+    Public NotInheritable Class TableListingDataTable
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
         
@@ -9944,7 +9944,7 @@ Partial Public NotInheritable Class StorageDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As StorageTable37 = CType(MyBase.Clone,StorageTable37)
+            Dim cln As TableListingDataTable = CType(MyBase.Clone,TableListingDataTable)
             cln.BindColumns
             Return cln
         End Function
@@ -9952,7 +9952,7 @@ Partial Public NotInheritable Class StorageDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New StorageTable37()
+            Return New TableListingDataTable()
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -114,7 +114,7 @@ Public Class BackupRestoreTests
             Assert.Equal(data, SettingsAccessor.GetSettings().Data)
             Dim restored As New StorageDataSet()
             DataSetXmlHelper.LoadDataSetXml(restored, SettingsAccessor.GetSettings().Data)
-            Assert.Equal({"Backed up rifle"}, restored.GetTable03().Rows.Cast(Of StorageDataSet.ItemRow)().Select(Function(r) r.Name).ToArray())
+            Assert.Equal({"Backed up rifle"}, restored.GetItemTable().Rows.Cast(Of StorageDataSet.ItemRow)().Select(Function(r) r.Name).ToArray())
         End If
     End Sub
 

@@ -11,12 +11,12 @@ Public Class ItemEditorTests
     ''' </summary>
     Private Shared Sub Prepare()
         TestEnvironment.Reset()
-        Globals.StorageData.GetTable10().LoadDataRow(New Object() {".308 Win"}, True)
+        Globals.StorageData.GetCalibersTable().LoadDataRow(New Object() {".308 Win"}, True)
         Globals.StorageData.AcceptChanges()
     End Sub
 
     Private Shared Function Attribute(ByVal id As Integer, ByVal kind As String, ByVal name As String) As String
-        Dim row As StorageDataSet.AttributeRow = Globals.StorageData.GetTable01().FindAttributeRow(id, kind, name)
+        Dim row As StorageDataSet.AttributeRow = Globals.StorageData.GetAttributeTable().FindAttributeRow(id, kind, name)
         Return If(row Is Nothing, Nothing, row.Value)
     End Function
 
@@ -48,7 +48,7 @@ Public Class ItemEditorTests
                 f.txtSerialNumber.Text = "G123"
             End Sub)
         Assert.True(id > 0)
-        Dim item As StorageDataSet.ItemRow = Globals.StorageData.GetTable03().FindByID(id)
+        Dim item As StorageDataSet.ItemRow = Globals.StorageData.GetItemTable().FindByID(id)
         Assert.Equal("Deer rifle", item.Name)
         Assert.Equal("firearm", item.ItemType)
         Assert.Equal("M70", Attribute(id, "firearm", "Model"))
@@ -56,7 +56,7 @@ Public Class ItemEditorTests
         Assert.Equal("G123", Attribute(id, "firearm", "Serial Number"))
         Assert.Equal(Today.ToString("d", BriteRenApp.DateCulture), Attribute(id, "firearm", "Purchased on"))
         Assert.Null(Attribute(id, "firearm", "Notes"))
-        Assert.NotNull(Globals.StorageData.GetTable10().Rows.Find("6.5 Test Magnum"))
+        Assert.NotNull(Globals.StorageData.GetCalibersTable().Rows.Find("6.5 Test Magnum"))
     End Sub
 
     <Fact>
@@ -84,12 +84,12 @@ Public Class ItemEditorTests
                 f.txtName.Text = "Box B"
             End Sub)
         Assert.NotEqual(id, copy)
-        Assert.Equal("Box B", Globals.StorageData.GetTable03().FindByID(copy).Name)
-        Assert.Equal("ammunition", Globals.StorageData.GetTable03().FindByID(copy).ItemType)
+        Assert.Equal("Box B", Globals.StorageData.GetItemTable().FindByID(copy).Name)
+        Assert.Equal("ammunition", Globals.StorageData.GetItemTable().FindByID(copy).ItemType)
         Assert.Equal(".308 Win", Attribute(copy, "ammunition", "Caliber"))
         Assert.Equal("20", Attribute(copy, "ammunition", "Quantity"))
         Assert.Equal(Today.ToString("d", BriteRenApp.DateCulture), Attribute(copy, "ammunition", "Purchased on"))
-        Assert.Equal("Box A", Globals.StorageData.GetTable03().FindByID(id).Name)
+        Assert.Equal("Box A", Globals.StorageData.GetItemTable().FindByID(id).Name)
         Assert.Equal("01/02/2020", Attribute(id, "ammunition", "Purchased on"))
     End Sub
 
@@ -99,7 +99,7 @@ Public Class ItemEditorTests
         Dim rifle As Integer = AddItem("firearm", "Rifle")
         Dim pistol As Integer = AddItem("firearm", "Pistol")
         Dim links As Func(Of Integer, StorageDataSet.ItemRelationshipRow()) =
-            Function(m) Globals.StorageData.GetTable05().Select(String.Format(CultureInfo.InvariantCulture, "ParentItemID={0}", m)).Cast(Of StorageDataSet.ItemRelationshipRow)().ToArray()
+            Function(m) Globals.StorageData.GetItemRelationshipTable().Select(String.Format(CultureInfo.InvariantCulture, "ParentItemID={0}", m)).Cast(Of StorageDataSet.ItemRelationshipRow)().ToArray()
 
         Dim id As Integer = SaveThrough(New FMaintenance(),
             Sub(f)
@@ -107,7 +107,7 @@ Public Class ItemEditorTests
                 f.cboAssociatedWithFirearm.Text = "Rifle"
                 f.txtCost.Text = "5"
             End Sub)
-        Assert.Equal("maintenance", Globals.StorageData.GetTable03().FindByID(id).ItemType)
+        Assert.Equal("maintenance", Globals.StorageData.GetItemTable().FindByID(id).ItemType)
         Assert.Equal("Rifle", Attribute(id, "maintenance", "Firearm"))
         Dim first As StorageDataSet.ItemRelationshipRow = Assert.Single(links(id))
         Assert.Equal(rifle, first.ID)
@@ -115,8 +115,8 @@ Public Class ItemEditorTests
 
         SaveThrough(New FMaintenance() With {.Id = id},
             Sub(f)
-                Assert.Same(Globals.StorageData.GetTable03().FindByID(rifle), f.cboAssociatedWithFirearm.SelectedItem)
-                f.cboAssociatedWithFirearm.SelectedItem = Globals.StorageData.GetTable03().FindByID(pistol)
+                Assert.Same(Globals.StorageData.GetItemTable().FindByID(rifle), f.cboAssociatedWithFirearm.SelectedItem)
+                f.cboAssociatedWithFirearm.SelectedItem = Globals.StorageData.GetItemTable().FindByID(pistol)
             End Sub)
         Assert.Equal(pistol, Assert.Single(links(id)).ID)
         Assert.Equal("Pistol", Attribute(id, "maintenance", "Firearm"))
@@ -162,13 +162,13 @@ Public Class ItemEditorTests
                 End Sub)
             Assert.Equal(0, driver.Pending)
         End Using
-        Assert.Equal("components", Globals.StorageData.GetTable03().FindByID(id).ItemType)
+        Assert.Equal("components", Globals.StorageData.GetItemTable().FindByID(id).ItemType)
         Assert.Equal("Powder", Attribute(id, "components", "ItemType"))
         Assert.Equal("4064", Attribute(id, "components", "Model"))
         Assert.Null(Attribute(id, "components", "Lot Number"))
     End Sub
 
     Private Shared Function Links(ByVal id As Integer) As Integer()
-        Return Globals.StorageData.GetTable05().Select("ItemID=" & id).Cast(Of StorageDataSet.ItemRelationshipRow)().Select(Function(r) r.ChildID).ToArray()
+        Return Globals.StorageData.GetItemRelationshipTable().Select("ItemID=" & id).Cast(Of StorageDataSet.ItemRelationshipRow)().Select(Function(r) r.ChildID).ToArray()
     End Function
 End Class

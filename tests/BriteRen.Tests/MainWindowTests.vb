@@ -85,17 +85,17 @@ Public Class MainWindowTests
     End Function
 
     Private Shared Function Item(ByVal id As Integer) As StorageDataSet.ItemRow
-        Return Globals.StorageData.GetTable03().FindByID(id)
+        Return Globals.StorageData.GetItemTable().FindByID(id)
     End Function
 
     Private Shared Sub ShowColumns(ByVal kind As String, ParamArray columns As String())
         For i As Integer = 0 To columns.Length - 1
-            Globals.StorageData.GetTable06().LoadDataRow(New Object() {kind, columns(i), (100 + i).ToString()}, True)
+            Globals.StorageData.GetColumnListingTable().LoadDataRow(New Object() {kind, columns(i), (100 + i).ToString()}, True)
         Next
     End Sub
 
     Private Shared Sub Link(ByVal itemId As Integer, ByVal linkedId As Integer, ByVal kind As String)
-        Globals.StorageData.GetTable05().LoadDataRow(New Object() {itemId, linkedId, kind}, True)
+        Globals.StorageData.GetItemRelationshipTable().LoadDataRow(New Object() {itemId, linkedId, kind}, True)
     End Sub
 
     ''' <summary>The data set as the last save stored it.</summary>
@@ -167,7 +167,7 @@ Public Class MainWindowTests
         Assert.Equal({"Caliber", "Model"}, checkedFirst)
         Assert.Equal({"Name", "Serial Number", "Model"}, ShownColumns())
         Assert.Equal("G1", GridRow("Rifle").Cells("Serial Number").Value)
-        Dim saved = Globals.StorageData.GetTable06().Select("", Globals.StorageData.GetTable06().GetTypeColumn().ColumnName).Cast(Of StorageDataSet.ColumnListingRow)()
+        Dim saved = Globals.StorageData.GetColumnListingTable().Select("", Globals.StorageData.GetColumnListingTable().GetTypeColumn().ColumnName).Cast(Of StorageDataSet.ColumnListingRow)()
         Assert.Equal({"Serial Number", "Model"}, saved.Select(Function(r) r.ColumnName))
         Assert.Equal({"100", "101"}, saved.Select(Function(r) r.Order))
         driver.Answer(Of FEditColumns)(Sub(f)
@@ -190,7 +190,7 @@ Public Class MainWindowTests
         Assert.Equal(SortOrder.Ascending, main.dataGridView.Columns("Round Count").HeaderCell.SortGlyphDirection)
         ClickHeader("Round Count")
         Assert.Equal({"Shot 100", "Shot 25", "Shot 3"}, Names())
-        Dim setting As StorageDataSet.ColumnSortRow = Globals.StorageData.GetTable07().FindByKey("firearm")
+        Dim setting As StorageDataSet.ColumnSortRow = Globals.StorageData.GetColumnSortTable().FindByKey("firearm")
         Assert.Equal("Round Count", setting.SortedColumn)
         Assert.Equal("Descending", setting.Direction)
         main.ammunitionButton.PerformClick()
@@ -251,7 +251,7 @@ Public Class MainWindowTests
         Assert.True(Item(id).Archived)
         Assert.Equal({"Pistol"}, Names())
         TestEnvironment.WaitFor(Function() main.statusLabel3.Text = "Options have been saved" AndAlso Not main.BackgroundWorker1.IsBusy)
-        Assert.True(Saved().GetTable03().FindByID(id).Archived)
+        Assert.True(Saved().GetItemTable().FindByID(id).Archived)
         Threading.Thread.Sleep(3000)
         Application.DoEvents()
         Assert.Equal("Options have been saved", main.statusLabel3.Text)
@@ -262,7 +262,7 @@ Public Class MainWindowTests
         main.unArchiveItem.PerformClick()
         Assert.False(Item(id).Archived)
         TestEnvironment.WaitFor(Function() Not main.BackgroundWorker1.IsBusy)
-        Assert.False(Saved().GetTable03().FindByID(id).Archived)
+        Assert.False(Saved().GetItemTable().FindByID(id).Archived)
     End Sub
 
     <Fact>
@@ -283,11 +283,11 @@ Public Class MainWindowTests
         Assert.Empty(Names())
         Assert.Null(Item(rifle))
         Assert.Null(Item(cleaning))
-        Assert.Equal(0, Globals.StorageData.GetTable01().Rows.Count)
-        Assert.Equal(0, Globals.StorageData.GetTable05().Rows.Count)
+        Assert.Equal(0, Globals.StorageData.GetAttributeTable().Rows.Count)
+        Assert.Equal(0, Globals.StorageData.GetItemRelationshipTable().Rows.Count)
         Assert.DoesNotContain(rifle.ToString(), Globals.Storage.ListDirectories(String.Empty))
         TestEnvironment.WaitFor(Function() Not main.BackgroundWorker1.IsBusy)
-        Assert.Null(Saved().GetTable03().FindByID(rifle))
+        Assert.Null(Saved().GetItemTable().FindByID(rifle))
     End Sub
 
     <Fact>
@@ -308,10 +308,10 @@ Public Class MainWindowTests
             End Using
         Next
         Dim expected As New List(Of DataTable)
-        For n As Integer = 8 To 36
-            Dim table As DataTable = CType(CallByName(Globals.StorageData, "GetTable" & n.ToString("00"), CallType.Method), DataTable)
+        ' The lists are the data set's 8th to 36th tables; the locations list has no menu of its own.
+        For Each table As DataTable In Globals.StorageData.GetTables().Cast(Of DataTable)().Skip(7).Take(29)
             Assert.True(table.Rows.Count >= 3, table.TableName)
-            If n <> 25 Then expected.Add(table)
+            If table IsNot Globals.StorageData.GetListLocationsTable() Then expected.Add(table)
         Next
         Assert.Equal(28, opened.Count)
         Assert.Equal(expected.OrderBy(Function(t) t.TableName), opened.Distinct().OrderBy(Function(t) t.TableName))
@@ -319,7 +319,7 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub EditListAddsRenamesAndDeletesOnOKAndCancelDropsTheEdits()
-        Dim calibers As DataTable = Globals.StorageData.GetTable10()
+        Dim calibers As DataTable = Globals.StorageData.GetCalibersTable()
         Dim refused As Boolean = False
         Open()
         driver.Answer(Of FEditTypes)(Sub(f)
@@ -354,7 +354,7 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub ReloadAllDefaultsRefillsAnEmptiedList()
-        Dim people As DataTable = Globals.StorageData.GetTable21()
+        Dim people As DataTable = Globals.StorageData.GetPeopleTable()
         Dim defaults As Integer = people.Rows.Count
         people.Rows.Clear()
         people.AcceptChanges()
@@ -396,7 +396,7 @@ Public Class MainWindowTests
         Assert.False(main.Visible)
         Assert.False(main.IsLoaded)
         Assert.Empty(Globals.Storage.ListDirectories(String.Empty))
-        Assert.Equal(0, Saved().GetTable03().Rows.Count)
+        Assert.Equal(0, Saved().GetItemTable().Rows.Count)
         Assert.Equal(SettingsAccessor.GetSettings().Data, SettingsAccessor.GetSettings().BackupData)
     End Sub
 
@@ -481,7 +481,7 @@ Public Class MainWindowTests
         Assert.Equal(0, driver.Pending)
         Assert.Equal(3, driver.Seen.Count)
         Assert.StartsWith("Form: " & ResourceStrings.GetString(618674514), driver.Seen.Last())
-        Assert.Equal(3, Globals.StorageData.GetTable03().Rows.Count)
+        Assert.Equal(3, Globals.StorageData.GetItemTable().Rows.Count)
     End Sub
 #End Region
 
@@ -528,7 +528,7 @@ Public Class MainWindowTests
         main.deleteButton.PerformClick()
         Assert.Equal({"Pistol"}, Names())
         Assert.NotNull(Item(repair))
-        Assert.Equal({pistol}, Globals.StorageData.GetTable05().Rows.Cast(Of StorageDataSet.ItemRelationshipRow)().Select(Function(r) r.ID))
+        Assert.Equal({pistol}, Globals.StorageData.GetItemRelationshipTable().Rows.Cast(Of StorageDataSet.ItemRelationshipRow)().Select(Function(r) r.ID))
     End Sub
 #End Region
 End Class

@@ -68,7 +68,7 @@ Public Class PasswordTests
         Globals.Session = reopened
         Dim data As New StorageDataSet()
         DataSetXmlHelper.LoadDataSetXml(data, SettingsAccessor.GetSettings().Data)
-        Assert.Equal("Rifle", data.GetTable03().FindByID(1).Name)
+        Assert.Equal("Rifle", data.GetItemTable().FindByID(1).Name)
         Assert.ThrowsAny(Of Exception)(Function() New KeyProtector(SettingsAccessor.GetSettings().EKey, TestEnvironment.Password, "BriteRen"))
     End Sub
 
@@ -82,11 +82,11 @@ Public Class PasswordTests
 
         Dim data As New StorageDataSet()
         DataSetXmlHelper.LoadDataSetXml(data, xml)
-        Assert.Equal("XY-1234", data.GetTable01().FindAttributeRow(1, "firearm", "Serial Number").Value)
+        Assert.Equal("XY-1234", data.GetAttributeTable().FindAttributeRow(1, "firearm", "Serial Number").Value)
 
         Globals.Session = New KeyProtector(String.Empty, "someone else", "BriteRen")
         Dim other As New StorageDataSet()
         Assert.ThrowsAny(Of Security.Cryptography.CryptographicException)(Sub() DataSetXmlHelper.LoadDataSetXml(other, xml))
-        Assert.Equal(0, other.GetTable03().Rows.Count)
+        Assert.Equal(0, other.GetItemTable().Rows.Count)
     End Sub
 End Class

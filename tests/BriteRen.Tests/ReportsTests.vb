@@ -22,7 +22,7 @@ Public Class ReportsTests
         TestEnvironment.Reset()
         TestEnvironment.SetReturningUser()
         ' Model is also shown as a grid column.
-        Globals.StorageData.GetTable06().LoadDataRow(New Object() {"firearm", "Model", "1", 60}, True)
+        Globals.StorageData.GetColumnListingTable().LoadDataRow(New Object() {"firearm", "Model", "1", 60}, True)
         Dim id As Integer = TestEnvironment.AddItem("firearm", "Rifle A", "Model", "M70", "Barrel Length", "24""")
         TestEnvironment.AddItem("firearm", "Pistol, B", "Model", "P226", "Round Count", "900")
         Return id

@@ -9,20 +9,20 @@ Public Class StorageDataSetTests
 
     Private Shared Function Filled() As StorageDataSet
         Dim ds As New StorageDataSet()
-        Dim items As StorageDataSet.ItemDataTable = ds.GetTable03()
+        Dim items As StorageDataSet.ItemDataTable = ds.GetItemTable()
         items.LoadDataRow(New Object() {1, "Rifle", "firearm", False}, True)
         items.LoadDataRow(New Object() {2, "Old pistol", "firearm", True}, True)
         items.LoadDataRow(New Object() {3, "Box", "ammunition", False}, True)
-        ds.GetTable01().LoadDataRow(New Object() {1, "firearm", "Caliber", "30-06"}, True)
-        ds.GetTable01().LoadDataRow(New Object() {1, "firearm", "Notes", "bolt action"}, True)
-        ds.GetTable01().LoadDataRow(New Object() {3, "ammunition", "Notes", "boxed"}, True)
-        ds.GetTable02().LoadDataRow(New Object() {"firearm", "Caliber", "Caliber", "tip"}, True)
-        ds.GetTable05().LoadDataRow(New Object() {1, 3, "ammunition"}, True)
-        ds.GetTable05().LoadDataRow(New Object() {2, 3, "ammunition"}, True)
-        ds.GetTable06().LoadDataRow(New Object() {"firearm", "Notes", "2", 80}, True)
-        ds.GetTable06().LoadDataRow(New Object() {"firearm", "Caliber", "1", 60}, True)
-        ds.GetTable06().LoadDataRow(New Object() {"ammunition", "Notes", "1", 60}, True)
-        ds.GetTable07().LoadDataRow(New Object() {"firearm", "Caliber", "Ascending"}, True)
+        ds.GetAttributeTable().LoadDataRow(New Object() {1, "firearm", "Caliber", "30-06"}, True)
+        ds.GetAttributeTable().LoadDataRow(New Object() {1, "firearm", "Notes", "bolt action"}, True)
+        ds.GetAttributeTable().LoadDataRow(New Object() {3, "ammunition", "Notes", "boxed"}, True)
+        ds.GetAttributeTypeTable().LoadDataRow(New Object() {"firearm", "Caliber", "Caliber", "tip"}, True)
+        ds.GetItemRelationshipTable().LoadDataRow(New Object() {1, 3, "ammunition"}, True)
+        ds.GetItemRelationshipTable().LoadDataRow(New Object() {2, 3, "ammunition"}, True)
+        ds.GetColumnListingTable().LoadDataRow(New Object() {"firearm", "Notes", "2", 80}, True)
+        ds.GetColumnListingTable().LoadDataRow(New Object() {"firearm", "Caliber", "1", 60}, True)
+        ds.GetColumnListingTable().LoadDataRow(New Object() {"ammunition", "Notes", "1", 60}, True)
+        ds.GetColumnSortTable().LoadDataRow(New Object() {"firearm", "Caliber", "Ascending"}, True)
         For Each table As DataTable In ds.GetTables()
             If table.Columns.Count = 1 Then
                 table.Rows.Add(New Object() {"entry of " & table.TableName})
@@ -53,6 +53,6 @@ Public Class StorageDataSetTests
                 Assert.Equal(table.Rows(i).ItemArray, copy.Rows(i).ItemArray)
             Next
         Next
-        Assert.Equal("bolt action", back.GetTable01().FindAttributeRow(1, "firearm", "Notes").Value)
+        Assert.Equal("bolt action", back.GetAttributeTable().FindAttributeRow(1, "firearm", "Notes").Value)
     End Sub
 End Class

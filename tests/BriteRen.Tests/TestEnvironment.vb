@@ -26,8 +26,8 @@ Friend Module TestEnvironment
         If key Is Nothing Then key = New KeyProtector(String.Empty, Password, "BriteRen")
         Globals.Session = key
         Globals.StorageData = New StorageDataSet()
-        DataTableLoader.FillRowsFromResource(Globals.StorageData.GetTable02(), IO.Path.ChangeExtension(Globals.StorageData.GetTable02().TableName, ResourceStrings.aap(618664502)))
-        DataTableLoader.FillRowsFromResource(Globals.StorageData.GetTable04(), IO.Path.ChangeExtension(Globals.StorageData.GetTable04().TableName, ResourceStrings.aap(618664502)))
+        DataTableLoader.FillRowsFromResource(Globals.StorageData.GetAttributeTypeTable(), IO.Path.ChangeExtension(Globals.StorageData.GetAttributeTypeTable().TableName, ResourceStrings.aap(618664502)))
+        DataTableLoader.FillRowsFromResource(Globals.StorageData.GetItemTypeTable(), IO.Path.ChangeExtension(Globals.StorageData.GetItemTypeTable().TableName, ResourceStrings.aap(618664502)))
         DataTableLoader.RegisterTables()
         BriteRenApp.Session = New SessionInfo()
     End Sub
@@ -40,9 +40,9 @@ Friend Module TestEnvironment
 
     ''' <summary>Adds an item with attributes the way the editors save them; returns its id.</summary>
     Friend Function AddItem(ByVal kind As String, ByVal name As String, ParamArray attributes As String()) As Integer
-        Dim id As Integer = CInt(Globals.StorageData.GetTable03().LoadDataRow(New Object() {Nothing, name, kind}, True)(Globals.StorageData.GetTable03().IdColumn))
+        Dim id As Integer = CInt(Globals.StorageData.GetItemTable().LoadDataRow(New Object() {Nothing, name, kind}, True)(Globals.StorageData.GetItemTable().IdColumn))
         For i As Integer = 0 To attributes.Length - 2 Step 2
-            Globals.StorageData.GetTable01().LoadDataRow(New Object() {id, kind, attributes(i), attributes(i + 1)}, True)
+            Globals.StorageData.GetAttributeTable().LoadDataRow(New Object() {id, kind, attributes(i), attributes(i + 1)}, True)
         Next
         Globals.StorageData.AcceptChanges()
         Return id
