@@ -12,101 +12,101 @@ Option Explicit On
 Partial Public NotInheritable Class StorageDataSet
     Inherits Global.System.Data.DataSet
     
-    Private _table01 As AttributeDataTable
+    Private tableAttribute As AttributeDataTable
     
-    Private _table02 As AttributeTypeDataTable
+    Private tableAttributeType As AttributeTypeDataTable
     
-    Private _table03 As ItemDataTable
+    Private tableItem As ItemDataTable
     
-    Private _table04 As ItemTypeDataTable
+    Private tableItemType As ItemTypeDataTable
     
-    Private _table05 As ItemRelationshipDataTable
+    Private tableItemRelationship As ItemRelationshipDataTable
     
-    Private _table06 As ColumnListingDataTable
+    Private tableColumnListing As ColumnListingDataTable
     
-    Private _table07 As ColumnSortDataTable
+    Private tableColumnSort As ColumnSortDataTable
     
-    Private _table08 As FirearmTypesDataTable
+    Private tableFirearmTypes As FirearmTypesDataTable
     
-    Private _table09 As ListCountryOfOriginDataTable
+    Private tableListCountryOfOrigin As ListCountryOfOriginDataTable
     
-    Private _table10 As CalibersTable
+    Private tableCalibers As CalibersTable
     
-    Private _table11 As AmmunitionTypesTable
+    Private tableAmmunitionTypes As AmmunitionTypesTable
     
-    Private _table12 As FinishTypesTable
+    Private tableFinishTypes As FinishTypesTable
     
-    Private _table13 As ListStorageLocationDataTable
+    Private tableListStorageLocation As ListStorageLocationDataTable
     
-    Private _table14 As SightTypesDataTable
+    Private tableSightTypes As SightTypesDataTable
     
-    Private _table15 As FirearmManufacturersDataTable
+    Private tableFirearmManufacturers As FirearmManufacturersDataTable
     
-    Private _table16 As ListAccessoryTypesDataTable
+    Private tableListAccessoryTypes As ListAccessoryTypesDataTable
     
-    Private _table17 As AccessoryManufacturersTable
+    Private tableAccessoryManufacturers As AccessoryManufacturersTable
     
-    Private _table18 As ConditionsTable
+    Private tableConditions As ConditionsTable
     
-    Private _table19 As ListAmmunitionManufacturersDataTable
+    Private tableListAmmunitionManufacturers As ListAmmunitionManufacturersDataTable
     
-    Private _table20 As ListMaintenanceTypesDataTable
+    Private tableListMaintenanceTypes As ListMaintenanceTypesDataTable
     
-    Private _table21 As PeopleTable
+    Private tablePeople As PeopleTable
     
-    Private _table22 As LightConditionsTable
+    Private tableLightConditions As LightConditionsTable
     
-    Private _table23 As ListDirectionDataTable
+    Private tableListDirection As ListDirectionDataTable
     
-    Private _table24 As ListTargetTypesTable
+    Private tableListTargetTypes As ListTargetTypesTable
     
-    Private _table25 As ListLocationsDataTable
+    Private tableListLocations As ListLocationsDataTable
     
-    Private _table26 As ListRankingTypesDataTable
+    Private tableListRankingTypes As ListRankingTypesDataTable
     
-    Private _table27 As ListBulletManufacturersDataTable
+    Private tableListBulletManufacturers As ListBulletManufacturersDataTable
     
-    Private _table28 As ListPowderTypesDataTable
+    Private tableListPowderTypes As ListPowderTypesDataTable
     
-    Private _table29 As ListPrimerTypesDataTable
+    Private tableListPrimerTypes As ListPrimerTypesDataTable
     
-    Private _table30 As ListCaseTypesDataTable
+    Private tableListCaseTypes As ListCaseTypesDataTable
     
-    Private _table31 As ListWadManufacturersDataTable
+    Private tableListWadManufacturers As ListWadManufacturersDataTable
     
-    Private _table32 As DataSetSchemaTable
+    Private tableDataSetSchema As DataSetSchemaTable
     
-    Private _table33 As ListStockTypeTable
+    Private tableListStockType As ListStockTypeTable
     
-    Private _table34 As ListBrassManufacturersDataTable
+    Private tableListBrassManufacturers As ListBrassManufacturersDataTable
     
-    Private _table35 As ListMiscReloadingManufacturersDataTable
+    Private tableListMiscReloadingManufacturers As ListMiscReloadingManufacturersDataTable
     
-    Private _table36 As ListLubesDataTable
+    Private tableListLubes As ListLubesDataTable
     
-    Private _table37 As TableListingDataTable
+    Private tableTableListing As TableListingDataTable
     
-    Private _relation01 As Global.System.Data.DataRelation
+    Private relationAttributeTypeAttribute As Global.System.Data.DataRelation
     
-    Private _relation02 As Global.System.Data.DataRelation
+    Private relationItemTypeItem As Global.System.Data.DataRelation
     
-    Private _relation03 As Global.System.Data.DataRelation
+    Private relationItemAttribute As Global.System.Data.DataRelation
     
-    Private _relation04 As Global.System.Data.DataRelation
+    Private relationItemItemRelationship As Global.System.Data.DataRelation
     
-    Private _relation05 As Global.System.Data.DataRelation
+    Private relationItemLinkedItemRelationship As Global.System.Data.DataRelation
     
-    Private _relation06 As Global.System.Data.DataRelation
+    Private relationAttributeTypeColumnListing As Global.System.Data.DataRelation
     
-    Private _relation07 As Global.System.Data.DataRelation
+    Private relationItemTypeColumnSort As Global.System.Data.DataRelation
     
-    Private _relation08 As Global.System.Data.DataRelation
+    Private relationItemTypeColumnListing As Global.System.Data.DataRelation
     
-    Private _relation09 As Global.System.Data.DataRelation
+    Private relationItemTypeAttributeType As Global.System.Data.DataRelation
     
-    Private _relation10 As Global.System.Data.DataRelation
+    Private relationItemTypeAttribute As Global.System.Data.DataRelation
     
-    Private _relation11 As Global.System.Data.DataRelation
+    Private relationItemTypeItemRelationship As Global.System.Data.DataRelation
     
     Private _schemaMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
     
@@ -266,151 +266,151 @@ Partial Public NotInheritable Class StorageDataSet
     End Sub
     
     Public Function GetAttributeTable() As AttributeDataTable
-        Return Me._table01
+        Return Me.tableAttribute
     End Function
     
     Public Function GetAttributeTypeTable() As AttributeTypeDataTable
-        Return Me._table02
+        Return Me.tableAttributeType
     End Function
     
     Public Function GetItemTable() As ItemDataTable
-        Return Me._table03
+        Return Me.tableItem
     End Function
     
     Public Function GetItemTypeTable() As ItemTypeDataTable
-        Return Me._table04
+        Return Me.tableItemType
     End Function
     
     Public Function GetItemRelationshipTable() As ItemRelationshipDataTable
-        Return Me._table05
+        Return Me.tableItemRelationship
     End Function
     
     Public Function GetColumnListingTable() As ColumnListingDataTable
-        Return Me._table06
+        Return Me.tableColumnListing
     End Function
     
     Public Function GetColumnSortTable() As ColumnSortDataTable
-        Return Me._table07
+        Return Me.tableColumnSort
     End Function
     
     Public Function GetFirearmTypesTable() As FirearmTypesDataTable
-        Return Me._table08
+        Return Me.tableFirearmTypes
     End Function
     
     Public Function GetListCountryOfOriginTable() As ListCountryOfOriginDataTable
-        Return Me._table09
+        Return Me.tableListCountryOfOrigin
     End Function
     
     Public Function GetCalibersTable() As CalibersTable
-        Return Me._table10
+        Return Me.tableCalibers
     End Function
     
     Public Function GetAmmunitionTypesTable() As AmmunitionTypesTable
-        Return Me._table11
+        Return Me.tableAmmunitionTypes
     End Function
     
     Public Function GetFinishTypesTable() As FinishTypesTable
-        Return Me._table12
+        Return Me.tableFinishTypes
     End Function
     
     Public Function GetListStorageLocationTable() As ListStorageLocationDataTable
-        Return Me._table13
+        Return Me.tableListStorageLocation
     End Function
     
     Public Function GetSightTypesTable() As SightTypesDataTable
-        Return Me._table14
+        Return Me.tableSightTypes
     End Function
     
     Public Function GetFirearmManufacturersTable() As FirearmManufacturersDataTable
-        Return Me._table15
+        Return Me.tableFirearmManufacturers
     End Function
     
     Public Function GetListAccessoryTypesTable() As ListAccessoryTypesDataTable
-        Return Me._table16
+        Return Me.tableListAccessoryTypes
     End Function
     
     Public Function GetAccessoryManufacturersTable() As AccessoryManufacturersTable
-        Return Me._table17
+        Return Me.tableAccessoryManufacturers
     End Function
     
     Public Function GetConditionsTable() As ConditionsTable
-        Return Me._table18
+        Return Me.tableConditions
     End Function
     
     Public Function GetListAmmunitionManufacturersTable() As ListAmmunitionManufacturersDataTable
-        Return Me._table19
+        Return Me.tableListAmmunitionManufacturers
     End Function
     
     Public Function GetListMaintenanceTypesTable() As ListMaintenanceTypesDataTable
-        Return Me._table20
+        Return Me.tableListMaintenanceTypes
     End Function
     
     Public Function GetPeopleTable() As PeopleTable
-        Return Me._table21
+        Return Me.tablePeople
     End Function
     
     Public Function GetLightConditionsTable() As LightConditionsTable
-        Return Me._table22
+        Return Me.tableLightConditions
     End Function
     
     Public Function GetListDirectionTable() As ListDirectionDataTable
-        Return Me._table23
+        Return Me.tableListDirection
     End Function
     
     Public Function GetListTargetTypesTable() As ListTargetTypesTable
-        Return Me._table24
+        Return Me.tableListTargetTypes
     End Function
     
     Public Function GetListLocationsTable() As ListLocationsDataTable
-        Return Me._table25
+        Return Me.tableListLocations
     End Function
     
     Public Function GetListRankingTypesTable() As ListRankingTypesDataTable
-        Return Me._table26
+        Return Me.tableListRankingTypes
     End Function
     
     Public Function GetListBulletManufacturersTable() As ListBulletManufacturersDataTable
-        Return Me._table27
+        Return Me.tableListBulletManufacturers
     End Function
     
     Public Function GetListPowderTypesTable() As ListPowderTypesDataTable
-        Return Me._table28
+        Return Me.tableListPowderTypes
     End Function
     
     Public Function GetListPrimerTypesTable() As ListPrimerTypesDataTable
-        Return Me._table29
+        Return Me.tableListPrimerTypes
     End Function
     
     Public Function GetListCaseTypesTable() As ListCaseTypesDataTable
-        Return Me._table30
+        Return Me.tableListCaseTypes
     End Function
     
     Public Function GetListWadManufacturersTable() As ListWadManufacturersDataTable
-        Return Me._table31
+        Return Me.tableListWadManufacturers
     End Function
     
     Public Function GetDataSetSchemaTable() As DataSetSchemaTable
-        Return Me._table32
+        Return Me.tableDataSetSchema
     End Function
     
     Public Function GetListStockTypeTable() As ListStockTypeTable
-        Return Me._table33
+        Return Me.tableListStockType
     End Function
     
     Public Function GetListBrassManufacturersTable() As ListBrassManufacturersDataTable
-        Return Me._table34
+        Return Me.tableListBrassManufacturers
     End Function
     
     Public Function GetListMiscReloadingManufacturersTable() As ListMiscReloadingManufacturersDataTable
-        Return Me._table35
+        Return Me.tableListMiscReloadingManufacturers
     End Function
     
     Public Function GetListLubesTable() As ListLubesDataTable
-        Return Me._table36
+        Return Me.tableListLubes
     End Function
     
     Public Function GetTableListingTable() As TableListingDataTable
-        Return Me._table37
+        Return Me.tableTableListing
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -613,239 +613,239 @@ Partial Public NotInheritable Class StorageDataSet
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Friend Sub BindTypedTables(ByVal initTable As Boolean)
-        Me._table01 = CType(MyBase.Tables(ResourceLookup.GetString(618687376)),AttributeDataTable)
+        Me.tableAttribute = CType(MyBase.Tables(ResourceLookup.GetString(618687376)),AttributeDataTable)
         If (initTable = true) Then
-            If (Not (Me._table01) Is Nothing) Then
-                Me._table01.InitializeColumns
+            If (Not (Me.tableAttribute) Is Nothing) Then
+                Me.tableAttribute.InitializeColumns
             End If
         End If
-        Me._table02 = CType(MyBase.Tables(ResourceLookup.GetString(618668563)),AttributeTypeDataTable)
+        Me.tableAttributeType = CType(MyBase.Tables(ResourceLookup.GetString(618668563)),AttributeTypeDataTable)
         If (initTable = true) Then
-            If (Not (Me._table02) Is Nothing) Then
-                Me._table02.InitVars
+            If (Not (Me.tableAttributeType) Is Nothing) Then
+                Me.tableAttributeType.InitVars
             End If
         End If
-        Me._table03 = CType(MyBase.Tables(ResourceLookup.GetString(618688479)),ItemDataTable)
+        Me.tableItem = CType(MyBase.Tables(ResourceLookup.GetString(618688479)),ItemDataTable)
         If (initTable = true) Then
-            If (Not (Me._table03) Is Nothing) Then
-                Me._table03.InitVars
+            If (Not (Me.tableItem) Is Nothing) Then
+                Me.tableItem.InitVars
             End If
         End If
-        Me._table04 = CType(MyBase.Tables(ResourceLookup.GetString(618687357)),ItemTypeDataTable)
+        Me.tableItemType = CType(MyBase.Tables(ResourceLookup.GetString(618687357)),ItemTypeDataTable)
         If (initTable = true) Then
-            If (Not (Me._table04) Is Nothing) Then
-                Me._table04.InitVars
+            If (Not (Me.tableItemType) Is Nothing) Then
+                Me.tableItemType.InitVars
             End If
         End If
-        Me._table05 = CType(MyBase.Tables(ResourceLookup.GetString(618687636)),ItemRelationshipDataTable)
+        Me.tableItemRelationship = CType(MyBase.Tables(ResourceLookup.GetString(618687636)),ItemRelationshipDataTable)
         If (initTable = true) Then
-            If (Not (Me._table05) Is Nothing) Then
-                Me._table05.InitializeVars
+            If (Not (Me.tableItemRelationship) Is Nothing) Then
+                Me.tableItemRelationship.InitializeVars
             End If
         End If
-        Me._table06 = CType(MyBase.Tables(ResourceLookup.GetString(618686943)),ColumnListingDataTable)
+        Me.tableColumnListing = CType(MyBase.Tables(ResourceLookup.GetString(618686943)),ColumnListingDataTable)
         If (initTable = true) Then
-            If (Not (Me._table06) Is Nothing) Then
-                Me._table06.InitVars
+            If (Not (Me.tableColumnListing) Is Nothing) Then
+                Me.tableColumnListing.InitVars
             End If
         End If
-        Me._table07 = CType(MyBase.Tables(ResourceLookup.GetString(618688208)),ColumnSortDataTable)
+        Me.tableColumnSort = CType(MyBase.Tables(ResourceLookup.GetString(618688208)),ColumnSortDataTable)
         If (initTable = true) Then
-            If (Not (Me._table07) Is Nothing) Then
-                Me._table07.InitVars
+            If (Not (Me.tableColumnSort) Is Nothing) Then
+                Me.tableColumnSort.InitVars
             End If
         End If
-        Me._table08 = CType(MyBase.Tables(ResourceLookup.GetString(618684760)),FirearmTypesDataTable)
+        Me.tableFirearmTypes = CType(MyBase.Tables(ResourceLookup.GetString(618684760)),FirearmTypesDataTable)
         If (initTable = true) Then
-            If (Not (Me._table08) Is Nothing) Then
-                Me._table08.InitVars
+            If (Not (Me.tableFirearmTypes) Is Nothing) Then
+                Me.tableFirearmTypes.InitVars
             End If
         End If
-        Me._table09 = CType(MyBase.Tables(ResourceLookup.GetString(618684470)),ListCountryOfOriginDataTable)
+        Me.tableListCountryOfOrigin = CType(MyBase.Tables(ResourceLookup.GetString(618684470)),ListCountryOfOriginDataTable)
         If (initTable = true) Then
-            If (Not (Me._table09) Is Nothing) Then
-                Me._table09.InitVars
+            If (Not (Me.tableListCountryOfOrigin) Is Nothing) Then
+                Me.tableListCountryOfOrigin.InitVars
             End If
         End If
-        Me._table10 = CType(MyBase.Tables(ResourceLookup.GetString(618684596)),CalibersTable)
+        Me.tableCalibers = CType(MyBase.Tables(ResourceLookup.GetString(618684596)),CalibersTable)
         If (initTable = true) Then
-            If (Not (Me._table10) Is Nothing) Then
-                Me._table10.InitVars
+            If (Not (Me.tableCalibers) Is Nothing) Then
+                Me.tableCalibers.InitVars
             End If
         End If
-        Me._table11 = CType(MyBase.Tables(ResourceLookup.GetString(618685299)),AmmunitionTypesTable)
+        Me.tableAmmunitionTypes = CType(MyBase.Tables(ResourceLookup.GetString(618685299)),AmmunitionTypesTable)
         If (initTable = true) Then
-            If (Not (Me._table11) Is Nothing) Then
-                Me._table11.InitVars
+            If (Not (Me.tableAmmunitionTypes) Is Nothing) Then
+                Me.tableAmmunitionTypes.InitVars
             End If
         End If
-        Me._table12 = CType(MyBase.Tables(ResourceLookup.GetString(618684892)),FinishTypesTable)
+        Me.tableFinishTypes = CType(MyBase.Tables(ResourceLookup.GetString(618684892)),FinishTypesTable)
         If (initTable = true) Then
-            If (Not (Me._table12) Is Nothing) Then
-                Me._table12.InitVars
+            If (Not (Me.tableFinishTypes) Is Nothing) Then
+                Me.tableFinishTypes.InitVars
             End If
         End If
-        Me._table13 = CType(MyBase.Tables(ResourceLookup.GetString(618685597)),ListStorageLocationDataTable)
+        Me.tableListStorageLocation = CType(MyBase.Tables(ResourceLookup.GetString(618685597)),ListStorageLocationDataTable)
         If (initTable = true) Then
-            If (Not (Me._table13) Is Nothing) Then
-                Me._table13.InitVars
+            If (Not (Me.tableListStorageLocation) Is Nothing) Then
+                Me.tableListStorageLocation.InitVars
             End If
         End If
-        Me._table14 = CType(MyBase.Tables(ResourceLookup.GetString(618686260)),SightTypesDataTable)
+        Me.tableSightTypes = CType(MyBase.Tables(ResourceLookup.GetString(618686260)),SightTypesDataTable)
         If (initTable = true) Then
-            If (Not (Me._table14) Is Nothing) Then
-                Me._table14.InitVars
+            If (Not (Me.tableSightTypes) Is Nothing) Then
+                Me.tableSightTypes.InitVars
             End If
         End If
-        Me._table15 = CType(MyBase.Tables(ResourceLookup.GetString(618684833)),FirearmManufacturersDataTable)
+        Me.tableFirearmManufacturers = CType(MyBase.Tables(ResourceLookup.GetString(618684833)),FirearmManufacturersDataTable)
         If (initTable = true) Then
-            If (Not (Me._table15) Is Nothing) Then
-                Me._table15.InitColumns
+            If (Not (Me.tableFirearmManufacturers) Is Nothing) Then
+                Me.tableFirearmManufacturers.InitColumns
             End If
         End If
-        Me._table16 = CType(MyBase.Tables(ResourceLookup.GetString(618685435)),ListAccessoryTypesDataTable)
+        Me.tableListAccessoryTypes = CType(MyBase.Tables(ResourceLookup.GetString(618685435)),ListAccessoryTypesDataTable)
         If (initTable = true) Then
-            If (Not (Me._table16) Is Nothing) Then
-                Me._table16.InitVars
+            If (Not (Me.tableListAccessoryTypes) Is Nothing) Then
+                Me.tableListAccessoryTypes.InitVars
             End If
         End If
-        Me._table17 = CType(MyBase.Tables(ResourceLookup.GetString(618685148)),AccessoryManufacturersTable)
+        Me.tableAccessoryManufacturers = CType(MyBase.Tables(ResourceLookup.GetString(618685148)),AccessoryManufacturersTable)
         If (initTable = true) Then
-            If (Not (Me._table17) Is Nothing) Then
-                Me._table17.InitVars
+            If (Not (Me.tableAccessoryManufacturers) Is Nothing) Then
+                Me.tableAccessoryManufacturers.InitVars
             End If
         End If
-        Me._table18 = CType(MyBase.Tables(ResourceLookup.GetString(618668272)),ConditionsTable)
+        Me.tableConditions = CType(MyBase.Tables(ResourceLookup.GetString(618668272)),ConditionsTable)
         If (initTable = true) Then
-            If (Not (Me._table18) Is Nothing) Then
-                Me._table18.InitVars
+            If (Not (Me.tableConditions) Is Nothing) Then
+                Me.tableConditions.InitVars
             End If
         End If
-        Me._table19 = CType(MyBase.Tables(ResourceLookup.GetString(618685382)),ListAmmunitionManufacturersDataTable)
+        Me.tableListAmmunitionManufacturers = CType(MyBase.Tables(ResourceLookup.GetString(618685382)),ListAmmunitionManufacturersDataTable)
         If (initTable = true) Then
-            If (Not (Me._table19) Is Nothing) Then
-                Me._table19.InitVars
+            If (Not (Me.tableListAmmunitionManufacturers) Is Nothing) Then
+                Me.tableListAmmunitionManufacturers.InitVars
             End If
         End If
-        Me._table20 = CType(MyBase.Tables(ResourceLookup.GetString(618686090)),ListMaintenanceTypesDataTable)
+        Me.tableListMaintenanceTypes = CType(MyBase.Tables(ResourceLookup.GetString(618686090)),ListMaintenanceTypesDataTable)
         If (initTable = true) Then
-            If (Not (Me._table20) Is Nothing) Then
-                Me._table20.InitVars
+            If (Not (Me.tableListMaintenanceTypes) Is Nothing) Then
+                Me.tableListMaintenanceTypes.InitVars
             End If
         End If
-        Me._table21 = CType(MyBase.Tables(ResourceLookup.GetString(618686456)),PeopleTable)
+        Me.tablePeople = CType(MyBase.Tables(ResourceLookup.GetString(618686456)),PeopleTable)
         If (initTable = true) Then
-            If (Not (Me._table21) Is Nothing) Then
-                Me._table21.InitVars
+            If (Not (Me.tablePeople) Is Nothing) Then
+                Me.tablePeople.InitVars
             End If
         End If
-        Me._table22 = CType(MyBase.Tables(ResourceLookup.GetString(618684707)),LightConditionsTable)
+        Me.tableLightConditions = CType(MyBase.Tables(ResourceLookup.GetString(618684707)),LightConditionsTable)
         If (initTable = true) Then
-            If (Not (Me._table22) Is Nothing) Then
-                Me._table22.InitVars
+            If (Not (Me.tableLightConditions) Is Nothing) Then
+                Me.tableLightConditions.InitVars
             End If
         End If
-        Me._table23 = CType(MyBase.Tables(ResourceLookup.GetString(618668261)),ListDirectionDataTable)
+        Me.tableListDirection = CType(MyBase.Tables(ResourceLookup.GetString(618668261)),ListDirectionDataTable)
         If (initTable = true) Then
-            If (Not (Me._table23) Is Nothing) Then
-                Me._table23.InitVars
+            If (Not (Me.tableListDirection) Is Nothing) Then
+                Me.tableListDirection.InitVars
             End If
         End If
-        Me._table24 = CType(MyBase.Tables(ResourceLookup.GetString(618685534)),ListTargetTypesTable)
+        Me.tableListTargetTypes = CType(MyBase.Tables(ResourceLookup.GetString(618685534)),ListTargetTypesTable)
         If (initTable = true) Then
-            If (Not (Me._table24) Is Nothing) Then
-                Me._table24.InitVars
+            If (Not (Me.tableListTargetTypes) Is Nothing) Then
+                Me.tableListTargetTypes.InitVars
             End If
         End If
-        Me._table25 = CType(MyBase.Tables(ResourceLookup.GetString(618686188)),ListLocationsDataTable)
+        Me.tableListLocations = CType(MyBase.Tables(ResourceLookup.GetString(618686188)),ListLocationsDataTable)
         If (initTable = true) Then
-            If (Not (Me._table25) Is Nothing) Then
-                Me._table25.InitVars
+            If (Not (Me.tableListLocations) Is Nothing) Then
+                Me.tableListLocations.InitVars
             End If
         End If
-        Me._table26 = CType(MyBase.Tables(ResourceLookup.GetString(618686317)),ListRankingTypesDataTable)
+        Me.tableListRankingTypes = CType(MyBase.Tables(ResourceLookup.GetString(618686317)),ListRankingTypesDataTable)
         If (initTable = true) Then
-            If (Not (Me._table26) Is Nothing) Then
-                Me._table26.InitVars
+            If (Not (Me.tableListRankingTypes) Is Nothing) Then
+                Me.tableListRankingTypes.InitVars
             End If
         End If
-        Me._table27 = CType(MyBase.Tables(ResourceLookup.GetString(618684659)),ListBulletManufacturersDataTable)
+        Me.tableListBulletManufacturers = CType(MyBase.Tables(ResourceLookup.GetString(618684659)),ListBulletManufacturersDataTable)
         If (initTable = true) Then
-            If (Not (Me._table27) Is Nothing) Then
-                Me._table27.InitializeColumns
+            If (Not (Me.tableListBulletManufacturers) Is Nothing) Then
+                Me.tableListBulletManufacturers.InitializeColumns
             End If
         End If
-        Me._table28 = CType(MyBase.Tables(ResourceLookup.GetString(618686423)),ListPowderTypesDataTable)
+        Me.tableListPowderTypes = CType(MyBase.Tables(ResourceLookup.GetString(618686423)),ListPowderTypesDataTable)
         If (initTable = true) Then
-            If (Not (Me._table28) Is Nothing) Then
-                Me._table28.InitVars
+            If (Not (Me.tableListPowderTypes) Is Nothing) Then
+                Me.tableListPowderTypes.InitVars
             End If
         End If
-        Me._table29 = CType(MyBase.Tables(ResourceLookup.GetString(618686360)),ListPrimerTypesDataTable)
+        Me.tableListPrimerTypes = CType(MyBase.Tables(ResourceLookup.GetString(618686360)),ListPrimerTypesDataTable)
         If (initTable = true) Then
-            If (Not (Me._table29) Is Nothing) Then
-                Me._table29.InitVars
+            If (Not (Me.tableListPrimerTypes) Is Nothing) Then
+                Me.tableListPrimerTypes.InitVars
             End If
         End If
-        Me._table30 = CType(MyBase.Tables(ResourceLookup.GetString(618684551)),ListCaseTypesDataTable)
+        Me.tableListCaseTypes = CType(MyBase.Tables(ResourceLookup.GetString(618684551)),ListCaseTypesDataTable)
         If (initTable = true) Then
-            If (Not (Me._table30) Is Nothing) Then
-                Me._table30.InitVars
+            If (Not (Me.tableListCaseTypes) Is Nothing) Then
+                Me.tableListCaseTypes.InitVars
             End If
         End If
-        Me._table31 = CType(MyBase.Tables(ResourceLookup.GetString(618685475)),ListWadManufacturersDataTable)
+        Me.tableListWadManufacturers = CType(MyBase.Tables(ResourceLookup.GetString(618685475)),ListWadManufacturersDataTable)
         If (initTable = true) Then
-            If (Not (Me._table31) Is Nothing) Then
-                Me._table31.InitVars
+            If (Not (Me.tableListWadManufacturers) Is Nothing) Then
+                Me.tableListWadManufacturers.InitVars
             End If
         End If
-        Me._table32 = CType(MyBase.Tables(ResourceLookup.GetString(618685691)),DataSetSchemaTable)
+        Me.tableDataSetSchema = CType(MyBase.Tables(ResourceLookup.GetString(618685691)),DataSetSchemaTable)
         If (initTable = true) Then
-            If (Not (Me._table32) Is Nothing) Then
-                Me._table32.InitColumns
+            If (Not (Me.tableDataSetSchema) Is Nothing) Then
+                Me.tableDataSetSchema.InitColumns
             End If
         End If
-        Me._table33 = CType(MyBase.Tables(ResourceLookup.GetString(618685644)),ListStockTypeTable)
+        Me.tableListStockType = CType(MyBase.Tables(ResourceLookup.GetString(618685644)),ListStockTypeTable)
         If (initTable = true) Then
-            If (Not (Me._table33) Is Nothing) Then
-                Me._table33.InitializeVars
+            If (Not (Me.tableListStockType) Is Nothing) Then
+                Me.tableListStockType.InitializeVars
             End If
         End If
-        Me._table34 = CType(MyBase.Tables(ResourceLookup.GetString(618685244)),ListBrassManufacturersDataTable)
+        Me.tableListBrassManufacturers = CType(MyBase.Tables(ResourceLookup.GetString(618685244)),ListBrassManufacturersDataTable)
         If (initTable = true) Then
-            If (Not (Me._table34) Is Nothing) Then
-                Me._table34.InitVars
+            If (Not (Me.tableListBrassManufacturers) Is Nothing) Then
+                Me.tableListBrassManufacturers.InitVars
             End If
         End If
-        Me._table35 = CType(MyBase.Tables(ResourceLookup.GetString(618686037)),ListMiscReloadingManufacturersDataTable)
+        Me.tableListMiscReloadingManufacturers = CType(MyBase.Tables(ResourceLookup.GetString(618686037)),ListMiscReloadingManufacturersDataTable)
         If (initTable = true) Then
-            If (Not (Me._table35) Is Nothing) Then
-                Me._table35.InitVars
+            If (Not (Me.tableListMiscReloadingManufacturers) Is Nothing) Then
+                Me.tableListMiscReloadingManufacturers.InitVars
             End If
         End If
-        Me._table36 = CType(MyBase.Tables(ResourceLookup.GetString(618686141)),ListLubesDataTable)
+        Me.tableListLubes = CType(MyBase.Tables(ResourceLookup.GetString(618686141)),ListLubesDataTable)
         If (initTable = true) Then
-            If (Not (Me._table36) Is Nothing) Then
-                Me._table36.InitVars
+            If (Not (Me.tableListLubes) Is Nothing) Then
+                Me.tableListLubes.InitVars
             End If
         End If
-        Me._table37 = CType(MyBase.Tables(ResourceLookup.GetString(618685922)),TableListingDataTable)
+        Me.tableTableListing = CType(MyBase.Tables(ResourceLookup.GetString(618685922)),TableListingDataTable)
         If (initTable = true) Then
-            If (Not (Me._table37) Is Nothing) Then
-                Me._table37.BindColumns
+            If (Not (Me.tableTableListing) Is Nothing) Then
+                Me.tableTableListing.BindColumns
             End If
         End If
-        Me._relation01 = Me.GetRelations()(ResourceLookup.GetString(618686718))
-        Me._relation02 = Me.GetRelations()(ResourceLookup.GetString(618687746))
-        Me._relation03 = Me.GetRelations()(ResourceLookup.GetString(618686686))
-        Me._relation04 = Me.GetRelations()(ResourceLookup.GetString(618687963))
-        Me._relation05 = Me.GetRelations()(ResourceLookup.GetString(618687943))
-        Me._relation06 = Me.GetRelations()(ResourceLookup.GetString(618686969))
-        Me._relation07 = Me.GetRelations()(ResourceLookup.GetString(618688497))
-        Me._relation08 = Me.GetRelations()(ResourceLookup.GetString(618688247))
-        Me._relation09 = Me.GetRelations()(ResourceLookup.GetString(618686492))
-        Me._relation10 = Me.GetRelations()(ResourceLookup.GetString(618686657))
-        Me._relation11 = Me.GetRelations()(ResourceLookup.GetString(618687904))
+        Me.relationAttributeTypeAttribute = Me.GetRelations()(ResourceLookup.GetString(618686718))
+        Me.relationItemTypeItem = Me.GetRelations()(ResourceLookup.GetString(618687746))
+        Me.relationItemAttribute = Me.GetRelations()(ResourceLookup.GetString(618686686))
+        Me.relationItemItemRelationship = Me.GetRelations()(ResourceLookup.GetString(618687963))
+        Me.relationItemLinkedItemRelationship = Me.GetRelations()(ResourceLookup.GetString(618687943))
+        Me.relationAttributeTypeColumnListing = Me.GetRelations()(ResourceLookup.GetString(618686969))
+        Me.relationItemTypeColumnSort = Me.GetRelations()(ResourceLookup.GetString(618688497))
+        Me.relationItemTypeColumnListing = Me.GetRelations()(ResourceLookup.GetString(618688247))
+        Me.relationItemTypeAttributeType = Me.GetRelations()(ResourceLookup.GetString(618686492))
+        Me.relationItemTypeAttribute = Me.GetRelations()(ResourceLookup.GetString(618686657))
+        Me.relationItemTypeItemRelationship = Me.GetRelations()(ResourceLookup.GetString(618687904))
     End Sub
     
     
@@ -857,102 +857,102 @@ Partial Public NotInheritable Class StorageDataSet
         Me.Namespace = "http://tempuri.org/StorageDataSet.xsd"
         Me.EnforceConstraints = true
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
-        Me._table01 = New AttributeDataTable()
-        Me.Tables.Add(Me._table01)
-        Me._table02 = New AttributeTypeDataTable()
-        Me.Tables.Add(Me._table02)
-        Me._table03 = New ItemDataTable()
-        Me.Tables.Add(Me._table03)
-        Me._table04 = New ItemTypeDataTable()
-        Me.Tables.Add(Me._table04)
-        Me._table05 = New ItemRelationshipDataTable()
-        Me.Tables.Add(Me._table05)
-        Me._table06 = New ColumnListingDataTable()
-        Me.Tables.Add(Me._table06)
-        Me._table07 = New ColumnSortDataTable()
-        Me.Tables.Add(Me._table07)
-        Me._table08 = New FirearmTypesDataTable()
-        Me.Tables.Add(Me._table08)
-        Me._table09 = New ListCountryOfOriginDataTable()
-        Me.Tables.Add(Me._table09)
-        Me._table10 = New CalibersTable()
-        Me.Tables.Add(Me._table10)
-        Me._table11 = New AmmunitionTypesTable()
-        Me.Tables.Add(Me._table11)
-        Me._table12 = New FinishTypesTable()
-        Me.Tables.Add(Me._table12)
-        Me._table13 = New ListStorageLocationDataTable()
-        Me.Tables.Add(Me._table13)
-        Me._table14 = New SightTypesDataTable()
-        Me.Tables.Add(Me._table14)
-        Me._table15 = New FirearmManufacturersDataTable()
-        Me.Tables.Add(Me._table15)
-        Me._table16 = New ListAccessoryTypesDataTable()
-        Me.Tables.Add(Me._table16)
-        Me._table17 = New AccessoryManufacturersTable()
-        Me.Tables.Add(Me._table17)
-        Me._table18 = New ConditionsTable()
-        Me.Tables.Add(Me._table18)
-        Me._table19 = New ListAmmunitionManufacturersDataTable()
-        Me.Tables.Add(Me._table19)
-        Me._table20 = New ListMaintenanceTypesDataTable()
-        Me.Tables.Add(Me._table20)
-        Me._table21 = New PeopleTable()
-        Me.Tables.Add(Me._table21)
-        Me._table22 = New LightConditionsTable()
-        Me.Tables.Add(Me._table22)
-        Me._table23 = New ListDirectionDataTable()
-        Me.Tables.Add(Me._table23)
-        Me._table24 = New ListTargetTypesTable()
-        Me.Tables.Add(Me._table24)
-        Me._table25 = New ListLocationsDataTable()
-        Me.Tables.Add(Me._table25)
-        Me._table26 = New ListRankingTypesDataTable()
-        Me.Tables.Add(Me._table26)
-        Me._table27 = New ListBulletManufacturersDataTable()
-        Me.Tables.Add(Me._table27)
-        Me._table28 = New ListPowderTypesDataTable()
-        Me.Tables.Add(Me._table28)
-        Me._table29 = New ListPrimerTypesDataTable()
-        Me.Tables.Add(Me._table29)
-        Me._table30 = New ListCaseTypesDataTable()
-        Me.Tables.Add(Me._table30)
-        Me._table31 = New ListWadManufacturersDataTable()
-        Me.Tables.Add(Me._table31)
-        Me._table32 = New DataSetSchemaTable()
-        Me.Tables.Add(Me._table32)
-        Me._table33 = New ListStockTypeTable()
-        Me.Tables.Add(Me._table33)
-        Me._table34 = New ListBrassManufacturersDataTable()
-        Me.Tables.Add(Me._table34)
-        Me._table35 = New ListMiscReloadingManufacturersDataTable()
-        Me.Tables.Add(Me._table35)
-        Me._table36 = New ListLubesDataTable()
-        Me.Tables.Add(Me._table36)
-        Me._table37 = New TableListingDataTable()
-        Me.Tables.Add(Me._table37)
-        Me._relation01 = New Global.System.Data.DataRelation("RelationMaintenanceTypesSentFirearmsMaintenance", New Global.System.Data.DataColumn() {Me._table02.GetItemColumn(), Me._table02.GetNameColumn()}, New Global.System.Data.DataColumn() {Me._table01.GetSecondColumn(), Me._table01.GetThirdColumn()}, false)
-        Me.GetRelations().Add(Me._relation01)
-        Me._relation02 = New Global.System.Data.DataRelation("RelationListEvaluationsCartridgeMaintenance", New Global.System.Data.DataColumn() {Me._table04.GetKeyColumn()}, New Global.System.Data.DataColumn() {Me._table03.SecondTextColumn()}, false)
-        Me.GetRelations().Add(Me._relation02)
-        Me._relation03 = New Global.System.Data.DataRelation("RelationCartridgeCartridgeMaintenance", New Global.System.Data.DataColumn() {Me._table03.IdColumn()}, New Global.System.Data.DataColumn() {Me._table01.GetFirstColumn()}, false)
-        Me.GetRelations().Add(Me._relation03)
-        Me._relation04 = New Global.System.Data.DataRelation("RelationCartridgeCartridgeReload", New Global.System.Data.DataColumn() {Me._table03.IdColumn()}, New Global.System.Data.DataColumn() {Me._table05.ItemIdColumn()}, false)
-        Me.GetRelations().Add(Me._relation04)
-        Me._relation05 = New Global.System.Data.DataRelation("RelationCartridgeCartridgeRange", New Global.System.Data.DataColumn() {Me._table03.IdColumn()}, New Global.System.Data.DataColumn() {Me._table05.ItemTypeIdColumn()}, false)
-        Me.GetRelations().Add(Me._relation05)
-        Me._relation06 = New Global.System.Data.DataRelation("RelationMaintenanceTypesSentCartridgeMaintenance", New Global.System.Data.DataColumn() {Me._table02.GetItemColumn(), Me._table02.GetNameColumn()}, New Global.System.Data.DataColumn() {Me._table06.GetNameColumn(), Me._table06.GetValueColumn()}, false)
-        Me.GetRelations().Add(Me._relation06)
-        Me._relation07 = New Global.System.Data.DataRelation("RelationCartridgeFirearm", New Global.System.Data.DataColumn() {Me._table04.GetKeyColumn()}, New Global.System.Data.DataColumn() {Me._table07.KeyColumn()}, false)
-        Me.GetRelations().Add(Me._relation07)
-        Me._relation08 = New Global.System.Data.DataRelation("RelationCartridgeCartridgeMaintenanceSent", New Global.System.Data.DataColumn() {Me._table04.GetKeyColumn()}, New Global.System.Data.DataColumn() {Me._table06.GetNameColumn()}, false)
-        Me.GetRelations().Add(Me._relation08)
-        Me._relation09 = New Global.System.Data.DataRelation("RelationCartridgeFirearmMaintenanceSent", New Global.System.Data.DataColumn() {Me._table04.GetKeyColumn()}, New Global.System.Data.DataColumn() {Me._table02.GetItemColumn()}, false)
-        Me.GetRelations().Add(Me._relation09)
-        Me._relation10 = New Global.System.Data.DataRelation("RelationCartridgeRawImage", New Global.System.Data.DataColumn() {Me._table04.GetKeyColumn()}, New Global.System.Data.DataColumn() {Me._table01.GetSecondColumn()}, false)
-        Me.GetRelations().Add(Me._relation10)
-        Me._relation11 = New Global.System.Data.DataRelation("RelationCartridgeRummageBulkCartridge", New Global.System.Data.DataColumn() {Me._table04.GetKeyColumn()}, New Global.System.Data.DataColumn() {Me._table05.LabelColumn()}, false)
-        Me.GetRelations().Add(Me._relation11)
+        Me.tableAttribute = New AttributeDataTable()
+        Me.Tables.Add(Me.tableAttribute)
+        Me.tableAttributeType = New AttributeTypeDataTable()
+        Me.Tables.Add(Me.tableAttributeType)
+        Me.tableItem = New ItemDataTable()
+        Me.Tables.Add(Me.tableItem)
+        Me.tableItemType = New ItemTypeDataTable()
+        Me.Tables.Add(Me.tableItemType)
+        Me.tableItemRelationship = New ItemRelationshipDataTable()
+        Me.Tables.Add(Me.tableItemRelationship)
+        Me.tableColumnListing = New ColumnListingDataTable()
+        Me.Tables.Add(Me.tableColumnListing)
+        Me.tableColumnSort = New ColumnSortDataTable()
+        Me.Tables.Add(Me.tableColumnSort)
+        Me.tableFirearmTypes = New FirearmTypesDataTable()
+        Me.Tables.Add(Me.tableFirearmTypes)
+        Me.tableListCountryOfOrigin = New ListCountryOfOriginDataTable()
+        Me.Tables.Add(Me.tableListCountryOfOrigin)
+        Me.tableCalibers = New CalibersTable()
+        Me.Tables.Add(Me.tableCalibers)
+        Me.tableAmmunitionTypes = New AmmunitionTypesTable()
+        Me.Tables.Add(Me.tableAmmunitionTypes)
+        Me.tableFinishTypes = New FinishTypesTable()
+        Me.Tables.Add(Me.tableFinishTypes)
+        Me.tableListStorageLocation = New ListStorageLocationDataTable()
+        Me.Tables.Add(Me.tableListStorageLocation)
+        Me.tableSightTypes = New SightTypesDataTable()
+        Me.Tables.Add(Me.tableSightTypes)
+        Me.tableFirearmManufacturers = New FirearmManufacturersDataTable()
+        Me.Tables.Add(Me.tableFirearmManufacturers)
+        Me.tableListAccessoryTypes = New ListAccessoryTypesDataTable()
+        Me.Tables.Add(Me.tableListAccessoryTypes)
+        Me.tableAccessoryManufacturers = New AccessoryManufacturersTable()
+        Me.Tables.Add(Me.tableAccessoryManufacturers)
+        Me.tableConditions = New ConditionsTable()
+        Me.Tables.Add(Me.tableConditions)
+        Me.tableListAmmunitionManufacturers = New ListAmmunitionManufacturersDataTable()
+        Me.Tables.Add(Me.tableListAmmunitionManufacturers)
+        Me.tableListMaintenanceTypes = New ListMaintenanceTypesDataTable()
+        Me.Tables.Add(Me.tableListMaintenanceTypes)
+        Me.tablePeople = New PeopleTable()
+        Me.Tables.Add(Me.tablePeople)
+        Me.tableLightConditions = New LightConditionsTable()
+        Me.Tables.Add(Me.tableLightConditions)
+        Me.tableListDirection = New ListDirectionDataTable()
+        Me.Tables.Add(Me.tableListDirection)
+        Me.tableListTargetTypes = New ListTargetTypesTable()
+        Me.Tables.Add(Me.tableListTargetTypes)
+        Me.tableListLocations = New ListLocationsDataTable()
+        Me.Tables.Add(Me.tableListLocations)
+        Me.tableListRankingTypes = New ListRankingTypesDataTable()
+        Me.Tables.Add(Me.tableListRankingTypes)
+        Me.tableListBulletManufacturers = New ListBulletManufacturersDataTable()
+        Me.Tables.Add(Me.tableListBulletManufacturers)
+        Me.tableListPowderTypes = New ListPowderTypesDataTable()
+        Me.Tables.Add(Me.tableListPowderTypes)
+        Me.tableListPrimerTypes = New ListPrimerTypesDataTable()
+        Me.Tables.Add(Me.tableListPrimerTypes)
+        Me.tableListCaseTypes = New ListCaseTypesDataTable()
+        Me.Tables.Add(Me.tableListCaseTypes)
+        Me.tableListWadManufacturers = New ListWadManufacturersDataTable()
+        Me.Tables.Add(Me.tableListWadManufacturers)
+        Me.tableDataSetSchema = New DataSetSchemaTable()
+        Me.Tables.Add(Me.tableDataSetSchema)
+        Me.tableListStockType = New ListStockTypeTable()
+        Me.Tables.Add(Me.tableListStockType)
+        Me.tableListBrassManufacturers = New ListBrassManufacturersDataTable()
+        Me.Tables.Add(Me.tableListBrassManufacturers)
+        Me.tableListMiscReloadingManufacturers = New ListMiscReloadingManufacturersDataTable()
+        Me.Tables.Add(Me.tableListMiscReloadingManufacturers)
+        Me.tableListLubes = New ListLubesDataTable()
+        Me.Tables.Add(Me.tableListLubes)
+        Me.tableTableListing = New TableListingDataTable()
+        Me.Tables.Add(Me.tableTableListing)
+        Me.relationAttributeTypeAttribute = New Global.System.Data.DataRelation("RelationMaintenanceTypesSentFirearmsMaintenance", New Global.System.Data.DataColumn() {Me.tableAttributeType.GetItemColumn(), Me.tableAttributeType.GetNameColumn()}, New Global.System.Data.DataColumn() {Me.tableAttribute.GetSecondColumn(), Me.tableAttribute.GetThirdColumn()}, false)
+        Me.GetRelations().Add(Me.relationAttributeTypeAttribute)
+        Me.relationItemTypeItem = New Global.System.Data.DataRelation("RelationListEvaluationsCartridgeMaintenance", New Global.System.Data.DataColumn() {Me.tableItemType.GetKeyColumn()}, New Global.System.Data.DataColumn() {Me.tableItem.SecondTextColumn()}, false)
+        Me.GetRelations().Add(Me.relationItemTypeItem)
+        Me.relationItemAttribute = New Global.System.Data.DataRelation("RelationCartridgeCartridgeMaintenance", New Global.System.Data.DataColumn() {Me.tableItem.IdColumn()}, New Global.System.Data.DataColumn() {Me.tableAttribute.GetFirstColumn()}, false)
+        Me.GetRelations().Add(Me.relationItemAttribute)
+        Me.relationItemItemRelationship = New Global.System.Data.DataRelation("RelationCartridgeCartridgeReload", New Global.System.Data.DataColumn() {Me.tableItem.IdColumn()}, New Global.System.Data.DataColumn() {Me.tableItemRelationship.ItemIdColumn()}, false)
+        Me.GetRelations().Add(Me.relationItemItemRelationship)
+        Me.relationItemLinkedItemRelationship = New Global.System.Data.DataRelation("RelationCartridgeCartridgeRange", New Global.System.Data.DataColumn() {Me.tableItem.IdColumn()}, New Global.System.Data.DataColumn() {Me.tableItemRelationship.ItemTypeIdColumn()}, false)
+        Me.GetRelations().Add(Me.relationItemLinkedItemRelationship)
+        Me.relationAttributeTypeColumnListing = New Global.System.Data.DataRelation("RelationMaintenanceTypesSentCartridgeMaintenance", New Global.System.Data.DataColumn() {Me.tableAttributeType.GetItemColumn(), Me.tableAttributeType.GetNameColumn()}, New Global.System.Data.DataColumn() {Me.tableColumnListing.GetNameColumn(), Me.tableColumnListing.GetValueColumn()}, false)
+        Me.GetRelations().Add(Me.relationAttributeTypeColumnListing)
+        Me.relationItemTypeColumnSort = New Global.System.Data.DataRelation("RelationCartridgeFirearm", New Global.System.Data.DataColumn() {Me.tableItemType.GetKeyColumn()}, New Global.System.Data.DataColumn() {Me.tableColumnSort.KeyColumn()}, false)
+        Me.GetRelations().Add(Me.relationItemTypeColumnSort)
+        Me.relationItemTypeColumnListing = New Global.System.Data.DataRelation("RelationCartridgeCartridgeMaintenanceSent", New Global.System.Data.DataColumn() {Me.tableItemType.GetKeyColumn()}, New Global.System.Data.DataColumn() {Me.tableColumnListing.GetNameColumn()}, false)
+        Me.GetRelations().Add(Me.relationItemTypeColumnListing)
+        Me.relationItemTypeAttributeType = New Global.System.Data.DataRelation("RelationCartridgeFirearmMaintenanceSent", New Global.System.Data.DataColumn() {Me.tableItemType.GetKeyColumn()}, New Global.System.Data.DataColumn() {Me.tableAttributeType.GetItemColumn()}, false)
+        Me.GetRelations().Add(Me.relationItemTypeAttributeType)
+        Me.relationItemTypeAttribute = New Global.System.Data.DataRelation("RelationCartridgeRawImage", New Global.System.Data.DataColumn() {Me.tableItemType.GetKeyColumn()}, New Global.System.Data.DataColumn() {Me.tableAttribute.GetSecondColumn()}, false)
+        Me.GetRelations().Add(Me.relationItemTypeAttribute)
+        Me.relationItemTypeItemRelationship = New Global.System.Data.DataRelation("RelationCartridgeRummageBulkCartridge", New Global.System.Data.DataColumn() {Me.tableItemType.GetKeyColumn()}, New Global.System.Data.DataColumn() {Me.tableItemRelationship.LabelColumn()}, false)
+        Me.GetRelations().Add(Me.relationItemTypeItemRelationship)
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
