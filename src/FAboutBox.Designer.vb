@@ -89,7 +89,7 @@ Partial Class FAboutBox
         'LogoPictureBox
         '
         Me.LogoPictureBox.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.LogoPictureBox.Image = ImageResources.GetBitmap16()
+        Me.LogoPictureBox.Image = ImageResources.GetEdit48x48Bitmap()
         Me.LogoPictureBox.Location = New System.Drawing.Point(3, 3)
         Me.LogoPictureBox.Name = "LogoPictureBox"
         Me.TableLayoutPanel.SetRowSpan(Me.LogoPictureBox, 9)

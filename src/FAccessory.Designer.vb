@@ -80,7 +80,7 @@ Partial Class FAccessory
         '
         'ToolStripButton1
         '
-        Me.ToolStripButton1.Image = ImageResources.GetBitmap1()
+        Me.ToolStripButton1.Image = ImageResources.Get2DoWithPicturesBitmap()
         Me.ToolStripButton1.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripButton1.Name = "ToolStripButton1"
         Me.ToolStripButton1.Size = New System.Drawing.Size(95, 22)
@@ -88,7 +88,7 @@ Partial Class FAccessory
         '
         'ToolStripButton2
         '
-        Me.ToolStripButton2.Image = ImageResources.GetBitmap9()
+        Me.ToolStripButton2.Image = ImageResources.GetNew32x32Bitmap()
         Me.ToolStripButton2.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripButton2.Name = "ToolStripButton2"
         Me.ToolStripButton2.Size = New System.Drawing.Size(129, 22)
@@ -96,7 +96,7 @@ Partial Class FAccessory
         '
         'ToolStripButton3
         '
-        Me.ToolStripButton3.Image = ImageResources.GetBitmap19()
+        Me.ToolStripButton3.Image = ImageResources.GetRemove48x48Bitmap()
         Me.ToolStripButton3.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripButton3.Name = "ToolStripButton3"
         Me.ToolStripButton3.Size = New System.Drawing.Size(62, 22)
@@ -105,7 +105,7 @@ Partial Class FAccessory
         '
         'ToolStripButton4
         '
-        Me.ToolStripButton4.Image = ImageResources.GetBitmap14()
+        Me.ToolStripButton4.Image = ImageResources.GetAcceptDatabaseBitmap()
         Me.ToolStripButton4.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripButton4.Name = "ToolStripButton4"
         Me.ToolStripButton4.Size = New System.Drawing.Size(52, 22)
@@ -376,7 +376,7 @@ Partial Class FAccessory
         '
         'Button1
         '
-        Me.Button1.BackgroundImage = ImageResources.GetBitmap22()
+        Me.Button1.BackgroundImage = ImageResources.GetProp16x16Bitmap()
         Me.Button1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         Me.Button1.Location = New System.Drawing.Point(433, 65)
         Me.Button1.Name = "Button1"

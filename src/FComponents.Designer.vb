@@ -82,7 +82,7 @@ Partial Class FComponents
         '
         'ToolStripButton1
         '
-        Me.ToolStripButton1.Image = ImageResources.GetBitmap1()
+        Me.ToolStripButton1.Image = ImageResources.Get2DoWithPicturesBitmap()
         Me.ToolStripButton1.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripButton1.Name = "ToolStripButton1"
         Me.ToolStripButton1.Size = New System.Drawing.Size(95, 22)
@@ -90,7 +90,7 @@ Partial Class FComponents
         '
         'ToolStripButton2
         '
-        Me.ToolStripButton2.Image = ImageResources.GetBitmap9()
+        Me.ToolStripButton2.Image = ImageResources.GetNew32x32Bitmap()
         Me.ToolStripButton2.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripButton2.Name = "ToolStripButton2"
         Me.ToolStripButton2.Size = New System.Drawing.Size(129, 22)
@@ -98,7 +98,7 @@ Partial Class FComponents
         '
         'ToolStripButton3
         '
-        Me.ToolStripButton3.Image = ImageResources.GetBitmap19()
+        Me.ToolStripButton3.Image = ImageResources.GetRemove48x48Bitmap()
         Me.ToolStripButton3.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripButton3.Name = "ToolStripButton3"
         Me.ToolStripButton3.Size = New System.Drawing.Size(62, 22)
@@ -107,7 +107,7 @@ Partial Class FComponents
         '
         'ToolStripButton4
         '
-        Me.ToolStripButton4.Image = ImageResources.GetBitmap14()
+        Me.ToolStripButton4.Image = ImageResources.GetAcceptDatabaseBitmap()
         Me.ToolStripButton4.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripButton4.Name = "ToolStripButton4"
         Me.ToolStripButton4.Size = New System.Drawing.Size(52, 22)
@@ -219,7 +219,7 @@ Partial Class FComponents
         '
         'Button1
         '
-        Me.Button1.BackgroundImage = ImageResources.GetBitmap22()
+        Me.Button1.BackgroundImage = ImageResources.GetProp16x16Bitmap()
         Me.Button1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         Me.Button1.Location = New System.Drawing.Point(104, 56)
         Me.Button1.Name = "Button1"
@@ -232,7 +232,7 @@ Partial Class FComponents
         '
         'Button2
         '
-        Me.Button2.BackgroundImage = ImageResources.GetBitmap22()
+        Me.Button2.BackgroundImage = ImageResources.GetProp16x16Bitmap()
         Me.Button2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         Me.Button2.Location = New System.Drawing.Point(433, 86)
         Me.Button2.Name = "Button2"

@@ -22,7 +22,7 @@ Public Class FComponents
     Private Sub FComponents_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' The title is built before any Duplicate reset, so a copy reads "Edit ... Copy".
         Me.Text = String.Format(CultureInfo.CurrentCulture, "{0} {1} {2}", My.Application.Info.ProductName, IIf(Id = 0, "Add", "Edit").ToString, Me.Text)
-        Me.Icon = ImageResources.GetIcon3()
+        Me.Icon = ImageResources.GetIcon()
         If Id = 0 Then
             Using frmItem = New FReloadingType
                 frmItem.ShowDialog()

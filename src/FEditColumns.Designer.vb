@@ -84,7 +84,7 @@ Partial Class FEditColumns
         '
         'Button1
         '
-        Me.Button1.Image = Global.BriteRen.ImageResources.GetBitmap6()
+        Me.Button1.Image = Global.BriteRen.ImageResources.GetArticleSearch256Bitmap()
         Me.Button1.Location = New System.Drawing.Point(233, 28)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(30, 93)
@@ -94,7 +94,7 @@ Partial Class FEditColumns
         '
         'Button2
         '
-        Me.Button2.Image = Global.BriteRen.ImageResources.GetBitmap5()
+        Me.Button2.Image = Global.BriteRen.ImageResources.GetFinancialRecord13Bitmap()
         Me.Button2.Location = New System.Drawing.Point(233, 146)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(30, 96)

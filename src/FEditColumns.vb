@@ -21,7 +21,7 @@ Public Class FEditColumns
         Dim theseRows2() As DataRow
 
         Me.Text = My.Application.Info.ProductName
-        Me.Icon = ImageResources.GetIcon3()
+        Me.Icon = ImageResources.GetIcon()
 
         ' Saved columns come first, in their stored order, and all start checked.
         theseRows = StorageData.GetColumnListingTable().Select(String.Format(CultureInfo.CurrentCulture, "[{0}] = '{1}'", StorageData.GetColumnListingTable().GetNameColumn().ColumnName, Me.GetTableKind()), StorageData.GetColumnListingTable().GetTypeColumn().ColumnName)

@@ -12,7 +12,7 @@ Public Class FEditTypes
 
     Private Sub FEditTypes_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         Me.Text = My.Application.Info.ProductName
-        Me.Icon = ImageResources.GetIcon3()
+        Me.Icon = ImageResources.GetIcon()
         ' An unsorted view: under Mono the grid fails when an edit moves its row in a sorted view.
         TypesGrid.DataSource = New DataView(typesTable)
     End Sub

@@ -286,10 +286,10 @@ Partial Public Class FMain
         ' The icon and the ShowArchivedItems setting change together. Bitmap10 means archived
         ' items are being shown.
         If Not SettingsAccessor.GetSettings().ShowArchivedItems Then
-            showArchiveButton.Image = ImageResources.GetBitmap10()
+            showArchiveButton.Image = ImageResources.GetReturn32x32Bitmap()
             SettingsAccessor.GetSettings().ShowArchivedItems = True
         Else
-            showArchiveButton.Image = ImageResources.GetBitmap11()
+            showArchiveButton.Image = ImageResources.GetStateBlueBitmap()
             SettingsAccessor.GetSettings().ShowArchivedItems = False
         End If
 

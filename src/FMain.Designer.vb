@@ -129,7 +129,7 @@ Partial Class FMain
         Me.mainToolStrip.Text = "ToolStrip1"
         'firearmsButton
         Me.firearmsButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.firearmsButton.Image = ImageResources.GetBitmap23()
+        Me.firearmsButton.Image = ImageResources.GetSearch24x24Bitmap()
         Me.firearmsButton.ImageTransparentColor = System.Drawing.Color.White
         Me.firearmsButton.Name = "firearmsButton"
         Me.firearmsButton.Size = New System.Drawing.Size(129, 77)
@@ -139,7 +139,7 @@ Partial Class FMain
         Me.mainSeparator1.Size = New System.Drawing.Size(6, 80)
         'ammunitionButton
         Me.ammunitionButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.ammunitionButton.Image = ImageResources.GetBitmap4()
+        Me.ammunitionButton.Image = ImageResources.GetFinancialRecord12Bitmap()
         Me.ammunitionButton.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ammunitionButton.Name = "ammunitionButton"
         Me.ammunitionButton.Size = New System.Drawing.Size(129, 77)
@@ -149,7 +149,7 @@ Partial Class FMain
         Me.mainSeparator2.Size = New System.Drawing.Size(6, 80)
         'accessoriesButton
         Me.accessoriesButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.accessoriesButton.Image = ImageResources.GetBitmap2()
+        Me.accessoriesButton.Image = ImageResources.GetFoldersExplorerBitmap()
         Me.accessoriesButton.ImageTransparentColor = System.Drawing.Color.White
         Me.accessoriesButton.Name = "accessoriesButton"
         Me.accessoriesButton.Size = New System.Drawing.Size(129, 77)
@@ -159,7 +159,7 @@ Partial Class FMain
         Me.mainSeparator4.Size = New System.Drawing.Size(6, 80)
         'maintenanceButton
         Me.maintenanceButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.maintenanceButton.Image = ImageResources.GetBitmap17()
+        Me.maintenanceButton.Image = ImageResources.GetNew48x48Bitmap()
         Me.maintenanceButton.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.maintenanceButton.Name = "maintenanceButton"
         Me.maintenanceButton.Size = New System.Drawing.Size(129, 77)
@@ -169,7 +169,7 @@ Partial Class FMain
         Me.mainSeparator5.Size = New System.Drawing.Size(6, 80)
         'targetsButton
         Me.targetsButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.targetsButton.Image = ImageResources.GetBitmap25()
+        Me.targetsButton.Image = ImageResources.GetBlueHome32x32Bitmap()
         Me.targetsButton.ImageTransparentColor = System.Drawing.Color.White
         Me.targetsButton.Name = "targetsButton"
         Me.targetsButton.Size = New System.Drawing.Size(129, 77)
@@ -179,7 +179,7 @@ Partial Class FMain
         Me.mainSeparator3.Size = New System.Drawing.Size(6, 80)
         'tsbComponents
         Me.tsbComponents.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.tsbComponents.Image = ImageResources.GetBitmap12()
+        Me.tsbComponents.Image = ImageResources.GetAcceptBitmap()
         Me.tsbComponents.ImageTransparentColor = System.Drawing.Color.White
         Me.tsbComponents.Name = "tsbComponents"
         Me.tsbComponents.Size = New System.Drawing.Size(129, 77)
@@ -191,7 +191,7 @@ Partial Class FMain
         'utilitiesDropDown
         Me.utilitiesDropDown.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
         Me.utilitiesDropDown.DropDown = Me.utilitiesContextMenu
-        Me.utilitiesDropDown.Image = ImageResources.GetBitmap27()
+        Me.utilitiesDropDown.Image = ImageResources.GetFolderClosedBlueBitmap()
         Me.utilitiesDropDown.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.utilitiesDropDown.Name = "utilitiesDropDown"
         Me.utilitiesDropDown.Size = New System.Drawing.Size(138, 77)
@@ -457,19 +457,19 @@ Partial Class FMain
         Me.subMenuStrip.TabIndex = 4
         Me.subMenuStrip.Text = "ToolStrip1"
         'addButton
-        Me.addButton.Image = ImageResources.GetBitmap3()
+        Me.addButton.Image = ImageResources.GetChecklistBitmap()
         Me.addButton.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.addButton.Name = "addButton"
         Me.addButton.Size = New System.Drawing.Size(58, 27)
         Me.addButton.Text = "Add"
         'editButton
-        Me.editButton.Image = ImageResources.GetBitmap18()
+        Me.editButton.Image = ImageResources.GetReturn48x48Bitmap()
         Me.editButton.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.editButton.Name = "editButton"
         Me.editButton.Size = New System.Drawing.Size(92, 27)
         Me.editButton.Text = "Edit"
         'deleteButton
-        Me.deleteButton.Image = ImageResources.GetBitmap9()
+        Me.deleteButton.Image = ImageResources.GetNew32x32Bitmap()
         Me.deleteButton.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.deleteButton.Name = "deleteButton"
         Me.deleteButton.Size = New System.Drawing.Size(69, 27)
@@ -478,20 +478,20 @@ Partial Class FMain
         Me.mainSeparator6.Name = "mainSeparator6"
         Me.mainSeparator6.Size = New System.Drawing.Size(6, 30)
         'editColumnsButton
-        Me.editColumnsButton.Image = ImageResources.GetBitmap24()
+        Me.editColumnsButton.Image = ImageResources.GetBack16x16Bitmap()
         Me.editColumnsButton.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.editColumnsButton.Name = "editColumnsButton"
         Me.editColumnsButton.Size = New System.Drawing.Size(107, 27)
         Me.editColumnsButton.Text = "Edit Columns"
         'showArchiveButton
-        Me.showArchiveButton.Image = ImageResources.GetBitmap11()
+        Me.showArchiveButton.Image = ImageResources.GetStateBlueBitmap()
         Me.showArchiveButton.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.showArchiveButton.Name = "showArchiveButton"
         Me.showArchiveButton.Size = New System.Drawing.Size(147, 27)
         Me.showArchiveButton.Text = "Show Archived"
         'tsbExport
         Me.tsbExport.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CSVForSpreadsheetsToolStripMenuItem, Me.CSVForSpreadsheetsBelowColumnsOnlyToolStripMenuItem, Me.HTMLReportToolStripMenuItem, Me.HTMLReportSelectedItemOnlyToolStripMenuItem})
-        Me.tsbExport.Image = ImageResources.GetBitmap19()
+        Me.tsbExport.Image = ImageResources.GetRemove48x48Bitmap()
         Me.tsbExport.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.tsbExport.Name = "tsbExport"
         Me.tsbExport.Size = New System.Drawing.Size(80, 27)
@@ -514,7 +514,7 @@ Partial Class FMain
         Me.HTMLReportSelectedItemOnlyToolStripMenuItem.Size = New System.Drawing.Size(307, 22)
         Me.HTMLReportSelectedItemOnlyToolStripMenuItem.Text = "HTML Report (Selected Item Only)"
         'archiveButton
-        Me.archiveButton.Image = ImageResources.GetBitmap8()
+        Me.archiveButton.Image = ImageResources.GetCancel2CRed32Bitmap()
         Me.archiveButton.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.archiveButton.Name = "archiveButton"
         Me.archiveButton.Size = New System.Drawing.Size(76, 27)
@@ -523,7 +523,7 @@ Partial Class FMain
         Me.archiveButton.Visible = False
         'printDropDown
         Me.printDropDown.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.previewItem, Me.printItem})
-        Me.printDropDown.Image = ImageResources.GetBitmap20()
+        Me.printDropDown.Image = ImageResources.GetRemoveBlue24Bitmap()
         Me.printDropDown.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.printDropDown.Name = "printDropDown"
         Me.printDropDown.Size = New System.Drawing.Size(101, 27)
@@ -549,7 +549,7 @@ Partial Class FMain
         'btnSearch
         Me.btnSearch.BackColor = System.Drawing.Color.Transparent
         Me.btnSearch.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.ImageAndText
-        Me.btnSearch.Image = ImageResources.GetBitmap22()
+        Me.btnSearch.Image = ImageResources.GetProp16x16Bitmap()
         Me.btnSearch.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.btnSearch.Name = "btnSearch"
         Me.btnSearch.Size = New System.Drawing.Size(29, 27)

@@ -33,7 +33,7 @@ Partial Public Class FMain
         BriteRenApp.LogMessage(Name, sConst.cBegin, "Version", My.Application.Info.Version.ToString)
 
         Me.Text = My.Application.Info.ProductName
-        Me.Icon = ImageResources.GetIcon3()
+        Me.Icon = ImageResources.GetIcon()
         PSTaskDialog.cTaskDialog.ForceEmulationMode = SettingsAccessor.GetSettings().PromptForceEmulation
 
         'Make sure I am licensed
@@ -115,7 +115,7 @@ Partial Public Class FMain
         Try
             ' IIf evaluates both arguments, so both bitmaps are always fetched. It returns
             ' Object, hence the CType.
-            showArchiveButton.Image = CType(IIf(SettingsAccessor.GetSettings().ShowArchivedItems, ImageResources.GetBitmap10(), ImageResources.GetBitmap11()), System.Drawing.Image)
+            showArchiveButton.Image = CType(IIf(SettingsAccessor.GetSettings().ShowArchivedItems, ImageResources.GetReturn32x32Bitmap(), ImageResources.GetStateBlueBitmap()), System.Drawing.Image)
         Catch Ex As Exception
             BriteRenApp.LogMessage(Me.Name, "Unable to get archived image", Ex.Message)
         End Try

@@ -125,7 +125,7 @@ Partial Class FReport
         '
         'Button2
         '
-        Me.Button2.BackgroundImage = ImageResources.GetBitmap13()
+        Me.Button2.BackgroundImage = ImageResources.GetBackBlueBitmap()
         Me.Button2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         Me.Button2.Location = New System.Drawing.Point(391, 113)
         Me.Button2.Name = "Button2"

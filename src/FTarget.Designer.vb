@@ -100,7 +100,7 @@ Partial Class FTarget
         '
         'ToolStripButton1
         '
-        Me.ToolStripButton1.Image = ImageResources.GetBitmap1()
+        Me.ToolStripButton1.Image = ImageResources.Get2DoWithPicturesBitmap()
         Me.ToolStripButton1.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripButton1.Name = "ToolStripButton1"
         Me.ToolStripButton1.Size = New System.Drawing.Size(95, 22)
@@ -108,7 +108,7 @@ Partial Class FTarget
         '
         'ToolStripButton2
         '
-        Me.ToolStripButton2.Image = ImageResources.GetBitmap9()
+        Me.ToolStripButton2.Image = ImageResources.GetNew32x32Bitmap()
         Me.ToolStripButton2.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripButton2.Name = "ToolStripButton2"
         Me.ToolStripButton2.Size = New System.Drawing.Size(129, 22)
@@ -116,7 +116,7 @@ Partial Class FTarget
         '
         'ToolStripButton3
         '
-        Me.ToolStripButton3.Image = ImageResources.GetBitmap19()
+        Me.ToolStripButton3.Image = ImageResources.GetRemove48x48Bitmap()
         Me.ToolStripButton3.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripButton3.Name = "ToolStripButton3"
         Me.ToolStripButton3.Size = New System.Drawing.Size(62, 22)
@@ -125,7 +125,7 @@ Partial Class FTarget
         '
         'ToolStripButton4
         '
-        Me.ToolStripButton4.Image = ImageResources.GetBitmap14()
+        Me.ToolStripButton4.Image = ImageResources.GetAcceptDatabaseBitmap()
         Me.ToolStripButton4.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripButton4.Name = "ToolStripButton4"
         Me.ToolStripButton4.Size = New System.Drawing.Size(52, 22)
@@ -310,7 +310,7 @@ Partial Class FTarget
         '
         'Button2
         '
-        Me.Button2.BackgroundImage = ImageResources.GetBitmap22()
+        Me.Button2.BackgroundImage = ImageResources.GetProp16x16Bitmap()
         Me.Button2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         Me.Button2.Location = New System.Drawing.Point(433, 117)
         Me.Button2.Name = "Button2"

@@ -30,7 +30,7 @@ Public Class FTarget
     Private Sub FTarget_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' For example, with Id 0 the title becomes "<product> - New Target".
         Me.Text = String.Format(Globalization.CultureInfo.CurrentCulture, "{0} - {1} {2}", My.Application.Info.ProductName, IIf(Me.Id = 0, "New", "Update").ToString, Me.Text)
-        Me.Icon = ImageResources.GetIcon3()
+        Me.Icon = ImageResources.GetIcon()
         Using dt As New WaitCursorScope(Me)
             For Each oControl As Control In SearchInControls(Me)
                 If oControl.Tag IsNot Nothing Then

@@ -44,210 +44,210 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function GetBitmap1() As System.Drawing.Bitmap
+    Friend Function Get2DoWithPicturesBitmap() As System.Drawing.Bitmap
         Return CType(GetResourceManager().GetObject("2Do_With_Pictures", resourceCulture), System.Drawing.Bitmap)
     End Function
     
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function GetBitmap2() As System.Drawing.Bitmap
+    Friend Function GetFoldersExplorerBitmap() As System.Drawing.Bitmap
         Return CType(GetResourceManager().GetObject("1428071459_folders_explorer", resourceCulture), System.Drawing.Bitmap)
     End Function
     
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function GetBitmap3() As System.Drawing.Bitmap
+    Friend Function GetChecklistBitmap() As System.Drawing.Bitmap
         Return CType(GetResourceManager().GetObject("Checklist", resourceCulture), System.Drawing.Bitmap)
     End Function
     
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Icon.
     '''</summary>
-    Friend Function GetIcon1() As System.Drawing.Icon
+    Friend Function GetCoolRedGlobePressIcon() As System.Drawing.Icon
         Return CType(GetResourceManager().GetObject("Cool_Red_Globe_Press_Icon", resourceCulture), System.Drawing.Icon)
     End Function
     
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Icon.
     '''</summary>
-    Friend Function GetIcon2() As System.Drawing.Icon
+    Friend Function GetGlossyFilmIcon() As System.Drawing.Icon
         Return CType(GetResourceManager().GetObject("Glossy_Film", resourceCulture), System.Drawing.Icon)
     End Function
     
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Icon.
     '''</summary>
-    Friend Function GetIcon3() As System.Drawing.Icon
+    Friend Function GetIcon() As System.Drawing.Icon
         Return CType(GetResourceManager().GetObject("Icon", resourceCulture), System.Drawing.Icon)
     End Function
     
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function GetBitmap4() As System.Drawing.Bitmap
+    Friend Function GetFinancialRecord12Bitmap() As System.Drawing.Bitmap
         Return CType(GetResourceManager().GetObject("1424672855_finnacial-record-12", resourceCulture), System.Drawing.Bitmap)
     End Function
     
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function GetBitmap5() As System.Drawing.Bitmap
+    Friend Function GetFinancialRecord13Bitmap() As System.Drawing.Bitmap
         Return CType(GetResourceManager().GetObject("1424672853_finnacial-record-13", resourceCulture), System.Drawing.Bitmap)
     End Function
     
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function GetBitmap6() As System.Drawing.Bitmap
+    Friend Function GetArticleSearch256Bitmap() As System.Drawing.Bitmap
         Return CType(GetResourceManager().GetObject("Article_Search_256", resourceCulture), System.Drawing.Bitmap)
     End Function
     
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function GetBitmap7() As System.Drawing.Bitmap
+    Friend Function GetSurveyBitmap() As System.Drawing.Bitmap
         Return CType(GetResourceManager().GetObject("Survey", resourceCulture), System.Drawing.Bitmap)
     End Function
     
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function GetBitmap8() As System.Drawing.Bitmap
+    Friend Function GetCancel2CRed32Bitmap() As System.Drawing.Bitmap
         Return CType(GetResourceManager().GetObject("Cancel_2C_red32", resourceCulture), System.Drawing.Bitmap)
     End Function
     
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function GetBitmap9() As System.Drawing.Bitmap
+    Friend Function GetNew32x32Bitmap() As System.Drawing.Bitmap
         Return CType(GetResourceManager().GetObject("new_32x32", resourceCulture), System.Drawing.Bitmap)
     End Function
     
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function GetBitmap10() As System.Drawing.Bitmap
+    Friend Function GetReturn32x32Bitmap() As System.Drawing.Bitmap
         Return CType(GetResourceManager().GetObject("return_32x32", resourceCulture), System.Drawing.Bitmap)
     End Function
     
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function GetBitmap11() As System.Drawing.Bitmap
+    Friend Function GetStateBlueBitmap() As System.Drawing.Bitmap
         Return CType(GetResourceManager().GetObject("1424672942_state_blue", resourceCulture), System.Drawing.Bitmap)
     End Function
     
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function GetBitmap12() As System.Drawing.Bitmap
+    Friend Function GetAcceptBitmap() As System.Drawing.Bitmap
         Return CType(GetResourceManager().GetObject("1428071344_Accept", resourceCulture), System.Drawing.Bitmap)
     End Function
     
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function GetBitmap13() As System.Drawing.Bitmap
+    Friend Function GetBackBlueBitmap() As System.Drawing.Bitmap
         Return CType(GetResourceManager().GetObject("1428071349_back_blue", resourceCulture), System.Drawing.Bitmap)
     End Function
     
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function GetBitmap14() As System.Drawing.Bitmap
+    Friend Function GetAcceptDatabaseBitmap() As System.Drawing.Bitmap
         Return CType(GetResourceManager().GetObject("1428071317_acceptdatabase", resourceCulture), System.Drawing.Bitmap)
     End Function
     
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function GetBitmap15() As System.Drawing.Bitmap
+    Friend Function GetDatabaseGearBitmap() As System.Drawing.Bitmap
         Return CType(GetResourceManager().GetObject("1428071304_database_gear", resourceCulture), System.Drawing.Bitmap)
     End Function
     
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function GetBitmap16() As System.Drawing.Bitmap
+    Friend Function GetEdit48x48Bitmap() As System.Drawing.Bitmap
         Return CType(GetResourceManager().GetObject("edit_48x48", resourceCulture), System.Drawing.Bitmap)
     End Function
     
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function GetBitmap17() As System.Drawing.Bitmap
+    Friend Function GetNew48x48Bitmap() As System.Drawing.Bitmap
         Return CType(GetResourceManager().GetObject("new_48x48", resourceCulture), System.Drawing.Bitmap)
     End Function
     
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function GetBitmap18() As System.Drawing.Bitmap
+    Friend Function GetReturn48x48Bitmap() As System.Drawing.Bitmap
         Return CType(GetResourceManager().GetObject("return_48x48", resourceCulture), System.Drawing.Bitmap)
     End Function
     
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function GetBitmap19() As System.Drawing.Bitmap
+    Friend Function GetRemove48x48Bitmap() As System.Drawing.Bitmap
         Return CType(GetResourceManager().GetObject("remove_48x48", resourceCulture), System.Drawing.Bitmap)
     End Function
     
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function GetBitmap20() As System.Drawing.Bitmap
+    Friend Function GetRemoveBlue24Bitmap() As System.Drawing.Bitmap
         Return CType(GetResourceManager().GetObject("remove_blue_24", resourceCulture), System.Drawing.Bitmap)
     End Function
     
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function GetBitmap21() As System.Drawing.Bitmap
+    Friend Function GetNew24x24Bitmap() As System.Drawing.Bitmap
         Return CType(GetResourceManager().GetObject("new_24x24", resourceCulture), System.Drawing.Bitmap)
     End Function
     
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function GetBitmap22() As System.Drawing.Bitmap
+    Friend Function GetProp16x16Bitmap() As System.Drawing.Bitmap
         Return CType(GetResourceManager().GetObject("prop_16x16", resourceCulture), System.Drawing.Bitmap)
     End Function
     
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function GetBitmap23() As System.Drawing.Bitmap
+    Friend Function GetSearch24x24Bitmap() As System.Drawing.Bitmap
         Return CType(GetResourceManager().GetObject("Search_24x24", resourceCulture), System.Drawing.Bitmap)
     End Function
     
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function GetBitmap24() As System.Drawing.Bitmap
+    Friend Function GetBack16x16Bitmap() As System.Drawing.Bitmap
         Return CType(GetResourceManager().GetObject("back_16x16", resourceCulture), System.Drawing.Bitmap)
     End Function
     
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function GetBitmap25() As System.Drawing.Bitmap
+    Friend Function GetBlueHome32x32Bitmap() As System.Drawing.Bitmap
         Return CType(GetResourceManager().GetObject("Blue_home_32x32", resourceCulture), System.Drawing.Bitmap)
     End Function
     
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function GetBitmap26() As System.Drawing.Bitmap
+    Friend Function GetPencilBitmap() As System.Drawing.Bitmap
         Return CType(GetResourceManager().GetObject("140844122224849201pencil1", resourceCulture), System.Drawing.Bitmap)
     End Function
     
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function GetBitmap27() As System.Drawing.Bitmap
+    Friend Function GetFolderClosedBlueBitmap() As System.Drawing.Bitmap
         Return CType(GetResourceManager().GetObject("140844119124849201Folder_Closed_Blue", resourceCulture), System.Drawing.Bitmap)
     End Function
 End Module

@@ -33,7 +33,7 @@ Friend NotInheritable Class ItemEditor
                                       ByVal nameBox As TextBox, ByVal dateBox As DateControl, ByVal toolTip As ToolTip,
                                       ByVal bindLists As Action, Optional ByVal loadLinks As Action(Of Integer) = Nothing)
         form.Text = String.Format(Globalization.CultureInfo.CurrentCulture, "{0} - {1} {2}", My.Application.Info.ProductName, IIf(itemId = 0, "New", "Update").ToString, form.Text)
-        form.Icon = ImageResources.GetIcon3()
+        form.Icon = ImageResources.GetIcon()
         Using New WaitCursorScope(form)
             For Each oControl As Control In SearchInControls(form)
                 If oControl.Tag IsNot Nothing Then

@@ -76,7 +76,7 @@ Partial Class PhotoBrowser
 		'
 		'ToolStripButton3
 		'
-		Me.ToolStripButton3.Image = ImageResources.GetBitmap3()
+		Me.ToolStripButton3.Image = ImageResources.GetChecklistBitmap()
 		Me.ToolStripButton3.ImageTransparentColor = System.Drawing.Color.Magenta
 		Me.ToolStripButton3.Name = "ToolStripButton3"
 		Me.ToolStripButton3.Size = New System.Drawing.Size(108, 22)
@@ -85,7 +85,7 @@ Partial Class PhotoBrowser
 		'ToolStripButton1
 		'
 		Me.ToolStripButton1.Enabled = False
-		Me.ToolStripButton1.Image = ImageResources.GetBitmap22()
+		Me.ToolStripButton1.Image = ImageResources.GetProp16x16Bitmap()
 		Me.ToolStripButton1.ImageTransparentColor = System.Drawing.Color.Magenta
 		Me.ToolStripButton1.Name = "ToolStripButton1"
 		Me.ToolStripButton1.Size = New System.Drawing.Size(52, 22)
@@ -94,7 +94,7 @@ Partial Class PhotoBrowser
 		'ToolStripDropDownButton1
 		'
 		Me.ToolStripDropDownButton1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PreviewToolStripMenuItem, Me.PrintToolStripMenuItem, Me.PrintAllToolStripMenuItem})
-		Me.ToolStripDropDownButton1.Image = ImageResources.GetBitmap20()
+		Me.ToolStripDropDownButton1.Image = ImageResources.GetRemoveBlue24Bitmap()
 		Me.ToolStripDropDownButton1.ImageTransparentColor = System.Drawing.Color.Magenta
 		Me.ToolStripDropDownButton1.Name = "ToolStripDropDownButton1"
 		Me.ToolStripDropDownButton1.Size = New System.Drawing.Size(61, 22)
@@ -123,7 +123,7 @@ Partial Class PhotoBrowser
 		'ToolStripButton4
 		'
 		Me.ToolStripButton4.Enabled = False
-		Me.ToolStripButton4.Image = ImageResources.GetBitmap9()
+		Me.ToolStripButton4.Image = ImageResources.GetNew32x32Bitmap()
 		Me.ToolStripButton4.ImageTransparentColor = System.Drawing.Color.Magenta
 		Me.ToolStripButton4.Name = "ToolStripButton4"
 		Me.ToolStripButton4.Size = New System.Drawing.Size(60, 22)
