@@ -3,7 +3,7 @@ Imports System.Globalization
 
 ''' <summary>
 ''' Prints or previews a DataGridView. Options are held here through the Get/Set pairs and are
-''' copied into a new PagePaginator on each Print2 call, so a change affects only later jobs.
+''' copied into a new PagePaginator on each Print call, so a change affects only later jobs.
 ''' </summary>
 Friend NotInheritable Class DataGridPrinter
     Implements IDisposable
@@ -539,7 +539,7 @@ Friend NotInheritable Class DataGridPrinter
 
 #Region "Member Variables"
     ''' <summary>
-    ''' Rebuilt on each Print2 call from the current option values.
+    ''' Rebuilt on each Print call from the current option values.
     ''' </summary>
     Private mPrintingClass As PagePaginator
     ''' <summary>
@@ -654,7 +654,7 @@ Friend NotInheritable Class DataGridPrinter
     ''' Handles preview, print to printer, or, for any other action, a print dialog with
     ''' print-to-file allowed. The paginator reads page size and margins once, in its constructor.
     ''' </summary>
-    Friend Sub Print2(ByVal owner As IWin32Window, ByVal printAction As PrintAction)
+    Friend Sub Print(ByVal owner As IWin32Window, ByVal printAction As PrintAction)
         ' Create print document
         mDoc = New PrintDocument
 
@@ -765,7 +765,7 @@ Friend NotInheritable Class DataGridPrinter
     End Sub
 
     ''' <summary>
-    ''' Settings are stored only on OK and take effect on the next Print2.
+    ''' Settings are stored only on OK and take effect on the next Print.
     ''' </summary>
     Friend Sub ShowPageSetup()
         Dim pgSetupDlg As PageSetupDialog = New PageSetupDialog

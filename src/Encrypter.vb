@@ -165,7 +165,7 @@ Friend NotInheritable Class KeyProtector
     End Function
 
 #Region " IDisposable Support "
-    Protected Sub Dispose3(ByVal disposing As Boolean)
+    Protected Sub Dispose(ByVal disposing As Boolean)
         If Not m_isDisposed Then
             m_rsa.Clear()
             m_rsa = Nothing
@@ -174,7 +174,7 @@ Friend NotInheritable Class KeyProtector
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Dispose3(True)
+        Dispose(True)
         GC.SuppressFinalize(Me)
     End Sub
 #End Region

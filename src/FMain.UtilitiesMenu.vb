@@ -96,7 +96,7 @@ Partial Class FMain
                 .SetPrintFont(New Font(ResourceStrings.aap(618662595), 16.0F, FontStyle.Bold, GraphicsUnit.Point))
                 ' Invariant casing keeps the header the same whatever the user's culture is.
                 .SetHeaderText(CurrentTable.ToString().ToUpperInvariant())
-                .Print2(Me, PrintAction.PrintToPreview)
+                .Print(Me, PrintAction.PrintToPreview)
             End With
         End Using
     End Sub
@@ -113,7 +113,7 @@ Partial Class FMain
                 .SetPrintColor(Color.Red)
                 .SetPrintFont(New Font(ResourceStrings.aap(618662595), 16.0F, FontStyle.Bold, GraphicsUnit.Point))
                 .SetHeaderText(CurrentTable.ToString().ToUpperInvariant())
-                .Print2(Me, PrintAction.PrintToPrinter)
+                .Print(Me, PrintAction.PrintToPrinter)
             End With
         End Using
     End Sub
