@@ -48,7 +48,7 @@ Public Class FAccessory
             ItemEditor.BindList(cboManufacturer, .GetAccessoryManufacturersTable())
             ItemEditor.BindList(cboType, .GetListAccessoryTypesTable())
             ItemEditor.BindList(cboCondition, .GetConditionsTable())
-            ItemEditor.BindList(cboStatus, .GetDataSetSchemaTable())
+            ItemEditor.BindList(cboStatus, .GetStatusTypesTable())
             ItemEditor.BindList(cboStorageLocation, .GetListStorageLocationTable())
         End With
     End Sub

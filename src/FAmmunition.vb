@@ -48,7 +48,7 @@ Public Class FAmmunition
             ItemEditor.BindList(cboManufacturer, .GetListAmmunitionManufacturersTable())
             ItemEditor.BindList(cboCaliber, .GetCalibersTable())
             ItemEditor.BindList(cboType, .GetAmmunitionTypesTable())
-            ItemEditor.BindList(cboStatus, .GetDataSetSchemaTable())
+            ItemEditor.BindList(cboStatus, .GetStatusTypesTable())
             ItemEditor.BindList(cboStorageLocation, .GetListStorageLocationTable())
         End With
     End Sub

@@ -48,7 +48,7 @@ Public Class FFirearm
             ItemEditor.BindList(cboManufacturer, .GetFirearmManufacturersTable())
             ItemEditor.BindList(cboType, .GetFirearmTypesTable())
             ItemEditor.BindList(cboCaliber, .GetCalibersTable())
-            ItemEditor.BindList(cboStatus, .GetDataSetSchemaTable())
+            ItemEditor.BindList(cboStatus, .GetStatusTypesTable())
             ItemEditor.BindList(cboStorageLocation, .GetListStorageLocationTable())
             ItemEditor.BindList(cboFinish, .GetFinishTypesTable())
             ItemEditor.BindList(cboSights, .GetSightTypesTable())

@@ -102,7 +102,7 @@ Partial Public Class FMain
     ''' </summary>
     Private Sub EditTypeList1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatusTypesToolStripMenuItem.Click
         Using edittypes As New FEditTypes
-            edittypes.SetTypesTable(Globals.StorageData.GetDataSetSchemaTable())
+            edittypes.SetTypesTable(Globals.StorageData.GetStatusTypesTable())
             edittypes.ShowDialog()
         End Using
     End Sub

@@ -74,7 +74,7 @@ Partial Public NotInheritable Class StorageDataSet
     
     Private tableListWadManufacturers As ListWadManufacturersDataTable
     
-    Private tableDataSetSchema As DataSetSchemaTable
+    Private tableStatusTypes As StatusTypesDataTable
     
     Private tableListStockType As ListStockTypeTable
     
@@ -231,7 +231,7 @@ Partial Public NotInheritable Class StorageDataSet
                 MyBase.Tables.Add(New ListWadManufacturersDataTable(ds.Tables(ResourceLookup.GetString(618685475))))
             End If
             If (Not (ds.Tables(ResourceLookup.GetString(618685691))) Is Nothing) Then
-                MyBase.Tables.Add(New DataSetSchemaTable(ds.Tables(ResourceLookup.GetString(618685691))))
+                MyBase.Tables.Add(New StatusTypesDataTable(ds.Tables(ResourceLookup.GetString(618685691))))
             End If
             If (Not (ds.Tables(ResourceLookup.GetString(618685644))) Is Nothing) Then
                 MyBase.Tables.Add(New ListStockTypeTable(ds.Tables(ResourceLookup.GetString(618685644))))
@@ -389,8 +389,8 @@ Partial Public NotInheritable Class StorageDataSet
         Return Me.tableListWadManufacturers
     End Function
     
-    Public Function GetDataSetSchemaTable() As DataSetSchemaTable
-        Return Me.tableDataSetSchema
+    Public Function GetStatusTypesTable() As StatusTypesDataTable
+        Return Me.tableStatusTypes
     End Function
     
     Public Function GetListStockTypeTable() As ListStockTypeTable
@@ -564,7 +564,7 @@ Partial Public NotInheritable Class StorageDataSet
                 MyBase.Tables.Add(New ListWadManufacturersDataTable(ds.Tables(ResourceLookup.GetString(618685475))))
             End If
             If (Not (ds.Tables(ResourceLookup.GetString(618685691))) Is Nothing) Then
-                MyBase.Tables.Add(New DataSetSchemaTable(ds.Tables(ResourceLookup.GetString(618685691))))
+                MyBase.Tables.Add(New StatusTypesDataTable(ds.Tables(ResourceLookup.GetString(618685691))))
             End If
             If (Not (ds.Tables(ResourceLookup.GetString(618685644))) Is Nothing) Then
                 MyBase.Tables.Add(New ListStockTypeTable(ds.Tables(ResourceLookup.GetString(618685644))))
@@ -799,10 +799,10 @@ Partial Public NotInheritable Class StorageDataSet
                 Me.tableListWadManufacturers.InitVars
             End If
         End If
-        Me.tableDataSetSchema = CType(MyBase.Tables(ResourceLookup.GetString(618685691)),DataSetSchemaTable)
+        Me.tableStatusTypes = CType(MyBase.Tables(ResourceLookup.GetString(618685691)),StatusTypesDataTable)
         If (initTable = true) Then
-            If (Not (Me.tableDataSetSchema) Is Nothing) Then
-                Me.tableDataSetSchema.InitColumns
+            If (Not (Me.tableStatusTypes) Is Nothing) Then
+                Me.tableStatusTypes.InitColumns
             End If
         End If
         Me.tableListStockType = CType(MyBase.Tables(ResourceLookup.GetString(618685644)),ListStockTypeTable)
@@ -919,8 +919,8 @@ Partial Public NotInheritable Class StorageDataSet
         Me.Tables.Add(Me.tableListCaseTypes)
         Me.tableListWadManufacturers = New ListWadManufacturersDataTable()
         Me.Tables.Add(Me.tableListWadManufacturers)
-        Me.tableDataSetSchema = New DataSetSchemaTable()
-        Me.Tables.Add(Me.tableDataSetSchema)
+        Me.tableStatusTypes = New StatusTypesDataTable()
+        Me.Tables.Add(Me.tableStatusTypes)
         Me.tableListStockType = New ListStockTypeTable()
         Me.Tables.Add(Me.tableListStockType)
         Me.tableListBrassManufacturers = New ListBrassManufacturersDataTable()
@@ -11939,7 +11939,7 @@ Partial Public NotInheritable Class StorageDataSet
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Partial Public NotInheritable Class DataSetSchemaTable
+    Partial Public NotInheritable Class StatusTypesDataTable
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
         
@@ -12111,7 +12111,7 @@ Partial Public NotInheritable Class StorageDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As DataSetSchemaTable = CType(MyBase.Clone,DataSetSchemaTable)
+            Dim cln As StatusTypesDataTable = CType(MyBase.Clone,StatusTypesDataTable)
             cln.InitColumns
             Return cln
         End Function
@@ -12119,7 +12119,7 @@ Partial Public NotInheritable Class StorageDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New DataSetSchemaTable()
+            Return New StatusTypesDataTable()
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -12217,7 +12217,7 @@ Partial Public NotInheritable Class StorageDataSet
     
 
     
-    Partial Public Class DataSetSchemaTable
+    Partial Public Class StatusTypesDataTable
         Inherits Global.System.Data.DataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
