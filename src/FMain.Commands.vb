@@ -97,87 +97,87 @@ Partial Public Class FMain
     End Sub
 
     ''' <summary>
-    ''' EditTypeList1 to EditTypeList12 differ only in which lookup table they pass to the same
-    ''' editor.
+    ''' The list handlers from EditStatusTypes to EditMiscReloadingManufacturers differ only in
+    ''' which lookup table they pass to the same editor.
     ''' </summary>
-    Private Sub EditTypeList1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatusTypesToolStripMenuItem.Click
+    Private Sub EditStatusTypes(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatusTypesToolStripMenuItem.Click
         Using edittypes As New FEditTypes
             edittypes.SetTypesTable(Globals.StorageData.GetStatusTypesTable())
             edittypes.ShowDialog()
         End Using
     End Sub
 
-    Private Sub EditTypeList2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sightListItem.Click
+    Private Sub EditSightTypes(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sightListItem.Click
         Using edittypes As New FEditTypes
             edittypes.SetTypesTable(Globals.StorageData.GetSightTypesTable())
             edittypes.ShowDialog()
         End Using
     End Sub
 
-    Private Sub EditTypeList3(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles finishListItem.Click
+    Private Sub EditFinishTypes(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles finishListItem.Click
         Using edittypes As New FEditTypes
             edittypes.SetTypesTable(Globals.StorageData.GetFinishTypesTable())
             edittypes.ShowDialog()
         End Using
     End Sub
 
-    Private Sub EditTypeList4(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles conditionListItem.Click
+    Private Sub EditConditions(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles conditionListItem.Click
         Using edittypes As New FEditTypes
             edittypes.SetTypesTable(Globals.StorageData.GetConditionsTable())
             edittypes.ShowDialog()
         End Using
     End Sub
 
-    Private Sub EditTypeList5(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ammunitionManufacturersItem.Click
+    Private Sub EditAmmunitionManufacturers(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ammunitionManufacturersItem.Click
         Using edittypes As New FEditTypes
             edittypes.SetTypesTable(Globals.StorageData.GetListAmmunitionManufacturersTable())
             edittypes.ShowDialog()
         End Using
     End Sub
 
-    Private Sub EditTypeList6(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles accessoryManufacturersItem.Click
+    Private Sub EditAccessoryManufacturers(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles accessoryManufacturersItem.Click
         Using edittypes As New FEditTypes
             edittypes.SetTypesTable(Globals.StorageData.GetAccessoryManufacturersTable())
             edittypes.ShowDialog()
         End Using
     End Sub
 
-    Private Sub EditTypeList7(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ammunitionTypesItem.Click
+    Private Sub EditAmmunitionTypes(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ammunitionTypesItem.Click
         Using edittypes As New FEditTypes
             edittypes.SetTypesTable(Globals.StorageData.GetAmmunitionTypesTable())
             edittypes.ShowDialog()
         End Using
     End Sub
 
-    Private Sub EditTypeList8(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles targetTypesItem.Click
+    Private Sub EditTargetTypes(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles targetTypesItem.Click
         Using edittypes As New FEditTypes
             edittypes.SetTypesTable(Globals.StorageData.GetListTargetTypesTable())
             edittypes.ShowDialog()
         End Using
     End Sub
 
-    Private Sub EditTypeList9(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles caseTypeItem.Click
+    Private Sub EditCaseTypes(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles caseTypeItem.Click
         Using edittypes As New FEditTypes
             edittypes.SetTypesTable(Globals.StorageData.GetListCaseTypesTable())
             edittypes.ShowDialog()
         End Using
     End Sub
 
-    Private Sub EditTypeList10(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrimerListToolStripMenuItem.Click
+    Private Sub EditPrimerTypes(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrimerListToolStripMenuItem.Click
         Using edittypes As New FEditTypes
             edittypes.SetTypesTable(Globals.StorageData.GetListPrimerTypesTable())
             edittypes.ShowDialog()
         End Using
     End Sub
 
-    Private Sub EditTypeList11(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrassToolStripMenuItem.Click
+    Private Sub EditBrassManufacturers(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrassToolStripMenuItem.Click
         Using edittypes As New FEditTypes
             edittypes.SetTypesTable(Globals.StorageData.GetListBrassManufacturersTable())
             edittypes.ShowDialog()
         End Using
     End Sub
 
-    Private Sub EditTypeList12(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MiscComponentToolStripMenuItem.Click
+    Private Sub EditMiscReloadingManufacturers(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MiscComponentToolStripMenuItem.Click
         Using edittypes As New FEditTypes
             edittypes.SetTypesTable(Globals.StorageData.GetListMiscReloadingManufacturersTable())
             edittypes.ShowDialog()
