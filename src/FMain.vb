@@ -49,23 +49,23 @@ Partial Public Class FMain
         ' and then asked for again. Cancelling either dialog closes the form. With a key
         ' present, a single prompt must return OK.
         If SettingsAccessor.GetSettings().EKey = String.Empty Then
-            Using do_not_reload = New FPassword
-                do_not_reload.PasswordMode = FPassword.PasswordStep.Initialize
-                If do_not_reload.ShowDialog = DialogResult.Cancel Then
+            Using passwordDialog = New FPassword
+                passwordDialog.PasswordMode = FPassword.PasswordStep.Initialize
+                If passwordDialog.ShowDialog = DialogResult.Cancel Then
                     Me.Close()
                     Exit Sub
                 End If
-                do_not_reload.PasswordMode = FPassword.PasswordStep.Reload
-                If do_not_reload.ShowDialog = DialogResult.Cancel Then
+                passwordDialog.PasswordMode = FPassword.PasswordStep.Reload
+                If passwordDialog.ShowDialog = DialogResult.Cancel Then
                     Me.Close()
                     Exit Sub
                 End If
             End Using
         Else
-            Using do_not_reload = New FPassword
-                If do_not_reload.ShowDialog <> System.Windows.Forms.DialogResult.OK Then
+            Using passwordDialog = New FPassword
+                If passwordDialog.ShowDialog <> System.Windows.Forms.DialogResult.OK Then
                     Me.Close()
-                    BriteRenApp.LogMessage(Me.Name, sConst.cAbort, do_not_reload.DialogResult.ToString)
+                    BriteRenApp.LogMessage(Me.Name, sConst.cAbort, passwordDialog.DialogResult.ToString)
                     Exit Sub
                 End If
             End Using
