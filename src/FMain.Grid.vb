@@ -208,7 +208,7 @@ Partial Public Class FMain
     Private Sub OpenSelectedItem(sender As System.Object, e As DataGridViewCellEventArgs)
         If dataGridView.CurrentRow Is Nothing Then
             ' With no current row there is nothing to open, so this shows a message and returns.
-            PSTaskDialog.cTaskDialog.MessageBox(ResourceLookup.GetString(618675376), ResourceLookup.GetString(618675367), String.Empty, PSTaskDialog.eTaskDialogButtons.Close, CType(4, PSTaskDialog.eSysIcons))
+            PSTaskDialog.cTaskDialog.MessageBox(ResourceLookup.GetString(618675376), ResourceLookup.GetString(618675367), String.Empty, PSTaskDialog.eTaskDialogButtons.Close, PSTaskDialog.eSysIcons.Shield)
             Exit Sub
         End If
 

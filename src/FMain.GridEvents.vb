@@ -156,7 +156,7 @@ Partial Class FMain
     ' The unlicensed edition stops adding once the grid shows three rows. The dialog tells the
     ' user why, and nothing is added.
     If Not BriteRenApp.Session.IsLicensed AndAlso dataGridView.RowCount >= 3 Then
-      PSTaskDialog.cTaskDialog.MessageBox(ResourceStrings.GetString(618674514), ResourceStrings.GetString(618674497), String.Empty, PSTaskDialog.eTaskDialogButtons.Close, CType(4, PSTaskDialog.eSysIcons))
+      PSTaskDialog.cTaskDialog.MessageBox(ResourceStrings.GetString(618674514), ResourceStrings.GetString(618674497), String.Empty, PSTaskDialog.eTaskDialogButtons.Close, PSTaskDialog.eSysIcons.Shield)
       Exit Sub
     End If
     ' The result starts as Cancel, so a list type with no case below saves nothing and clears the

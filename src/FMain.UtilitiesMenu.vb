@@ -65,7 +65,7 @@ Partial Class FMain
     Private Sub rollbackChangesItem_Click(sender As Object, e As EventArgs) Handles rollbackChangesItem.Click
         ' Runs only when the first command button (index 0) is chosen; any other choice or closing
         ' the dialog leaves the data untouched.
-        If PSTaskDialog.cTaskDialog.ShowCommandBox(Me, My.Application.Info.ProductName, ResourceStrings.aap(618670045), ResourceStrings.aap(618669953), Nothing, Nothing, Nothing, ResourceStrings.aap(618669251), False, PSTaskDialog.eSysIcons.Warning, CType(4, PSTaskDialog.eSysIcons), 1) = 0 Then
+        If PSTaskDialog.cTaskDialog.ShowCommandBox(Me, My.Application.Info.ProductName, ResourceStrings.aap(618670045), ResourceStrings.aap(618669953), Nothing, Nothing, Nothing, ResourceStrings.aap(618669251), False, PSTaskDialog.eSysIcons.Warning, PSTaskDialog.eSysIcons.Shield, 1) = 0 Then
             ' The current data is overwritten by the backup before reloading, so whatever was
             ' stored in Data is lost once this line runs.
             My.Settings.Data = My.Settings.BackupData

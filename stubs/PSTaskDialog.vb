@@ -9,12 +9,11 @@ Namespace Global.PSTaskDialog
         Close
     End Enum
 
-    ''' <summary>The callers also cast 4 to an icon: that is Shield.</summary>
     Public Enum eSysIcons
         Information
         Warning
         [Error]
-        Shield = 4
+        Shield
     End Enum
 
     Public NotInheritable Class cTaskDialog
