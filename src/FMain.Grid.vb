@@ -56,7 +56,7 @@ Partial Public Class FMain
                 End If
 
                 ' Archived items are excluded unless the ShowArchivedItems setting is on.
-                For Each i As StorageDataSet.ItemRow In Globals.StorageData.GetItemTable().Select(String.Format(CultureInfo.CurrentCulture, "[{0}] = '{1}' {2}", Globals.StorageData.GetItemTable().SecondTextColumn.ColumnName, CurrentTable.ToString, IIf(SettingsAccessor.GetSettings().ShowArchivedItems, String.Empty, " AND [" & Globals.StorageData.GetItemTable().FlagColumn.ColumnName & "] = 0").ToString))
+                For Each i As StorageDataSet.ItemRow In Globals.StorageData.GetItemTable().Select(String.Format(CultureInfo.CurrentCulture, "[{0}] = '{1}' {2}", Globals.StorageData.GetItemTable().ItemTypeColumn.ColumnName, CurrentTable.ToString, IIf(SettingsAccessor.GetSettings().ShowArchivedItems, String.Empty, " AND [" & Globals.StorageData.GetItemTable().ArchivedColumn.ColumnName & "] = 0").ToString))
                     Dim r As DataRow = dtTable.NewRow()
                     r("DB ID") = i.ID
                     r("Name") = i.Name

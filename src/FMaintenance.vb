@@ -48,7 +48,7 @@ Public Class FMaintenance
         With Globals.StorageData
             ItemEditor.BindList(cboMaintenanceType, .GetListMaintenanceTypesTable())
             ItemEditor.BindList(cboPerformedBy, .GetPeopleTable())
-            cboAssociatedWithFirearm.DataSource = .GetItemTable().Select(String.Format("[{0}]='firearm'", .GetItemTable().SecondTextColumn.ColumnName))
+            cboAssociatedWithFirearm.DataSource = .GetItemTable().Select(String.Format("[{0}]='firearm'", .GetItemTable().ItemTypeColumn.ColumnName))
             cboAssociatedWithFirearm.DisplayMember = "Name"
             cboAssociatedWithFirearm.ValueMember = "ID"
         End With
@@ -85,7 +85,7 @@ Public Class FMaintenance
     ''' </summary>
     Private Shared Function LinkFilter(ByVal id As Integer) As String
         With Globals.StorageData.GetItemRelationshipTable()
-            Return String.Format(Globalization.CultureInfo.InvariantCulture, "[{0}]={1} AND [{2}]='{3}'", .ItemTypeIdColumn.ColumnName, id, .LabelColumn.ColumnName, Globals.tabletype.maintenance.ToString)
+            Return String.Format(Globalization.CultureInfo.InvariantCulture, "[{0}]={1} AND [{2}]='{3}'", .ChildIdColumn.ColumnName, id, .RelationshipTypeColumn.ColumnName, Globals.tabletype.maintenance.ToString)
         End With
     End Function
 

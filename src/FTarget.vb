@@ -49,13 +49,13 @@ Public Class FTarget
             Next
 
             With Globals.StorageData
-                cboAssociatedWithFirearm.DataSource = .GetItemTable().Select(String.Format("[{0}]='firearm'", .GetItemTable().SecondTextColumn.ColumnName))
+                cboAssociatedWithFirearm.DataSource = .GetItemTable().Select(String.Format("[{0}]='firearm'", .GetItemTable().ItemTypeColumn.ColumnName))
                 cboAssociatedWithFirearm.DisplayMember = "Name"
                 cboAssociatedWithFirearm.ValueMember = "ID"
-                cboAssociatedWithAmmo.DataSource = .GetItemTable().Select(String.Format("[{0}]='ammunition'", .GetItemTable().SecondTextColumn.ColumnName))
+                cboAssociatedWithAmmo.DataSource = .GetItemTable().Select(String.Format("[{0}]='ammunition'", .GetItemTable().ItemTypeColumn.ColumnName))
                 cboAssociatedWithAmmo.DisplayMember = "Name"
                 cboAssociatedWithAmmo.ValueMember = "ID"
-                clbAccessories.DataSource = .GetItemTable().Select(String.Format("[{0}]='accessory'", .GetItemTable().SecondTextColumn.ColumnName))
+                clbAccessories.DataSource = .GetItemTable().Select(String.Format("[{0}]='accessory'", .GetItemTable().ItemTypeColumn.ColumnName))
                 clbAccessories.DisplayMember = "Name"
                 clbAccessories.ValueMember = "ID"
                 cboAssignedTo.DataSource = .GetPeopleTable()

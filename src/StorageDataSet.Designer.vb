@@ -931,27 +931,27 @@ Partial Public NotInheritable Class StorageDataSet
         Me.Tables.Add(Me.tableListLubes)
         Me.tableTableListing = New TableListingDataTable()
         Me.Tables.Add(Me.tableTableListing)
-        Me.relationAttributeTypeAttribute = New Global.System.Data.DataRelation("RelationMaintenanceTypesSentFirearmsMaintenance", New Global.System.Data.DataColumn() {Me.tableAttributeType.GetItemColumn(), Me.tableAttributeType.GetNameColumn()}, New Global.System.Data.DataColumn() {Me.tableAttribute.GetSecondColumn(), Me.tableAttribute.GetThirdColumn()}, false)
+        Me.relationAttributeTypeAttribute = New Global.System.Data.DataRelation("RelationMaintenanceTypesSentFirearmsMaintenance", New Global.System.Data.DataColumn() {Me.tableAttributeType.GetItemTypeColumn(), Me.tableAttributeType.GetNameColumn()}, New Global.System.Data.DataColumn() {Me.tableAttribute.GetItemTypeColumn(), Me.tableAttribute.GetAttributeTypeColumn()}, false)
         Me.GetRelations().Add(Me.relationAttributeTypeAttribute)
-        Me.relationItemTypeItem = New Global.System.Data.DataRelation("RelationListEvaluationsCartridgeMaintenance", New Global.System.Data.DataColumn() {Me.tableItemType.GetKeyColumn()}, New Global.System.Data.DataColumn() {Me.tableItem.SecondTextColumn()}, false)
+        Me.relationItemTypeItem = New Global.System.Data.DataRelation("RelationListEvaluationsCartridgeMaintenance", New Global.System.Data.DataColumn() {Me.tableItemType.GetKeyColumn()}, New Global.System.Data.DataColumn() {Me.tableItem.ItemTypeColumn()}, false)
         Me.GetRelations().Add(Me.relationItemTypeItem)
-        Me.relationItemAttribute = New Global.System.Data.DataRelation("RelationCartridgeCartridgeMaintenance", New Global.System.Data.DataColumn() {Me.tableItem.IdColumn()}, New Global.System.Data.DataColumn() {Me.tableAttribute.GetFirstColumn()}, false)
+        Me.relationItemAttribute = New Global.System.Data.DataRelation("RelationCartridgeCartridgeMaintenance", New Global.System.Data.DataColumn() {Me.tableItem.IdColumn()}, New Global.System.Data.DataColumn() {Me.tableAttribute.GetItemIdColumn()}, false)
         Me.GetRelations().Add(Me.relationItemAttribute)
         Me.relationItemItemRelationship = New Global.System.Data.DataRelation("RelationCartridgeCartridgeReload", New Global.System.Data.DataColumn() {Me.tableItem.IdColumn()}, New Global.System.Data.DataColumn() {Me.tableItemRelationship.ItemIdColumn()}, false)
         Me.GetRelations().Add(Me.relationItemItemRelationship)
-        Me.relationItemLinkedItemRelationship = New Global.System.Data.DataRelation("RelationCartridgeCartridgeRange", New Global.System.Data.DataColumn() {Me.tableItem.IdColumn()}, New Global.System.Data.DataColumn() {Me.tableItemRelationship.ItemTypeIdColumn()}, false)
+        Me.relationItemLinkedItemRelationship = New Global.System.Data.DataRelation("RelationCartridgeCartridgeRange", New Global.System.Data.DataColumn() {Me.tableItem.IdColumn()}, New Global.System.Data.DataColumn() {Me.tableItemRelationship.ChildIdColumn()}, false)
         Me.GetRelations().Add(Me.relationItemLinkedItemRelationship)
-        Me.relationAttributeTypeColumnListing = New Global.System.Data.DataRelation("RelationMaintenanceTypesSentCartridgeMaintenance", New Global.System.Data.DataColumn() {Me.tableAttributeType.GetItemColumn(), Me.tableAttributeType.GetNameColumn()}, New Global.System.Data.DataColumn() {Me.tableColumnListing.GetNameColumn(), Me.tableColumnListing.GetValueColumn()}, false)
+        Me.relationAttributeTypeColumnListing = New Global.System.Data.DataRelation("RelationMaintenanceTypesSentCartridgeMaintenance", New Global.System.Data.DataColumn() {Me.tableAttributeType.GetItemTypeColumn(), Me.tableAttributeType.GetNameColumn()}, New Global.System.Data.DataColumn() {Me.tableColumnListing.GetNameColumn(), Me.tableColumnListing.GetValueColumn()}, false)
         Me.GetRelations().Add(Me.relationAttributeTypeColumnListing)
         Me.relationItemTypeColumnSort = New Global.System.Data.DataRelation("RelationCartridgeFirearm", New Global.System.Data.DataColumn() {Me.tableItemType.GetKeyColumn()}, New Global.System.Data.DataColumn() {Me.tableColumnSort.KeyColumn()}, false)
         Me.GetRelations().Add(Me.relationItemTypeColumnSort)
         Me.relationItemTypeColumnListing = New Global.System.Data.DataRelation("RelationCartridgeCartridgeMaintenanceSent", New Global.System.Data.DataColumn() {Me.tableItemType.GetKeyColumn()}, New Global.System.Data.DataColumn() {Me.tableColumnListing.GetNameColumn()}, false)
         Me.GetRelations().Add(Me.relationItemTypeColumnListing)
-        Me.relationItemTypeAttributeType = New Global.System.Data.DataRelation("RelationCartridgeFirearmMaintenanceSent", New Global.System.Data.DataColumn() {Me.tableItemType.GetKeyColumn()}, New Global.System.Data.DataColumn() {Me.tableAttributeType.GetItemColumn()}, false)
+        Me.relationItemTypeAttributeType = New Global.System.Data.DataRelation("RelationCartridgeFirearmMaintenanceSent", New Global.System.Data.DataColumn() {Me.tableItemType.GetKeyColumn()}, New Global.System.Data.DataColumn() {Me.tableAttributeType.GetItemTypeColumn()}, false)
         Me.GetRelations().Add(Me.relationItemTypeAttributeType)
-        Me.relationItemTypeAttribute = New Global.System.Data.DataRelation("RelationCartridgeRawImage", New Global.System.Data.DataColumn() {Me.tableItemType.GetKeyColumn()}, New Global.System.Data.DataColumn() {Me.tableAttribute.GetSecondColumn()}, false)
+        Me.relationItemTypeAttribute = New Global.System.Data.DataRelation("RelationCartridgeRawImage", New Global.System.Data.DataColumn() {Me.tableItemType.GetKeyColumn()}, New Global.System.Data.DataColumn() {Me.tableAttribute.GetItemTypeColumn()}, false)
         Me.GetRelations().Add(Me.relationItemTypeAttribute)
-        Me.relationItemTypeItemRelationship = New Global.System.Data.DataRelation("RelationCartridgeRummageBulkCartridge", New Global.System.Data.DataColumn() {Me.tableItemType.GetKeyColumn()}, New Global.System.Data.DataColumn() {Me.tableItemRelationship.LabelColumn()}, false)
+        Me.relationItemTypeItemRelationship = New Global.System.Data.DataRelation("RelationCartridgeRummageBulkCartridge", New Global.System.Data.DataColumn() {Me.tableItemType.GetKeyColumn()}, New Global.System.Data.DataColumn() {Me.tableItemRelationship.RelationshipTypeColumn()}, false)
         Me.GetRelations().Add(Me.relationItemTypeItemRelationship)
     End Sub
     
@@ -3500,13 +3500,13 @@ Partial Public NotInheritable Class StorageDataSet
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
         
-        Private IdColumn As Global.System.Data.DataColumn
+        Private _itemIdColumn As Global.System.Data.DataColumn
         
-        Private NameColumn As Global.System.Data.DataColumn
+        Private _itemTypeColumn As Global.System.Data.DataColumn
         
-        Private ValueColumn As Global.System.Data.DataColumn
+        Private _attributeTypeColumn As Global.System.Data.DataColumn
         
-        Private SourceColumn As Global.System.Data.DataColumn
+        Private _valueColumn As Global.System.Data.DataColumn
         
         Private _attributeRowChanging As AttributeChangeHandler
         
@@ -3551,20 +3551,20 @@ Partial Public NotInheritable Class StorageDataSet
             Me.InitializeColumns
         End Sub
         
-        Public Function GetFirstColumn() As Global.System.Data.DataColumn
-            Return Me.IdColumn
+        Public Function GetItemIdColumn() As Global.System.Data.DataColumn
+            Return Me._itemIdColumn
         End Function
         
-        Public Function GetSecondColumn() As Global.System.Data.DataColumn
-            Return Me.NameColumn
+        Public Function GetItemTypeColumn() As Global.System.Data.DataColumn
+            Return Me._itemTypeColumn
         End Function
         
-        Public Function GetThirdColumn() As Global.System.Data.DataColumn
-            Return Me.ValueColumn
+        Public Function GetAttributeTypeColumn() As Global.System.Data.DataColumn
+            Return Me._attributeTypeColumn
         End Function
         
-        Public Function GetFourthColumn() As Global.System.Data.DataColumn
-            Return Me.SourceColumn
+        Public Function GetValueColumn() As Global.System.Data.DataColumn
+            Return Me._valueColumn
         End Function
         
         Public Function RowCount() As Integer
@@ -3713,28 +3713,28 @@ Partial Public NotInheritable Class StorageDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub InitializeColumns()
-            Me.IdColumn = MyBase.Columns("ItemID")
-            Me.NameColumn = MyBase.Columns("ItemType")
-            Me.ValueColumn = MyBase.Columns("AttributeType")
-            Me.SourceColumn = MyBase.Columns("Value")
+            Me._itemIdColumn = MyBase.Columns("ItemID")
+            Me._itemTypeColumn = MyBase.Columns("ItemType")
+            Me._attributeTypeColumn = MyBase.Columns("AttributeType")
+            Me._valueColumn = MyBase.Columns("Value")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub BuildColumns()
-            Me.IdColumn = New Global.System.Data.DataColumn("ItemID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.IdColumn)
-            Me.NameColumn = New Global.System.Data.DataColumn("ItemType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.NameColumn)
-            Me.ValueColumn = New Global.System.Data.DataColumn("AttributeType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.ValueColumn)
-            Me.SourceColumn = New Global.System.Data.DataColumn("Value", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.SourceColumn)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.IdColumn, Me.NameColumn, Me.ValueColumn}, true))
-            Me.IdColumn.AllowDBNull = false
-            Me.NameColumn.AllowDBNull = false
-            Me.ValueColumn.AllowDBNull = false
-            Me.SourceColumn.DefaultValue = CType("",String)
+            Me._itemIdColumn = New Global.System.Data.DataColumn("ItemID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._itemIdColumn)
+            Me._itemTypeColumn = New Global.System.Data.DataColumn("ItemType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._itemTypeColumn)
+            Me._attributeTypeColumn = New Global.System.Data.DataColumn("AttributeType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._attributeTypeColumn)
+            Me._valueColumn = New Global.System.Data.DataColumn("Value", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._valueColumn)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me._itemIdColumn, Me._itemTypeColumn, Me._attributeTypeColumn}, true))
+            Me._itemIdColumn.AllowDBNull = false
+            Me._itemTypeColumn.AllowDBNull = false
+            Me._attributeTypeColumn.AllowDBNull = false
+            Me._valueColumn.DefaultValue = CType("",String)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -7918,13 +7918,13 @@ Partial Public NotInheritable Class StorageDataSet
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
         
-        Private _itemColumn As Global.System.Data.DataColumn
+        Private _itemTypeColumn As Global.System.Data.DataColumn
         
         Private _nameColumn As Global.System.Data.DataColumn
         
-        Private _valueColumn As Global.System.Data.DataColumn
+        Private _descriptionColumn As Global.System.Data.DataColumn
         
-        Private _typeColumn As Global.System.Data.DataColumn
+        Private _idColumn As Global.System.Data.DataColumn
         
         Private _attributeRowChangingDelegate As AttributeTypeRowChangeEventHandler
         
@@ -7969,20 +7969,20 @@ Partial Public NotInheritable Class StorageDataSet
             Me.InitVars
         End Sub
         
-        Public Function GetItemColumn() As Global.System.Data.DataColumn
-            Return Me._itemColumn
+        Public Function GetItemTypeColumn() As Global.System.Data.DataColumn
+            Return Me._itemTypeColumn
         End Function
         
         Public Function GetNameColumn() As Global.System.Data.DataColumn
             Return Me._nameColumn
         End Function
         
-        Public Function GetValueColumn() As Global.System.Data.DataColumn
-            Return Me._valueColumn
+        Public Function GetDescriptionColumn() As Global.System.Data.DataColumn
+            Return Me._descriptionColumn
         End Function
         
-        Public Function GetTypeColumn() As Global.System.Data.DataColumn
-            Return Me._typeColumn
+        Public Function GetIdColumn() As Global.System.Data.DataColumn
+            Return Me._idColumn
         End Function
         
         Public Function GetRowCount() As Integer
@@ -8073,25 +8073,25 @@ Partial Public NotInheritable Class StorageDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub InitVars()
-            Me._itemColumn = MyBase.Columns("ItemType")
+            Me._itemTypeColumn = MyBase.Columns("ItemType")
             Me._nameColumn = MyBase.Columns("Name")
-            Me._valueColumn = MyBase.Columns("Description")
-            Me._typeColumn = MyBase.Columns("ID")
+            Me._descriptionColumn = MyBase.Columns("Description")
+            Me._idColumn = MyBase.Columns("ID")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
-            Me._itemColumn = New Global.System.Data.DataColumn("ItemType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me._itemColumn)
+            Me._itemTypeColumn = New Global.System.Data.DataColumn("ItemType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me._itemTypeColumn)
             Me._nameColumn = New Global.System.Data.DataColumn("Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             Me.Columns.Add(Me._nameColumn)
-            Me._valueColumn = New Global.System.Data.DataColumn("Description", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me._valueColumn)
-            Me._typeColumn = New Global.System.Data.DataColumn("ID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me._typeColumn)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me._itemColumn, Me._nameColumn}, true))
-            Me._itemColumn.AllowDBNull = false
+            Me._descriptionColumn = New Global.System.Data.DataColumn("Description", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me._descriptionColumn)
+            Me._idColumn = New Global.System.Data.DataColumn("ID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me._idColumn)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me._itemTypeColumn, Me._nameColumn}, true))
+            Me._itemTypeColumn.AllowDBNull = false
             Me._nameColumn.AllowDBNull = false
         End Sub
         
@@ -8239,9 +8239,9 @@ Partial Public NotInheritable Class StorageDataSet
         
         Private _itemIdColumn As Global.System.Data.DataColumn
         
-        Private _itemTypeIdColumn As Global.System.Data.DataColumn
+        Private _childIdColumn As Global.System.Data.DataColumn
         
-        Private _labelColumn As Global.System.Data.DataColumn
+        Private _relationshipTypeColumn As Global.System.Data.DataColumn
         
         Private _rowChangingDelegate As ItemRelationshipRowChangeEventHandler
         
@@ -8290,12 +8290,12 @@ Partial Public NotInheritable Class StorageDataSet
             Return Me._itemIdColumn
         End Function
         
-        Public Function ItemTypeIdColumn() As Global.System.Data.DataColumn
-            Return Me._itemTypeIdColumn
+        Public Function ChildIdColumn() As Global.System.Data.DataColumn
+            Return Me._childIdColumn
         End Function
         
-        Public Function LabelColumn() As Global.System.Data.DataColumn
-            Return Me._labelColumn
+        Public Function RelationshipTypeColumn() As Global.System.Data.DataColumn
+            Return Me._relationshipTypeColumn
         End Function
         
         Public Function Count() As Integer
@@ -8435,8 +8435,8 @@ Partial Public NotInheritable Class StorageDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub InitializeVars()
             Me._itemIdColumn = MyBase.Columns("ItemID")
-            Me._itemTypeIdColumn = MyBase.Columns("ParentItemID")
-            Me._labelColumn = MyBase.Columns("RelationshipType")
+            Me._childIdColumn = MyBase.Columns("ParentItemID")
+            Me._relationshipTypeColumn = MyBase.Columns("RelationshipType")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -8444,12 +8444,12 @@ Partial Public NotInheritable Class StorageDataSet
         Private Sub InitializeColumns()
             Me._itemIdColumn = New Global.System.Data.DataColumn("ItemID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._itemIdColumn)
-            Me._itemTypeIdColumn = New Global.System.Data.DataColumn("ParentItemID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._itemTypeIdColumn)
-            Me._labelColumn = New Global.System.Data.DataColumn("RelationshipType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._labelColumn)
+            Me._childIdColumn = New Global.System.Data.DataColumn("ParentItemID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._childIdColumn)
+            Me._relationshipTypeColumn = New Global.System.Data.DataColumn("RelationshipType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._relationshipTypeColumn)
             Me._itemIdColumn.AllowDBNull = false
-            Me._labelColumn.DefaultValue = CType("",String)
+            Me._relationshipTypeColumn.DefaultValue = CType("",String)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -12403,11 +12403,11 @@ Partial Public NotInheritable Class StorageDataSet
         
         Private _idColumn As Global.System.Data.DataColumn
         
-        Private _firstTextColumn As Global.System.Data.DataColumn
+        Private _nameColumn As Global.System.Data.DataColumn
         
-        Private _secondTextColumn As Global.System.Data.DataColumn
+        Private _itemTypeColumn As Global.System.Data.DataColumn
         
-        Private _flagColumn As Global.System.Data.DataColumn
+        Private _archivedColumn As Global.System.Data.DataColumn
         
         Private _rowChangingHandler As ItemRowChangeEventHandler
         
@@ -12462,25 +12462,25 @@ Partial Public NotInheritable Class StorageDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property FirstTextColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property NameColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._firstTextColumn
+                Return Me._nameColumn
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property SecondTextColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property ItemTypeColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._secondTextColumn
+                Return Me._itemTypeColumn
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property FlagColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property ArchivedColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._flagColumn
+                Return Me._archivedColumn
             End Get
         End Property
         
@@ -12623,9 +12623,9 @@ Partial Public NotInheritable Class StorageDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub InitVars()
             Me._idColumn = MyBase.Columns(ResourceStrings.aap(618660213))
-            Me._firstTextColumn = MyBase.Columns(ResourceStrings.aap(618662123))
-            Me._secondTextColumn = MyBase.Columns(ResourceStrings.aap(618687357))
-            Me._flagColumn = MyBase.Columns(ResourceStrings.aap(618665156))
+            Me._nameColumn = MyBase.Columns(ResourceStrings.aap(618662123))
+            Me._itemTypeColumn = MyBase.Columns(ResourceStrings.aap(618687357))
+            Me._archivedColumn = MyBase.Columns(ResourceStrings.aap(618665156))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -12633,19 +12633,19 @@ Partial Public NotInheritable Class StorageDataSet
         Private Sub InitClass()
             Me._idColumn = New Global.System.Data.DataColumn(ResourceStrings.aap(618660213), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._idColumn)
-            Me._firstTextColumn = New Global.System.Data.DataColumn(ResourceStrings.aap(618662123), GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._firstTextColumn)
-            Me._secondTextColumn = New Global.System.Data.DataColumn(ResourceStrings.aap(618687357), GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._secondTextColumn)
-            Me._flagColumn = New Global.System.Data.DataColumn(ResourceStrings.aap(618665156), GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._flagColumn)
+            Me._nameColumn = New Global.System.Data.DataColumn(ResourceStrings.aap(618662123), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._nameColumn)
+            Me._itemTypeColumn = New Global.System.Data.DataColumn(ResourceStrings.aap(618687357), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._itemTypeColumn)
+            Me._archivedColumn = New Global.System.Data.DataColumn(ResourceStrings.aap(618665156), GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._archivedColumn)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint(ResourceStrings.aap(618687340), New Global.System.Data.DataColumn() {Me._idColumn}, True))
             Me._idColumn.AutoIncrement = True
             Me._idColumn.AutoIncrementSeed = 1
             Me._idColumn.AllowDBNull = False
             Me._idColumn.Unique = True
-            Me._flagColumn.AllowDBNull = False
-            Me._flagColumn.DefaultValue = CType(False,Object)
+            Me._archivedColumn.AllowDBNull = False
+            Me._archivedColumn.DefaultValue = CType(False,Object)
             Me.ExtendedProperties.Add(ResourceStrings.aap(618688458), ResourceStrings.aap(618688439))
             Me.ExtendedProperties.Add(ResourceStrings.aap(618688417), ResourceStrings.aap(618688386))
             Me.ExtendedProperties.Add(ResourceStrings.aap(618688363), ResourceStrings.aap(618688328))
@@ -15028,10 +15028,10 @@ Partial Public NotInheritable Class StorageDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property ItemID() As Integer
             Get
-                Return CType(Me(Me._attributeTable.GetFirstColumn()),Integer)
+                Return CType(Me(Me._attributeTable.GetItemIdColumn()),Integer)
             End Get
             Set
-                Me(Me._attributeTable.GetFirstColumn()) = value
+                Me(Me._attributeTable.GetItemIdColumn()) = value
             End Set
         End Property
         
@@ -15039,10 +15039,10 @@ Partial Public NotInheritable Class StorageDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property ItemType() As String
             Get
-                Return CType(Me(Me._attributeTable.GetSecondColumn()),String)
+                Return CType(Me(Me._attributeTable.GetItemTypeColumn()),String)
             End Get
             Set
-                Me(Me._attributeTable.GetSecondColumn()) = value
+                Me(Me._attributeTable.GetItemTypeColumn()) = value
             End Set
         End Property
         
@@ -15050,10 +15050,10 @@ Partial Public NotInheritable Class StorageDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property AttributeType() As String
             Get
-                Return CType(Me(Me._attributeTable.GetThirdColumn()),String)
+                Return CType(Me(Me._attributeTable.GetAttributeTypeColumn()),String)
             End Get
             Set
-                Me(Me._attributeTable.GetThirdColumn()) = value
+                Me(Me._attributeTable.GetAttributeTypeColumn()) = value
             End Set
         End Property
         
@@ -15062,13 +15062,13 @@ Partial Public NotInheritable Class StorageDataSet
         Public Property Value() As String
             Get
                 Try 
-                    Return CType(Me(Me._attributeTable.GetFourthColumn()),String)
+                    Return CType(Me(Me._attributeTable.GetValueColumn()),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(StringTable.aap(618687291), e)
                 End Try
             End Get
             Set
-                Me(Me._attributeTable.GetFourthColumn()) = value
+                Me(Me._attributeTable.GetValueColumn()) = value
             End Set
         End Property
         
@@ -15108,13 +15108,13 @@ Partial Public NotInheritable Class StorageDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsValueNull() As Boolean
-            Return Me.IsNull(Me._attributeTable.GetFourthColumn())
+            Return Me.IsNull(Me._attributeTable.GetValueColumn())
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetValueNull()
-            Me(Me._attributeTable.GetFourthColumn()) = Global.System.Convert.DBNull
+            Me(Me._attributeTable.GetValueColumn()) = Global.System.Convert.DBNull
         End Sub
     End Class
     
@@ -15137,10 +15137,10 @@ Partial Public NotInheritable Class StorageDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property ItemType() As String
             Get
-                Return CType(Me(Me._attributeTypeTable.GetItemColumn()),String)
+                Return CType(Me(Me._attributeTypeTable.GetItemTypeColumn()),String)
             End Get
             Set
-                Me(Me._attributeTypeTable.GetItemColumn()) = value
+                Me(Me._attributeTypeTable.GetItemTypeColumn()) = value
             End Set
         End Property
         
@@ -15160,13 +15160,13 @@ Partial Public NotInheritable Class StorageDataSet
         Public Property DisplayInColumn() As String
             Get
                 Try 
-                    Return CType(Me(Me._attributeTypeTable.GetValueColumn()),String)
+                    Return CType(Me(Me._attributeTypeTable.GetDescriptionColumn()),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(StringTable.aap(618686575), e)
                 End Try
             End Get
             Set
-                Me(Me._attributeTypeTable.GetValueColumn()) = value
+                Me(Me._attributeTypeTable.GetDescriptionColumn()) = value
             End Set
         End Property
         
@@ -15177,11 +15177,11 @@ Partial Public NotInheritable Class StorageDataSet
                 If Me.IsToolTipNull Then
                     Return String.Empty
                 Else
-                    Return CType(Me(Me._attributeTypeTable.GetTypeColumn()),String)
+                    Return CType(Me(Me._attributeTypeTable.GetIdColumn()),String)
                 End If
             End Get
             Set
-                Me(Me._attributeTypeTable.GetTypeColumn()) = value
+                Me(Me._attributeTypeTable.GetIdColumn()) = value
             End Set
         End Property
         
@@ -15199,25 +15199,25 @@ Partial Public NotInheritable Class StorageDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsDisplayInColumnNull() As Boolean
-            Return Me.IsNull(Me._attributeTypeTable.GetValueColumn())
+            Return Me.IsNull(Me._attributeTypeTable.GetDescriptionColumn())
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetDisplayInColumnNull()
-            Me(Me._attributeTypeTable.GetValueColumn()) = Global.System.Convert.DBNull
+            Me(Me._attributeTypeTable.GetDescriptionColumn()) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsToolTipNull() As Boolean
-            Return Me.IsNull(Me._attributeTypeTable.GetTypeColumn())
+            Return Me.IsNull(Me._attributeTypeTable.GetIdColumn())
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetToolTipNull()
-            Me(Me._attributeTypeTable.GetTypeColumn()) = Global.System.Convert.DBNull
+            Me(Me._attributeTypeTable.GetIdColumn()) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -15478,13 +15478,13 @@ Partial Public NotInheritable Class StorageDataSet
         Public Property ChildID() As Integer
             Get
                 Try 
-                    Return CType(Me(Me._itemRelationshipTable.ItemTypeIdColumn()),Integer)
+                    Return CType(Me(Me._itemRelationshipTable.ChildIdColumn()),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(StringTable.aap(618687535), e)
                 End Try
             End Get
             Set
-                Me(Me._itemRelationshipTable.ItemTypeIdColumn()) = value
+                Me(Me._itemRelationshipTable.ChildIdColumn()) = value
             End Set
         End Property
         
@@ -15495,11 +15495,11 @@ Partial Public NotInheritable Class StorageDataSet
                 If Me.IsChildItemTypeNull Then
                     Return Nothing
                 Else
-                    Return CType(Me(Me._itemRelationshipTable.LabelColumn()),String)
+                    Return CType(Me(Me._itemRelationshipTable.RelationshipTypeColumn()),String)
                 End If
             End Get
             Set
-                Me(Me._itemRelationshipTable.LabelColumn()) = value
+                Me(Me._itemRelationshipTable.RelationshipTypeColumn()) = value
             End Set
         End Property
         
@@ -15539,25 +15539,25 @@ Partial Public NotInheritable Class StorageDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsChildIDNull() As Boolean
-            Return Me.IsNull(Me._itemRelationshipTable.ItemTypeIdColumn())
+            Return Me.IsNull(Me._itemRelationshipTable.ChildIdColumn())
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetChildIDNull()
-            Me(Me._itemRelationshipTable.ItemTypeIdColumn()) = Global.System.Convert.DBNull
+            Me(Me._itemRelationshipTable.ChildIdColumn()) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsChildItemTypeNull() As Boolean
-            Return Me.IsNull(Me._itemRelationshipTable.LabelColumn())
+            Return Me.IsNull(Me._itemRelationshipTable.RelationshipTypeColumn())
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetChildItemTypeNull()
-            Me(Me._itemRelationshipTable.LabelColumn()) = Global.System.Convert.DBNull
+            Me(Me._itemRelationshipTable.RelationshipTypeColumn()) = Global.System.Convert.DBNull
         End Sub
     End Class
     
@@ -15592,13 +15592,13 @@ Partial Public NotInheritable Class StorageDataSet
         Public Property Name() As String
             Get
                 Try 
-                    Return CType(Me(Me._itemTable.FirstTextColumn()),String)
+                    Return CType(Me(Me._itemTable.NameColumn()),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(StringTable.aap(618687872), e)
                 End Try
             End Get
             Set
-                Me(Me._itemTable.FirstTextColumn()) = value
+                Me(Me._itemTable.NameColumn()) = value
             End Set
         End Property
         
@@ -15607,13 +15607,13 @@ Partial Public NotInheritable Class StorageDataSet
         Public Property ItemType() As String
             Get
                 Try 
-                    Return CType(Me(Me._itemTable.SecondTextColumn()),String)
+                    Return CType(Me(Me._itemTable.ItemTypeColumn()),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(StringTable.aap(618687821), e)
                 End Try
             End Get
             Set
-                Me(Me._itemTable.SecondTextColumn()) = value
+                Me(Me._itemTable.ItemTypeColumn()) = value
             End Set
         End Property
         
@@ -15621,10 +15621,10 @@ Partial Public NotInheritable Class StorageDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property Archived() As Boolean
             Get
-                Return CType(Me(Me._itemTable.FlagColumn()),Boolean)
+                Return CType(Me(Me._itemTable.ArchivedColumn()),Boolean)
             End Get
             Set
-                Me(Me._itemTable.FlagColumn()) = value
+                Me(Me._itemTable.ArchivedColumn()) = value
             End Set
         End Property
         
@@ -15642,13 +15642,13 @@ Partial Public NotInheritable Class StorageDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsNameNull() As Boolean
-            Return Me.IsNull(Me._itemTable.FirstTextColumn())
+            Return Me.IsNull(Me._itemTable.NameColumn())
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetNameNull()
-            Me(Me._itemTable.FirstTextColumn()) = Global.System.Convert.DBNull
+            Me(Me._itemTable.NameColumn()) = Global.System.Convert.DBNull
         End Sub
     End Class
     
