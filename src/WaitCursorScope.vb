@@ -13,20 +13,20 @@ Friend NotInheritable Class WaitCursorScope
         targetForm = owner
         windowHandle = owner.Handle
         ' Redrawing stays paused until Dispose runs, so wrap the scope in Using.
-        WindowControl.acp(windowHandle, 11UI, New IntPtr(0), IntPtr.Zero)
+        WindowControl.SendMessage(windowHandle, 11UI, New IntPtr(0), IntPtr.Zero)
     End Sub
 
-    Protected Sub Dispose2(ByVal disposing As Boolean)
+    Protected Sub Dispose(ByVal disposing As Boolean)
         ' A second Dispose call does nothing.
         If Not disposed Then
-            WindowControl.acp(windowHandle, 11UI, New IntPtr(1), IntPtr.Zero)
+            WindowControl.SendMessage(windowHandle, 11UI, New IntPtr(1), IntPtr.Zero)
             targetForm.Cursor = Cursors.Default
         End If
         disposed = True
     End Sub
 
     Friend Sub Dispose() Implements IDisposable.Dispose
-        Dispose2(True)
+        Dispose(True)
         GC.SuppressFinalize(Me)
     End Sub
 End Class

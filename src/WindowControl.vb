@@ -14,7 +14,7 @@ Friend NotInheritable Class WindowControl
     End Sub
 
     <DllImport("user32.dll", EntryPoint:="SendMessage")>
-    Private Shared Function SendMessage(ByVal hWnd As IntPtr, ByVal msg As UInteger, ByVal wParam As IntPtr, ByVal lParam As IntPtr) As IntPtr
+    Private Shared Function SendMessageNative(ByVal hWnd As IntPtr, ByVal msg As UInteger, ByVal wParam As IntPtr, ByVal lParam As IntPtr) As IntPtr
     End Function
 
     <DllImport("user32.dll", EntryPoint:="ShowWindow")>
@@ -26,9 +26,9 @@ Friend NotInheritable Class WindowControl
     End Function
 
     ''' <summary>Sends a window message, for example WM_SETREDRAW (11).</summary>
-    Friend Shared Function acp(ByVal hWnd As IntPtr, ByVal msg As UInteger, ByVal wParam As IntPtr, ByVal lParam As IntPtr) As IntPtr
+    Friend Shared Function SendMessage(ByVal hWnd As IntPtr, ByVal msg As UInteger, ByVal wParam As IntPtr, ByVal lParam As IntPtr) As IntPtr
         If Not HasUser32() Then Return IntPtr.Zero
-        Return SendMessage(hWnd, msg, wParam, lParam)
+        Return SendMessageNative(hWnd, msg, wParam, lParam)
     End Function
 
     Friend Shared Function ShowWindow(ByVal hWnd As IntPtr, ByVal cmd As WindowCommand) As Boolean
