@@ -28,14 +28,6 @@ Friend NotInheritable Class ThumbnailGallery
         InitializeComponent()
     End Sub
 
-    Private Sub ThumbnailGallery_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
-        If Not Me.DesignMode AndAlso picturesList Is Nothing Then
-            ' A list set to Nothing before Load is replaced by an empty one, together with the map.
-            picturesList = New System.Collections.ObjectModel.Collection(Of PictureInfo)()
-            pictureMap = New Dictionary(Of PictureBox, PictureInfo)()
-        End If
-    End Sub
-
     Friend Property Images() As List(Of Image)
 
     Friend Property Pictures() As System.Collections.ObjectModel.Collection(Of PictureInfo)
