@@ -405,13 +405,14 @@ Public NotInheritable Class PhotoBrowser
     e.Graphics.DrawImage(Printphoto.GetImage(), r)
     e.Graphics.Dispose()
 
-    ' PrintIndex moves forward one entry per page. The job stops after the last photo in the
-    ' strip.
-    If NextPhotoIndex(PrintIndex + 1) = -1 Then
+    ' PrintIndex moves on to the next photo for the next page. The job stops after the last photo
+    ' in the strip.
+    Dim nextPhoto As Integer = NextPhotoIndex(PrintIndex + 1)
+    If nextPhoto = -1 Then
       e.HasMorePages = False
     Else
       e.HasMorePages = True
-      PrintIndex += 1
+      PrintIndex = nextPhoto
     End If
   End Sub
 
