@@ -32,6 +32,7 @@ Module BriteRenApp
                 Next
             Catch ex As Exception
             End Try
+            Return
         End If
         Application.EnableVisualStyles()
         Application.SetCompatibleTextRenderingDefault(False)
