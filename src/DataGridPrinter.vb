@@ -704,12 +704,9 @@ Friend NotInheritable Class DataGridPrinter
 
                 If .ShowDialog(owner) = System.Windows.Forms.DialogResult.OK Then
                     ' If the page settings were NOT specified, use printer page settings as defaults.
-                    ' Otherwise use margins of 40
                     If IsNothing(mPageSettings) Then
                         mDoc.PrinterSettings = .PrinterSettings
                         mDoc.DefaultPageSettings = .PrinterSettings.DefaultPageSettings
-                    Else
-                        mDoc.DefaultPageSettings.Margins = New Drawing.Printing.Margins(40, 40, 40, 40)
                     End If
 
                     ' Create new class to handle page printing
@@ -735,12 +732,9 @@ Friend NotInheritable Class DataGridPrinter
                 .AllowPrintToFile = True
 
                 ' If the page settings were NOT specified, use printer page settings as defaults.
-                ' Otherwise use margins of 40
                 If IsNothing(mPageSettings) Then
                     mDoc.PrinterSettings = .PrinterSettings
                     mDoc.DefaultPageSettings = .PrinterSettings.DefaultPageSettings
-                Else
-                    mDoc.DefaultPageSettings.Margins = New Drawing.Printing.Margins(40, 40, 40, 40)
                 End If
 
                 .UseEXDialog = True

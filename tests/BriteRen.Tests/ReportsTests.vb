@@ -180,17 +180,27 @@ Public Class ReportsTests
         Directory.CreateDirectory(output)
         Dim before As New HashSet(Of String)(Directory.GetFiles(output))
         AddTwoFirearms()
+        ' Margins chosen in page setup are printed with, and stay as chosen for the next job.
+        Dim settings As New Printing.PageSettings() With {.Margins = New Printing.Margins(100, 100, 100, 100)}
         Using driver As New DialogDriver(), main As FMain = OpenMain(driver)
             driver.Answer(Function(f) f.Text = "Print", Sub(f) TestEnvironment.Click(f, "OK"))
             main.printItem.PerformClick()
+            driver.Answer(Function(f) f.Text = "Print", Sub(f) TestEnvironment.Click(f, "OK"))
+            Using printer As New DataGridPrinter(main.dataGridView)
+                printer.SetPageSettings(settings)
+                printer.Print(main, Printing.PrintAction.PrintToPrinter)
+            End Using
             Assert.Equal(0, driver.Pending)
         End Using
+        Assert.Equal(100, settings.Margins.Left)
         Dim printed As Func(Of String()) = Function() Directory.GetFiles(output, "*.pdf").Where(Function(f) Not before.Contains(f) AndAlso New FileInfo(f).Length > 0).ToArray()
-        TestEnvironment.WaitFor(Function() printed().Length > 0, 30000)
+        TestEnvironment.WaitFor(Function() printed().Length > 1, 30000)
         Dim files As String() = printed()
-        Assert.Single(files)
-        Assert.StartsWith("%PDF", File.ReadAllText(files(0)))
-        File.Delete(files(0))
+        Assert.Equal(2, files.Length)
+        For Each f As String In files
+            Assert.StartsWith("%PDF", File.ReadAllText(f))
+            File.Delete(f)
+        Next
     End Sub
 
     <Fact>
