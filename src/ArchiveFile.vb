@@ -1,10 +1,11 @@
 Imports System.IO
+Imports System.IO.Compression
 Imports System.Text
 Imports ICSharpCode.SharpZipLib.Tar
 
 ''' <summary>
-''' The backup archive: a plain, uncompressed tar file (the ".tgz" name notwithstanding), which
-''' tar_cs.TarReader reads back in RestoreSettings. Entry names are stored exactly as given
+''' The backup archive: a gzip-compressed tar file, which RestoreSettings reads back through a
+''' GZipStream and tar_cs.TarReader. Entry names are stored exactly as given
 ''' (either separator), in UTF-8; names over 100 bytes get a GNU long-name entry.
 ''' </summary>
 Friend NotInheritable Class ArchiveFile
@@ -27,7 +28,7 @@ Friend NotInheritable Class ArchiveFile
         End Sub
     End Class
 
-    ' One 512-byte block per record, instead of SharpZipLib's 20: the file grows block by block
+    ' One 512-byte block per record, instead of SharpZipLib's 20: less is held back while writing
     ' (see GetCurrentSize), and after a header is read the file position is at the entry's data.
     Private Const BlockFactor As Integer = 1
 
@@ -46,11 +47,17 @@ Friend NotInheritable Class ArchiveFile
     ''' </summary>
     Friend Shared Function Create(ByVal path As String, ByVal s As String) As ArchiveFile
         Dim file As New FileStream(path, FileMode.Create, FileAccess.Write)
-        Return New ArchiveFile(file, New TarOutputStream(file, BlockFactor, Encoding.UTF8))
+        Return New ArchiveFile(file, New TarOutputStream(New GZipStream(file, CompressionMode.Compress), BlockFactor, Encoding.UTF8))
     End Function
 
     Friend Shared Function Open(ByVal path As String, ByVal access As FileAccess) As ArchiveFile
-        Return New ArchiveFile(New FileStream(path, FileMode.Open, access, FileShare.Read), Nothing)
+        ' The tar is unpacked to a temporary file, deleted when it is closed, so that entries can
+        ' be read at their offsets.
+        Dim tar As New FileStream(System.IO.Path.GetTempFileName(), FileMode.Create, FileAccess.ReadWrite, FileShare.None, 4096, FileOptions.DeleteOnClose)
+        Using gzip As New GZipStream(New FileStream(path, FileMode.Open, access, FileShare.Read), CompressionMode.Decompress)
+            gzip.CopyTo(tar)
+        End Using
+        Return New ArchiveFile(tar, Nothing)
     End Function
 
     ''' <summary>
@@ -70,12 +77,12 @@ Friend NotInheritable Class ArchiveFile
     End Sub
 
     ''' <summary>
-    ''' Size of the archive with the entries written so far, without the 1024-byte end marker that
-    ''' Dispose adds.
+    ''' About the size of the archive with the entries written so far: the compressed bytes in the
+    ''' file and one block, without the end marker that Dispose adds.
     ''' </summary>
     Friend Function GetCurrentSize() As Long
-        ' SharpZipLib sends a record (here one block) to the file only when the next one starts,
-        ' so once an entry is written its last block is still held in memory.
+        ' SharpZipLib passes a record (here one block) on only when the next one starts, and the
+        ' compressor holds some data back, so the file lags a little behind the entries written.
         If Not hasEntries Then
             Return 0
         End If

@@ -224,7 +224,7 @@ Public Class FBackupRestore
          Me.ProgressBar1.Maximum = 0
 
          Using gzipReader As GZipStream = New GZipStream(inputStream, CompressionMode.Decompress)
-            Dim reader As New TarReader(inputStream)
+            Dim reader As New TarReader(gzipReader)
             Do While reader.MoveNext(True)
                Me.ProgressBar1.Maximum += 1
 
@@ -242,7 +242,7 @@ Public Class FBackupRestore
       Next
       Using inputStream As System.IO.FileStream = System.IO.File.OpenRead(Me.OpenFileDialog1.FileName)
          Using gzipReader As GZipStream = New GZipStream(inputStream, CompressionMode.Decompress)
-            Dim reader As New TarReader(inputStream)
+            Dim reader As New TarReader(gzipReader)
             Me.Label1.Text = String.Format(CultureInfo.CurrentCulture, _
                                            text, _
                                            "Unpacking")
