@@ -259,7 +259,9 @@ Public Class FBackupRestore
                ' Skipped entries are still read into Stream.Null so the reader moves past their
                ' data to the next header.
                If IsRelativeEntryName(reader.FileInfo.FileName) Then
-                  reader.Read(Globals.Storage.CreateFileStream(reader.FileInfo.FileName))
+                  Using outputStream As System.IO.FileStream = Globals.Storage.CreateFileStream(reader.FileInfo.FileName)
+                     reader.Read(outputStream)
+                  End Using
                Else
                   reader.Read(System.IO.Stream.Null)
                End If

@@ -43,14 +43,10 @@ Namespace Global.tar_cs
         End Property
 
         ''' <summary>
-        ''' Copies the current entry's data to dest, then closes dest.
+        ''' Copies the current entry's data to dest. dest is not closed.
         ''' </summary>
         Public Function Read(ByVal dest As Stream) As ITarHeader
-            Try
-                tarInput.CopyEntryContents(dest)
-            Finally
-                dest.Close()
-            End Try
+            tarInput.CopyEntryContents(dest)
             Return current
         End Function
 
